@@ -1,0 +1,16 @@
+Public Structure AttProcessDataClass
+    Implements IEquatable(Of AttProcessDataClass)
+
+    Public paycode As String
+    Public GrpId As String
+    Public ISROUNDTHECLOCKWORK As String
+
+    ''' <summary>
+    ''' Records match only when all three fields are equal, compared ordinally and
+    ''' case-sensitively.
+    ''' </summary>
+    Public Overloads Function Equals(ByVal other As AttProcessDataClass) As Boolean Implements IEquatable(Of AttProcessDataClass).Equals
+        Return paycode.Equals(other.paycode) AndAlso GrpId.Equals(other.GrpId) AndAlso ISROUNDTHECLOCKWORK.Equals(other.ISROUNDTHECLOCKWORK)
+    End Function
+
+End Structure

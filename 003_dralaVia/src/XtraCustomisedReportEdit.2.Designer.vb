@@ -1,0 +1,61 @@
+Partial Class XtraCustomisedReportEdit
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SidePanel1 As DevExpress.XtraEditors.SidePanel
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckOS As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckOT As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckShiftEnd As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckShiftStart As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckShift As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEarlyDeparture As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckIN1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckLate As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckOut1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckHourWorked As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckIN2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckStatus As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckOut2 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckEmpPay As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEmpGrp As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEmpName As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckCat As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckUserNo As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckGrade As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckCompany As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckDept As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckLocation As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckGender As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckDoj As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckDes As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckGName As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents TextPayCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextPayPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextGenPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextGenCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextDojPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextDojCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextDesPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextDesCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextGNamePos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextGNameCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEmpGrpPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEmpGrpCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextCatPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextCatCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextGradPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextGradeCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextDeptPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextDeptCap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextLocPos As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextLocCap As DevExpress.XtraEditors.TextEdit
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class XtraMasterDashBoard
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents TimerShowClock As System.Windows.Forms.Timer
+    Friend WithEvents TimerReportEmail As System.Windows.Forms.Timer
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents ToastNotificationsManager1 As DevExpress.XtraBars.ToastNotifications.ToastNotificationsManager
+    Friend WithEvents TimerDataProcess As System.Windows.Forms.Timer
+    Friend WithEvents TimerSMS As System.Windows.Forms.Timer
+    Friend WithEvents TimerCloud As System.Windows.Forms.Timer
+    Friend WithEvents TimerAutoDownload As System.Windows.Forms.Timer
+    Friend WithEvents TimerAutpBK As System.Windows.Forms.Timer
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl3 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarManager2 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents BarButtonHome As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemDevice As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl2 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl4 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarButtonItemLogs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemUser As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemReal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemMaster As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemComp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemLocation As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemDept As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemShift As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemGrade As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemEmpGrp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemBank As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemDisp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemCat As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemEmp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemTrans As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemManual As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemDataMaint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemHoliday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItemLeaveMgmt As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItemLMaster As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItemlAcc As DevExpress.XtraBars.BarButtonItem
+End Class

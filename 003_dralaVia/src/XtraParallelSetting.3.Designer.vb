@@ -1,0 +1,4 @@
+Partial Class XtraParallelSetting
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class XtraTimeOfficePolicyNew
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,33 @@
+Imports DevExpress.XtraBars.Navigation
+
+Public Class XtraVisitorMenu
+    Private Sub XtraVisitorMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        NavigationPane1.Width = NavigationPane1.Parent.Width
+        NavigationPage1.Width = NavigationPage1.Parent.Width
+        Me.Width = Me.Parent.Width
+        Me.Height = Me.Parent.Height
+        Common.NavHeight = NavigationPage1.Height
+        Common.NavWidth = NavigationPage1.Width
+    End Sub
+
+    Private Sub NavigationPane1_SelectedPageIndexChanged(sender As Object, e As EventArgs) Handles NavigationPane1.SelectedPageIndexChanged
+        ' Index 0 is NavigationPage1 because it comes first in Pages, even though it is the last
+        ' control added.
+        If NavigationPane1.SelectedPageIndex = 0 Then
+            NavigationPage1.Controls.Clear()
+            Dim controlToLoad1 As UserControl = New XtraVisitorEntry
+            controlToLoad1.Dock = DockStyle.Fill
+            NavigationPage1.Controls.Add(controlToLoad1)
+            controlToLoad1.Show()
+        End If
+        ' This is also keyed to index 0, so the history view is rebuilt only on returning to
+        ' entry, not when its own page is selected.
+        If NavigationPane1.SelectedPageIndex = 0 Then
+            NavigationPage2.Controls.Clear()
+            Dim controlToLoad2 As UserControl = New XtraVisitorGrid
+            controlToLoad2.Dock = DockStyle.Fill
+            NavigationPage2.Controls.Add(controlToLoad2)
+            controlToLoad2.Show()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,9 @@
+namespace HttpServer.Model
+{
+    /// <summary>
+    /// 读取设备密钥
+    /// </summary>
+    public class TaskDeviceReadSecretKeyClass : TaskInfoClass
+    {
+    }
+}

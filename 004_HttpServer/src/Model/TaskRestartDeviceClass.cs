@@ -1,0 +1,13 @@
+using UniversalOfflineSDK;
+using static UniversalOfflineSDK.UniversalOfflineSDK;
+
+namespace HttpServer.Model
+{
+    /// <summary>
+    /// 重启机器
+    /// </summary>
+    public class TaskRestartDeviceClass: TaskInfoClass
+    {
+
+    }
+}
