@@ -246,14 +246,11 @@ namespace AlraTo.UMXClient
 
                 ConfigOperations configOperations = new ConfigOperations(_emaLockingConnection);
                 // The device is told about the upgrade first, and the worker then streams the
-                // file. The worker is built once and reused, so its Filename and Forceupgrade keep
-                // the values from the first call.
+                // file. The worker is built once and reused.
                 configOperations.UploadFW(forceUpdate);
                 if (_uploadThread == null)
                 {
                     _uploadThread = new UploadThread(new ConfigOperations(_emaLockingConnection));
-                    _uploadThread.Filename = filename;
-                    _uploadThread.Forceupgrade = forceUpdate;
                     _uploadThread.WorkerSupportsCancellation = true;
                     _uploadThread.RunWorkerCompleted += new RunWorkerCompletedEventHandler(_uploadThread_RunWorkerCompleted);
                     _uploadThread.ProgressStatusEvent += new UploadThread.ProgressStatusEventHandler(_uploadThread_ProgressStatusEvent);
@@ -261,7 +258,12 @@ namespace AlraTo.UMXClient
                     _uploadThread.TimeOutEvent += new UploadThread.TimeOutEventHandler(_uploadThread_TimeOutEvent);
                 }
                 // RunWorkerAsync throws InvalidOperationException if the previous upload is still
-                // busy.
+                // busy; a busy worker keeps its file and flag.
+                if (!_uploadThread.IsBusy)
+                {
+                    _uploadThread.Filename = filename;
+                    _uploadThread.Forceupgrade = forceUpdate;
+                }
                 _uploadThread.RunWorkerAsync();
             }
         }

@@ -30,7 +30,7 @@ namespace AlraTo.UMXClient {
             webHttpBinding.ReaderQuotas.MaxStringContentLength = 20000000;
             webHttpBinding.UseDefaultWebProxy = false;
 
-            if (_ipAddress[this._ipAddress.Length - 5] != ':') {
+            if (this._ipAddress.IndexOf(':') < 0) {
                 this._ipAddress += ":9980";
             }
             

@@ -18,6 +18,7 @@ namespace AlraTo.UMXClient {
     [ServiceContract]
     interface IUMXClient {
         [WebGet(UriTemplate="/1.0/version", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         VersionResponse GetVersion();
 
         /// <summary>
@@ -25,9 +26,11 @@ namespace AlraTo.UMXClient {
         /// holds it. Swapping the verbs would turn a polite request into a takeover.
         /// </summary>
         [WebInvoke(Method="POST", UriTemplate="/1.0/lock", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         LockResponse TryLock();
 
         [WebInvoke(Method="PUT", UriTemplate="/1.0/lock", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         LockResponse StealLock();
 
         /// <summary>
@@ -35,6 +38,7 @@ namespace AlraTo.UMXClient {
         /// must be the exact UID returned by the lock call.
         /// </summary>
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/lock/{lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void Unlock(string lockUID);
 
         /// <summary>
@@ -42,12 +46,15 @@ namespace AlraTo.UMXClient {
         /// rather than the query string.
         /// </summary>
         [WebInvoke(Method="POST", UriTemplate="/1.0/heartbeat", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void HeartBeat(string lockUID);
 
         [WebGet(UriTemplate="/1.0/config/curDoorStatus?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CurDoorStatusResponse CurDoorStatus(string lockUID);
 
         [WebGet(UriTemplate="/1.0/config/door-status?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         DoorStatusResponse GetDoorStatus(string lockUID);
 
         /// <summary>
@@ -55,6 +62,7 @@ namespace AlraTo.UMXClient {
         /// exactly. A bool goes out as true or false and the int as decimal text.
         /// </summary>
         [WebInvoke(Method="PUT", UriTemplate="/1.0/config/relay?lock_uid={lockUID}&forced={forced}&duration={duration}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void Relay(string lockUID, bool forced, int duration);
 
         /// <summary>
@@ -62,15 +70,19 @@ namespace AlraTo.UMXClient {
         /// characters would change the route.
         /// </summary>
         [WebGet(UriTemplate="/1.0/config/{title}/{type}?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         ConfigData GetConfig(string lockUID, string title, string type);
 
         [WebInvoke(Method="PUT", UriTemplate="/1.0/config/{title}/{type}?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void SetConfig(string lockUID, string title, string type, ConfigData configData);
 
         [WebGet(UriTemplate = "/1.0/camera?lock_uid={lockUID}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         CameraConfiguration GetCameraData(string lockUID);
 
         [WebInvoke(Method = "PUT", UriTemplate = "/1.0/camera?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void UpdateCameraData(string lockUID, CameraConfiguration cameraConfiguration);
 
         /// <summary>
@@ -78,33 +90,42 @@ namespace AlraTo.UMXClient {
         /// one returns a control response.
         /// </summary>
         [WebInvoke(Method = "POST", UriTemplate = "/1.0/camera?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CameraControlResponse SetMode(string lockUID, CameraConfiguration cameraConfiguration);
 
         [WebGet(UriTemplate = "/1.0/neoface?lock_uid={lockUID}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         UMXControlResponse GetCameraTestData(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/control/card/start?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void StartReadCard(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/control/card/stop?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void StopReadCard(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/control/apb/clearall?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void ClearAPBStatusAll(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/control/apb/clear/{id}?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void ClearAPBStatus(string lockUID, string id);
 
         /// <summary>
         /// WebInvoke with GET behaves like WebGet, so nothing can be sent in a body here.
         /// </summary>
         [WebInvoke(Method="GET", UriTemplate="/1.0/control/card/data?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CardData GetCardData(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/control?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void RequestSetControl(string lockUID, ControlData data);
 
         [WebInvoke(Method = "POST", UriTemplate = "/1.0/camera/control/start?lock_uid={lockUID}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         CameraControlResponse StartCamera(string lockUID);
 
         /// <summary>
@@ -124,27 +145,34 @@ namespace AlraTo.UMXClient {
         CameraControlResponse MatchTemplate(string lockUID, string seqUID, SubjectData subjectData);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/camera/control/start_face?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CameraControlResponse StartFaceCamera(string lockUID, FaceData bigOffFaceData);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/camera/control/poweroff?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void PowerOff(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/camera/control/reboot?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void Reboot(string lockUID);
 
         /// <summary>
         /// The date is a path segment, so its text format must not contain a slash.
         /// </summary>
         [WebInvoke(Method="POST", UriTemplate="/1.0/camera/control/setDeviceTime/{date}?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void SetDeviceTime(string lockUID, string date);
 
         [WebInvoke(Method = "POST", UriTemplate = "/1.0/camera/control/stop?lock_uid={lockUID}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         CameraControlResponse StopCamera(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/camera/control/wide?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CameraControlResponse CaptureWideViewImage(string lockUID);
 
         [WebInvoke(Method="GET", UriTemplate="/1.0/camera/control?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CameraControlResponse GetCameraControlStatus(string lockUID);
 
         /// <summary>
@@ -152,45 +180,58 @@ namespace AlraTo.UMXClient {
         /// the device.
         /// </summary>
         [WebGet(UriTemplate="/1.0/biometric-data/ver1?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<BiometricData> GetBiometricDataVer1(string lockUID);
 
         [WebGet(UriTemplate="/1.0/biometric-data?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<BiometricData> GetBiometricData(string lockUID);
 
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/biometric-data/{id}?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteBiometricData(string lockUID, string id);
 
         [WebGet(UriTemplate="/1.0/preview?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         PreviewResponse GetPreviewData(string lockUID);
 
         [WebGet(UriTemplate="/1.0/preview/selected-face?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         SelectedFacePreviewResponse GetSelectedFacePreviewData(string lockUID);
 
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/preview/selected-face?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteAllSelectedFacePreviewData(string lockUID);
 
         [WebInvoke(Method="PUT", UriTemplate="/1.0/biometric-data/save-8bmp?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void SaveBMP8ImageToDevice(string lockUID, ImageToSaveData imageToSaveData);
 
         [WebInvoke(Method="PUT", UriTemplate="/1.0/biometric-data/save-24bmp?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void SaveBMP24ImageToDevice(string lockUID, ImageToSaveData imageToSaveData);
 
         /// <summary>
         /// The filename rides in the query string while the file content goes as the JSON body.
         /// </summary>
         [WebInvoke(Method="PUT", UriTemplate="/1.0/biometric-data/save-file?lock_uid={lockUID}&filename={filename}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void SaveFileToDevice(string lockUID, string filename, FileData file);
 
         [WebInvoke(Method="GET", UriTemplate="/1.0/biometric-data/load-file?lock_uid={lockUID}&filename={filename}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         FileData LoadFileFromDevice(string lockUID, string filename);
 
         [WebGet(UriTemplate="/1.0/match-data?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<MatchData> GetMatchData(string lockUID);
 
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/match-data/{id}?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteMatchData(string lockUID, string id);
 
         [WebInvoke(Method = "POST", UriTemplate = "/1.0/user-info?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void AddUserInfo(string lockUID, UserInfoData userInfoData);
 
         /// <summary>
@@ -198,6 +239,7 @@ namespace AlraTo.UMXClient {
         /// explicitly under its own operation name.
         /// </summary>
         [WebGet(UriTemplate = "/1.0/user-info?lock_uid={lockUID}&page={page}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<UserInfoData> GetAllUserInfo(string lockUID, int page);
 
         [WebGet( UriTemplate = "/1.0/user-info?lock_uid={lockUID}&page={page}&page_size={pageSize}", ResponseFormat = WebMessageFormat.Json )]
@@ -213,15 +255,19 @@ namespace AlraTo.UMXClient {
         UserInfoData GetUserInfoByCard(string lockUID, string card);
 
         [WebInvoke(Method = "DELETE", UriTemplate = "/1.0/user-info/uuid/{uuid}?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteUserInfoByUUID(string lockUID, string uuid);
 
         [WebInvoke(Method = "PUT", UriTemplate = "/1.0/user-info/uuid/{uuid}?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void UpdateUserInfoByUUID(string lockUID, string uuid, UserInfoData userInfo);
 
         [WebInvoke(Method = "POST", UriTemplate = "/1.0/faces?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void AddFace(string lockUID, FaceData faceData);
 
         [WebGet(UriTemplate = "/1.0/faces?lock_uid={lockUID}&page={page}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<FaceData> GetFaces(string lockUID, int page);
 
         [WebGet( UriTemplate = "/1.0/faces?lock_uid={lockUID}&page={page}&page_size={pageSize}", ResponseFormat = WebMessageFormat.Json )]
@@ -240,21 +286,26 @@ namespace AlraTo.UMXClient {
         /// subId is a query value, while id is a path segment.
         /// </summary>
         [WebGet(UriTemplate = "/1.0/faces/subId/{id}?lock_uid={lockUID}&subId={subId}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         FaceData GetFace(string lockUID, string id, int subId);
 
         [WebInvoke(Method = "DELETE", UriTemplate = "/1.0/faces/{id}?lock_uid={lockUID}&subId={subId}")]
+        [OperationContract]
         void DeleteFace(string lockUID, string id, int subId);
 
         [WebInvoke(Method = "PUT", UriTemplate = "/1.0/faces/{id}?lock_uid={lockUID}&subId={subId}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void UpdateFace(string lockUID, string id, int subId, FaceData faceData);
 
         /// <summary>
         /// RequestFormat has no effect on a GET with no body parameter.
         /// </summary>
         [WebGet(UriTemplate="/1.0/subjects/record-version?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         SubjectRecordVersionData GetSubjectRecordVersion(string lockUID);
 
         [WebGet(UriTemplate="/1.0/subjects/user/list?lock_uid={lockUID}&page={page}&page_size={pageSize}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<UserSimpleData> GetUserList(string lockUID, int page, int pageSize);
 
         /// <summary>
@@ -262,15 +313,19 @@ namespace AlraTo.UMXClient {
         /// UUID found.
         /// </summary>
         [WebInvoke(Method="PUT", UriTemplate="/1.0/subjects/is-exist/template?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         DupUUIDResponse IsExistTemplate(string lockUID, SubjectData subjectData);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/subjects/vacuum?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void VacuumService(string lockUID);
 
         [WebInvoke(Method = "POST", UriTemplate = "/1.0/subjects?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void AddSubject(string lockUID, SubjectData subjectData);
 
         [WebGet(UriTemplate = "/1.0/subjects?lock_uid={lockUID}&page={page}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<SubjectData> GetSubjects(string lockUID, int page);
 
         [WebGet(UriTemplate = "/1.0/subjects?lock_uid={lockUID}&page={page}&page_size={pageSize}", ResponseFormat = WebMessageFormat.Json)]
@@ -278,18 +333,23 @@ namespace AlraTo.UMXClient {
         CommonCollectionResponse<SubjectData> GetSubjects(string lockUID, int page, int pageSize);
 
         [WebGet(UriTemplate = "/1.0/subjects/{id}?lock_uid={lockUID}", ResponseFormat = WebMessageFormat.Json)]
+        [OperationContract]
         SubjectData GetSubject(string lockUID, string id);
 
         [WebInvoke(Method = "DELETE", UriTemplate = "/1.0/subjects/{id}?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteSubject(string lockUID, string id);
 
         [WebInvoke(Method = "PUT", UriTemplate = "/1.0/subjects/{id}?lock_uid={lockUID}", RequestFormat = WebMessageFormat.Json)]
+        [OperationContract]
         void UpdateSubject(string lockUID, string id, SubjectData subjectData);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/logs/vacuum?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void VacuumServiceLog(string lockUID);
 
         [WebGet(UriTemplate="/1.0/logs?lock_uid={lockUID}&page={page}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<LogEntry> GetLogs(string lockUID, int page);
 
         /// <summary>
@@ -297,6 +357,7 @@ namespace AlraTo.UMXClient {
         /// parameters.
         /// </summary>
         [WebGet(UriTemplate="/1.0/logs/from/to?lock_uid={lockUID}&page={page}&min={fromId}&max={toId}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<LogEntry> GetLogsFromTo(string lockUID, int page, int fromId, int toId);
 
         /// <summary>
@@ -304,24 +365,30 @@ namespace AlraTo.UMXClient {
         /// pageSize entries.
         /// </summary>
         [WebGet(UriTemplate="/1.0/logs?lock_uid={lockUID}&page=1&page_size={pageSize}&order=desc", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         CommonCollectionResponse<LogEntry> GetLatestLogs(string lockUID, int pageSize);
 
         /// <summary>
         /// Deletes the whole range between min and max in one call.
         /// </summary>
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/logs?lock_uid={lockUID}&min={fromId}&max={toId}")]
+        [OperationContract]
         void DeleteLog(string lockUID, int fromId, int toId);
 
         [WebGet(UriTemplate="/1.0/logs/{id}?lock_uid={lockUID}", ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         LogEntry GetLog(string lockUID, string id);
 
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/logs/{id}?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteLogById(string lockUID, string id);
 
         [WebInvoke(Method="DELETE", UriTemplate="/1.0/logs/db?lock_uid={lockUID}")]
+        [OperationContract]
         void DeleteServiceLogDB(string lockUID);
 
         [WebInvoke(Method="POST", UriTemplate="/1.0/update/start?lock_uid={lockUID}")]
+        [OperationContract]
         void StartUpdateFW(string lockUID);
 
         /// <summary>
@@ -330,6 +397,7 @@ namespace AlraTo.UMXClient {
         /// body.
         /// </summary>
         [WebInvoke(Method="POST", UriTemplate="/1.0/update/continuos/{size}?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void SendDataForUpdateFW(string lockUID, string size, string data);
 
         /// <summary>
@@ -337,6 +405,7 @@ namespace AlraTo.UMXClient {
         /// of the upload.
         /// </summary>
         [WebInvoke(Method="POST", UriTemplate="/1.0/update/done/{size}/{totalSize}?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         FileData SendLastDataForUpdateFW(string lockUID, string size, string totalSize, string data);
 
         /// <summary>
@@ -344,12 +413,15 @@ namespace AlraTo.UMXClient {
         /// select normal versus forced update.
         /// </summary>
         [WebInvoke(Method="PUT", UriTemplate="/1.0/update/start?lock_uid={lockUID}")]
+        [OperationContract]
         void StartForceUpdateFW(string lockUID);
 
         [WebInvoke(Method="PUT", UriTemplate="/1.0/update/continuos/{size}?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json)]
+        [OperationContract]
         void SendDataForForceUpdateFW(string lockUID, string size, string data);
 
         [WebInvoke(Method="PUT", UriTemplate="/1.0/update/done/{size}/{totalSize}?lock_uid={lockUID}", RequestFormat=WebMessageFormat.Json, ResponseFormat=WebMessageFormat.Json)]
+        [OperationContract]
         FileData SendLastDataForForceUpdateFW(string lockUID, string size, string totalSize, string data);
     }
 

@@ -3,7 +3,7 @@ using Newtonsoft.Json;
 using System;
 using System.Net;
 using System.Net.Sockets;
-using SXlB0w9lvwnad43L1w;
+using Multicast;
 using NetworkConfig;
 using UniversalOfflineSDK.Model;
 

@@ -232,10 +232,8 @@ namespace AlraTo.UMXClient.Operations
             faceData.FaceRoll = face.FaceRoll;
             faceData.FaceScore = face.FaceScore;
             if (face.EnrolFaceFeature != null
-                && face.EnrolFaceFeature != null )
+                && face.EnrolFaceFeature.FaceFeature != null )
             {
-                // If EnrolFaceFeature is set but its FaceFeature array is null,
-                // Convert.ToBase64String throws ArgumentNullException.
                 faceData.FaceFeature = Convert.ToBase64String(face.EnrolFaceFeature.FaceFeature);
             }
             return faceData;

@@ -212,11 +212,9 @@ namespace AlraTo.UMXClient.Operations
                 // inside the body.
                 _emaLockingConnection.Client.UpdateFace(_emaLockingConnection.Lock, face.FaceUID, face.SubId, ConvertFace(face));
             }
-            catch (ProtocolException e)
+            catch (EndpointNotFoundException e)
             {
-                // Unlike GetFace and DeleteFace, "not found" is detected here on a
-                // ProtocolException message rather than on an EndpointNotFoundException.
-                if (e.Message.Contains("404"))
+                if (e.InnerException != null && e.InnerException.Message.Contains("404"))
                 {
                     throw new ArgumentException("Face " + face.FaceUID + " does not exist");
                 }
@@ -249,7 +247,7 @@ namespace AlraTo.UMXClient.Operations
             faceData.FaceScore = face.FaceScore;
             faceData.FaceLEDState = face.FaceLEDState;
             if (face.EnrolFaceFeature != null
-                && face.EnrolFaceFeature != null )
+                && face.EnrolFaceFeature.FaceFeature != null )
             {
                 faceData.FaceFeature = Convert.ToBase64String(face.EnrolFaceFeature.FaceFeature);
             }

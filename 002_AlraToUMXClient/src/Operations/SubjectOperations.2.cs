@@ -246,11 +246,9 @@ namespace AlraTo.UMXClient.Operations
 				// The subject UID is sent both as the key and inside the body.
 				_emaLockingConnection.Client.UpdateSubject(_emaLockingConnection.Lock, subject.SubjectUID, ConvertSubject(subject));
 			}
-			catch (System.ServiceModel.ProtocolException ex)
+			catch (System.ServiceModel.EndpointNotFoundException ex)
 			{
-				// UpdateSubject looks for 404 in the ProtocolException message, while Get and
-				// Delete look in the EndpointNotFoundException inner message.
-				if (ex.Message.Contains("404"))
+				if (ex.InnerException.Message.Contains("404"))
 				{
 					throw new ArgumentException("Subject " + subject.SubjectUID + " does not exist");
 				}

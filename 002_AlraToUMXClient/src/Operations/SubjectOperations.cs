@@ -171,14 +171,13 @@ namespace AlraTo.UMXClient.Operations
 
         /// <summary>
         /// The uuid in the URL comes from the record itself, so it is also the key being updated.
-        /// Unlike the getters, 404 here arrives as ProtocolException.
         /// </summary>
         public void UpdateUserInfoByUUID(UserInfo userInfo) {
             CheckConnection();
             try{
                 this._emaLockingConnection.Client.UpdateUserInfoByUUID(this._emaLockingConnection.Lock, userInfo.UUID, ConvertUserInfo(userInfo));
-            } catch (System.ServiceModel.ProtocolException e) {
-                if (e.Message.Contains("404"))
+            } catch (System.ServiceModel.EndpointNotFoundException e) {
+                if (e.InnerException.Message.Contains("404"))
                 {
                     throw new ArgumentException("UserInfo uuid " + userInfo.UUID + " does not exist");
                 }

@@ -30,7 +30,7 @@ namespace HttpServer.Controller
                 GetTaskInfoClass ti = JsonConvert.DeserializeObject<GetTaskInfoClass>(json);
                 GlobalAction.ShowMsg?.Invoke(json, "请求任务数据");
 
-                var td = GlobalAction.TaskList.FirstOrDefault(a => !a.Result);
+                var td = GlobalAction.TaskList.FirstOrDefault(a => !a.Result) ?? new TaskInfoData { JsonStr = JsonConvert.SerializeObject(new ResponseClass()) };
                 GlobalAction.ShowMsg?.Invoke(td.JsonStr, "请求任务数据回复");
                 ret = td.JsonStr;
                 isok = true;

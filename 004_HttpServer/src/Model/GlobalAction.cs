@@ -25,7 +25,7 @@ namespace HttpServer.Model
         /// <summary>
         /// 任务列表 入列
         /// </summary>
-        private static void AppToTaskList<T>(string taskNo,T data) where T :class
+        public static void AppToTaskList<T>(string taskNo,T data) where T :class
         {
             // The payload is stored as serialized JSON text, so later edits to the passed object
             // do not reach the queued task.

@@ -120,8 +120,8 @@ namespace HttpServer.Model
     }
 
     /// <summary>
-    /// result is kept as raw text so that each interface can return its own JSON shape, to be
-    /// parsed according to the task.
+    /// result is kept as the JSON the device sends (text or object) so that each interface can
+    /// return its own shape, to be parsed according to the task.
     /// </summary>
     public class TaskResultData
     {
@@ -138,6 +138,6 @@ namespace HttpServer.Model
         /// <summary>
         /// 记录 【此处的返回数据类型根据接口名称决定】
         /// </summary>
-        public string result { get; set; }
+        public object result { get; set; }
     }
 }

@@ -1,5 +1,4 @@
 using UniversalOfflineSDK;
-using static UniversalOfflineSDK.UniversalOfflineSDK;
 
 namespace HttpServer.Model
 {

@@ -1,0 +1,72 @@
+using System.Collections.Generic;
+using System.Net.Http;
+using System.Text;
+using System.Text.RegularExpressions;
+using HttpServer.Model;
+using Owin;
+using Xunit;
+
+public class RouteTests
+{
+    class App : IAppBuilder { public HttpMessageHandler Handler; public void Use(HttpMessageHandler h) => Handler = h; }
+
+    readonly List<string> shown = new List<string>();
+    readonly HttpClient client;
+
+    public RouteTests()
+    {
+        GlobalAction.OnlineDev.Clear();
+        GlobalAction.TaskList.Clear();
+        GlobalAction.ShowMsg = (text, caption) => shown.Add(caption + "|" + Regex.Replace(text, @"\s", ""));
+        var app = new App();
+        new global::HttpServer.Startup().Configuration(app);
+        client = new HttpClient(app.Handler);
+    }
+
+    string Post(string route, string body, int status = 200)
+    {
+        var r = client.PostAsync("http://localhost/api/" + route, new StringContent(body, Encoding.UTF8, "application/json")).Result;
+        Assert.Equal(status, (int)r.StatusCode);
+        return r.Content.ReadAsStringAsync().Result;
+    }
+
+    [Fact]
+    public void HeartBeatShowsNewDeviceOnce()
+    {
+        const string hb = "{\"deviceKey\":\"D1\",\"ip\":\"10.0.0.5\",\"version\":\"1.0\"}";
+        Assert.Equal("{\"result\":false}", Post("DevHeartBeat", hb));
+        Assert.Equal("{\"result\":false}", Post("DevHeartBeat", hb));
+        Assert.Equal(new[] { "设备上线|10.0.0.5_D1_1.0" }, shown);
+        Assert.Equal(new[] { "D1" }, GlobalAction.OnlineDev);
+    }
+
+    [Theory]
+    [InlineData("\"ok\"")]
+    [InlineData("{\"code\":0}")]
+    public void TaskFetchedAndMarkedDone(string result)
+    {
+        GlobalAction.AppToTaskList("T1", new TaskRestartDeviceClass { taskNo = "T1", interfaceName = "restartDevice" });
+        Assert.Equal("{\"result\":true}", Post("DevHeartBeat", "{\"deviceKey\":\"D1\"}"));
+        Assert.Equal("{\"taskNo\":\"T1\",\"interfaceName\":\"restartDevice\",\"result\":true}", Post("TaskInfo", "{\"deviceKey\":\"D1\"}"));
+        Assert.Equal("{\"result\":false}", Post("TaskResult", "{\"deviceKey\":\"D1\",\"taskNo\":\"T1\",\"result\":" + result + "}"));
+        Assert.True(GlobalAction.TaskList[0].Result);
+    }
+
+    [Fact]
+    public void TaskInfoWithNoTaskAnswersResultFalse() =>
+        Assert.Equal("{\"result\":false}", Post("TaskInfo", "{\"deviceKey\":\"D1\"}"));
+
+    [Theory]
+    [InlineData("SetIdentify", "识别记录上报")]
+    [InlineData("ImgRegCallback", "注册照片记录上报")]
+    [InlineData("QRCode", "二维码回调")]
+    public void CallbackReachesShowMsg(string route, string caption)
+    {
+        Assert.Equal("{\"result\":1,\"success\":true}", Post(route, "{\"personId\":\"7\"}"));
+        Assert.Equal(caption + "|{\"personId\":\"7\"}", shown[0]);
+    }
+
+    [Fact]
+    public void BodyNotJsonIsRefused() =>
+        Assert.Contains("\"code\":-1", Post("DevHeartBeat", "not json", 403));
+}
