@@ -71,7 +71,7 @@ namespace Multicast
                     byte[] buffer = client.Receive(ref point);
                     PacketHeader packageinfo = PacketBuilder.ParseHeader(buffer);
 
-                    if (packageinfo.GetSignature() == "EVNONO")
+                    if (packageinfo.GetSignature() == "YFZN")
                     {
                         MessageReceived?.Invoke(buffer);
                     }

@@ -370,8 +370,8 @@ namespace UniversalOfflineSDK
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetDeviceDisableImg(string base64)
         {
-            // The same device address as ChangeDeviceImg1 is sent, with the same field name.
-            string url = Url_Head("device/img1");
+            // The same field name as ChangeDeviceImg1 is sent, to its own device address.
+            string url = Url_Head("device/disableImg");
             string contentStr = ContentStr_SetDeviceDisableImg(base64);
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";

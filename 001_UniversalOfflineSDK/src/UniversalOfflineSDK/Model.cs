@@ -17,7 +17,7 @@ namespace UniversalOfflineSDK
         public string isEasyWay;//是否只检测一个人脸 true or  false
         private string _imgUrl;
         /// <summary>
-        /// Setting null stores null; any other value is kept only in URL-encoded form.
+        /// Kept as given; the request builders URL-encode it.
         /// </summary>
         public string imgUrl
         {
@@ -26,9 +26,7 @@ namespace UniversalOfflineSDK
             {
                 if (value != null)
                 {
-                    // The stored value is already URL-encoded with UTF-8, so the getter returns
-                    // the encoded form; callers must pass a raw URL or it is encoded twice.
-                    _imgUrl = HttpUtility.UrlEncode(value, System.Text.Encoding.UTF8);
+                    _imgUrl = value;
                 }
                 else
                 {
@@ -53,9 +51,7 @@ namespace UniversalOfflineSDK
             {
                 if (value != null)
                 {
-                    // Same rule as FaceCreateByUrlParam.imgUrl: the getter returns the encoded
-                    // text, never the value that was set.
-                    _url = HttpUtility.UrlEncode(value, System.Text.Encoding.UTF8);
+                    _url = value;
                 }
                 else
                 {

@@ -87,7 +87,7 @@ namespace UniversalOfflineSDK
         {
             // The person field carries the serialized JSON of the create or update parameters as a
             // single form value.
-            string url = "pass=" + Pass + "&person=" + responseJson;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&person=" + HttpUtility.UrlEncode(responseJson);
             return url;
         }
 
@@ -101,7 +101,7 @@ namespace UniversalOfflineSDK
             string id = string.Empty;
 
             // Multiple IDs are joined with commas into a single id field. For example,
-            // ["1","2","3"] gives "id=1,2,3", while a single ["7"] gives "id=7". The list must
+            // ["1","2","3"] gives the value "1,2,3", while a single ["7"] gives "7". The list must
             // hold at least one element.
             if(idList.Count > 1)
             {
@@ -117,7 +117,7 @@ namespace UniversalOfflineSDK
                 id = idList[0];
             }
 
-            string url = "pass=" + Pass + "&id=" + id;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&id=" + HttpUtility.UrlEncode(id);
             return url;
         }
 
@@ -128,7 +128,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedByPersonID(string personId)
         {
-            string url = "pass=" + Pass + "&personId=" + personId;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId);
             return url;
         }
 
@@ -139,7 +139,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedById(string id)
         {
-            string url = "pass=" + Pass + "&id=" + id;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&id=" + HttpUtility.UrlEncode(id);
             return url;
         }
 
@@ -154,7 +154,7 @@ namespace UniversalOfflineSDK
         {
             // The integers are appended in their decimal form. For example, personId "p1", length
             // 10 and index 0 give "personId=p1&length=10&index=0".
-            string url = "pass=" + Pass + "&personId=" + personId + "&length=" + length + "&index=" + index;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId) + "&length=" + length + "&index=" + index;
             return url;
         }
 
@@ -172,8 +172,8 @@ namespace UniversalOfflineSDK
             string personId= string.Join(",", personIdList.ToArray());
 
             // Permission-group IDs and person IDs are each sent as one comma-separated field. For
-            // example, ["a","b"] and ["p1"] give "passtime=a,b&personId=p1".
-            string url = "pass=" + Pass + "&passtime=" + passtime + "&personId=" + personId;
+            // example, ["a","b"] and ["p1"] give passtime "a,b" and personId "p1".
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(passtime) + "&personId=" + HttpUtility.UrlEncode(personId);
             return url;
         }
 
@@ -184,7 +184,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedTemporary(string responseJson)
         {
-            string url = "pass=" + Pass + "&passtime=" + responseJson;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(responseJson);
             return url;
         }
 
@@ -195,7 +195,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedByPersonId(string personID)
         {
-            string url = "pass=" + Pass + "&personId=" + personID;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personID);
             return url;
         }
 
@@ -209,7 +209,7 @@ namespace UniversalOfflineSDK
         {
             // The caller's value goes into a field named time, not passtime, for the
             // permissionsCreate request.
-            string url = "pass=" + Pass + "&time=" + passtime + "&personId=" + personId;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&time=" + HttpUtility.UrlEncode(passtime) + "&personId=" + HttpUtility.UrlEncode(personId);
             return url;
         }
 
@@ -222,7 +222,7 @@ namespace UniversalOfflineSDK
         {
             // The start and end times are passed through as the caller's strings, with no parsing
             // or ordering check here.
-            string url = "pass=" + Pass + "&personId=" + PersonPermissionTimeParam.personId + "&startTime=" + PersonPermissionTimeParam.startTime + "&endTime=" + PersonPermissionTimeParam.endTime;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.personId) + "&startTime=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.startTime) + "&endTime=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.endTime);
             return url;
         }
 
@@ -237,7 +237,7 @@ namespace UniversalOfflineSDK
         {
             // This builds the same field layout as GetURLEncodedWithLIPageParm. Here it is used
             // for the permission paging query.
-            string url = "pass=" + Pass + "&personId=" + personId + "&length=" + length + "&index=" + index;
+            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId) + "&length=" + length + "&index=" + index;
             return url;
         }
 

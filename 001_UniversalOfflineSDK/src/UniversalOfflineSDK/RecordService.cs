@@ -1,5 +1,6 @@
 using Transport;
 using System;
+using System.Web;
 
 namespace UniversalOfflineSDK
 {
@@ -85,19 +86,19 @@ namespace UniversalOfflineSDK
             return string.Concat(new object[]
             {
                 "pass=",
-                this.Pass,
+                HttpUtility.UrlEncode(this.Pass),
                 "&personId=",
-                newFindRecordsParam.personId,
+                HttpUtility.UrlEncode(newFindRecordsParam.personId),
                 "&startTime=",
-                newFindRecordsParam.startTime,
+                HttpUtility.UrlEncode(newFindRecordsParam.startTime),
                 "&endTime=",
-                newFindRecordsParam.endTime,
+                HttpUtility.UrlEncode(newFindRecordsParam.endTime),
                 "&length=",
                 newFindRecordsParam.length,
                 "&model=",
                 newFindRecordsParam.model,
                 "&order=",
-                newFindRecordsParam.order,
+                HttpUtility.UrlEncode(newFindRecordsParam.order),
                 "&index=",
                 newFindRecordsParam.index
             });
@@ -142,13 +143,13 @@ namespace UniversalOfflineSDK
             return string.Concat(new object[]
             {
                 "pass=",
-                this.Pass,
+                HttpUtility.UrlEncode(this.Pass),
                 "&personId=",
-                findRecordsParam.personId,
+                HttpUtility.UrlEncode(findRecordsParam.personId),
                 "&startTime=",
-                findRecordsParam.startTime,
+                HttpUtility.UrlEncode(findRecordsParam.startTime),
                 "&endTime=",
-                findRecordsParam.endTime,
+                HttpUtility.UrlEncode(findRecordsParam.endTime),
                 "&model=",
                 findRecordsParam.model
             });
@@ -189,13 +190,13 @@ namespace UniversalOfflineSDK
             return string.Concat(new object[]
             {
                 "pass=",
-                this.Pass,
+                HttpUtility.UrlEncode(this.Pass),
                 "&personId=",
-                newDeleteRecordsParam.personId,
+                HttpUtility.UrlEncode(newDeleteRecordsParam.personId),
                 "&startTime=",
-                newDeleteRecordsParam.startTime,
+                HttpUtility.UrlEncode(newDeleteRecordsParam.startTime),
                 "&endTime=",
-                newDeleteRecordsParam.endTime,
+                HttpUtility.UrlEncode(newDeleteRecordsParam.endTime),
                 "&model=",
                 newDeleteRecordsParam.model
             });
@@ -240,13 +241,13 @@ namespace UniversalOfflineSDK
             return string.Concat(new object[]
             {
                 "pass=",
-                this.Pass,
+                HttpUtility.UrlEncode(this.Pass),
                 "&personId=",
-                findRecordsParam.personId,
+                HttpUtility.UrlEncode(findRecordsParam.personId),
                 "&startTime=",
-                findRecordsParam.startTime,
+                HttpUtility.UrlEncode(findRecordsParam.startTime),
                 "&endTime=",
-                findRecordsParam.endTime,
+                HttpUtility.UrlEncode(findRecordsParam.endTime),
                 "&index=",
                 findRecordsParam.index,
                 "&length=",
@@ -286,7 +287,7 @@ namespace UniversalOfflineSDK
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
         private string GetDataString(string time)
         {
-            return "pass=" + this.Pass + "&time=" + time;
+            return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&time=" + HttpUtility.UrlEncode(time);
         }
 
 
@@ -322,7 +323,7 @@ namespace UniversalOfflineSDK
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
         private string GetDataString1(string time)
         {
-            return "pass=" + this.Pass + "&unixTime=" + time;
+            return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&unixTime=" + HttpUtility.UrlEncode(time);
         }
 
         /// <summary>
@@ -364,13 +365,13 @@ namespace UniversalOfflineSDK
             return string.Concat(new object[]
             {
                 "pass=",
-                this.Pass,
+                HttpUtility.UrlEncode(this.Pass),
                 "&personId=",
-                findICRecordsParam.personId,
+                HttpUtility.UrlEncode(findICRecordsParam.personId),
                 "&startTime=",
-                findICRecordsParam.startTime,
+                HttpUtility.UrlEncode(findICRecordsParam.startTime),
                 "&endTime=",
-                findICRecordsParam.endTime,
+                HttpUtility.UrlEncode(findICRecordsParam.endTime),
                 "&length=",
                 findICRecordsParam.length,
                 "&index=",
@@ -410,7 +411,7 @@ namespace UniversalOfflineSDK
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
         private string GetDataString2(string time)
         {
-            return "pass=" + this.Pass + "&time=" + time;
+            return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&time=" + HttpUtility.UrlEncode(time);
         }
 
         /// <summary>
@@ -445,7 +446,7 @@ namespace UniversalOfflineSDK
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
         private string GetDataString3(string time)
         {
-            return "pass=" + this.Pass + "&unixTime=" + time;
+            return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&unixTime=" + HttpUtility.UrlEncode(time);
         }
 
         /// <summary>

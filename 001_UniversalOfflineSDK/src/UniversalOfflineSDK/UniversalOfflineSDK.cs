@@ -86,9 +86,8 @@ namespace UniversalOfflineSDK
 
 		private string BuildFaceCreateByUrlData(FaceCreateByUrlParam param)
 		{
-			// Here isEasyWay goes through ToString first, so a bool is sent as "true" or "false".
-			// A null reference-typed value would throw before encoding.
-			return "pass=" + Encode(this.pass) + "&personId=" + Encode(param.personId) + "&faceId=" + Encode(param.faceId) + "&imgUrl=" + Encode(param.imgUrl) + "&isEasyWay=" + Encode(param.isEasyWay.ToString().ToLower());
+			// isEasyWay is lower-cased as given; null is sent as an empty value.
+			return "pass=" + Encode(this.pass) + "&personId=" + Encode(param.personId) + "&faceId=" + Encode(param.faceId) + "&imgUrl=" + Encode(param.imgUrl) + "&isEasyWay=" + Encode((param.isEasyWay ?? "").ToLower());
 		}
 
 		public ResponseMsg FaceCreateByUrl(FaceCreateByUrlParam faceCreateByUrlParam)
