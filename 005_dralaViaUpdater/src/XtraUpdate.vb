@@ -22,7 +22,7 @@ Public Class XtraUpdate
             Dim AppPath As String = My.Application.Info.DirectoryPath
             Dim fs As New IO.FileStream(AppPath & "\dralaVia_New.exe", IO.FileMode.Create)
             Dim ftp As Net.FtpWebRequest =
-                DirectCast(Net.WebRequest.Create(New Uri("ftp://203.0.113.10/dralaVia_Merged/dralaVia.exe")), System.Net.FtpWebRequest)
+                DirectCast(Net.WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/dralaVia_Merged/dralaVia.exe")), System.Net.FtpWebRequest)
             ftp.Method = Net.WebRequestMethods.Ftp.DownloadFile
             ftp.UseBinary = True
             Dim ftpResp As Net.FtpWebResponse = DirectCast(ftp.GetResponse, Net.FtpWebResponse)
@@ -62,7 +62,7 @@ Public Class XtraUpdate
             Do While sr.Peek <> -1
                 s = sr.ReadLine
                 data = s.Split(",")
-                SQLType = data(0)
+                SQLType = data(0).Replace(":", ",")
             Loop
             sr.Close()
             fs.Close()
