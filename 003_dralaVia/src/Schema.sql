@@ -52,19 +52,20 @@ CREATE TABLE [EmployeeGroup] (
   PRIMARY KEY ([GroupId])
 );
 CREATE TABLE [Holiday] (
-  [HDate] datetime,
+  [HDate] datetime NOT NULL,
   [HOLIDAY] varchar(50),
   [ADJUSTMENTHOLIDAY] datetime,
   [OT_FACTOR] float,
-  [COMPANYCODE] char(5),
-  [BRANCHCODE] char(3),
-  [DEPARTMENTCODE] char(3),
+  [COMPANYCODE] char(5) NOT NULL,
+  [BRANCHCODE] char(3) NOT NULL,
+  [DEPARTMENTCODE] char(3) NOT NULL,
   [LastModifiedDate] datetime,
-  [LastModifiedBy] varchar(50)
+  [LastModifiedBy] varchar(50),
+  PRIMARY KEY ([HDate], [COMPANYCODE], [BRANCHCODE], [DEPARTMENTCODE])
 );
 CREATE TABLE [LeaveApplication] (
-  [VOUCHER_NO] varchar(50),
-  [PayCode] varchar(10),
+  [VOUCHER_NO] varchar(50) NOT NULL,
+  [PayCode] varchar(10) NOT NULL,
   [LeaveCode] varchar(3),
   [ForDate] datetime,
   [Days] varchar(50),
@@ -73,11 +74,12 @@ CREATE TABLE [LeaveApplication] (
   [Reason] varchar(50),
   [ApprovedDate] datetime,
   [LastModifiedDate] datetime,
-  [LastModifiedBy] varchar(50)
+  [LastModifiedBy] varchar(50),
+  PRIMARY KEY ([VOUCHER_NO], [PayCode])
 );
 CREATE TABLE [MachineRawPunch] (
-  [CARDNO] char(8),
-  [OFFICEPUNCH] datetime,
+  [CARDNO] char(8) NOT NULL,
+  [OFFICEPUNCH] datetime NOT NULL,
   [P_DAY] char(1),
   [ISMANUAL] char(1),
   [ReasonCode] char(3),
@@ -91,7 +93,8 @@ CREATE TABLE [MachineRawPunch] (
   [MachineCarNo] varchar(50),
   [MaskStatus] varchar(10),
   [Temperature] varchar(10),
-  [VerifyMode] varchar(20)
+  [VerifyMode] varchar(20),
+  PRIMARY KEY ([CARDNO], [OFFICEPUNCH])
 );
 CREATE TABLE [Pay_Master] (
   [PAYCODE] varchar(50) NOT NULL,
@@ -169,16 +172,17 @@ CREATE TABLE [Pay_Master] (
   PRIMARY KEY ([PAYCODE])
 );
 CREATE TABLE [TBLADVANCEDATA] (
-  [PAYCODE] char(10),
+  [PAYCODE] char(10) NOT NULL,
   [A_L] char(1),
-  [IDNO] decimal(7,0),
-  [MON_YEAR] datetime,
+  [IDNO] decimal(7,0) NOT NULL,
+  [MON_YEAR] datetime NOT NULL,
   [INST_AMT] decimal(7,2),
   [CASH_AMT] decimal(7,2),
   [BALANCE_AMT] decimal(10,2),
   [PAMT] decimal(7,2),
   [IAMT] decimal(7,2),
-  [INSTNO] decimal(3,0)
+  [INSTNO] decimal(3,0),
+  PRIMARY KEY ([PAYCODE], [IDNO], [MON_YEAR])
 );
 CREATE TABLE [TBLADVANCE] (
   [PAYCODE] char(10) NOT NULL,
@@ -190,7 +194,8 @@ CREATE TABLE [TBLADVANCE] (
   [ADV_AMT] decimal(10,2),
   [INST_AMT] decimal(7,2),
   [INSTNO] decimal(3,0),
-  [INTREST_RATE] decimal(5,2)
+  [INTREST_RATE] decimal(5,2),
+  PRIMARY KEY ([PAYCODE], [IDNO])
 );
 CREATE TABLE [TblEmployee] (
   [ACTIVE] char(1),
@@ -591,14 +596,15 @@ CREATE TABLE [tblTimeRegister] (
   PRIMARY KEY ([PAYCODE], [DateOFFICE])
 );
 CREATE TABLE [tblTimeSlab] (
-  [Shift] char(3),
+  [Shift] char(3) NOT NULL,
   [BStart] datetime,
   [BEnd] datetime,
   [LStart] datetime,
   [LEnd] datetime,
   [DStart] datetime,
   [DEnd] datetime,
-  [MealType] varchar(20)
+  [MealType] varchar(20),
+  PRIMARY KEY ([Shift])
 );
 CREATE TABLE [tblUser] (
   [USER_R] char(20) NOT NULL,

@@ -20,8 +20,7 @@ namespace DevExpress.XtraBars
     public class ItemClickEventArgs : EventArgs
     {
         public BarItem Item { get; }
-        public BarItemLink Link { get; }
-        public ItemClickEventArgs(BarItem item, BarItemLink link) { Item = item; Link = link; }
+        public ItemClickEventArgs(BarItem item) { Item = item; }
     }
     public delegate void ItemClickEventHandler(object sender, ItemClickEventArgs e);
 
@@ -35,55 +34,42 @@ namespace DevExpress.XtraBars
         public AppearanceObject Normal { get; } = new AppearanceObject();
         public AppearanceObject Hovered { get; } = new AppearanceObject();
         public AppearanceObject Pressed { get; } = new AppearanceObject();
-        public AppearanceObject Disabled { get; } = new AppearanceObject();
     }
     public class BarSubItemMenuAppearance
     {
         public StateAppearances AppearanceMenu { get; } = new StateAppearances();
         public AppearanceObject HeaderItemAppearance { get; } = new AppearanceObject();
         public AppearanceObject MenuCaption { get; } = new AppearanceObject();
-        public AppearanceObject SideStrip { get; } = new AppearanceObject();
-        public AppearanceObject Menu { get; } = new AppearanceObject();
     }
 
-    /// One place where an item is shown.
-    public class BarItemLink
-    {
-        public BarItem Item { get; }
-        internal ToolStripMenuItem Strip;
-        internal BarItemLink(BarItem item) { Item = item; }
-    }
 
     public abstract class BarItem : Component
     {
         string caption = ""; BarItemVisibility vis; bool enabled = true;
-        internal readonly List<BarItemLink> Links = new List<BarItemLink>();
+        internal readonly List<ToolStripMenuItem> Links = new List<ToolStripMenuItem>();
         public string Name { get; set; }
         public int Id { get; set; }
         public BarManager Manager { get; set; }
-        public string Caption { get => caption; set { caption = value; foreach (var l in Links) l.Strip.Text = value; } }
-        public BarItemVisibility Visibility { get => vis; set { vis = value; foreach (var l in Links) l.Strip.Visible = value != BarItemVisibility.Never && value != BarItemVisibility.OnlyInCustomizing; } }
-        public bool Enabled { get => enabled; set { enabled = value; foreach (var l in Links) l.Strip.Enabled = value; } }
+        public string Caption { get => caption; set { caption = value; foreach (var l in Links) l.Text = value; } }
+        public BarItemVisibility Visibility { get => vis; set { vis = value; foreach (var l in Links) l.Visible = value != BarItemVisibility.Never && value != BarItemVisibility.OnlyInCustomizing; } }
+        public bool Enabled { get => enabled; set { enabled = value; foreach (var l in Links) l.Enabled = value; } }
         public BarItemImageOptions ImageOptions { get; } = new BarItemImageOptions();
         public StateAppearances ItemAppearance { get; } = new StateAppearances();
         public StateAppearances ItemInMenuAppearance { get; } = new StateAppearances();
         public BarItemPaintStyle PaintStyle { get; set; }
         public BarItemEventFireMode ItemClickFireMode { get; set; }
-        public SuperToolTip SuperTip { get; set; }
         public event ItemClickEventHandler ItemClick;
-        public void PerformClick() => Click(null);
-        internal void Click(BarItemLink link) { ItemClick?.Invoke(this, new ItemClickEventArgs(this, link)); Manager?.RaiseItemClick(this, link); }
+        internal void Click() => ItemClick?.Invoke(this, new ItemClickEventArgs(this));
         internal virtual ToolStripMenuItem Build(bool inMenu)
         {
-            var link = new BarItemLink(this);
             var t = new ToolStripMenuItem(caption) { Enabled = enabled, Visible = vis != BarItemVisibility.Never && vis != BarItemVisibility.OnlyInCustomizing };
             var img = ImageOptions.Image ?? ImageOptions.LargeImage;
             if (img != null && (inMenu || PaintStyle == BarItemPaintStyle.CaptionGlyph || PaintStyle == BarItemPaintStyle.Standard)) t.Image = img;
             var a = inMenu ? ItemInMenuAppearance.Normal : ItemAppearance.Normal;
             if (a.Font != null) t.Font = a.Font;
             if (!a.ForeColor.IsEmpty) t.ForeColor = a.ForeColor;
-            link.Strip = t; Links.Add(link);
-            t.Click += (s, e) => Click(link);
+            Links.Add(t);
+            t.Click += (s, e) => Click();
             return t;
         }
     }
@@ -93,7 +79,7 @@ namespace DevExpress.XtraBars
     public class LinkPersistInfo
     {
         public BarItem Item { get; }
-        public bool BeginGroup { get; }
+        internal bool BeginGroup { get; }
         public LinkPersistInfo() { }
         public LinkPersistInfo(BarItem item) { Item = item; }
         public LinkPersistInfo(BarItem item, bool beginGroup) { Item = item; BeginGroup = beginGroup; }
@@ -136,8 +122,6 @@ namespace DevExpress.XtraBars
         public bool DrawDragBorder { get; set; } = true;
         public bool MultiLine { get; set; }
         public bool UseWholeRow { get; set; }
-        public bool DrawBorder { get; set; } = true;
-        public bool AllowCollapse { get; set; }
     }
 
     public class Bar
@@ -192,9 +176,6 @@ namespace DevExpress.XtraBars
         public int MaxItemId { get; set; }
         public bool AllowShowToolbarsPopup { get; set; }
         public Bar MainMenu { get; set; }
-        public Bar StatusBar { get; set; }
-        public event ItemClickEventHandler ItemClick;
-        internal void RaiseItemClick(BarItem i, BarItemLink l) => ItemClick?.Invoke(this, new ItemClickEventArgs(i, l));
         public void BeginInit() { }
         public void EndInit()
         {
@@ -213,19 +194,14 @@ namespace DevExpress.XtraBars
         }
     }
 
-    public class PopupMenu : Component
+    public class PopupMenu : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public PopupMenu() { }
         public PopupMenu(IContainer container) { container?.Add(this); }
         public string Name { get; set; }
         public BarManager Manager { get; set; }
-        public LinksInfo LinksPersistInfo { get; } = new LinksInfo();
-        public void ShowPopup(Point screenPoint)
-        {
-            var m = new ContextMenuStrip();
-            LinksPersistInfo.Fill(m.Items);
-            m.Show(screenPoint);
-        }
     }
 }
 
@@ -270,8 +246,10 @@ namespace DevExpress.XtraBars.Navigation
     }
 
     /// A column of page buttons on the left and the selected page beside it.
-    public class NavigationPane : Panel
+    public class NavigationPane : Panel, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly FlowLayoutPanel buttons = new FlowLayoutPanel { Dock = DockStyle.Left, Width = 48, FlowDirection = FlowDirection.TopDown, WrapContents = false, AutoScroll = true };
         int selected = -1;
         public NavigationPane() { Pages = new NavigationPageCollection(this); Controls.Add(buttons); }
@@ -314,8 +292,10 @@ namespace DevExpress.XtraBars.Navigation
     }
 
     /// Shows one of its pages at a time.
-    public class NavigationFrame : Panel
+    public class NavigationFrame : Panel, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         Control selected;
         protected override void OnControlAdded(ControlEventArgs e) { base.OnControlAdded(e); e.Control.Dock = DockStyle.Fill; e.Control.Visible = selected == null; if (selected == null) selected = e.Control; }
         public Control SelectedPage { get => selected; set { selected = value; foreach (Control c in Controls) c.Visible = c == value; } }
@@ -344,7 +324,6 @@ namespace DevExpress.XtraBars.Navigation
     }
     public class OptionsPeekFormButtonPanel
     {
-        public bool ShowButtons { get; set; }
         public PeekFormButtons Buttons { get; } = new PeekFormButtons();
     }
     public class PeekFormButtons : Collection<XtraEditors.ButtonPanel.IBaseButton>
@@ -352,8 +331,10 @@ namespace DevExpress.XtraBars.Navigation
         public void AddRange(XtraEditors.ButtonPanel.IBaseButton[] buttons) { foreach (var b in buttons) Add(b); }
     }
 
-    public class OfficeNavigationBar : FlowLayoutPanel
+    public class OfficeNavigationBar : FlowLayoutPanel, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         NavigationBarItem selected;
         public OfficeNavigationBar() { Items = new NavigationBarItemCollection(this); Height = 40; }
         public NavigationBarItemCollection Items { get; }
@@ -413,21 +394,20 @@ namespace DevExpress.XtraBars.ToastNotifications
         public object ID { get; set; }
         public string Header { get; set; }
         public string Body { get; set; }
-        public string Body2 { get; set; }
         public Image Image { get; set; }
         public ToastNotificationTemplate Template { get; set; }
         public ToastNotification() { }
-        public ToastNotification(string id, Image image, string header, string body, string body2, ToastNotificationTemplate template) { ID = id; Image = image; Header = header; Body = body; Body2 = body2; Template = template; }
+        public ToastNotification(string id, Image image, string header, string body, string body2, ToastNotificationTemplate template) { ID = id; Image = image; Header = header; Body = body; Template = template; }
     }
-    public class ToastNotificationsManager : Component
+    public class ToastNotificationsManager : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public ToastNotificationsManager() { }
         public ToastNotificationsManager(IContainer container) { container?.Add(this); }
         public string ApplicationId { get; set; }
         public string ApplicationName { get; set; }
         public List<IToastNotificationProperties> Notifications { get; } = new List<IToastNotificationProperties>();
-        public void ShowNotification(IToastNotificationProperties n) => new Alerter.AlertControl().Show(null, n.Header, n.Body, "", null, n);
-        public void ShowNotification(object id) { var n = Notifications.FirstOrDefault(x => Equals(x.ID, id)); if (n != null) ShowNotification(n); }
     }
 }
 
@@ -438,8 +418,10 @@ namespace DevExpress.XtraBars.Ribbon
         public string Name { get; set; }
         public string Text { get; set; }
     }
-    public class ApplicationMenu : Component
+    public class ApplicationMenu : Component, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public ApplicationMenu() { }
         public ApplicationMenu(IContainer container) { container?.Add(this); }
         public string Name { get; set; }

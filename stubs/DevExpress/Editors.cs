@@ -77,8 +77,10 @@ namespace DevExpress.XtraEditors
         public SimpleButton() { Appearance = new AppearanceObject { Target = this }; }
     }
 
-    public class GroupControl : GroupBox
+    public class GroupControl : GroupBox, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel(null);
     }
@@ -101,7 +103,11 @@ namespace DevExpress.XtraEditors
         public SidePanel() { Appearance = new AppearanceObject { Target = this }; }
     }
 
-    public class PopupContainerControl : Panel { }
+    public class PopupContainerControl : Panel, ISupportInitialize
+    {
+        public void BeginInit() { }
+        public void EndInit() { }
+    }
 
     public class SplitContainerControl : SplitContainer
     {
@@ -357,8 +363,10 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class ListBoxControl : ListBox
+    public class ListBoxControl : ListBox, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public AppearanceObject Appearance { get; }
         public ListBoxControl() { Appearance = new AppearanceObject { Target = this }; }
     }
@@ -378,7 +386,7 @@ namespace DevExpress.XtraEditors
         protected abstract Control PopupContent();
         protected abstract object Result(object current);
         protected virtual bool Opening() => true;
-        public void ShowPopup()
+        void ShowPopup()
         {
             var c = PopupContent();
             if (c == null || !Opening()) return;
@@ -389,7 +397,6 @@ namespace DevExpress.XtraEditors
             drop.Closed += (s, e) => { drop.Items.Clear(); EditValue = Result(EditValue); };
             drop.Show(this, new Point(0, Height));
         }
-        public void ClosePopup() => drop?.Close();
     }
 
     public class PopupContainerEdit : PopupHostEdit
@@ -445,10 +452,10 @@ namespace DevExpress.XtraEditors
 
     public class NavigatorButtons
     {
-        public NavigatorButton First { get; } = new NavigatorButton(NavigatorButtonType.First);
-        public NavigatorButton Prev { get; } = new NavigatorButton(NavigatorButtonType.Prev);
-        public NavigatorButton Next { get; } = new NavigatorButton(NavigatorButtonType.Next);
-        public NavigatorButton Last { get; } = new NavigatorButton(NavigatorButtonType.Last);
+        internal NavigatorButton First { get; } = new NavigatorButton(NavigatorButtonType.First);
+        internal NavigatorButton Prev { get; } = new NavigatorButton(NavigatorButtonType.Prev);
+        internal NavigatorButton Next { get; } = new NavigatorButton(NavigatorButtonType.Next);
+        internal NavigatorButton Last { get; } = new NavigatorButton(NavigatorButtonType.Last);
         public NavigatorButton Append { get; } = new NavigatorButton(NavigatorButtonType.Append);
         public NavigatorButton Remove { get; } = new NavigatorButton(NavigatorButtonType.Remove);
         public NavigatorButton Edit { get; } = new NavigatorButton(NavigatorButtonType.Edit);
@@ -607,15 +614,12 @@ namespace DevExpress.XtraEditors.Controls
 
     public class EditorButton
     {
-        public ButtonPredefines Kind { get; set; }
         public string Caption { get; set; }
         public bool Visible { get; set; } = true;
         public bool Enabled { get; set; } = true;
-        public EditorButtonImageOptions ImageOptions { get; } = new EditorButtonImageOptions();
         public EditorButton() { }
-        public EditorButton(ButtonPredefines kind) { Kind = kind; }
-        public EditorButton(ButtonPredefines kind, string caption, int width, bool enabled, bool visible, bool isLeft, EditorButtonImageOptions imageOptions)
-        { Kind = kind; Caption = caption; Enabled = enabled; Visible = visible; if (imageOptions != null) ImageOptions.Image = imageOptions.Image; }
+        public EditorButton(ButtonPredefines kind) { }
+        public EditorButton(ButtonPredefines kind, string caption, int width, bool enabled, bool visible, bool isLeft, EditorButtonImageOptions imageOptions) { Caption = caption; Enabled = enabled; Visible = visible; }
     }
 
     public class EditorButtonCollection : Collection<EditorButton>
@@ -689,7 +693,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         ProgressBar Bar => (ProgressBar)Owner;
         public int Maximum { get => Bar.Maximum; set => Bar.Maximum = value; }
-        public int Minimum { get => Bar.Minimum; set => Bar.Minimum = value; }
         public int Step { get; set; } = 10;
     }
 
@@ -821,7 +824,7 @@ namespace DevExpress.XtraEditors.Repository
         public object DataSource { get; set; }
         public string DisplayMember { get; set; }
         public string ValueMember { get; set; }
-        public char SeparatorChar { get; set; } = ',';
+        internal char SeparatorChar = ',';
         public bool AllowMultiSelect { get; set; }
     }
 }

@@ -38,7 +38,6 @@ namespace DevExpress.XtraGrid
     public class GridLevelNode
     {
         public string RelationName { get; set; }
-        public BaseView LevelTemplate { get; set; }
         public GridLevelNodeCollection Nodes { get; } = new GridLevelNodeCollection();
     }
     public class GridLevelNodeCollection : Collection<GridLevelNode>
@@ -56,8 +55,8 @@ namespace DevExpress.XtraGrid
 
     public class GridControl : UserControl, ISupportInitialize, XtraPrinting.IPrintable
     {
-        public const int NewItemRowHandle = int.MinValue + 1;
-        public const int InvalidRowHandle = int.MinValue;
+        internal const int NewItemRowHandle = int.MinValue + 1;
+        internal const int InvalidRowHandle = int.MinValue;
         internal readonly DataGridView Grid = new DataGridView
         {
             Dock = DockStyle.Fill, AutoGenerateColumns = false, AllowUserToAddRows = false, AllowUserToDeleteRows = false,
@@ -103,26 +102,18 @@ namespace DevExpress.XtraGrid.Columns
 {
     public class OptionsColumn
     {
-        public bool AllowEdit { get; set; } = true;
         public bool ReadOnly { get; set; }
         public DefaultBoolean AllowSort { get; set; }
-        public bool AllowFocus { get; set; } = true;
-        public bool FixedWidth { get; set; }
-        public bool AllowMove { get; set; } = true;
-        public bool AllowSize { get; set; } = true;
     }
     public class OptionsColumnEditForm
     {
         public string Caption { get; set; }
         public bool Visible { get; set; } = true;
         public DefaultBoolean UseEditorColRowSpan { get; set; }
-        public bool StartNewRow { get; set; }
     }
     public class OptionsColumnFilter
     {
         public bool FilterBySortField { get; set; }
-        public bool AllowFilter { get; set; } = true;
-        public DefaultBoolean AllowAutoFilter { get; set; }
     }
 
     public class GridColumn : Component
@@ -133,7 +124,6 @@ namespace DevExpress.XtraGrid.Columns
         public string Name { get; set; }
         public string FieldName { get => fieldName; set { fieldName = value ?? ""; Changed(); } }
         public string Caption { get => string.IsNullOrEmpty(caption) ? fieldName : caption; set { caption = value; Changed(); } }
-        public string GetCaption() => Caption;
         public bool Visible { get => visibleIndex >= 0; set { if (value != Visible) { visibleIndex = value ? (View?.Columns.Where(c => c.Visible).Select(c => c.visibleIndex + 1).DefaultIfEmpty(0).Max() ?? 0) : -1; Changed(); } } }
         public int VisibleIndex { get => visibleIndex; set { visibleIndex = value < 0 ? -1 : value; Changed(); } }
         public int Width { get => width; set { width = value; Changed(); } }
@@ -144,12 +134,10 @@ namespace DevExpress.XtraGrid.Columns
         public OptionsColumnFilter OptionsFilter { get; } = new OptionsColumnFilter();
         public FormatInfo DisplayFormat { get; } = new FormatInfo();
         public AppearanceObject AppearanceCell { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceHeader { get; } = new AppearanceObject();
         public ColumnSortMode SortMode { get; set; }
         public ColumnFilterMode FilterMode { get; set; }
         public UnboundColumnType UnboundType { get; set; }
-        public ColumnSortOrder SortOrder { get => sort; set { sort = value; View?.ApplySort(); } }
-        public int AbsoluteIndex => View?.Columns.IndexOf(this) ?? -1;
+        internal ColumnSortOrder SortOrder { get => sort; set { sort = value; View?.ApplySort(); } }
         internal int Order => visibleIndex;
         void Changed() => View?.LayoutChanged();
     }
@@ -160,8 +148,6 @@ namespace DevExpress.XtraGrid.Columns
         internal GridColumnCollection(ColumnView v) { view = v; }
         public GridColumn this[string fieldName] => this.FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)) ?? this.FirstOrDefault(c => c.Name == fieldName);
         public void AddRange(GridColumn[] columns) { foreach (var c in columns) Items.Add(Bind(c)); view.LayoutChanged(); }
-        public GridColumn AddField(string fieldName) { var c = new GridColumn { FieldName = fieldName }; Add(c); return c; }
-        public GridColumn ColumnByFieldName(string fieldName) => this[fieldName];
         GridColumn Bind(GridColumn c) { c.View = view; return c; }
         protected override void InsertItem(int index, GridColumn item) { base.InsertItem(index, Bind(item)); view.LayoutChanged(); }
         protected override void RemoveItem(int index) { base.RemoveItem(index); view.LayoutChanged(); }
@@ -171,7 +157,7 @@ namespace DevExpress.XtraGrid.Columns
     public class GridColumnSortInfo
     {
         public GridColumn Column { get; set; }
-        public ColumnSortOrder SortOrder { get; set; }
+        internal ColumnSortOrder SortOrder { get; set; }
         public GridColumnSortInfo() { }
         public GridColumnSortInfo(GridColumn column, ColumnSortOrder sortOrder) { Column = column; SortOrder = sortOrder; }
     }
@@ -206,12 +192,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public GridColumn Column { get; }
         public object Value { get; }
         public CellValueChangedEventArgs(int rowHandle, GridColumn column, object value) { RowHandle = rowHandle; Column = column; Value = value; }
-    }
-    public class FocusedRowChangedEventArgs : EventArgs
-    {
-        public int PrevFocusedRowHandle { get; }
-        public int FocusedRowHandle { get; }
-        public FocusedRowChangedEventArgs(int prev, int focused) { PrevFocusedRowHandle = prev; FocusedRowHandle = focused; }
     }
     public class RowCellCustomDrawEventArgs : EventArgs
     {
@@ -273,7 +253,6 @@ namespace DevExpress.XtraGrid.Views.Base
             var s = string.Join(",", Columns.Where(c => c.SortOrder != ColumnSortOrder.None && c.FieldName.Length > 0).Select(c => "[" + c.FieldName + "]" + (c.SortOrder == ColumnSortOrder.Descending ? " DESC" : "")));
             try { if (Source.DataSource != null && (Source.Sort ?? "") != s) Source.Sort = s.Length == 0 ? null : s; } catch (Exception) { }
         }
-        public string ActiveFilterString { get => Source.Filter ?? ""; set { try { Source.Filter = string.IsNullOrEmpty(value) ? null : value; } catch (Exception) { } } }
         public int DataRowCount => Source.DataSource == null ? 0 : Source.Count - (Pending != null ? 1 : 0);
         public int RowCount => DataRowCount;
 
@@ -376,8 +355,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public NewItemRowPosition NewItemRowPosition { get; set; }
         public bool ShowGroupExpandCollapseButtons { get; set; } = true;
         public bool AllowCellMerge { get; set; }
-        public bool ShowIndicator { get; set; } = true;
-        public bool ShowAutoFilterRow { get; set; }
     }
     public class GridOptionsEditForm
     {
@@ -391,17 +368,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         public AppearanceObject Row { get; } = new AppearanceObject();
         public AppearanceObject GroupRow { get; } = new AppearanceObject();
         public AppearanceObject FooterPanel { get; } = new AppearanceObject();
-        public AppearanceObject FocusedRow { get; } = new AppearanceObject();
-        public AppearanceObject SelectedRow { get; } = new AppearanceObject();
-        public AppearanceObject EvenRow { get; } = new AppearanceObject();
-        public AppearanceObject OddRow { get; } = new AppearanceObject();
     }
     public class GridColumnSortInfoCollection : Collection<GridColumnSortInfo>
     {
         readonly ColumnView view;
         internal GridColumnSortInfoCollection(ColumnView v) { view = v; }
         public void AddRange(GridColumnSortInfo[] infos) { foreach (var i in infos) { Items.Add(i); if (i.Column != null) i.Column.SortOrder = i.SortOrder; } view.ApplySort(); }
-        public void ClearAndAddRange(GridColumnSortInfo[] infos) { foreach (var c in view.Columns) c.SortOrder = ColumnSortOrder.None; Items.Clear(); AddRange(infos); }
     }
 
     public class EditFormShowingEventArgs : EventArgs { public bool Allow { get; set; } = true; public int RowHandle { get; internal set; } }
@@ -428,10 +400,6 @@ namespace DevExpress.XtraGrid.Views.Grid
     public class CellMergeEventArgs : EventArgs
     {
         public GridColumn Column { get; internal set; }
-        public int RowHandle1 { get; internal set; }
-        public int RowHandle2 { get; internal set; }
-        public object CellValue1 { get; internal set; }
-        public object CellValue2 { get; internal set; }
         public bool Merge { get; set; }
         public bool Handled { get; set; }
     }
@@ -476,7 +444,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public event EventHandler<RowStyleEventArgs> RowStyle;
         public event EventHandler<CellMergeEventArgs> CellMerge;
         public event EventHandler<RowCellClickEventArgs> RowCellClick;
-        public event EventHandler<FocusedRowChangedEventArgs> FocusedRowChanged;
         public event EventHandler<SelectionChangedEventArgs> SelectionChanged;
         public event EventHandler<RowCellCustomDrawEventArgs> CustomDrawCell;
         public event EventHandler DoubleClick;
@@ -489,7 +456,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         {
             var d = g.Grid;
             d.DataSource = Source;
-            d.CurrentCellChanged += (s, e) => { if (!building) FocusMoved(); };
+            d.CurrentCellChanged += (s, e) => { if (building) return; if (Pending == null) pendingFocused = false; FocusMoved(); };
+            d.CellMouseDown += (s, e) => { if (e.RowIndex >= 0 && Pending == null && pendingFocused) { pendingFocused = false; FocusMoved(); } };
             d.SelectionChanged += (s, e) => { if (!building && !CheckMode) SelectionChanged?.Invoke(this, new SelectionChangedEventArgs()); };
             d.CellFormatting += Formatting;
             d.CellPainting += Painting;
@@ -535,7 +503,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 if (col is DataGridViewCheckBoxColumn cb && c.ColumnEdit is RepositoryItemCheckEdit ce) { cb.TrueValue = ce.ValueChecked; cb.FalseValue = ce.ValueUnchecked; }
                 col.Tag = c; col.HeaderText = c.Caption; col.Width = Math.Max(20, c.Width); col.Name = c.Name ?? c.FieldName;
                 if (Source.GetItemProperties(null)?.Find(c.FieldName, true) != null) col.DataPropertyName = c.FieldName;
-                col.ReadOnly = !Editable || EditFormMode || !c.OptionsColumn.AllowEdit || c.OptionsColumn.ReadOnly;
+                col.ReadOnly = !Editable || EditFormMode || c.OptionsColumn.ReadOnly;
                 col.SortMode = DataGridViewColumnSortMode.Automatic;
                 d.Columns.Add(col);
             }
@@ -606,8 +574,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             int now = FocusedRowHandle;
             if (now == lastFocus) return;
             if (Pending != null && now != GridControl.NewItemRowHandle && !pendingFocused) UpdateCurrentRow();
-            int prev = lastFocus; lastFocus = now;
-            FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, now));
+            lastFocus = now;
         }
 
         public int[] GetSelectedRows()
@@ -626,26 +593,12 @@ namespace DevExpress.XtraGrid.Views.Grid
             else if (Dgv != null && rowHandle >= 0 && rowHandle < Dgv.Rows.Count) Dgv.Rows[rowHandle].Selected = true;
             SelectionChanged?.Invoke(this, new SelectionChangedEventArgs());
         }
-        public void UnselectRow(int rowHandle)
-        {
-            var row = GetRow(rowHandle); if (row == null) return;
-            checkedRows.Remove(row);
-            if (Dgv != null && rowHandle >= 0 && rowHandle < Dgv.Rows.Count) Dgv.Rows[rowHandle].Selected = false;
-            Dgv?.Invalidate();
-            SelectionChanged?.Invoke(this, new SelectionChangedEventArgs());
-        }
         public void SelectAll() { for (int i = 0; i < DataRowCount; i++) checkedRows.Add(GetRow(i)); Dgv?.SelectAll(); Dgv?.Invalidate(); SelectionChanged?.Invoke(this, new SelectionChangedEventArgs()); }
         public void ClearSelection() { checkedRows.Clear(); Dgv?.ClearSelection(); Dgv?.Invalidate(); SelectionChanged?.Invoke(this, new SelectionChangedEventArgs()); }
-        public bool IsRowSelected(int rowHandle) => GetSelectedRows().Contains(rowHandle);
         void ToggleCheck(int rowHandle) { var r = GetRow(rowHandle); if (!checkedRows.Remove(r)) checkedRows.Add(r); Dgv.InvalidateRow(rowHandle); SelectionChanged?.Invoke(this, new SelectionChangedEventArgs()); }
 
         public bool IsGroupRow(int rowHandle) => false;
         public bool IsNewItemRow(int rowHandle) => rowHandle == GridControl.NewItemRowHandle;
-        public bool IsValidRowHandle(int rowHandle) => GetRow(rowHandle) != null;
-        public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(FocusedRowHandle, fieldName);
-        public object GetFocusedRowCellValue(GridColumn column) => GetRowCellValue(FocusedRowHandle, column);
-        public DataRow GetFocusedDataRow() => GetDataRow(FocusedRowHandle);
-        public object GetFocusedRow() => GetRow(FocusedRowHandle);
 
         public void SetRowCellValue(int rowHandle, string fieldName, object value) => SetRowCellValue(rowHandle, Columns[fieldName] ?? new GridColumn { FieldName = fieldName }, value);
         public void SetRowCellValue(int rowHandle, GridColumn column, object value)
@@ -660,11 +613,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public int LocateByValue(string fieldName, object value)
         {
             for (int h = 0; h < DataRowCount; h++) if (XtraEditors.Tip.Same(GetRowCellValue(h, fieldName), value)) return h;
-            return GridControl.InvalidRowHandle;
-        }
-        public int LocateByValue(int startRowHandle, GridColumn column, object value)
-        {
-            for (int h = Math.Max(0, startRowHandle); h < DataRowCount; h++) if (XtraEditors.Tip.Same(GetRowCellValue(h, column), value)) return h;
             return GridControl.InvalidRowHandle;
         }
 
@@ -730,7 +678,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
 
         /// The popup edit form: one editor per visible column, Update and Cancel.
-        public void ShowEditForm()
+        internal void ShowEditForm()
         {
             int h = FocusedRowHandle;
             var a = new EditFormShowingEventArgs { RowHandle = h };
@@ -752,7 +700,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 if (c.ColumnEdit is RepositoryItemCheckEdit ce) ed = new CheckBox { Checked = XtraEditors.Tip.Same(v, ce.ValueChecked) || v is bool b && b };
                 else if (c.ColumnEdit is RepositoryItemComboBox cb) { var x = new ComboBox { Dock = DockStyle.Fill }; x.Items.AddRange(cb.Items.ToArray()); x.Text = Convert.ToString(v); ed = x; }
                 else { var t = new TextBox { Dock = DockStyle.Fill, Text = v == null || v is DBNull ? "" : Convert.ToString(v) }; if (c.ColumnEdit is RepositoryItemTextEdit te) { if (te.MaxLength > 0) t.MaxLength = te.MaxLength; t.CharacterCasing = te.CharacterCasing; } ed = t; }
-                ed.Enabled = c.OptionsColumn.AllowEdit && !c.OptionsColumn.ReadOnly;
+                ed.Enabled = !c.OptionsColumn.ReadOnly;
                 table.Controls.Add(new Label { Text = c.OptionsEditForm.Caption ?? c.Caption, AutoSize = true, Anchor = AnchorStyles.Left });
                 table.Controls.Add(ed);
                 prepared.BindableControls[c] = ed;
@@ -764,7 +712,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             buttons.Controls.Add(cancel); buttons.Controls.Add(ok);
             panel.Controls.Add(buttons);
             form.Controls.Add(panel);
-            form.CancelButton = cancel;
+            form.CancelButton = cancel; form.AcceptButton = ok;
             form.Height = Math.Min(600, 90 + 30 * prepared.BindableControls.Count + 40);
             ok.Click += (s, e) =>
             {
@@ -809,6 +757,5 @@ namespace DevExpress.XtraGrid.Views.Grid
         public void ExportToPdf(string filePath) => Export(filePath, "pdf", null);
         public void ExportToCsv(string filePath) => Export(filePath, "csv", null);
         public void ExportToText(string filePath) => Export(filePath, "txt", null);
-        public void ExportToHtml(string filePath) => Export(filePath, "html", null);
     }
 }

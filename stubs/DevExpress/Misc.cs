@@ -90,7 +90,6 @@ namespace DevExpress.XtraTab
         public AppearanceObject Header { get; } = new AppearanceObject();
         public AppearanceObject HeaderActive { get; } = new AppearanceObject();
         public AppearanceObject HeaderHotTracked { get; } = new AppearanceObject();
-        public AppearanceObject PageClient { get; } = new AppearanceObject();
     }
     public class XtraTabControl : TabControl, ISupportInitialize
     {
@@ -167,10 +166,6 @@ namespace DevExpress.XtraWaitForm
         public ProgressPanel() { Controls.Add(bar); Controls.Add(description); Controls.Add(caption); Caption = "Please Wait"; Description = "Loading ..."; }
         public string Caption { get => caption.Text; set => caption.Text = value; }
         public string Description { get => description.Text; set => description.Text = value; }
-        public bool AutoHeight { get; set; }
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceDescription { get; } = new AppearanceObject();
     }
 }
 
@@ -213,10 +208,9 @@ namespace DevExpress.XtraCharts
 
     public class SeriesPoint
     {
-        public object Argument { get; }
         public double[] Values { get; }
         public string ColorSerializable { get; set; }
-        public SeriesPoint(object argument, params double[] values) { Argument = argument; Values = values; }
+        public SeriesPoint(object argument, params double[] values) { Values = values; }
         internal double Value => Values.Length > 0 ? Values[0] : 0;
     }
     public class SeriesPointCollection : Collection<SeriesPoint>
@@ -246,9 +240,8 @@ namespace DevExpress.XtraCharts
     public class HotTrackEventArgs : EventArgs
     {
         public object Object { get; }
-        public object AdditionalObject { get; }
         public bool Cancel { get; set; }
-        public HotTrackEventArgs(object obj, object additional) { Object = obj; AdditionalObject = additional; }
+        public HotTrackEventArgs(object obj) { Object = obj; }
     }
     public delegate void HotTrackEventHandler(object sender, HotTrackEventArgs e);
 
@@ -315,13 +308,13 @@ namespace DevExpress.XtraCharts
             base.OnMouseMove(e);
             var h = CalcHitInfo(e.Location);
             if (h.Series == null) { Cursor = Cursors.Default; return; }
-            var a = new HotTrackEventArgs(h.Series, h.SeriesPoint); ObjectHotTracked?.Invoke(this, a);
+            var a = new HotTrackEventArgs(h.Series); ObjectHotTracked?.Invoke(this, a);
             Cursor = a.Cancel ? Cursors.Default : Cursors.Hand;
         }
         protected override void OnMouseClick(MouseEventArgs e)
         {
             var h = CalcHitInfo(e.Location);
-            if (h.Series != null && SelectionMode != ElementSelectionMode.None) ObjectSelected?.Invoke(this, new HotTrackEventArgs(h.Series, h.SeriesPoint));
+            if (h.Series != null && SelectionMode != ElementSelectionMode.None) ObjectSelected?.Invoke(this, new HotTrackEventArgs(h.Series));
             base.OnMouseClick(e);
         }
     }

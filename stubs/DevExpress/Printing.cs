@@ -80,8 +80,8 @@ namespace DevExpress.Export.Xl
     }
     public class XlCellRange
     {
-        public XlCellPosition TopLeft { get; }
-        public XlCellPosition BottomRight { get; }
+        internal XlCellPosition TopLeft { get; }
+        internal XlCellPosition BottomRight { get; }
         public XlCellRange(XlCellPosition topLeft, XlCellPosition bottomRight) { TopLeft = topLeft; BottomRight = bottomRight; }
     }
 }

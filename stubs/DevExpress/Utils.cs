@@ -28,7 +28,6 @@ namespace DevExpress.Utils
         public bool UseBackColor { get; set; }
         public bool UseBorderColor { get; set; }
         public bool UseTextOptions { get; set; }
-        public bool UseImage { get; set; }
     }
 
     public class AppearanceObject
@@ -60,7 +59,7 @@ namespace DevExpress.Utils
     {
         public FormatType FormatType { get; set; }
         public string FormatString { get; set; } = "";
-        public string GetDisplayText(object value)
+        internal string GetDisplayText(object value)
         {
             if (value == null || value is DBNull) return "";
             if (FormatType != FormatType.None && FormatString.Length > 0 && value is IFormattable f)
@@ -80,7 +79,6 @@ namespace DevExpress.LookAndFeel
         public UserLookAndFeel(object owner) { }
         public string SkinName { get; set; } = "";
         public bool UseDefaultLookAndFeel { get; set; } = true;
-        public bool UseWindowsXPTheme { get; set; }
         public Utils.DefaultBoolean TouchUIMode { get; set; }
         public LookAndFeelStyle Style { get; set; } = LookAndFeelStyle.Skin;
         public void SetSkinStyle(string skinName) { SkinName = skinName; }
