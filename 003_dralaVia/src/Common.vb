@@ -498,3 +498,439 @@ Structure DEPT_NAME
         ReDim PostName(GlobalConstants.NAME_BYTE_SIZE - 1)
     End Sub
 End Structure
+
+Partial Public Class Common
+    Public Shared con As SqlClient.SqlConnection
+    Public Shared con1 As OleDbConnection
+    Public Shared servername As String = ""
+    Public Shared ConnectionString, DB, SQLUserId, SQLPassword, ApplicationType As String
+    Public Shared res_man As System.Resources.ResourceManager
+    Public Shared cul As System.Globalization.CultureInfo
+    Public Shared test As Integer
+    Public Shared USER_R, USERTYPE, PASSWORD, AdminPASSWORD, auth_comp, Auth_dept, Auth_Branch As String
+    Public Shared IsSuperAdmin, IsCompliance, IsFullPayroll, IsComplianceFromLic, HomeLoad, ReportMail, FENRIVO, CallCompInfoFromDevice As Boolean
+    ' user rights, "Y"/"N", from the tblUser columns of the same names
+    Public Shared Main, Company, Department, Section, Grade, Category, Shift, Employee, Admin, Reports, Leave, V_Transaction, Payroll,
+        UserPrevilege, DeviceMgmt, LogMgmt, UserSetupTemplate, DBSetting, SMSSetting, BulkSMS, EmailSetting, BackUpSetting, ParallelSetting,
+        Branch, MonthlyReport, DalyReport, LeaveReport, Manual_Attendance, HoliDay, DataMaintenance, LeaveAccuralAuto, LeaveMaster,
+        LeaveApplication, LeaveAccural, Visitor, canteen, TimeOfficeSetup, AutoProcess, CatAdd, CatModi, CatDel, SecAdd, SecModi, SecDel,
+        GrdAdd, GrdModi, GrdDel, SftAdd, SftModi, SftDel, EmpAdd, EmpModi, EmpDel, BranchAdd, BranchModi, BranchDel As String
+    Private Shared ReadOnly RightNames() As String = ("Main Company Department Section Grade Category Shift Employee Admin Reports Leave V_Transaction Payroll " &
+        "UserPrevilege DeviceMgmt LogMgmt UserSetupTemplate DBSetting SMSSetting BulkSMS EmailSetting BackUpSetting ParallelSetting Branch MonthlyReport " &
+        "DalyReport LeaveReport Manual_Attendance HoliDay DataMaintenance LeaveAccuralAuto LeaveMaster LeaveApplication LeaveAccural Visitor canteen " &
+        "TimeOfficeSetup AutoProcess CatAdd CatModi CatDel SecAdd SecModi SecDel GrdAdd GrdModi GrdDel SftAdd SftModi SftDel EmpAdd EmpModi EmpDel " &
+        "BranchAdd BranchModi BranchDel").Split(" "c)
+    Public Shared NavWidth, NavHeight, SplitterPosition, splitforMasterMenuWidth, LogDownLoadCounter, IOCLInterval, FENRIVOInterval As Integer
+    ' tblSetUp policy
+    Public Shared BioPort, ZKPort, TWIR102Port, online, IsNepali, TimerDur, AutoDwnDur, AllowSeconds, OnlineStartUp, TWCloud, iDMS, IsWDMS,
+        IsBioSecurity, IsZKAccess, IsTWAccess, IsIOCL, IsFENRIVO, IOCLLink, PrcessMode, Skin As String
+    ' automatic backup (table BackUpData)
+    Public Shared IsAutoBackUp, DeleteAfterAutoBackUp As Boolean
+    Public Shared NextAutoBackUpDateTime As String = ""
+    Public Shared AutoBackUpForDays As Double
+    Public Shared BackUpPath As String = "", BackUpType As String = "", AccessAutoBackUpPath As String = ""
+    ' SMS policy (table tblSMS)
+    Public Shared g_SMSApplicable As String = "", g_isAllSMS, g_AllContent1, g_AllContent2, g_InContent1, g_InContent2, g_OutContent1, g_OutContent2,
+        g_DeviceWiseInOut, InTemplate, OutTemplate, AllTemplate, AbsTemplate, g_isAbsentSMS, g_AbsMsgFor, g_MealApplicable As String
+    Public Shared IsParallel As String = "N"
+    Public Shared ParallelDBRow As DataRow
+    Public Shared reportName, whereClauseEmail, frodatetodatetoReportGrid, runningDateTime, dashBoardClick As String
+    Public Shared tbl As DataTable
+    Public Shared EmpNonAdmin, EmpNonAdminGrp, CompanyNonAdmin, LocationNonAdmin, MachineNonAdmin, MachineNonAdminUltra, MachineNonAdminAll As New DataTable
+    Public Shared EmpArr() As String = {}
+    Public Shared EmpGrpArr() As EmpGrp = {}
+    Public Shared InstalledDate, LastUpdated, LicenseStr As String
+    Public Shared SystemIp As String = ""
+    ' PF challan details (XtraPfBank)
+    Public Shared pfBankName, BankName, BankBranch, ChequeNo, Depositor As String, ChequeAmt As Object, ChequeDate As Date
+    Public Shared NepaliMonth() As String = {"Baisakh", "Jestha", "Asar", "Shrawan", "Bhadra", "Asoj", "Kartik", "Mangsir", "Poush", "Magh", "Falgun", "Chaitra"}
+
+    ' One EmployeeGroup row, indexed in EmpGrpArr by EmployeeGroup.Id.
+    Public Structure EmpGrp
+        Public GroupId, GroupName, SHIFT, SHIFTTYPE, SHIFTPATTERN, ISROUNDTHECLOCKWORK, g_Wo_Include As String
+    End Structure
+
+    Public Class IOCLDATA
+        Public RdrNum, EMP, IO, Site, RdrName, [Date] As String
+    End Class
+
+    ' Fills a table from a statement whose values are @p0, @p1 ... on either back end.
+    Public Shared Function FillTable(sql As String, ParamArray values() As Object) As DataTable
+        Dim ds As New DataSet
+        If servername = "Access" Then
+            Dim da As New OleDbDataAdapter(sql, con1)
+            For i As Integer = 0 To values.Length - 1 : da.SelectCommand.Parameters.AddWithValue("@p" & i, values(i)) : Next
+            da.Fill(ds)
+        Else
+            Dim da As New SqlClient.SqlDataAdapter(sql, con)
+            For i As Integer = 0 To values.Length - 1 : da.SelectCommand.Parameters.AddWithValue("@p" & i, values(i)) : Next
+            da.Fill(ds)
+        End If
+        Return ds.Tables(0)
+    End Function
+
+    Public Shared Function ExecSql(sql As String, ParamArray values() As Object) As Integer
+        Dim cmd As Data.Common.DbCommand
+        Dim cn As Data.Common.DbConnection = If(servername = "Access", CType(con1, Data.Common.DbConnection), con)
+        If servername = "Access" Then cmd = New OleDbCommand(sql, con1) Else cmd = New SqlClient.SqlCommand(sql, con)
+        For i As Integer = 0 To values.Length - 1
+            Dim p = cmd.CreateParameter() : p.ParameterName = "@p" & i : p.Value = If(values(i), DBNull.Value) : cmd.Parameters.Add(p)
+        Next
+        Dim wasOpen As Boolean = cn.State = ConnectionState.Open
+        If Not wasOpen Then cn.Open()
+        Try
+            Return cmd.ExecuteNonQuery()
+        Finally
+            If Not wasOpen Then cn.Close()
+        End Try
+    End Function
+
+    ' "IN (@p0, @p1 ...)" for the user's comma list of authorised codes; no filter where the list is empty.
+    Private Shared Function AuthFilter(column As String, list As String, values As List(Of Object)) As String
+        If Trim(list) = "" Then Return ""
+        Dim names As New List(Of String)
+        For Each s As String In If(list, "").Split(","c)
+            names.Add("@p" & values.Count) : values.Add(s.Trim)
+        Next
+        Return " and " & column & " IN (" & String.Join(", ", names) & ")"
+    End Function
+
+    Private Shared Function Col(r As DataRow, name As String) As String
+        If r Is Nothing OrElse Not r.Table.Columns.Contains(name) Then Return ""
+        Return r(name).ToString.Trim
+    End Function
+
+    Public Shared Sub LogPost(ByVal text As String)
+        Try
+            IO.Directory.CreateDirectory("ProcessLog")
+            IO.File.AppendAllText("ProcessLog\Log_" & Now.ToString("yyyyMMdd") & ".txt", Now.ToString("yyyy-MM-dd HH:mm:ss") & vbTab & USER_R & vbTab & SystemIp & vbTab & text & vbCrLf)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Shared Sub TraceServiceText(ByVal text As String)
+        Try
+            IO.File.AppendAllText("String_" & Now.ToString("yyyyMMdd") & ".txt", vbLf & text.Trim(ControlChars.NullChar) & " " & Now.ToString("yyyy-MM-dd HH:mm:ss") & vbCrLf)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Shared Sub GetSystemIp()
+        Try
+            For Each a As Net.IPAddress In Net.Dns.GetHostAddresses(Net.Dns.GetHostName())
+                If a.AddressFamily = Net.Sockets.AddressFamily.InterNetwork Then SystemIp = a.ToString : Exit For
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Shared Sub SetGridFont(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal font As Font)
+        view.Appearance.Row.Font = font
+        view.Appearance.HeaderPanel.Font = font
+        view.Appearance.FooterPanel.Font = font
+        view.Appearance.GroupRow.Font = font
+    End Sub
+
+    Public Shared Sub SetFont(ByVal ctrl As Control, ByVal size As Integer)
+        ctrl.Font = New Font(ctrl.Font.FontFamily, size)
+        For Each c As Control In ctrl.Controls
+            SetFont(c, size)
+        Next
+    End Sub
+
+    Public Shared Function GetInt(ByVal s As String) As Integer
+        Dim v As Integer
+        Integer.TryParse(Trim(s), v)
+        Return v
+    End Function
+
+    ' Minutes of an offset given as minutes, "HH:mm" or "+HH:mm"/"-HH:mm".
+    Public Shared Function GetMinute(ByVal value As Object) As Double
+        Dim s As String = Convert.ToString(value).Trim
+        If s = "" Then Return 0
+        If Not s.Contains(":") Then Return Val(s)
+        Dim sign As Integer = If(s.StartsWith("-"), -1, 1)
+        Dim p() As String = s.TrimStart("+"c, "-"c).Split(":"c)
+        Return sign * (Val(p(0)) * 60 + Val(p(1)))
+    End Function
+
+    Public Shared Sub LoadUserMgmt(ByVal userId As String)
+        Dim dt As DataTable = FillTable("select * from tblUser where USER_R = @p0", userId)
+        Dim r As DataRow = If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
+        For Each n As String In RightNames
+            GetType(Common).GetField(n).SetValue(Nothing, If(IsSuperAdmin, "Y", Col(r, n)))
+        Next
+        USERTYPE = If(IsSuperAdmin, "A", Col(r, "USERTYPE"))
+        PASSWORD = Col(r, "PASSWORD")
+        auth_comp = Col(r, "auth_comp")
+        Auth_dept = Col(r, "Auth_dept")
+        Auth_Branch = Col(r, "Auth_Branch")
+        IsCompliance = Col(r, "IsCompliance") = "Y"
+        Dim adm As DataTable = FillTable("select PASSWORD from tblUser where USERTYPE = @p0", "A")
+        AdminPASSWORD = If(adm.Rows.Count > 0, adm.Rows(0)(0).ToString.Trim, PASSWORD)
+    End Sub
+
+    Public Shared Sub Load_Corporate_PolicySql()
+        Dim sql As String = If(servername = "Access", "Select * from tblSetUp where setupid =(Select CVar(Max(CInt(Setupid))) from tblsetup )",
+            "Select * from tblSetUp where setupid =(Select Convert(varchar(10),Max(Convert(int,Setupid))) from tblsetup )")
+        Dim dt As DataTable = FillTable(sql)
+        If dt.Rows.Count = 0 Then Exit Sub
+        Dim r As DataRow = dt.Rows(0)
+        BioPort = Col(r, "BioPort") : ZKPort = Col(r, "ZKPort") : TWIR102Port = Col(r, "TWIR102Port")
+        online = Col(r, "Online") : IsNepali = Col(r, "IsNepali") : TimerDur = Col(r, "TimerDur") : AutoDwnDur = Col(r, "AutoDwnDur")
+        If AutoDwnDur = "" Then AutoDwnDur = "0"
+        AllowSeconds = Col(r, "AllowSeconds") : OnlineStartUp = Col(r, "OnlineStartUp") : TWCloud = Col(r, "TWCloud") : iDMS = Col(r, "iDMS")
+        IsWDMS = Col(r, "IsWDMS") : IsBioSecurity = Col(r, "IsBioSecurity") : IsZKAccess = Col(r, "IsZKAccess") : IsTWAccess = Col(r, "IsTWAccess")
+        IsIOCL = Col(r, "IsIOCL") : IOCLInterval = GetInt(Col(r, "IOCLInterval")) : IOCLLink = Col(r, "IOCLLink") : PrcessMode = Col(r, "PrcessMode")
+        IsFENRIVO = IsIOCL : FENRIVOInterval = IOCLInterval : FENRIVO = IsIOCL = "Y"
+        Load_SMS_Policy()
+    End Sub
+
+    Public Shared Sub Load_SMS_Policy()
+        Dim dt As DataTable = FillTable("select * from tblSMS")
+        Dim r As DataRow = If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
+        g_SMSApplicable = If(r IsNot Nothing AndAlso Col(r, "SMSKey") <> "", "Y", "")
+        g_isAbsentSMS = Col(r, "IsAbsent") : g_AbsMsgFor = Col(r, "AbsentSMSFor")
+        g_isAllSMS = Col(r, "IsAll") : g_AllContent1 = Col(r, "AllSMS1") : g_AllContent2 = Col(r, "AllSMS2")
+        g_InContent1 = If(Col(r, "IsIn") = "Y", Col(r, "InSMS1"), "") : g_InContent2 = Col(r, "InSMS2")
+        g_OutContent1 = If(Col(r, "IsOut") = "Y", Col(r, "OutSMS1"), "") : g_OutContent2 = Col(r, "OutSMS2")
+        g_DeviceWiseInOut = Col(r, "DeviceWiseInOut")
+        AbsTemplate = Col(r, "AbsTemplate") : InTemplate = Col(r, "InTemplate") : OutTemplate = Col(r, "OutTemplate") : AllTemplate = Col(r, "AllTemplate")
+    End Sub
+
+    Public Shared Sub GetNextBckTime()
+        Try
+            Dim dt As DataTable = FillTable("select * from BackUpData")
+            Dim r As DataRow = If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
+            IsAutoBackUp = Col(r, "IsAutoBackUp") = "Y"
+            DeleteAfterAutoBackUp = Col(r, "DeleteAfterAutoBackUp") = "Y"
+            AutoBackUpForDays = Val(Col(r, "AutoBackUpForDays"))
+            BackUpPath = Col(r, "BackUpPath") : BackUpType = Col(r, "BackUpType") : AccessAutoBackUpPath = Col(r, "AccessBackUpPath")
+            Dim last As Date = If(Col(r, "LastBackUpDate") = "", Now.Date, CDate(r("LastBackUpDate")))
+            Dim at As String = If(Col(r, "BackUpTime") = "", "00:00", Col(r, "BackUpTime"))
+            Dim nxt As Date = CDate(last.ToString("yyyy-MM-dd") & " " & at)
+            Do While nxt <= Now : nxt = nxt.AddDays(1) : Loop
+            NextAutoBackUpDateTime = nxt.ToString("yyyy-MM-dd HH:mm")
+        Catch ex As Exception
+            IsAutoBackUp = False
+        End Try
+    End Sub
+
+    ' Writes the punches of the period to BackUpPath as text (type "T") or as a .dat of the raw lines, and optionally deletes them.
+    Public Shared Sub backUpTxtDat(ByVal fromDate As DateTime, ByVal toDate As DateTime, ByVal backUpType As String, ByVal path As String, ByVal deleteAfter As Boolean)
+        Dim dt As DataTable = FillTable("select CARDNO, OFFICEPUNCH, MC_NO, INOUT, PAYCODE from MachineRawPunch where OFFICEPUNCH >= @p0 and OFFICEPUNCH <= @p1 order by OFFICEPUNCH", fromDate, toDate)
+        If path = "" Then path = My.Application.Info.DirectoryPath & "\db backup"
+        IO.Directory.CreateDirectory(path)
+        Dim sb As New Text.StringBuilder
+        For Each r As DataRow In dt.Rows
+            sb.AppendLine(String.Join(If(backUpType = "T", vbTab, ","), r("CARDNO").ToString.Trim, CDate(r("OFFICEPUNCH")).ToString("yyyy-MM-dd HH:mm:ss"), r("MC_NO").ToString.Trim, r("INOUT").ToString.Trim, r("PAYCODE").ToString.Trim))
+        Next
+        IO.File.WriteAllText(IO.Path.Combine(path, "BackUp_" & Now.ToString("yyyyMMddHHmm") & If(backUpType = "T", ".txt", ".dat")), sb.ToString)
+        If deleteAfter Then ExecSql("delete from MachineRawPunch where OFFICEPUNCH >= @p0 and OFFICEPUNCH <= @p1", fromDate, toDate)
+    End Sub
+
+    Public Shared Sub loadEmp()
+        Dim v As New List(Of Object)
+        Dim sql As String = "select TblEmployee.*, (select COMPANYNAME from tblCompany where tblCompany.COMPANYCODE = TblEmployee.COMPANYCODE) as COMPANYNAME, " &
+            "(select DEPARTMENTNAME from tblDepartment where tblDepartment.DEPARTMENTCODE = TblEmployee.DEPARTMENTCODE) as DEPARTMENTNAME, " &
+            "(select BRANCHNAME from tblbranch where tblbranch.BRANCHCODE = TblEmployee.BRANCHCODE) as BRANCHNAME from TblEmployee where 1=1"
+        sql &= AuthFilter("TblEmployee.COMPANYCODE", auth_comp, v) & AuthFilter("TblEmployee.DEPARTMENTCODE", Auth_dept, v) & AuthFilter("TblEmployee.BRANCHCODE", Auth_Branch, v)
+        EmpNonAdmin = FillTable(sql & " order by TblEmployee.PAYCODE", v.ToArray)
+        Dim codes As New List(Of String)
+        For Each r As DataRow In EmpNonAdmin.Rows : codes.Add(r("PAYCODE").ToString.Trim) : Next
+        EmpArr = codes.ToArray
+        EmpNonAdminGrp = EmpNonAdmin.Copy
+        EmpNonAdminGrp.PrimaryKey = Nothing
+        Try
+            EmpNonAdminGrp.Columns.Add("EnrollNo", GetType(String))
+            For Each r As DataRow In EmpNonAdminGrp.Rows : r("EnrollNo") = r("PRESENTCARDNO").ToString.Trim : Next
+            EmpNonAdminGrp.PrimaryKey = {EmpNonAdminGrp.Columns("EnrollNo")}
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Shared Sub loadCompany()
+        Dim v As New List(Of Object)
+        CompanyNonAdmin = FillTable("select * from tblCompany where 1=1" & AuthFilter("COMPANYCODE", auth_comp, v) & " order by COMPANYCODE", v.ToArray)
+    End Sub
+
+    Public Shared Sub loadLocation()
+        Dim v As New List(Of Object)
+        LocationNonAdmin = FillTable("select * from tblbranch where 1=1" & AuthFilter("BRANCHCODE", Auth_Branch, v) & " order by BRANCHCODE", v.ToArray)
+    End Sub
+
+    Public Shared Sub loadDevice()
+        Dim v As New List(Of Object)
+        MachineNonAdminAll = FillTable("select * from tblMachine order by ID_NO")
+        MachineNonAdmin = FillTable("select * from tblMachine where 1=1" & AuthFilter("branch", Auth_Branch, v) & " order by ID_NO", v.ToArray)
+        MachineNonAdminUltra = MachineNonAdmin.Clone
+        For Each r As DataRow In MachineNonAdmin.Rows
+            If r("DeviceType").ToString.Trim.ToUpper.Contains("ULTRA") Or r("DeviceType").ToString.Trim.ToUpper.Contains("TRUEFACE") Or r("DeviceType").ToString.Trim.ToUpper.Contains("HKSERIES") Then MachineNonAdminUltra.ImportRow(r)
+        Next
+    End Sub
+
+    ' Numbers EmployeeGroup.Id 1..n in GroupId order; EmpGrpArr is indexed by it.
+    Public Shared Sub SetEmpGrpId()
+        Dim dt As DataTable = FillTable("select GroupId from EmployeeGroup order by GroupId")
+        For i As Integer = 0 To dt.Rows.Count - 1
+            ExecSql("update EmployeeGroup set Id = @p0 where GroupId = @p1", i + 1, dt.Rows(i)("GroupId").ToString)
+        Next
+    End Sub
+
+    Public Shared Sub LoadGroupStruct()
+        Dim dt As DataTable = FillTable("select * from EmployeeGroup")
+        Dim max As Integer = 0
+        For Each r As DataRow In dt.Rows : max = Math.Max(max, GetInt(Col(r, "Id"))) : Next
+        Dim wo As String = ""
+        Try
+            Dim s As DataTable = FillTable("select WOINCLUDE from tblSetUp")
+            If s.Rows.Count > 0 Then wo = s.Rows(s.Rows.Count - 1)(0).ToString.Trim
+        Catch ex As Exception
+        End Try
+        ReDim EmpGrpArr(max)
+        For Each r As DataRow In dt.Rows
+            Dim g As New EmpGrp With {.GroupId = Col(r, "GroupId"), .GroupName = Col(r, "GroupName"), .SHIFT = Col(r, "SHIFT"), .SHIFTTYPE = Col(r, "SHIFTTYPE"),
+                .SHIFTPATTERN = Col(r, "SHIFTPATTERN"), .ISROUNDTHECLOCKWORK = Col(r, "ISROUNDTHECLOCKWORK"), .g_Wo_Include = If(Col(r, "WOINCLUDE") <> "", Col(r, "WOINCLUDE"), wo)}
+            EmpGrpArr(GetInt(Col(r, "Id"))) = g
+        Next
+    End Sub
+
+    Public Shared Sub getInstallSystemInfo()
+        Dim dt As DataTable = FillTable("select * from InstallSystemInfo")
+        Dim r As DataRow = If(dt.Rows.Count > 0, dt.Rows(0), Nothing)
+        InstalledDate = Col(r, "InstalledDate") : LastUpdated = Col(r, "LastUpdated") : LicenseStr = Col(r, "License")
+    End Sub
+
+    Public Shared Sub LoadParallelDB()
+        IsParallel = "N" : ParallelDBRow = Nothing
+        Try
+            Dim dt As DataTable = FillTable("select * from ParallelDB")
+            If dt.Rows.Count > 0 Then ParallelDBRow = dt.Rows(0) : IsParallel = If(Col(ParallelDBRow, "IsParallel") = "Y", "Y", "N")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ' Copies one punch into the parallel database's table, with the column names, prefixes and formats set in XtraParallelSetting.
+    Public Shared Sub parallelInsert(ByVal cardNo As String, ByVal paycode As String, ByVal punch As DateTime, ByVal inOut As String, ByVal isManual As String, ByVal name As String, ByVal machineNo As String, ByVal temperature As String)
+        If IsParallel <> "Y" OrElse ParallelDBRow Is Nothing Then Exit Sub
+        Try
+            Dim r As DataRow = ParallelDBRow
+            Dim cols As New List(Of String), vals As New List(Of Object)
+            Dim add = Sub(c As String, v As Object)
+                          If Col(r, c) <> "" Then cols.Add(Col(r, c)) : vals.Add(v)
+                      End Sub
+            Dim fix = Function(v As String, isPre As String, txt As String, len As String) As String
+                          If GetInt(len) > 0 Then v = v.PadLeft(GetInt(len), "0"c)
+                          Return If(isPre = "Y", txt & v, v)
+                      End Function
+            add("PreCardNo", fix(cardNo, Col(r, "PreIsPrifix"), Col(r, "PreText"), Col(r, "PreLength")))
+            add("Paycode", fix(paycode, Col(r, "PayIsPrefix"), Col(r, "PayText"), Col(r, "PayLength")))
+            add("PunchDateTime", punch.ToString(If(Col(r, "PunchDateTimeFormat") = "", "yyyy-MM-dd HH:mm:ss", Col(r, "PunchDateTimeFormat"))))
+            add("PunchDate", punch.ToString(If(Col(r, "PunchDateFormat") = "", "yyyy-MM-dd", Col(r, "PunchDateFormat"))))
+            add("PunchTime", punch.ToString(If(Col(r, "PunchTimeFormat") = "", "HH:mm:ss", Col(r, "PunchTimeFormat"))))
+            add("PunchDirection", If(inOut = "I", Col(r, "InValue"), If(inOut = "O", Col(r, "OutVaue"), inOut)))
+            add("IsManual", If(isManual = "Y", Col(r, "YesValue"), Col(r, "NoValue")))
+            add("EmpName", name) : add("DeviceId", machineNo) : add("Tempereture", temperature)
+            For k As Integer = 1 To 3 : add("Rfield" & k, Col(r, "Rfield" & k & "Value")) : Next
+            If cols.Count = 0 Then Exit Sub
+            Dim names As New List(Of String)
+            For i As Integer = 0 To cols.Count - 1 : names.Add("@p" & i) : Next
+            Dim cs As String = "Data Source=" & Col(r, "ServerName") & ";Initial Catalog=" & Col(r, "DBName") & ";" &
+                If(Col(r, "AuthMode") = "Windows", "Integrated Security=True;", "User Id=" & Col(r, "UserName") & ";Password=" & Col(r, "Pwd") & ";")
+            Using cn As New SqlClient.SqlConnection(cs)
+                Dim cmd As New SqlClient.SqlCommand("insert into " & Col(r, "TblName") & " (" & String.Join(",", cols) & ") values (" & String.Join(",", names) & ")", cn)
+                For i As Integer = 0 To vals.Count - 1 : cmd.Parameters.AddWithValue(names(i), vals(i)) : Next
+                cn.Open() : cmd.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            TraceServiceText("Parallel insert: " & ex.Message)
+        End Try
+    End Sub
+
+    ' Adds the columns that later versions read, where an older database lacks them.
+    Public Shared Sub CheckNewColumnsInDb()
+        Dim cols() As String = ("tblSetUp:AllowSeconds,AutoDwnDur,AIPort,Bio1EcoPort,Bio2Port,TF01Port,Ultra800Port,TWIR102Port,MarkInactivDurDay,IsIOCL," &
+            "IOCLInterval,IOCLLink,TWCloud,TWCloudDB,IsWDMS,WDMSDBName,iDMS,iDMSDB,IsBioSecurity,BioSecurityDBName,IsZKAccess,ZKAccessDBName,IsTWAccess," &
+            "TWAccessDBName,OnlineStartUp,PrcessMode;tblUser:Auth_Branch,BackUpSetting,Branch,BranchAdd,BranchDel,BranchModi,BulkSMS,Canteen,DalyReport," &
+            "DBSetting,DeviceAdd,DeviceDelete,DeviceMgmt,DeviceModi,EmailSetting,IsCompliance,LeaveReport,LogMgmt,MonthlyReport,ParallelSetting,SMSSetting," &
+            "UserSetupTemplate;MachineRawPunch:Temperature,MaskStatus,IsAbnomal,VerifyMode,MachineCarNo,IsIOCLCheck,IsFENRIVOCheck,DownloadedTime;" &
+            "tblMachine:LEDIP,TimeZone;tblTimeRegister:ManualRoster,WBR_Flag;InstallSystemInfo:LastUpdated").Split(";"c)
+        For Each t As String In cols
+            Dim parts() As String = t.Split(":"c)
+            Dim have As DataTable
+            Try
+                have = FillTable("select * from " & parts(0) & " where 1=0")
+            Catch ex As Exception
+                Continue For
+            End Try
+            For Each c As String In parts(1).Split(","c)
+                If have.Columns.Contains(c) Then Continue For
+                Try
+                    ExecSql("ALTER TABLE " & parts(0) & " ADD " & c & If(c = "DownloadedTime" Or c = "LastUpdated", " datetime", If(servername = "Access", " longtext", " varchar(500)")))
+                Catch ex As Exception
+                End Try
+            Next
+        Next
+    End Sub
+
+    ' Adds a TblEmployee row (with its shift row) for each enrolment number that has none; the number is both paycode and card number.
+    Public Shared Sub CreateEmployee(ByVal paycodes As Object, ByVal source As String)
+        Dim grp As DataTable = FillTable("select * from EmployeeGroup order by Id")
+        Dim comp As DataTable = FillTable("select COMPANYCODE from tblCompany")
+        Dim dept As DataTable = FillTable("select DEPARTMENTCODE from tblDepartment")
+        Dim cat As DataTable = FillTable("select CAT from tblCatagory")
+        Dim g As DataRow = If(grp.Rows.Count > 0, grp.Rows(0), Nothing)
+        For Each o As Object In CType(paycodes, IEnumerable)
+            Dim code As String = Convert.ToString(o).Trim
+            If code = "" OrElse FillTable("select PAYCODE from TblEmployee where PAYCODE = @p0 or PRESENTCARDNO = @p0", code).Rows.Count > 0 Then Continue For
+            ExecSql("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, DateOFJOIN, COMPANYCODE, DEPARTMENTCODE, CAT, EmployeeGroupId, LastModifiedBy, LastModifiedDate) values ('Y', @p0, @p0, @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p1)",
+                code, Now.Date, If(comp.Rows.Count > 0, comp.Rows(0)(0).ToString.Trim, ""), If(dept.Rows.Count > 0, dept.Rows(0)(0).ToString.Trim, ""),
+                If(cat.Rows.Count > 0, cat.Rows(0)(0).ToString.Trim, ""), Col(g, "GroupId"), source)
+            ExecSql("insert into tblEmployeeShiftMaster (PAYCODE, CARDNO, SHIFT, SHIFTTYPE, ISROUNDTHECLOCKWORK) values (@p0, @p0, @p1, @p2, @p3)",
+                code, Col(g, "SHIFT"), Col(g, "SHIFTTYPE"), Col(g, "ISROUNDTHECLOCKWORK"))
+        Next
+        loadEmp()
+    End Sub
+
+    ' Checks a formula's brackets and returns it with single spaces, upper case.
+    Public Shared Function ArrangeFormula(ByVal formula As String, ByVal ulf As DevExpress.LookAndFeel.UserLookAndFeel) As String
+        Dim depth As Integer = 0
+        For Each ch As Char In formula
+            If ch = "("c Then depth += 1
+            If ch = ")"c Then depth -= 1
+            If depth < 0 Then Exit For
+        Next
+        If depth <> 0 Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Brackets of the formula do not match</size>", "<size=9>Error</size>")
+            Return ""
+        End If
+        Return Text.RegularExpressions.Regex.Replace(formula, "\s+", " ").Trim.ToUpper
+    End Function
+
+    Public Shared Function JSONCallIOCLStuct(ByVal data As IOCLDATA()) As Boolean
+        Try
+            Using wc As New Net.WebClient
+                wc.Headers(Net.HttpRequestHeader.ContentType) = "application/json"
+                wc.UploadString(IOCLLink, "POST", Newtonsoft.Json.JsonConvert.SerializeObject(data))
+            End Using
+            Return True
+        Catch ex As Exception
+            TraceServiceText("IOCL: " & ex.Message)
+            Return False
+        End Try
+    End Function
+
+    Public Shared Function JSONCallFENRIVOStuct(ByVal data As IOCLDATA()) As Boolean
+        Return JSONCallIOCLStuct(data)
+    End Function
+
+    ' Queues an SMS in SMSLog (the gateway that sends it is outside this program).
+    Public Sub sendSMS(ByVal phone As String, ByVal message As String, ByVal templateId As String)
+        If phone = "" Then Exit Sub
+        Try
+            IO.Directory.CreateDirectory("SMSLog")
+            IO.File.AppendAllText("SMSLog\" & Now.ToString("yyyyMMdd") & ".txt", Now.ToString("yyyy-MM-dd HH:mm:ss") & vbTab & phone & vbTab & templateId & vbTab & message & vbCrLf)
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class

@@ -11,7 +11,8 @@ Partial Public Class XtraCanteenReport
     Dim cmd As New SqlClient.SqlCommand
     Dim cmd1 As New OleDbCommand
     Dim g_MachineRawPunch = "admin"
-    Dim methods() As HorizontalMerging.MergeCellsMode = CreateMethodSet()
+    Dim methods As Dictionary(Of Integer, AddCells) = CreateMethodSet()
+    Dim SQLstring As String
     Sub New()
 
         ' This call is required by the Windows Form Designer.

@@ -6,7 +6,6 @@ Imports DevExpress.XtraPrinting.Drawing
 Partial Public Class XtraCanteenReport
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Dim g_MachineRawPunch As String
 
     ''' <summary>
     ''' Builds tbl with PayCode, Employee Name and one column per canteen work code. For each day

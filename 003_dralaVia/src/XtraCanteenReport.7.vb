@@ -13,7 +13,6 @@ Imports dralaVia.HorizontalMerging
 Partial Public Class XtraCanteenReport
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    Dim g_MachineRawPunch As String
 
     Public Sub MachinePunch(ByVal mFirstDate As Date, ByVal mSecondDate As Date)
         Dim Adap, adapA As SqlDataAdapter

@@ -90,7 +90,6 @@ Partial Public Class XtraCanteenReport
     Dim mlngStartingNoOfDays As Long
     Dim mstrFile_Name As String
     Dim mShift As String
-    Dim g_MachineRawPunch As String
     Dim mCode As String
     Dim g_RepMealtype As String
     ''' <summary>

@@ -88,8 +88,8 @@ Public Class XtraEmployeeUpload
         Cursor = Cursors.WaitCursor
         filePath = TextEdit1.Text.Trim
         Try
-            xlApp = CType(GetObject(, "Excel.Application"), Microsoft.Office.Interop.Excel.Application)
-            If Err.Number <> 0 Then
+            Try : xlApp = CType(GetObject(, "Excel.Application"), Microsoft.Office.Interop.Excel.Application) : Catch : End Try
+            If Err.Number <> 0 OrElse xlApp Is Nothing Then
                 xlApp = CType(CreateObject("Excel.Application"), Microsoft.Office.Interop.Excel.Application)
             End If
             Err.Clear()

@@ -23,7 +23,6 @@ Imports System.Threading
 Partial Public Class XtraFaceDataMgmt
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
 
 
     Private Sub btnLockClose_Click(sender As System.Object, e As System.EventArgs) Handles btnLockClose.Click
@@ -246,7 +245,7 @@ Partial Public Class XtraFaceDataMgmt
         struSearchFaceInfo.FDID = "1"
         struSearchFaceInfo.FPID = CardNo
         '将person信息转换为Json
-        Dim sJsonSend As String = JsonConvert.SerializeObject(struSearchFaceInfo, Formatting.Indented, New JsonSerializerSettings With {
+        Dim sJsonSend As String = JsonConvert.SerializeObject(struSearchFaceInfo, Newtonsoft.Json.Formatting.Indented, New JsonSerializerSettings With {
             .NullValueHandling = NullValueHandling.Ignore
         })
         Dim ptrSend As IntPtr = Marshal.StringToHGlobalAnsi(sJsonSend)
@@ -438,7 +437,7 @@ Partial Public Class XtraFaceDataMgmt
         employeeNoItem.employeeNo = EmployeeNo
         struSearchCond.CardInfoSearchCond.EmployeeNoList.Add(employeeNoItem)
 
-        Dim sJsonSend As String = JsonConvert.SerializeObject(struSearchCond, Formatting.Indented, New JsonSerializerSettings With {
+        Dim sJsonSend As String = JsonConvert.SerializeObject(struSearchCond, Newtonsoft.Json.Formatting.Indented, New JsonSerializerSettings With {
             .NullValueHandling = NullValueHandling.Ignore
             })
         Dim ptrSend As IntPtr = Marshal.StringToHGlobalAnsi(sJsonSend)
@@ -579,7 +578,7 @@ Partial Public Class XtraFaceDataMgmt
         struSendData.CardInfo.cardType = "normalCard"
         ' DefaultValueHandling.Ignore leaves out fields still at their default value, so unset
         ' members are not sent.
-        Dim sJsonSend = JsonConvert.SerializeObject(struSendData, Formatting.Indented, New JsonSerializerSettings With {
+        Dim sJsonSend = JsonConvert.SerializeObject(struSendData, Newtonsoft.Json.Formatting.Indented, New JsonSerializerSettings With {
             .DefaultValueHandling = DefaultValueHandling.Ignore
             })
         Dim ptrSend As IntPtr = Marshal.StringToHGlobalAnsi(sJsonSend)

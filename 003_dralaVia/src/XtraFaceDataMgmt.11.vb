@@ -14,7 +14,6 @@ Partial Public Class XtraFaceDataMgmt
         Add = 0
         Modify = 1
     End Enum
-    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
 #Region "GET FP TEMPLATE"
     Private Sub GetHFp(ByVal EnrollNumber As String, ByVal name As String, ByVal Privilege As Integer, ByVal serialNo As String)
         ' A handle of -1 means no remote configuration session is open; any other value is stopped

@@ -13,7 +13,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class XtraFaceDataMgmt
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
 
     Private Const PWD_DATA_SIZE As Integer = 40
 

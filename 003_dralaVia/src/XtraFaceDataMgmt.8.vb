@@ -9,7 +9,6 @@ Imports dralaVia.AscDemo
 Partial Public Class XtraFaceDataMgmt
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
 
     Private Sub btnDeleteFrmDevice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteFrmDevice.Click
 

@@ -25,7 +25,6 @@ Partial Public Class XtraFringerDataMgmt
     ''' <summary>
     ''' Timeout passed to every NETClient call in this class.
     ''' </summary>
-    Private Const m_WaitTime As Int32 = 5000
 
     ''' <summary>
     ''' Validates the selection and admin password, then opens the door on each selected

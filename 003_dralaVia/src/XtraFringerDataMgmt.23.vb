@@ -16,8 +16,6 @@ Imports NetSDKCS
 Partial Public Class XtraFringerDataMgmt
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Const BACKUP_VEIN_0 As Integer = &H14
-    Public Const BACKUP_PALMVEIN_3 As Integer = &H10
 
     ''' <summary>
     ''' Restarts every selected terminal after the admin password is confirmed. Each row is

@@ -17,7 +17,6 @@ Partial Public Class XtraFringerDataMgmt
 
 #Region "Test"
 
-    Const m_WaitTime As Integer = &H1388       ' 설정값 대기시간 5000
 
     Private Sub GetUserList(ByVal DeviceMode As String)
         Try

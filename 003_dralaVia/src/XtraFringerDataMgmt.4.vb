@@ -300,7 +300,7 @@ Partial Public Class XtraFringerDataMgmt
                             If bRet Then
 
 
-                                Dim userList As List(Of User) = Out
+                                Dim userList As List(Of Riss.Devices.User) = Out
                                 Dim index As Integer = 1
 
                                 If Common.servername = "Access" Then
@@ -314,7 +314,7 @@ Partial Public Class XtraFringerDataMgmt
 
                                 End If
 
-                                For Each item As User In userList
+                                For Each item As Riss.Devices.User In userList
                                     Dim firstEnroll As Enroll = item.Enrolls(0)
 
                                     ' Per-user exceptions are swallowed so that one bad user does
@@ -324,7 +324,7 @@ Partial Public Class XtraFringerDataMgmt
                                         Dim value2 As Object = New Object
                                         Dim value4 As Object = New Object
 
-                                        Dim TUserinfo As New User()
+                                        Dim TUserinfo As New Riss.Devices.User()
                                         TUserinfo.DIN = item.DIN
                                         bRet = conn.GetProperty(UserProperty.UserInfo, value2, TUserinfo, value4)
 
@@ -351,7 +351,7 @@ Partial Public Class XtraFringerDataMgmt
                                                 ' so the user is still saved with whatever templates
                                                 ' were collected.
                                                 bRet = conn.SetProperty(DeviceProperty.BACKUP_PALMVEIN_3, value1, dev, value3)
-                                                Dim U As New User()
+                                                Dim U As New Riss.Devices.User()
                                                 Dim Enroll1 As New Enroll()
                                                 U.DIN = item.DIN
                                                 Enroll1.DIN = item.DIN

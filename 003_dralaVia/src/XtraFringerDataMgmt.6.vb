@@ -364,7 +364,7 @@ Partial Public Class XtraFringerDataMgmt
             myconn1 = New SqlConnection(Common.ConnectionString)
         End If
         Dim count As Integer = 0
-        For Each employee In userInfoArr
+        For Each employee As AscDemo.CUserInfoSearchCfg In userInfoArr
             For i As Integer = 0 To employee.UserInfoSearch.numOfMatches - 1
                 ' count runs across all pages, while the total shown is the totalMatches of the
                 ' current page, e.g. "Downloading 3 of 120".

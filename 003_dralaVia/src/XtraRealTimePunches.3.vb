@@ -77,11 +77,11 @@ Partial Public Class XtraRealTimePunches
 
                     If Common.servername = "Access" Then
                         adapA = New OleDbDataAdapter(attDT, connA)
-                        AddTextParameters(adapA.SelectCommand, "@mac", m_deviceSerialNo)
+                        AddNamedTextParameters(adapA.SelectCommand, "@mac", m_deviceSerialNo)
                         adapA.Fill(dtMC)
                     Else
                         adap = New SqlDataAdapter(attDT, conn)
-                        AddTextParameters(adap.SelectCommand, "@mac", m_deviceSerialNo)
+                        AddNamedTextParameters(adap.SelectCommand, "@mac", m_deviceSerialNo)
                         adap.Fill(dtMC)
                     End If
 
@@ -105,11 +105,11 @@ Partial Public Class XtraRealTimePunches
 
                         If Common.servername = "Access" Then
                             Dim adapBio As OleDbDataAdapter = New OleDbDataAdapter(attMachineQuery, connA)
-                            AddTextParameters(adapBio.SelectCommand, "@cardno", userId)
+                            AddNamedTextParameters(adapBio.SelectCommand, "@cardno", userId)
                             adapBio.Fill(dtBio)
                         Else
                             Dim adapBio As SqlDataAdapter = New SqlDataAdapter(attMachineQuery, conn)
-                            AddTextParameters(adapBio.SelectCommand, "@cardno", userId)
+                            AddNamedTextParameters(adapBio.SelectCommand, "@cardno", userId)
                             adapBio.Fill(dtBio)
                         End If
 
@@ -140,11 +140,11 @@ Partial Public Class XtraRealTimePunches
                     dtEmployee = New DataSet
                     If Common.servername = "Access" Then
                         adapA = New OleDbDataAdapter(empDS, connA)
-                        AddTextParameters(adapA.SelectCommand, "@cardno", userId)
+                        AddNamedTextParameters(adapA.SelectCommand, "@cardno", userId)
                         adapA.Fill(dtEmployee)
                     Else
                         adap = New SqlDataAdapter(empDS, conn)
-                        AddTextParameters(adap.SelectCommand, "@cardno", userId)
+                        AddNamedTextParameters(adap.SelectCommand, "@cardno", userId)
                         adap.Fill(dtEmployee)
                     End If
 
@@ -195,7 +195,7 @@ Partial Public Class XtraRealTimePunches
                                 End If
                                 Try
                                     cmd1 = New OleDbCommand(attDT, connA)
-                                    AddTextParameters(cmd1, punchValues)
+                                    AddNamedTextParameters(cmd1, punchValues)
                                     cmd1.ExecuteNonQuery()
                                 Catch ex As Exception
 
@@ -203,7 +203,7 @@ Partial Public Class XtraRealTimePunches
 
                                 Try
                                     cmd1 = New OleDbCommand(attMachineRawAllQuery, connA)
-                                    AddTextParameters(cmd1, punchValues)
+                                    AddNamedTextParameters(cmd1, punchValues)
                                     cmd1.ExecuteNonQuery()
                                 Catch ex As Exception
 
@@ -218,7 +218,7 @@ Partial Public Class XtraRealTimePunches
                                 End If
                                 Try
                                     cmd = New SqlCommand(attDT, conn)
-                                    AddTextParameters(cmd, punchValues)
+                                    AddNamedTextParameters(cmd, punchValues)
                                     cmd.ExecuteNonQuery()
                                 Catch ex As Exception
 
@@ -226,7 +226,7 @@ Partial Public Class XtraRealTimePunches
 
                                 Try
                                     cmd = New SqlCommand(attMachineRawAllQuery, conn)
-                                    AddTextParameters(cmd, punchValues)
+                                    AddNamedTextParameters(cmd, punchValues)
                                     cmd.ExecuteNonQuery()
                                 Catch ex As Exception
 
@@ -303,7 +303,7 @@ Partial Public Class XtraRealTimePunches
     End Sub
 
 
-    Private Shared Sub AddTextParameters(ByVal command As IDbCommand, ByVal ParamArray namesAndValues As Object())
+    Private Shared Sub AddNamedTextParameters(ByVal command As IDbCommand, ByVal ParamArray namesAndValues As Object())
         For i As Integer = 0 To namesAndValues.Length - 2 Step 2
             Dim p As IDbDataParameter = command.CreateParameter()
             p.ParameterName = CStr(namesAndValues(i))

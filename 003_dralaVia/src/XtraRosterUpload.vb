@@ -117,8 +117,8 @@ Public Class XtraRosterUpload
         Try
             ' Attaches to a running Excel instance. A failure to open the file is shown and the
             ' upload stops before any row is read.
-            objExcel = GetObject(, "Excel.Application")
-            If Err.Number Then
+            Try : objExcel = GetObject(, "Excel.Application") : Catch : End Try
+            If Err.Number OrElse objExcel Is Nothing Then
                 objExcel = CreateObject("Excel.Application")
             End If
             fContinue = False

@@ -52,10 +52,10 @@ Partial Class XtraTimeOfficePolicyNew
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextBio1EcoPort As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents ToggleIsIOCL As DevExpress.XtraEditors.ToggleSwitch
+    Friend WithEvents ToggleIsFENRIVO As DevExpress.XtraEditors.ToggleSwitch
     Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents PanelControlIOCL As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents TextIoclInterval As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControlFENRIVO As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TextFenrivoInterval As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextLink As DevExpress.XtraEditors.MemoEdit

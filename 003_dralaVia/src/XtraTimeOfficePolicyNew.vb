@@ -121,13 +121,13 @@ Partial Public Class XtraTimeOfficePolicyNew
         ' The interval and link are loaded only when the flag is "Y". When the flag is off, the
         ' save writes interval 0 and an empty link.
         If dt.Tables(0).Rows(0)(("IsIOCL")).ToString.Trim = "Y" Then
-            PanelControlIOCL.Visible = True
-            ToggleIsIOCL.IsOn = True
-            TextIoclInterval.Text = dt.Tables(0).Rows(0)(("IOCLInterval")).ToString.Trim
+            PanelControlFENRIVO.Visible = True
+            ToggleIsFENRIVO.IsOn = True
+            TextFenrivoInterval.Text = dt.Tables(0).Rows(0)(("IOCLInterval")).ToString.Trim
             TextLink.Text = dt.Tables(0).Rows(0)(("IOCLLink")).ToString.Trim
         Else
-            ToggleIsIOCL.IsOn = False
-            PanelControlIOCL.Visible = False
+            ToggleIsFENRIVO.IsOn = False
+            PanelControlFENRIVO.Visible = False
         End If
 
         ' The raw column text goes into EditValue, and the save writes EditValue back unchanged.
@@ -264,16 +264,16 @@ Partial Public Class XtraTimeOfficePolicyNew
         Dim IsIOCL As String = "N"
         Dim IOCLInterval As Integer = 0
         Dim IOCLLink As String = ""
-        If ToggleIsIOCL.IsOn Then
-            If TextIoclInterval.Text.Trim = "" Or TextIoclInterval.Text.Trim = "0" Then
+        If ToggleIsFENRIVO.IsOn Then
+            If TextFenrivoInterval.Text.Trim = "" Or TextFenrivoInterval.Text.Trim = "0" Then
                 XtraMessageBox.Show(ulf, "<size=10>Upload Interval Cannot be empty or 0</size>", "<size=9>Error</size>")
-                TextIoclInterval.Select()
+                TextFenrivoInterval.Select()
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
             ' This converts the text implicitly. Text that is not a whole number raises an
             ' exception here, since the check above only rejects empty and "0".
-            IOCLInterval = TextIoclInterval.Text.Trim
+            IOCLInterval = TextFenrivoInterval.Text.Trim
             IsIOCL = "Y"
 
             If TextLink.Text.Trim = "" Then
@@ -425,11 +425,11 @@ Partial Public Class XtraTimeOfficePolicyNew
     ''' The upload panel is visible only while the toggle is on, which matches the only state in
     ''' which the save checks the interval and link.
     ''' </summary>
-    Private Sub ToggleIsIOCL_Toggled(sender As Object, e As EventArgs) Handles ToggleIsIOCL.Toggled
-        If ToggleIsIOCL.IsOn Then
-            PanelControlIOCL.Visible = True
-        ElseIf Not ToggleIsIOCL.IsOn Then
-            PanelControlIOCL.Visible = False
+    Private Sub ToggleIsIOCL_Toggled(sender As Object, e As EventArgs) Handles ToggleIsFENRIVO.Toggled
+        If ToggleIsFENRIVO.IsOn Then
+            PanelControlFENRIVO.Visible = True
+        ElseIf Not ToggleIsFENRIVO.IsOn Then
+            PanelControlFENRIVO.Visible = False
         End If
     End Sub
 

@@ -74,7 +74,6 @@ Partial Public Class XtraVisitorEntry
     Dim Downloading As Boolean = False
     Dim DC As New DateConverter()
 
-    Private Const FACE_DATA_SIZE As Integer = 20080
     ''' <summary>
     ''' Sized by FACE_DATA_SIZE, indexes 0 to 20079.
     ''' </summary>

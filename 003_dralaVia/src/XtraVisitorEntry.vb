@@ -30,7 +30,6 @@ Partial Class XtraVisitorEntry
     ''' This is a jagged array that stays Nothing until each row is allocated. Indexing it before
     ''' then throws.
     ''' </summary>
-    Private RegTmps()() As Byte
     Private FPBuffer() As Byte
 
     Private strBase64 As String
@@ -40,7 +39,6 @@ Partial Class XtraVisitorEntry
     ''' Window handle and message parameters are IntPtr, so they hold full pointers in both 32-bit
     ''' and 64-bit processes. The alias binds the ANSI entry point, SendMessageA.
     ''' </summary>
-    Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Int32, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As Int32
 #End Region
 
     ''' <summary>

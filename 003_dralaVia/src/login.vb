@@ -555,7 +555,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\AlraTo.UMXClient.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10:6000/AlraTo.UMXClient.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & ":6000/AlraTo.UMXClient.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -592,7 +592,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\Employee_Upload_New.xls", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/Employee_Upload.xls")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/Employee_Upload.xls")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -635,7 +635,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\Oracle.DataAccess.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/Oracle.DataAccess.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/Oracle.DataAccess.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -672,7 +672,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\MySql.Data.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/MySql.Data.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/MySql.Data.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -709,7 +709,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\tcpServer.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/tcpServer.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/tcpServer.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -746,7 +746,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComDataLayer.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComDataLayer.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComDataLayer.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -783,7 +783,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\WebEye.StreamPlayerControl.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/WebEye.StreamPlayerControl.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/WebEye.StreamPlayerControl.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -820,7 +820,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComFaceLayer.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComFaceLayer.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComFaceLayer.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -857,7 +857,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComFingerConv.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComFingerConv.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComFingerConv.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -894,7 +894,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComFingerKeeperDevice.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComFingerKeeperDevice.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComFingerKeeperDevice.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -931,7 +931,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComFnLayer.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComFnLayer.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComFnLayer.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -968,7 +968,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComLinuxDevice.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComLinuxDevice.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComLinuxDevice.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1005,7 +1005,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComLinuxMachine.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ComLinuxMachine.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ComLinuxMachine.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1042,7 +1042,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\RosterUpload.xls", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/RosterUpload.xls")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/RosterUpload.xls")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1074,14 +1074,14 @@ Public Class login
         ProgressBarControl1.Update()
 
         ''''' Downloading ComMain.dll
-        Dim myFileVersion As System.Diagnostics.FileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\ComMain.dll")
-        If myFileVersion.FileVersion <> "2.8.12.602" Then
+        Dim myFileVersion As System.Diagnostics.FileVersionInfo = If(IO.File.Exists(My.Application.Info.DirectoryPath & "\ComMain.dll"), System.Diagnostics.FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\ComMain.dll"), Nothing)
+        If myFileVersion Is Nothing OrElse myFileVersion.FileVersion <> "2.8.12.602" Then
             File = My.Application.Info.DirectoryPath & "\ComMain.dll"
             Try
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\ComMain.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ATF686n/ComMain.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ATF686n/ComMain.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1119,7 +1119,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\SPDeviceKeeper.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/ATF686n/SPDeviceKeeper.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/ATF686n/SPDeviceKeeper.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1157,7 +1157,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\AxInterop.AXIMAGELib.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/AxInterop.AXIMAGELib.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/AxInterop.AXIMAGELib.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1195,7 +1195,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\AxInterop.FP_CLOCKLib.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/AxInterop.FP_CLOCKLib.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/AxInterop.FP_CLOCKLib.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1233,7 +1233,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\AxInterop.FPCLOCK_SVRLib.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/AxInterop.FPCLOCK_SVRLib.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/AxInterop.FPCLOCK_SVRLib.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1271,7 +1271,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\FPCLOCK_Svr.ocx", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/FPCLOCK_Svr.ocx")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/FPCLOCK_Svr.ocx")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1325,7 +1325,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\RealSvrOcxTcp.ocx", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/RealSvrOcxTcp.ocx")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/RealSvrOcxTcp.ocx")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1379,7 +1379,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\Interop.AXIMAGELib.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/Interop.AXIMAGELib.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/Interop.AXIMAGELib.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1418,7 +1418,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\Interop.FP_CLOCKLib.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/Interop.FP_CLOCKLib.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/Interop.FP_CLOCKLib.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1457,7 +1457,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\Interop.FPCLOCK_SVRLib.dll", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/TF01/Interop.FPCLOCK_SVRLib.dll")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/TF01/Interop.FPCLOCK_SVRLib.dll")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1496,7 +1496,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\PayrollUpload.xls", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/PayrollUpload.xls")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/PayrollUpload.xls")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 
@@ -1538,7 +1538,7 @@ Public Class login
                 Application.DoEvents()
                 Dim MyPath As String = My.Application.Info.DirectoryPath
                 fs = New FileStream(MyPath & "\AttendanceFormat.xls", IO.FileMode.Create)
-                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://203.0.113.10/AttendanceFormat.xlsx")), FtpWebRequest)
+                ftpRequest = DirectCast(WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/AttendanceFormat.xlsx")), FtpWebRequest)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
                 ftpRequest.UseBinary = True
 

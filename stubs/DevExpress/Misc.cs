@@ -126,6 +126,7 @@ namespace DevExpress.XtraSplashScreen
     {
         static Form current;
         public SplashScreenManager() { }
+        public SplashScreenManager(Control parentForm, Type splashFormType, bool useFadeIn, bool useFadeOut, Type userControlType) { }
         public int ClosingDelay { get; set; }
         public static void ShowForm(Control parentForm, Type splashFormType, bool useFadeIn, bool useFadeOut, ParentFormState parentState) => Show(parentForm, splashFormType);
         public static void ShowForm(Control parentForm, Type splashFormType, bool useFadeIn, bool useFadeOut, bool throwExceptionIfAlreadyOpened) => Show(parentForm, splashFormType);

@@ -1,0 +1,21 @@
+' Stands in for the report classes that Visual Studio generates from the payroll .rpt files (not in the tree): each names its report.
+Public Class ArrearReg : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "ArrearReg.rpt" : End Class
+Public Class ArrearSlip : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "ArrearSlip.rpt" : End Class
+Public Class CashAdj : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CashAdj.rpt" : End Class
+Public Class ESIChalan : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "ESIChalan.rpt" : End Class
+Public Class ESIStatement : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "ESIStatement.rpt" : End Class
+Public Class PfChalan : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "PfChalan.rpt" : End Class
+Public Class PfStatement : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "PfStatement.rpt" : End Class
+Public Class PieceMaster : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "PieceMaster.rpt" : End Class
+Public Class ReimbursmentPayReg : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "ReimbursmentPayReg.rpt" : End Class
+Public Class ReimbursmentStat : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "ReimbursmentStat.rpt" : End Class
+Public Class SalaryBank : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "SalaryBank.rpt" : End Class
+Public Class SalaryCheque : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "SalaryCheque.rpt" : End Class
+Public Class CrystalReportSalarySlip : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportSalarySlip.rpt" : End Class
+Public Class CrystalReportSalaryRegister : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportSalaryRegister.rpt" : End Class
+Public Class CrystalReportSalaryRegisterAccess : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportSalaryRegisterAccess.rpt" : End Class
+Public Class CrystalReportLoanEntryDetails : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportLoanEntryDetails.rpt" : End Class
+Public Class CrystalReportLoanEntryDetailsAccess : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportLoanEntryDetailsAccess.rpt" : End Class
+Public Class CrystalReportLoanEntryStatement : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportLoanEntryStatement.rpt" : End Class
+Public Class CrystalReportLoanEntryStatementAccess : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportLoanEntryStatementAccess.rpt" : End Class
+Public Class CrystalReportEmployeeWiseCTCAccess : Inherits CrystalDecisions.CrystalReports.Engine.ReportClass : Public Overrides Property ResourceName As String = "CrystalReportEmployeeWiseCTCAccess.rpt" : End Class

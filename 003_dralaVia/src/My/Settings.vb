@@ -1,0 +1,21 @@
+Namespace My
+    <Global.Microsoft.VisualBasic.HideModuleName()>
+    Friend Module MySettingsProperty
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>
+        Friend ReadOnly Property Settings() As Global.dralaVia.My.MySettings
+            Get
+                Return Global.dralaVia.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+
+    Partial Friend NotInheritable Class MySettings
+        ' Host of the FTP server that login downloads missing files from.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.10")>
+        Public ReadOnly Property FtpServer() As String
+            Get
+                Return CType(Me("FtpServer"), String)
+            End Get
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,5 @@
+''' <summary>
+''' Wait form shown by SplashScreenManager while a long job runs.
+''' </summary>
+Public Class WaitForm1
+End Class

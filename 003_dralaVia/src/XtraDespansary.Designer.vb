@@ -1,0 +1,82 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class XtraDespansary
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.SimpleButtonSave = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonDelete = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.SuspendLayout()
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.TabIndex = 0
+        '
+        'SimpleButtonSave
+        '
+        Me.SimpleButtonSave.Location = New System.Drawing.Point(12, 10)
+        Me.SimpleButtonSave.Size = New System.Drawing.Size(100, 28)
+        Me.SimpleButtonSave.Text = "Save"
+        Me.SimpleButtonSave.Name = "SimpleButtonSave"
+        Me.SimpleButtonSave.TabIndex = 1
+        '
+        'SimpleButtonDelete
+        '
+        Me.SimpleButtonDelete.Location = New System.Drawing.Point(120, 10)
+        Me.SimpleButtonDelete.Size = New System.Drawing.Size(100, 28)
+        Me.SimpleButtonDelete.Text = "Delete"
+        Me.SimpleButtonDelete.Name = "SimpleButtonDelete"
+        Me.SimpleButtonDelete.TabIndex = 2
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.TabIndex = 3
+        '
+        'XtraDespansary
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Size = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonSave)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonDelete)
+        Me.LookAndFeel.SkinName = "iMaginary"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Name = "XtraDespansary"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButtonSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+End Class

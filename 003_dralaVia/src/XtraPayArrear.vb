@@ -1,0 +1,31 @@
+Imports DevExpress.LookAndFeel
+Imports DevExpress.XtraEditors
+
+''' <summary>
+''' Arrear entry: the pay results of the chosen months with their arrears.
+''' </summary>
+Public Class XtraPayArrear
+    Private ulf As UserLookAndFeel
+
+    Private Sub XtraPayArrear_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Width = NavWidth
+        Me.Height = NavHeight
+        ulf = New UserLookAndFeel(Me)
+        ulf.SetSkinStyle("iMaginary")
+        XtraMessageBox.AllowHtmlText = True
+        XtraMessageBox.AllowCustomLookAndFeel = True
+        DateEditFrom.DateTime = Now.Date
+        DateEditTo.DateTime = Now.Date
+        SetGridFont(GridView1, New Font("Tahoma", 10))
+        LoadGrid()
+    End Sub
+
+    Private Sub LoadGrid()
+        GridView1.Columns.Clear()
+        GridControl1.DataSource = FillTable("select * from PAY_RESULT order by PAYCODE", DateEditFrom.DateTime.Date, DateEditTo.DateTime.Date.AddDays(1))
+    End Sub
+
+    Private Sub SimpleButtonShow_Click(sender As Object, e As EventArgs) Handles SimpleButtonShow.Click
+        LoadGrid()
+    End Sub
+End Class

@@ -1,0 +1,32 @@
+// Stands in for WebEye.StreamPlayerControl (an RTSP player): no decoder here; it shows the stream address it was asked to play.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace WebEye
+{
+    public class StreamPlayerControl : UserControl
+    {
+        public string Address { get; private set; } = "";
+        public bool IsPlaying { get; private set; }
+        public event EventHandler StreamStarted, StreamStopped, StreamFailed;
+
+        public void StartPlay(Uri uri) => StartPlay(uri, TimeSpan.FromSeconds(10));
+        public void StartPlay(Uri uri, TimeSpan connectionTimeout)
+        {
+            Address = uri?.ToString() ?? "";
+            IsPlaying = uri != null;
+            Invalidate();
+            (IsPlaying ? StreamStarted : StreamFailed)?.Invoke(this, EventArgs.Empty);
+        }
+
+        public void Stop() { IsPlaying = false; Invalidate(); StreamStopped?.Invoke(this, EventArgs.Empty); }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            e.Graphics.Clear(Color.Black);
+            TextRenderer.DrawText(e.Graphics, IsPlaying ? Address : "", Font, ClientRectangle, Color.White);
+        }
+    }
+}
