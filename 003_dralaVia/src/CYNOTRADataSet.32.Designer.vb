@@ -105,7 +105,7 @@ Partial Public Class CYNOTRADataSet
             MyBase.Columns.Add(Me.columnINOUT)
             Me.columnPAYCODE = New Global.System.Data.DataColumn("PAYCODE", GetType(String))
             MyBase.Columns.Add(Me.columnPAYCODE)
-            Me.columnCARDNO.MaxLength = 8
+            Me.columnCARDNO.MaxLength = 12
             Me.columnP_DAY.MaxLength = 1
             Me.columnISMANUAL.MaxLength = 1
             Me.columnReasonCode.MaxLength = 3
@@ -205,7 +205,7 @@ Partial Public Class CYNOTRADataSet
             MyBase.Columns.Add(Me.columnINOUT)
             Me.columnPAYCODE = New Global.System.Data.DataColumn("PAYCODE", GetType(String))
             MyBase.Columns.Add(Me.columnPAYCODE)
-            Me.columnCARDNO.MaxLength = 8
+            Me.columnCARDNO.MaxLength = 12
             Me.columnP_DAY.MaxLength = 1
             Me.columnISMANUAL.MaxLength = 1
             Me.columnReasonCode.MaxLength = 3

@@ -159,7 +159,7 @@ Public Class CommonReport
                 objWriter.WriteLine(Space(2) & Space(Len("-----------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------")))
                 objWriter.WriteLine(Space(2) & "Run Date & Time :" & Now.ToString("dd/MM/yyyy HH:mm"))
                 objWriter.WriteLine(Space(2) & "Page No." & PageNo)
-                objWriter.WriteLine(Space(2) & "                                                                                                                                                                   Run Date & Time : " & Format(Now, "dd/MMM/yyyy HH:MM"))
+                objWriter.WriteLine(Space(2) & "                                                                                                                                                                   Run Date & Time : " & Format(Now, "dd/MMM/yyyy HH:mm"))
                 objWriter.WriteLine(Space(2) & "Performance Register from " + startdate.ToString("dd/MMM/yyyy") + " To " + Today.ToString("dd/MMM/yyyy"), Len("-----------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------------") & "Performance Register from " + startdate.ToString("dd/MMM/yyyy") + " To " + enddate.ToString("dd/MMM/yyyy"))
                 LineNo = 5 : PageNo = PageNo + 1
             End If
@@ -739,7 +739,8 @@ Partial Public Class Common
         Dim codes As New List(Of String)
         For Each r As DataRow In EmpNonAdmin.Rows : codes.Add(r("PAYCODE").ToString.Trim) : Next
         EmpArr = codes.ToArray
-        EmpNonAdminGrp = EmpNonAdmin.Copy
+        ' The real-time monitors also need each employee's group Id and round-the-clock flag.
+        EmpNonAdminGrp = FillTable(sql.Replace("select TblEmployee.*,", "select TblEmployee.*, (select Id from EmployeeGroup where EmployeeGroup.GroupId = TblEmployee.EmployeeGroupId) as Id, (select ISROUNDTHECLOCKWORK from tblEmployeeShiftMaster where tblEmployeeShiftMaster.PAYCODE = TblEmployee.PAYCODE) as ISROUNDTHECLOCKWORK,") & " order by TblEmployee.PAYCODE", v.ToArray)
         EmpNonAdminGrp.PrimaryKey = Nothing
         Try
             EmpNonAdminGrp.Columns.Add("EnrollNo", GetType(String))
@@ -756,7 +757,9 @@ Partial Public Class Common
 
     Public Shared Sub loadLocation()
         Dim v As New List(Of Object)
-        LocationNonAdmin = FillTable("select * from tblbranch where 1=1" & AuthFilter("BRANCHCODE", Auth_Branch, v) & " order by BRANCHCODE", v.ToArray)
+        Dim t As DataTable = FillTable("select * from tblbranch where 1=1" & AuthFilter("BRANCHCODE", Auth_Branch, v) & " order by BRANCHCODE", v.ToArray)
+        ' Refilled in place: XtraBranch's grid stays bound to this table after an edit.
+        If LocationNonAdmin Is Nothing Then LocationNonAdmin = t Else LocationNonAdmin.Clear() : LocationNonAdmin.Merge(t)
     End Sub
 
     Public Shared Sub loadDevice()
@@ -811,6 +814,15 @@ Partial Public Class Common
     End Sub
 
     ' Copies one punch into the parallel database's table, with the column names, prefixes and formats set in XtraParallelSetting.
+    ' The parallel database's connection for ParallelDB.DBType: MY SQL and Oracle use the connection string XtraParallelSetting stored, SQL Server the one given.
+    Public Shared Function ParallelConnection(ByVal r As DataRow, ByVal sqlServerCs As String) As Data.Common.DbConnection
+        Select Case Col(r, "DBType")
+            Case "MY SQL" : Return New MySql.Data.MySqlClient.MySqlConnection(Col(r, "ConnectionString"))
+            Case "Oracle" : Return New Oracle.ManagedDataAccess.Client.OracleConnection(Col(r, "ConnectionString"))
+            Case Else : Return New SqlClient.SqlConnection(sqlServerCs)
+        End Select
+    End Function
+
     Public Shared Sub parallelInsert(ByVal cardNo As String, ByVal paycode As String, ByVal punch As DateTime, ByVal inOut As String, ByVal isManual As String, ByVal name As String, ByVal machineNo As String, ByVal temperature As String)
         If IsParallel <> "Y" OrElse ParallelDBRow Is Nothing Then Exit Sub
         Try
@@ -837,9 +849,12 @@ Partial Public Class Common
             For i As Integer = 0 To cols.Count - 1 : names.Add("@p" & i) : Next
             Dim cs As String = "Data Source=" & Col(r, "ServerName") & ";Initial Catalog=" & Col(r, "DBName") & ";" &
                 If(Col(r, "AuthMode") = "Windows", "Integrated Security=True;", "User Id=" & Col(r, "UserName") & ";Password=" & Col(r, "Pwd") & ";")
-            Using cn As New SqlClient.SqlConnection(cs)
-                Dim cmd As New SqlClient.SqlCommand("insert into " & Col(r, "TblName") & " (" & String.Join(",", cols) & ") values (" & String.Join(",", names) & ")", cn)
-                For i As Integer = 0 To vals.Count - 1 : cmd.Parameters.AddWithValue(names(i), vals(i)) : Next
+            Using cn As Data.Common.DbConnection = ParallelConnection(r, cs)
+                Dim cmd As Data.Common.DbCommand = cn.CreateCommand()
+                cmd.CommandText = "insert into " & Col(r, "TblName") & " (" & String.Join(",", cols) & ") values (" & String.Join(",", names) & ")"
+                For i As Integer = 0 To vals.Count - 1
+                    Dim p = cmd.CreateParameter() : p.ParameterName = names(i) : p.Value = vals(i) : cmd.Parameters.Add(p)
+                Next
                 cn.Open() : cmd.ExecuteNonQuery()
             End Using
         Catch ex As Exception
@@ -881,13 +896,17 @@ Partial Public Class Common
         Dim cat As DataTable = FillTable("select CAT from tblCatagory")
         Dim g As DataRow = If(grp.Rows.Count > 0, grp.Rows(0), Nothing)
         For Each o As Object In CType(paycodes, IEnumerable)
-            Dim code As String = Convert.ToString(o).Trim
-            If code = "" OrElse FillTable("select PAYCODE from TblEmployee where PAYCODE = @p0 or PRESENTCARDNO = @p0", code).Rows.Count > 0 Then Continue For
-            ExecSql("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, DateOFJOIN, COMPANYCODE, DEPARTMENTCODE, CAT, EmployeeGroupId, LastModifiedBy, LastModifiedDate) values ('Y', @p0, @p0, @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p1)",
-                code, Now.Date, If(comp.Rows.Count > 0, comp.Rows(0)(0).ToString.Trim, ""), If(dept.Rows.Count > 0, dept.Rows(0)(0).ToString.Trim, ""),
+            ' The devices hand "id;name": the id is the paycode, the card number is the id padded to 12 digits as the downloads write it.
+            Dim parts() As String = Convert.ToString(o).Split(";"c)
+            Dim code As String = parts(0).Trim
+            Dim name As String = If(parts.Length > 1 AndAlso parts(1).Trim <> "", parts(1).Trim, code)
+            Dim card As String = If(IsNumeric(code), Convert.ToInt64(code).ToString("000000000000"), code)
+            If code = "" OrElse FillTable("select PAYCODE from TblEmployee where PAYCODE = @p0 or PRESENTCARDNO = @p1", code, card).Rows.Count > 0 Then Continue For
+            ExecSql("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, DateOFJOIN, COMPANYCODE, DEPARTMENTCODE, CAT, EmployeeGroupId, LastModifiedBy, LastModifiedDate) values ('Y', @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p3)",
+                code, name, card, Now.Date, If(comp.Rows.Count > 0, comp.Rows(0)(0).ToString.Trim, ""), If(dept.Rows.Count > 0, dept.Rows(0)(0).ToString.Trim, ""),
                 If(cat.Rows.Count > 0, cat.Rows(0)(0).ToString.Trim, ""), Col(g, "GroupId"), source)
-            ExecSql("insert into tblEmployeeShiftMaster (PAYCODE, CARDNO, SHIFT, SHIFTTYPE, ISROUNDTHECLOCKWORK) values (@p0, @p0, @p1, @p2, @p3)",
-                code, Col(g, "SHIFT"), Col(g, "SHIFTTYPE"), Col(g, "ISROUNDTHECLOCKWORK"))
+            ExecSql("insert into tblEmployeeShiftMaster (PAYCODE, CARDNO, SHIFT, SHIFTTYPE, ISROUNDTHECLOCKWORK) values (@p0, @p1, @p2, @p3, @p4)",
+                code, card, Col(g, "SHIFT"), Col(g, "SHIFTTYPE"), Col(g, "ISROUNDTHECLOCKWORK"))
         Next
         loadEmp()
     End Sub

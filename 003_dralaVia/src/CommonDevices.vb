@@ -285,4 +285,79 @@ Partial Public Class Common
                 clock.CloseCommPort()
             End Sub, clear, pur, operationType, location, fileName)
     End Function
+
+    ''' <summary>
+    ''' Puts an employee on a device of tblMachine as a user (enroll number, name, card) and, when a photo is given,
+    ''' as its face or photo: the Export to Device screens' job for the ZK, TrueFace and TF-01 devices.
+    ''' Returns False when the device can't be reached or takes no users this way.
+    ''' </summary>
+    Public Shared Function ExportUserToDevice(ByVal device As DataRow, ByVal enroll As String, ByVal name As String, ByVal card As String, ByVal photo As Byte()) As Boolean
+        Dim ip As String = device("LOCATION").ToString.Trim, key As String = device("commkey").ToString.Trim
+        Dim id As String = If(IsNumeric(enroll), Convert.ToInt64(enroll).ToString, enroll.Trim)
+        Select Case device("DeviceType").ToString.Trim
+            Case "ZK(TFT)", "Bio-1Pro/ATF305Pro/ATF686Pro"
+                Dim zk As New zkemkeeper.CZKEM
+                zk.SetCommPassword(CInt(Val(key)))
+                If Not zk.Connect_Net(ip, 4370) Then Return False
+                zk.SetStrCardNumber(card)
+                Dim ok As Boolean = zk.SSR_SetUserInfo(1, id, name, "", 0, True)
+                zk.RefreshData(1)
+                zk.Disconnect()
+                Return ok
+            Case "TF-01"
+                Dim clock As New AxFP_CLOCKLib.AxFP_CLOCK, n As Integer = CInt(Val(device("ID_NO").ToString))
+                If Not (clock.SetIPAddress(ip, 5005, 0) AndAlso clock.OpenCommPort(n)) Then Return False
+                Try
+                    If Not clock.SetUserName(0, n, id, n, CObj(name)) Then Return False
+                    If card <> "" Then clock.SetEnrollData(n, id, n, 11, 0, Nothing, card)
+                    If photo Is Nothing Then Return True
+                    Dim h As GCHandle = GCHandle.Alloc(photo, GCHandleType.Pinned)
+                    Try
+                        Return clock.SetEnrollPhotoCS(n, id, photo.Length, h.AddrOfPinnedObject())
+                    Finally
+                        h.Free()
+                    End Try
+                Finally
+                    clock.CloseCommPort()
+                End Try
+            Case "TrueFace"
+                Dim info As New NetSDKCS.NET_DEVICEINFO_Ex, port As UInteger = 37777, fails As NetSDKCS.NET_EM_FAILCODE() = Nothing
+                UInteger.TryParse(key, port)
+                Dim login As IntPtr = NetSDKCS.NETClient.LoginWithHighLevelSecurity(ip, CUShort(port), "TrueConnect", "DEVICE_PASSWORD", NetSDKCS.EM_LOGIN_SPAC_CAP_TYPE.TCP, IntPtr.Zero, info)
+                If login = IntPtr.Zero Then Return False
+                Try
+                    Dim user As New NetSDKCS.NET_ACCESS_USER_INFO With {.szUserID = id, .szName = name, .szPsw = "", .nDoorNum = 1, .nDoors = New Integer(31) {}, .nTimeSectionNum = 1,
+                        .nTimeSectionNo = Enumerable.Repeat(255, 32).ToArray(), .nSpecialDaysSchedule = New Integer(127) {}, .nFirstEnterDoors = New Integer(31) {},
+                        .stuValidBeginTime = NetSDKCS.NET_TIME.FromDateTime(Now.Date), .stuValidEndTime = NetSDKCS.NET_TIME.FromDateTime(New Date(2037, 12, 31))}
+                    If Not NetSDKCS.NETClient.InsertOperateAccessUserService(login, {user}, fails, 5000) Then Return False
+                    If card <> "" Then NetSDKCS.NETClient.InsertOperateAccessCardService(login, {New NetSDKCS.NET_ACCESS_CARD_INFO With {.szCardNo = ConvertCardToTrueFace(card), .szUserID = id}}, fails, 5000)
+                    If photo Is Nothing Then Return True
+                    Dim face As New NetSDKCS.NET_ACCESS_FACE_INFO With {.szUserID = id, .nFacePhoto = 1, .nInFacePhotoLen = {photo.Length, 0, 0, 0, 0}, .nOutFacePhotoLen = New Integer(4) {}, .pFacePhoto = New IntPtr(4) {}}
+                    Dim faceIn As New NetSDKCS.NET_IN_ACCESS_FACE_SERVICE_INSERT With {.dwSize = CUInt(Marshal.SizeOf(GetType(NetSDKCS.NET_IN_ACCESS_FACE_SERVICE_INSERT))), .nFaceInfoNum = 1}
+                    Dim faceOut As New NetSDKCS.NET_OUT_ACCESS_FACE_SERVICE_INSERT With {.dwSize = CUInt(Marshal.SizeOf(GetType(NetSDKCS.NET_OUT_ACCESS_FACE_SERVICE_INSERT))), .nMaxRetNum = 1}
+                    Dim mem As New List(Of IntPtr)
+                    Dim alloc As Func(Of Integer, IntPtr) = Function(size)
+                                                                mem.Add(Marshal.AllocHGlobal(size))
+                                                                Return mem(mem.Count - 1)
+                                                            End Function
+                    Try
+                        face.pFacePhoto(0) = alloc(photo.Length)
+                        Marshal.Copy(photo, 0, face.pFacePhoto(0), photo.Length)
+                        faceIn.pFaceInfo = alloc(Marshal.SizeOf(face))
+                        Marshal.StructureToPtr(face, faceIn.pFaceInfo, False)
+                        faceOut.pFailCode = alloc(Marshal.SizeOf(GetType(NetSDKCS.NET_EM_FAILCODE)))
+                        Dim inPtr As IntPtr = alloc(Marshal.SizeOf(faceIn)), outPtr As IntPtr = alloc(Marshal.SizeOf(faceOut))
+                        Marshal.StructureToPtr(faceIn, inPtr, False)
+                        Marshal.StructureToPtr(faceOut, outPtr, False)
+                        Return NetSDKCS.NETClient.OperateAccessFaceService(login, NetSDKCS.EM_NET_ACCESS_CTL_FACE_SERVICE.INSERT, inPtr, outPtr, 5000) OrElse
+                            NetSDKCS.NETClient.OperateAccessFaceService(login, NetSDKCS.EM_NET_ACCESS_CTL_FACE_SERVICE.UPDATE, inPtr, outPtr, 5000)
+                    Finally
+                        mem.ForEach(AddressOf Marshal.FreeHGlobal)
+                    End Try
+                Finally
+                    NetSDKCS.NETClient.Logout(login)
+                End Try
+        End Select
+        Return False
+    End Function
 End Class

@@ -81,6 +81,61 @@ Partial Public Class Common
         PrAbsentSMS(sms.Rows(0), Now.Date, Now.AddMinutes(-Val(Col(sms.Rows(0), "AbsentSMSAfter"))))
     End Sub
 
+    ' One employee over a date range, by the member the callers choose (XtraHolidayEntry.vb:169-188): In/Out mode,
+    ' round the clock from the day before, else the day and then the multi-shift pass.
+    Friend Sub ProcessEmployee(ByVal pay As String, ByVal fromDate As Date, ByVal toDate As Date)
+        Dim g As DataTable = FillTable("select EmployeeGroup.Id, EmployeeGroup.SHIFTTYPE, EmployeeGroup.ISROUNDTHECLOCKWORK from TblEmployee, EmployeeGroup where TblEmployee.PAYCODE = @p0 and TblEmployee.EmployeeGroupId = EmployeeGroup.GroupId", pay)
+        If g.Rows.Count = 0 Then Exit Sub
+        Dim id As Integer = CInt(Val(Col(g.Rows(0), "Id"))), rtc As String = Col(g.Rows(0), "ISROUNDTHECLOCKWORK")
+        If PrcessMode = "M" Then
+            Process_AllnonRTCINOUT(If(rtc = "Y", fromDate.AddDays(-1), fromDate), toDate, pay, pay, id, rtc)
+        ElseIf rtc = "Y" Then
+            Process_AllRTC(fromDate.AddDays(-1), toDate, pay, pay, id)
+        Else
+            Process_AllnonRTC(fromDate, toDate, pay, pay, id)
+            If Col(g.Rows(0), "SHIFTTYPE") = "M" Then Process_AllnonRTCMulti(fromDate, toDate, pay, pay, id)
+        End If
+    End Sub
+
+    ' Leave ledger (tblLeaveLedger, one row per PAYCODE and LYEAR): for the leave in column Lnn (tblLeaveMaster.LEAVEFIELD),
+    ' Lnn_ADD is credited, Lnn taken, Lnn_CASH encashed.
+    Friend Shared Function LeaveLedger(ByVal pay As String, ByVal year As Integer) As DataRow
+        Dim dt As DataTable = FillTable("select * from tblLeaveLedger where PAYCODE = @p0 and LYEAR = @p1", pay, year)
+        If dt.Rows.Count > 0 Then Return dt.Rows(0)
+        ExecSql("insert into tblLeaveLedger (PAYCODE, LYEAR) values (@p0, @p1)", pay, year)
+        Return FillTable("select * from tblLeaveLedger where PAYCODE = @p0 and LYEAR = @p1", pay, year).Rows(0)
+    End Function
+
+    Friend Shared Function LeaveBalance(ByVal ledger As DataRow, ByVal field As String) As Double
+        Return Val(Col(ledger, field & "_ADD")) - Val(Col(ledger, field)) - Val(Col(ledger, field & "_CASH"))
+    End Function
+
+    Friend Shared Function LeaveField(ByVal field As String) As Boolean
+        Return Text.RegularExpressions.Regex.IsMatch(field, "^L(0[1-9]|1[0-9]|20)$")
+    End Function
+
+    ' Credits the year's accrued leave up to upTo (Leave Master: "Is Accrual", "Monthly Leave Accrual", Present/Leave, Max Accrual
+    ' Limit, Carried/Fixed): LEAVE days for every PRESENT days present (LEAVE a month when PRESENT is 0), counted over the year, or
+    ' month by month for monthly leaves; a carried leave adds last year's balance; at most LEAVELIMIT.
+    Friend Shared Sub AccrueLeave(ByVal pay As String, ByVal year As Integer, ByVal upTo As Date, ByVal monthly As Boolean)
+        LeaveLedger(pay, year)
+        Dim prev As DataTable = FillTable("select * from tblLeaveLedger where PAYCODE = @p0 and LYEAR = @p1", pay, year - 1)
+        For Each lm As DataRow In FillTable("select * from tblLeaveMaster").Rows
+            Dim f As String = Col(lm, "LEAVEFIELD"), per As Double = Val(Col(lm, "PRESENT")), days As Double = Val(Col(lm, "LEAVE"))
+            If Not LeaveField(f) OrElse If(monthly, Col(lm, "isMonthly") <> "Y", Col(lm, "ISLEAVEACCRUAL") <> "Y" OrElse Col(lm, "isMonthly") = "Y") Then Continue For
+            Dim total As Double = If(Col(lm, "FIXED") = "N" AndAlso prev.Rows.Count > 0, Math.Max(0, LeaveBalance(prev.Rows(0), f)), 0)
+            Dim m As New Date(year, 1, 1), last As Date = If(upTo.Year > year, New Date(year, 12, 31), upTo.Date)
+            Do While m <= last
+                Dim e As Date = If(monthly, m.AddMonths(1), last.AddDays(1))
+                Dim pres As Double = Val(FillTable("select sum(PRESENTVALUE) from tblTimeRegister where PAYCODE = @p0 and DateOFFICE >= @p1 and DateOFFICE < @p2", pay, m, If(e > last, last.AddDays(1), e)).Rows(0)(0).ToString)
+                total += If(per > 0, Int(pres / per) * days, days)
+                m = e
+            Loop
+            If Val(Col(lm, "LEAVELIMIT")) > 0 Then total = Math.Min(total, Val(Col(lm, "LEAVELIMIT")))
+            ExecSql("update tblLeaveLedger set " & f & "_ADD = @p0 where PAYCODE = @p1 and LYEAR = @p2", total, pay, year)
+        Next
+    End Sub
+
     ' The third-party databases these import from (TW Cloud, ZK WDMS, iDMS, BioSecurity, ZKAccess, TW Access) are not described by this program.
     Public Sub Convertdat_Cloud()
     End Sub

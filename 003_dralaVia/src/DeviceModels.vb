@@ -354,7 +354,7 @@ Namespace Smackbio
 
         Public Sub New(ByVal port As UShort, ByVal onTime As TimeLogCallback, ByVal onAdmin As AdminLogCallback, ByVal onAlarm As AlarmLogCallback, ByVal onPing As PingCallback, ByVal onVerify As VerifyRequestCallback)
             Me.onTime = onTime : Me.onAdmin = onAdmin : Me.onAlarm = onAlarm : Me.onPing = onPing : Me.onVerify = onVerify
-            listener = New TcpListener(IPAddress.Any, port)
+            listener = New TcpListener(IPAddress.Loopback, port)
             listener.Start()
             Dim t As New Thread(AddressOf Accept) With {.IsBackground = True}
             t.Start()

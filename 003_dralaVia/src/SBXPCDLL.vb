@@ -8,9 +8,24 @@ Namespace sbxpc
     Public Class SBXPCDLL
         Private Const Dll As String = "SBXPCDLL.dll"
 
-        <DllImport(Dll)> Public Shared Sub DotNET()
+        <DllImport(Dll, EntryPoint:="DotNET")> Private Shared Sub NativeDotNET()
         End Sub
-        <DllImport(Dll)> Public Shared Sub _DisableTranseiveCallback()
+        <DllImport(Dll, EntryPoint:="_DisableTranseiveCallback")> Private Shared Sub NativeDisableTranseiveCallback()
+        End Sub
+
+        ''' <summary>Start-up calls of the template screen: where SBXPCDLL.dll is absent they do nothing, and the Bio-2 calls fail alone.</summary>
+        Public Shared Sub DotNET()
+            Try
+                NativeDotNET()
+            Catch ex As DllNotFoundException
+            End Try
+        End Sub
+
+        Public Shared Sub _DisableTranseiveCallback()
+            Try
+                NativeDisableTranseiveCallback()
+            Catch ex As DllNotFoundException
+            End Try
         End Sub
         <DllImport(Dll)> Public Shared Function ConnectSerial(ByVal dwMachineNumber As Integer, ByVal dwCommPort As Integer, ByVal dwBaudRate As Integer) As Boolean
         End Function

@@ -7,6 +7,7 @@ CREATE TABLE [EmployeeGroup] (
   [GroupName] varchar(50),
   [Branch] varchar(50),
   [SHIFT] char(3),
+  [MSHIFT] char(3),
   [SHIFTTYPE] char(1),
   [SHIFTPATTERN] char(50),
   [SHIFTREMAINDAYS] int,
@@ -78,7 +79,7 @@ CREATE TABLE [LeaveApplication] (
   PRIMARY KEY ([VOUCHER_NO], [PayCode])
 );
 CREATE TABLE [MachineRawPunch] (
-  [CARDNO] char(8) NOT NULL,
+  [CARDNO] char(12) NOT NULL,
   [OFFICEPUNCH] datetime NOT NULL,
   [P_DAY] char(1),
   [ISMANUAL] char(1),
@@ -763,7 +764,7 @@ CREATE TABLE [tblbranch] (
   [LastModifiedDate] datetime
 );
 CREATE TABLE [MachineRawPunchAll] (
-  [CARDNO] char(8) NOT NULL,
+  [CARDNO] char(12) NOT NULL,
   [OFFICEPUNCH] datetime NOT NULL,
   [P_DAY] char(1),
   [ISMANUAL] char(1),
@@ -780,7 +781,7 @@ CREATE TABLE [MachineRawPunchAll] (
 );
 CREATE TABLE [tblEmployeeShiftMaster] (
   [PAYCODE] char(10) NOT NULL PRIMARY KEY,
-  [CARDNO] char(8),
+  [CARDNO] char(12),
   [SHIFT] char(3),
   [SHIFTTYPE] char(1),
   [SHIFTPATTERN] char(50),
@@ -816,7 +817,7 @@ CREATE TABLE [tblEmployeeShiftMaster] (
   [MSHIFT] char(3)
 );
 CREATE TABLE [tblcanteen] (
-  [CARDNO] char(8),
+  [CARDNO] char(12),
   [OFFICEPUNCH] datetime,
   [ISMANUAL] char(1),
   [SHIFT] char(3),
@@ -851,6 +852,9 @@ CREATE TABLE [PAY_RESULT] (
 );
 CREATE TABLE [ReportEmailSetting] (
   [BranchCode] varchar(max),
+  [CompanyCode] varchar(max),
+  [DepartmentCode] varchar(max),
+  [Paycode] varchar(max),
   [ReportType] varchar(max),
   [SentTime] varchar(20),
   [LastModifiedBy] varchar(50),
@@ -1299,7 +1303,7 @@ CREATE TABLE [EmployeeGroupLeaveLedger] (
   [L20] float
 );
 CREATE TABLE [Rawdata] (
-  [CARDNO] char(8),
+  [CARDNO] char(12),
   [OFFICEPUNCH] datetime,
   [MC_NO] char(3),
   [INOUT] char(1)

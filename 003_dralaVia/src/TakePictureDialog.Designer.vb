@@ -15,50 +15,87 @@ Partial Class TakePictureDialog
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEditCamera = New DevExpress.XtraEditors.TextEdit()
+        Me.SimpleButtonStart = New DevExpress.XtraEditors.SimpleButton()
+        Me.StreamPlayerControl1 = New WebEye.StreamPlayerControl()
         Me.PictureEdit1 = New DevExpress.XtraEditors.PictureEdit()
-        Me.SimpleButtonBrowse = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonTake = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButtonOK = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButtonClose = New DevExpress.XtraEditors.SimpleButton()
         Me.SuspendLayout()
         '
+        'LabelControl1
+        '
+        Me.LabelControl1.Location = New System.Drawing.Point(20, 23)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(50, 16)
+        Me.LabelControl1.Text = "Camera"
+        '
+        'TextEditCamera
+        '
+        Me.TextEditCamera.Location = New System.Drawing.Point(80, 20)
+        Me.TextEditCamera.Name = "TextEditCamera"
+        Me.TextEditCamera.Size = New System.Drawing.Size(475, 22)
+        Me.TextEditCamera.TabIndex = 0
+        '
+        'SimpleButtonStart
+        '
+        Me.SimpleButtonStart.Location = New System.Drawing.Point(565, 16)
+        Me.SimpleButtonStart.Name = "SimpleButtonStart"
+        Me.SimpleButtonStart.Size = New System.Drawing.Size(95, 30)
+        Me.SimpleButtonStart.TabIndex = 1
+        Me.SimpleButtonStart.Text = "Start"
+        '
+        'StreamPlayerControl1
+        '
+        Me.StreamPlayerControl1.Location = New System.Drawing.Point(20, 60)
+        Me.StreamPlayerControl1.Name = "StreamPlayerControl1"
+        Me.StreamPlayerControl1.Size = New System.Drawing.Size(320, 240)
+        Me.StreamPlayerControl1.TabIndex = 2
+        '
         'PictureEdit1
         '
-        Me.PictureEdit1.Location = New System.Drawing.Point(20, 20)
-        Me.PictureEdit1.Size = New System.Drawing.Size(320, 240)
+        Me.PictureEdit1.Location = New System.Drawing.Point(350, 60)
         Me.PictureEdit1.Name = "PictureEdit1"
-        Me.PictureEdit1.TabIndex = 0
+        Me.PictureEdit1.Size = New System.Drawing.Size(310, 240)
+        Me.PictureEdit1.TabIndex = 3
         '
-        'SimpleButtonBrowse
+        'SimpleButtonTake
         '
-        Me.SimpleButtonBrowse.Location = New System.Drawing.Point(360, 20)
-        Me.SimpleButtonBrowse.Size = New System.Drawing.Size(95, 30)
-        Me.SimpleButtonBrowse.Text = "Browse"
-        Me.SimpleButtonBrowse.Name = "SimpleButtonBrowse"
-        Me.SimpleButtonBrowse.TabIndex = 1
+        Me.SimpleButtonTake.Location = New System.Drawing.Point(20, 315)
+        Me.SimpleButtonTake.Name = "SimpleButtonTake"
+        Me.SimpleButtonTake.Size = New System.Drawing.Size(120, 30)
+        Me.SimpleButtonTake.TabIndex = 4
+        Me.SimpleButtonTake.Text = "Take Picture"
         '
         'SimpleButtonOK
         '
-        Me.SimpleButtonOK.Location = New System.Drawing.Point(360, 60)
-        Me.SimpleButtonOK.Size = New System.Drawing.Size(95, 30)
-        Me.SimpleButtonOK.Text = "OK"
+        Me.SimpleButtonOK.Location = New System.Drawing.Point(460, 315)
         Me.SimpleButtonOK.Name = "SimpleButtonOK"
-        Me.SimpleButtonOK.TabIndex = 2
+        Me.SimpleButtonOK.Size = New System.Drawing.Size(95, 30)
+        Me.SimpleButtonOK.TabIndex = 5
+        Me.SimpleButtonOK.Text = "OK"
         '
         'SimpleButtonClose
         '
-        Me.SimpleButtonClose.Location = New System.Drawing.Point(370, 275)
-        Me.SimpleButtonClose.Size = New System.Drawing.Size(95, 30)
-        Me.SimpleButtonClose.Text = "Close"
+        Me.SimpleButtonClose.Location = New System.Drawing.Point(565, 315)
         Me.SimpleButtonClose.Name = "SimpleButtonClose"
-        Me.SimpleButtonClose.TabIndex = 3
+        Me.SimpleButtonClose.Size = New System.Drawing.Size(95, 30)
+        Me.SimpleButtonClose.TabIndex = 6
+        Me.SimpleButtonClose.Text = "Close"
         '
         'TakePictureDialog
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(480, 320)
+        Me.ClientSize = New System.Drawing.Size(680, 360)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.TextEditCamera)
+        Me.Controls.Add(Me.SimpleButtonStart)
+        Me.Controls.Add(Me.StreamPlayerControl1)
         Me.Controls.Add(Me.PictureEdit1)
-        Me.Controls.Add(Me.SimpleButtonBrowse)
+        Me.Controls.Add(Me.SimpleButtonTake)
         Me.Controls.Add(Me.SimpleButtonOK)
         Me.Controls.Add(Me.SimpleButtonClose)
         Me.LookAndFeel.SkinName = "iMaginary"
@@ -73,8 +110,12 @@ Partial Class TakePictureDialog
 
     End Sub
 
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEditCamera As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SimpleButtonStart As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents StreamPlayerControl1 As WebEye.StreamPlayerControl
     Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
-    Friend WithEvents SimpleButtonBrowse As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonTake As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButtonOK As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButtonClose As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -2,28 +2,46 @@ Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' Takes the visitor picture from an image file; Image holds it once OK closes the dialog.
+''' Camera dialog of the visitor entry: shows the camera's stream (WebEye player) and takes its
+''' current frame; Image holds the picture once OK closes the dialog.
 ''' </summary>
 Public Class TakePictureDialog
     Private ulf As UserLookAndFeel
+    ' The camera address used last in this run; the dialog starts it again when it opens.
+    Public Shared CameraAddress As String = ""
+
+    Public Property Image As Image
 
     Private Sub TakePictureDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True
         XtraMessageBox.AllowCustomLookAndFeel = True
-        SetDefaultValue()
+        TextEditCamera.Text = CameraAddress
+        If CameraAddress <> "" Then StartCamera()
     End Sub
 
-    Public Property Image As Image
-
-    Private Sub SetDefaultValue()
+    Private Sub StartCamera()
+        Try
+            StreamPlayerControl1.StartPlay(New Uri(CameraAddress))
+        Catch ex As Exception
+            XtraMessageBox.Show(ulf, "<size=10>Camera not found: " & ex.Message & "</size>", "<size=9>Error</size>")
+        End Try
     End Sub
 
-    Private Sub SimpleButtonBrowse_Click(sender As Object, e As EventArgs) Handles SimpleButtonBrowse.Click
-        Using dlg As New OpenFileDialog With {.Filter = "Images|*.jpg;*.jpeg;*.png;*.bmp"}
-            If dlg.ShowDialog() = DialogResult.OK Then PictureEdit1.Image = Image.FromFile(dlg.FileName)
-        End Using
+    Private Sub SimpleButtonStart_Click(sender As Object, e As EventArgs) Handles SimpleButtonStart.Click
+        CameraAddress = TextEditCamera.Text.Trim
+        StartCamera()
+    End Sub
+
+    Private Sub SimpleButtonTake_Click(sender As Object, e As EventArgs) Handles SimpleButtonTake.Click
+        Try
+            ' WebEye's GetCurrentFrame, called late-bound.
+            Dim player As Object = StreamPlayerControl1
+            PictureEdit1.Image = player.GetCurrentFrame()
+        Catch ex As Exception
+            XtraMessageBox.Show(ulf, "<size=10>No picture from the camera: " & ex.Message & "</size>", "<size=9>Error</size>")
+        End Try
     End Sub
 
     Private Sub SimpleButtonOK_Click(sender As Object, e As EventArgs) Handles SimpleButtonOK.Click
@@ -34,5 +52,9 @@ Public Class TakePictureDialog
 
     Private Sub SimpleButtonClose_Click(sender As Object, e As EventArgs) Handles SimpleButtonClose.Click
         Me.Close()
+    End Sub
+
+    Private Sub TakePictureDialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        StreamPlayerControl1.Stop()
     End Sub
 End Class

@@ -64,7 +64,7 @@ Public Class XtraAppInfo
 
         Try
             Dim wc As New System.Net.WebClient()
-            Dim _URI As String = String.Format("http://203.0.113.10:6001/Service1.svc/GetVsersion/Current_Version_Merged")
+            Dim _URI As String = String.Format("http://" & My.Settings.LicenceServer & "/Service1.svc/GetVsersion/Current_Version_Merged")
             Dim _Out As Byte()
             _Out = wc.DownloadData(_URI)
 

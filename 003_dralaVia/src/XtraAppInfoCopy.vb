@@ -67,7 +67,7 @@ Public Class XtraAppInfoCopy
         Try
             Dim client = New WebClient()
 
-            Dim dataURI As String = String.Format("http://203.0.113.10:6001/Service1.svc/GetVsersion/Current_Version_Merged")
+            Dim dataURI As String = String.Format("http://" & My.Settings.LicenceServer & "/Service1.svc/GetVsersion/Current_Version_Merged")
 
             Dim responseData As Byte() = client.DownloadData(dataURI)
             Dim dataStream As Stream = New MemoryStream(responseData)

@@ -447,7 +447,7 @@ Public Class XtraCompanyInfo
             Dim result As String
             Dim filename As String
             Dim wcTest As New WebClient
-            Dim MyURL As String = ("http://203.0.113.10:6001/Service1.svc/SetLicenseInfo/" & _
+            Dim MyURL As String = ("http://" & My.Settings.LicenceServer & "/Service1.svc/SetLicenseInfo/" & _
                                    ol.MAC & "," & ol.ComName & "," & ol.ComAdd & "," & ol.ComContact & "," & ol.ComEmailPublic & "," & ol.AppName & "," & _
                                    ol.NoOfTime & "," & ol.LastModifiedBy & "," & ol.City & "," & ol.State & "," & ol.Pincode & "," & _
                                    ol.NoOfUsers & "," & ol.NoOfDevices)

@@ -15,33 +15,59 @@ Partial Class XtraCompliance
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.SimpleButtonClose = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SuspendLayout()
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(700, 50)
+        Me.PanelControl1.TabIndex = 0
         '
         'LabelControl1
         '
-        Me.LabelControl1.Location = New System.Drawing.Point(20, 30)
-        Me.LabelControl1.Size = New System.Drawing.Size(460, 60)
-        Me.LabelControl1.Text = "Compliance mode is on: Manual Entry and Data Maintenance are not available to this user."
+        Me.LabelControl1.Location = New System.Drawing.Point(12, 16)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 0
+        Me.LabelControl1.Text = "Employees over the OT limits of OT Setup"
         '
         'SimpleButtonClose
         '
-        Me.SimpleButtonClose.Location = New System.Drawing.Point(410, 155)
-        Me.SimpleButtonClose.Size = New System.Drawing.Size(95, 30)
-        Me.SimpleButtonClose.Text = "Close"
+        Me.SimpleButtonClose.Location = New System.Drawing.Point(590, 10)
         Me.SimpleButtonClose.Name = "SimpleButtonClose"
+        Me.SimpleButtonClose.Size = New System.Drawing.Size(95, 30)
         Me.SimpleButtonClose.TabIndex = 1
+        Me.SimpleButtonClose.Text = "Close"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.TabIndex = 2
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ShowGroupPanel = False
         '
         'XtraCompliance
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(520, 200)
-        Me.Controls.Add(Me.LabelControl1)
-        Me.Controls.Add(Me.SimpleButtonClose)
+        Me.ClientSize = New System.Drawing.Size(700, 400)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.PanelControl1.Controls.Add(Me.LabelControl1)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonClose)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "XtraCompliance"
@@ -50,10 +76,12 @@ Partial Class XtraCompliance
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Compliance"
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
 
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents SimpleButtonClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

@@ -2,7 +2,6 @@
 Partial Class XtraDeparment
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -15,68 +14,135 @@ Partial Class XtraDeparment
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
-        Me.SimpleButtonSave = New DevExpress.XtraEditors.SimpleButton()
-        Me.SimpleButtonDelete = New DevExpress.XtraEditors.SimpleButton()
+        Me.components = New System.ComponentModel.Container()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colDEPARTMENTCODE = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemTextEditDEPARTMENTCODE = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.colDEPARTMENTNAME = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemTextEditDEPARTMENTNAME = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.colLastModifiedBy = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colLastModifiedDate = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.CYNOTRADataSet = New dralaVia.CYNOTRADataSet()
+        Me.TblDepartmentTableAdapter = New dralaVia.CYNOTRADataSetTableAdapters.tblDepartmentTableAdapter()
+        Me.TblDepartment1TableAdapter1 = New dralaVia.CYNOTRADataSetTableAdapters.tblDepartment1TableAdapter()
+        Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.MemoEdit1 = New DevExpress.XtraEditors.MemoEdit()
+        Me.SplitContainerControl1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'PanelControl1
-        '
-        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
-        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
-        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.TabIndex = 0
-        '
-        'SimpleButtonSave
-        '
-        Me.SimpleButtonSave.Location = New System.Drawing.Point(12, 10)
-        Me.SimpleButtonSave.Size = New System.Drawing.Size(100, 28)
-        Me.SimpleButtonSave.Text = "Save"
-        Me.SimpleButtonSave.Name = "SimpleButtonSave"
-        Me.SimpleButtonSave.TabIndex = 1
-        '
-        'SimpleButtonDelete
-        '
-        Me.SimpleButtonDelete.Location = New System.Drawing.Point(120, 10)
-        Me.SimpleButtonDelete.Size = New System.Drawing.Size(100, 28)
-        Me.SimpleButtonDelete.Text = "Delete"
-        Me.SimpleButtonDelete.Name = "SimpleButtonDelete"
-        Me.SimpleButtonDelete.TabIndex = 2
         '
         'GridControl1
         '
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.EmbeddedNavigator.Buttons.Append.Visible = False
+        Me.GridControl1.EmbeddedNavigator.Buttons.CancelEdit.Visible = False
+        Me.GridControl1.EmbeddedNavigator.Buttons.Edit.Visible = False
+        Me.GridControl1.EmbeddedNavigator.Buttons.EndEdit.Visible = False
         Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemTextEditDEPARTMENTCODE, Me.RepositoryItemTextEditDEPARTMENTNAME})
+        Me.GridControl1.Size = New System.Drawing.Size(1036, 568)
+        Me.GridControl1.TabIndex = 0
+        Me.GridControl1.UseEmbeddedNavigator = True
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.TopNewRow.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.GridView1.Appearance.TopNewRow.ForeColor = System.Drawing.Color.Blue
+        Me.GridView1.Appearance.TopNewRow.Options.UseFont = True
+        Me.GridView1.Appearance.TopNewRow.Options.UseForeColor = True
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colDEPARTMENTCODE, Me.colDEPARTMENTNAME, Me.colLastModifiedBy, Me.colLastModifiedDate})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
-        Me.GridView1.OptionsView.ShowGroupPanel = False
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.TabIndex = 3
+        Me.GridView1.NewItemRowText = "Click here to add new Department"
+        Me.GridView1.OptionsBehavior.EditingMode = DevExpress.XtraGrid.Views.Grid.GridEditingMode.EditFormInplaceHideCurrentRow
+        Me.GridView1.OptionsEditForm.EditFormColumnCount = 1
+        Me.GridView1.OptionsEditForm.PopupEditFormWidth = 400
+        Me.GridView1.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.Top
+        Me.GridView1.OptionsView.ShowFooter = True
+        '
+        'colDEPARTMENTCODE
+        '
+        Me.colDEPARTMENTCODE.Caption = "Department Code"
+        Me.colDEPARTMENTCODE.ColumnEdit = Me.RepositoryItemTextEditDEPARTMENTCODE
+        Me.colDEPARTMENTCODE.FieldName = "DEPARTMENTCODE"
+        Me.colDEPARTMENTCODE.Name = "colDEPARTMENTCODE"
+        Me.colDEPARTMENTCODE.OptionsEditForm.Caption = "Department Code: *"
+        Me.colDEPARTMENTCODE.Visible = True
+        Me.colDEPARTMENTCODE.VisibleIndex = 0
+        Me.RepositoryItemTextEditDEPARTMENTCODE.AutoHeight = False
+        Me.RepositoryItemTextEditDEPARTMENTCODE.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.RepositoryItemTextEditDEPARTMENTCODE.MaxLength = 3
+        Me.RepositoryItemTextEditDEPARTMENTCODE.Name = "RepositoryItemTextEditDEPARTMENTCODE"
+        '
+        'colDEPARTMENTNAME
+        '
+        Me.colDEPARTMENTNAME.Caption = "Department Name"
+        Me.colDEPARTMENTNAME.ColumnEdit = Me.RepositoryItemTextEditDEPARTMENTNAME
+        Me.colDEPARTMENTNAME.FieldName = "DEPARTMENTNAME"
+        Me.colDEPARTMENTNAME.Name = "colDEPARTMENTNAME"
+        Me.colDEPARTMENTNAME.OptionsEditForm.Caption = "Department Name: *"
+        Me.colDEPARTMENTNAME.Visible = True
+        Me.colDEPARTMENTNAME.VisibleIndex = 1
+        Me.RepositoryItemTextEditDEPARTMENTNAME.AutoHeight = False
+        Me.RepositoryItemTextEditDEPARTMENTNAME.MaxLength = 45
+        Me.RepositoryItemTextEditDEPARTMENTNAME.Name = "RepositoryItemTextEditDEPARTMENTNAME"
+        Me.colLastModifiedBy.FieldName = "LastModifiedBy"
+        Me.colLastModifiedBy.Name = "colLastModifiedBy"
+        Me.colLastModifiedDate.FieldName = "LastModifiedDate"
+        Me.colLastModifiedDate.Name = "colLastModifiedDate"
+        '
+        Me.CYNOTRADataSet.DataSetName = "CYNOTRADataSet"
+        Me.CYNOTRADataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        Me.TblDepartmentTableAdapter.ClearBeforeFill = True
+        Me.TblDepartment1TableAdapter1.ClearBeforeFill = True
+        '
+        'SplitContainerControl1
+        '
+        Me.SplitContainerControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainerControl1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainerControl1.Name = "SplitContainerControl1"
+        Me.SplitContainerControl1.Panel1.Controls.Add(Me.GridControl1)
+        Me.SplitContainerControl1.Panel2.Controls.Add(Me.MemoEdit1)
+        Me.SplitContainerControl1.Size = New System.Drawing.Size(1145, 568)
+        Me.SplitContainerControl1.SplitterPosition = 1036
+        Me.SplitContainerControl1.TabIndex = 1
+        '
+        'MemoEdit1
+        '
+        Me.MemoEdit1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MemoEdit1.EditValue = "Department: use the grid to view, add, edit and delete the records; the navigator below it removes rows."
+        Me.MemoEdit1.Name = "MemoEdit1"
+        Me.MemoEdit1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.MemoEdit1.Properties.Appearance.Options.UseFont = True
+        Me.MemoEdit1.Properties.ReadOnly = True
+        Me.MemoEdit1.TabIndex = 1
         '
         'XtraDeparment
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Size = New System.Drawing.Size(900, 600)
-        Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.PanelControl1)
-        Me.PanelControl1.Controls.Add(Me.SimpleButtonSave)
-        Me.PanelControl1.Controls.Add(Me.SimpleButtonDelete)
+        Me.Controls.Add(Me.SplitContainerControl1)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "XtraDeparment"
+        Me.Size = New System.Drawing.Size(1145, 568)
+        Me.SplitContainerControl1.ResumeLayout(False)
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
-
-    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents SimpleButtonSave As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents SimpleButtonDelete As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents CYNOTRADataSet As dralaVia.CYNOTRADataSet
+    Friend WithEvents colDEPARTMENTCODE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemTextEditDEPARTMENTCODE As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colDEPARTMENTNAME As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemTextEditDEPARTMENTNAME As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colLastModifiedBy As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLastModifiedDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TblDepartmentTableAdapter As dralaVia.CYNOTRADataSetTableAdapters.tblDepartmentTableAdapter
+    Friend WithEvents TblDepartment1TableAdapter1 As dralaVia.CYNOTRADataSetTableAdapters.tblDepartment1TableAdapter
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
 End Class

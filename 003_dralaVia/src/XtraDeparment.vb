@@ -1,65 +1,77 @@
-Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
-''' Department master: the departments of tblDepartment, edited in the grid.
+''' Department master: tblDepartment in a grid, added and edited in the grid's edit form (as XtraGrade).
 ''' </summary>
 Public Class XtraDeparment
-    Private ulf As UserLookAndFeel
-    Dim dt As DataTable
+    Dim ulf As DevExpress.LookAndFeel.UserLookAndFeel
+
+    Public Sub New()
+        InitializeComponent()
+        If Common.servername = "Access" Then
+            Me.TblDepartment1TableAdapter1.Fill(Me.CYNOTRADataSet.tblDepartment1)
+            GridControl1.DataSource = CYNOTRADataSet.tblDepartment1
+        Else
+            TblDepartmentTableAdapter.Connection.ConnectionString = Common.ConnectionString
+            Me.TblDepartmentTableAdapter.Fill(Me.CYNOTRADataSet.tblDepartment)
+            GridControl1.DataSource = CYNOTRADataSet.tblDepartment
+        End If
+        Common.SetGridFont(GridView1, New Font("Tahoma", 11))
+    End Sub
 
     Private Sub XtraDeparment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Width = NavWidth
-        Me.Height = NavHeight
-        ulf = New UserLookAndFeel(Me)
+        Me.Width = Common.NavWidth
+        Me.Height = Common.NavHeight
+        SplitContainerControl1.SplitterPosition = Common.SplitterPosition
+        ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True
         XtraMessageBox.AllowCustomLookAndFeel = True
-        SetGridFont(GridView1, New Font("Tahoma", 11))
-        LoadGrid()
     End Sub
 
-    Private Sub LoadGrid()
-        dt = FillTable("select * from tblDepartment order by DEPARTMENTCODE")
-        GridView1.Columns.Clear()
-        GridControl1.DataSource = dt
+    Private Sub SaveGrid()
+        Me.TblDepartmentTableAdapter.Update(Me.CYNOTRADataSet.tblDepartment)
+        Me.TblDepartment1TableAdapter1.Update(Me.CYNOTRADataSet.tblDepartment1)
     End Sub
 
-    ' Writes the grid's added, changed and removed rows to tblDepartment.
-    Private Sub SimpleButtonSave_Click(sender As Object, e As EventArgs) Handles SimpleButtonSave.Click
-        GridView1.PostEditor()
-        GridView1.UpdateCurrentRow()
-        For Each row As DataRow In dt.Rows
-            Select Case row.RowState
-                Case DataRowState.Added, DataRowState.Modified
-                    Dim code As String = row("DEPARTMENTCODE").ToString.Trim
-                    If code = "" Or row("DEPARTMENTNAME").ToString.Trim = "" Then
-                        XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("cannot_be_empty", cul) & "</size>", "<size=9>Error</size>")
-                        Exit Sub
-                    End If
-                    If FillTable("select DEPARTMENTCODE from tblDepartment where DEPARTMENTCODE = @p0", code).Rows.Count = 0 Then
-                        ExecSql("insert into tblDepartment (DEPARTMENTCODE, DEPARTMENTNAME) values (@p0, @p1)", code, row("DEPARTMENTNAME").ToString.Trim)
-                    Else
-                        ExecSql("update tblDepartment set DEPARTMENTNAME = @p1 where DEPARTMENTCODE = @p0", code, row("DEPARTMENTNAME").ToString.Trim)
-                    End If
-                Case DataRowState.Deleted
-                    Dim code As String = row("DEPARTMENTCODE", DataRowVersion.Original).ToString.Trim
-                    If FillTable("select PAYCODE from TblEmployee where DEPARTMENTCODE = @p0", code).Rows.Count > 0 Then
-                        XtraMessageBox.Show(ulf, "<size=10>Department already assigned to Employee. Cannot delete.</size>", "<size=9>Error</size>")
-                    Else
-                        ExecSql("delete from tblDepartment where DEPARTMENTCODE = @p0", code)
-                        LogPost("Department Delete; DEPARTMENTCODE: " & code)
-                    End If
-            End Select
-        Next
-        XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("msgsuccess", cul) & "</size>", "<size=9>dralaVia</size>")
-        LoadGrid()
+    Private Sub GridView1_RowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs) Handles GridView1.RowDeleted
+        SaveGrid()
+        XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("deletesuccess", Common.cul) & "</size>", Common.res_man.GetString("msgsuccess", Common.cul))
     End Sub
 
-    Private Sub SimpleButtonDelete_Click(sender As Object, e As EventArgs) Handles SimpleButtonDelete.Click
-        If GridView1.FocusedRowHandle < 0 Then Exit Sub
-        If XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("askdelete", cul) & "</size>", res_man.GetString("confirmdeleteion", cul), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-            GridView1.DeleteRow(GridView1.FocusedRowHandle)
+    Private Sub GridView1_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridView1.RowUpdated
+        Dim code As String = CType(e.Row, DataRowView)("DEPARTMENTCODE").ToString.Trim
+        SaveGrid()
+        Common.LogPost("Department Save; Department Code: " & code)
+    End Sub
+
+    Private Sub GridView1_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridView1.ValidateRow
+        Dim msg As String = Common.MasterRowError(GridView1, "tblDepartment", "DEPARTMENTCODE", "DEPARTMENTNAME", "Department")
+        If msg <> "" Then e.Valid = False : e.ErrorText = "<size=10>" & msg & ","
+    End Sub
+
+    Private Sub GridControl1_EmbeddedNavigator_ButtonClick(sender As Object, e As NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick
+        If e.Button.ButtonType = NavigatorButtonType.Remove AndAlso Not Common.MasterMayDelete(ulf, GridView1, "DEPARTMENTCODE", "Department") Then
+            Me.Validate()
+            e.Handled = True
         End If
+    End Sub
+
+    Private Sub GridView1_EditFormPrepared(sender As Object, e As EditFormPreparedEventArgs) Handles GridView1.EditFormPrepared
+        For Each obj As Control In e.Panel.Controls
+            For Each edit As Control In obj.Controls
+                If edit.Text = "Update" Then edit.Text = Common.res_man.GetString("save", Common.cul)
+                If edit.Text = "Cancel" Then edit.Text = Common.res_man.GetString("cancel", Common.cul)
+            Next
+        Next
+        e.BindableControls(colDEPARTMENTCODE).Enabled = GridView1.IsNewItemRow(GridView1.FocusedRowHandle)
+    End Sub
+
+    Private Sub GridView1_ShowingPopupEditForm(sender As Object, e As ShowingPopupEditFormEventArgs) Handles GridView1.ShowingPopupEditForm
+        For Each c As Control In e.EditForm.Controls
+            Common.SetFont(c, 9)
+        Next
+        e.EditForm.StartPosition = FormStartPosition.CenterParent
     End Sub
 End Class

@@ -1,65 +1,77 @@
-Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors
+Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
-''' Dispensary master: the dispensaries of tblDESPANSARY, edited in the grid.
+''' Dispensary master: tblDESPANSARY in a grid, added and edited in the grid's edit form (as XtraGrade).
 ''' </summary>
 Public Class XtraDespansary
-    Private ulf As UserLookAndFeel
-    Dim dt As DataTable
+    Dim ulf As DevExpress.LookAndFeel.UserLookAndFeel
+
+    Public Sub New()
+        InitializeComponent()
+        If Common.servername = "Access" Then
+            Me.TblDESPANSARY1TableAdapter1.Fill(Me.CYNOTRADataSet.tblDESPANSARY1)
+            GridControl1.DataSource = CYNOTRADataSet.tblDESPANSARY1
+        Else
+            TblDESPANSARYTableAdapter.Connection.ConnectionString = Common.ConnectionString
+            Me.TblDESPANSARYTableAdapter.Fill(Me.CYNOTRADataSet.tblDESPANSARY)
+            GridControl1.DataSource = CYNOTRADataSet.tblDESPANSARY
+        End If
+        Common.SetGridFont(GridView1, New Font("Tahoma", 11))
+    End Sub
 
     Private Sub XtraDespansary_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Width = NavWidth
-        Me.Height = NavHeight
-        ulf = New UserLookAndFeel(Me)
+        Me.Width = Common.NavWidth
+        Me.Height = Common.NavHeight
+        SplitContainerControl1.SplitterPosition = Common.SplitterPosition
+        ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True
         XtraMessageBox.AllowCustomLookAndFeel = True
-        SetGridFont(GridView1, New Font("Tahoma", 11))
-        LoadGrid()
     End Sub
 
-    Private Sub LoadGrid()
-        dt = FillTable("select * from tblDESPANSARY order by DESPANSARYCODE")
-        GridView1.Columns.Clear()
-        GridControl1.DataSource = dt
+    Private Sub SaveGrid()
+        Me.TblDESPANSARYTableAdapter.Update(Me.CYNOTRADataSet.tblDESPANSARY)
+        Me.TblDESPANSARY1TableAdapter1.Update(Me.CYNOTRADataSet.tblDESPANSARY1)
     End Sub
 
-    ' Writes the grid's added, changed and removed rows to tblDESPANSARY.
-    Private Sub SimpleButtonSave_Click(sender As Object, e As EventArgs) Handles SimpleButtonSave.Click
-        GridView1.PostEditor()
-        GridView1.UpdateCurrentRow()
-        For Each row As DataRow In dt.Rows
-            Select Case row.RowState
-                Case DataRowState.Added, DataRowState.Modified
-                    Dim code As String = row("DESPANSARYCODE").ToString.Trim
-                    If code = "" Or row("DESPANSARYNAME").ToString.Trim = "" Then
-                        XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("cannot_be_empty", cul) & "</size>", "<size=9>Error</size>")
-                        Exit Sub
-                    End If
-                    If FillTable("select DESPANSARYCODE from tblDESPANSARY where DESPANSARYCODE = @p0", code).Rows.Count = 0 Then
-                        ExecSql("insert into tblDESPANSARY (DESPANSARYCODE, DESPANSARYNAME) values (@p0, @p1)", code, row("DESPANSARYNAME").ToString.Trim)
-                    Else
-                        ExecSql("update tblDESPANSARY set DESPANSARYNAME = @p1 where DESPANSARYCODE = @p0", code, row("DESPANSARYNAME").ToString.Trim)
-                    End If
-                Case DataRowState.Deleted
-                    Dim code As String = row("DESPANSARYCODE", DataRowVersion.Original).ToString.Trim
-                    If FillTable("select PAYCODE from TblEmployee where DESPANSARYCODE = @p0", code).Rows.Count > 0 Then
-                        XtraMessageBox.Show(ulf, "<size=10>Dispensary already assigned to Employee. Cannot delete.</size>", "<size=9>Error</size>")
-                    Else
-                        ExecSql("delete from tblDESPANSARY where DESPANSARYCODE = @p0", code)
-                        LogPost("Dispensary Delete; DESPANSARYCODE: " & code)
-                    End If
-            End Select
-        Next
-        XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("msgsuccess", cul) & "</size>", "<size=9>dralaVia</size>")
-        LoadGrid()
+    Private Sub GridView1_RowDeleted(sender As Object, e As DevExpress.Data.RowDeletedEventArgs) Handles GridView1.RowDeleted
+        SaveGrid()
+        XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("deletesuccess", Common.cul) & "</size>", Common.res_man.GetString("msgsuccess", Common.cul))
     End Sub
 
-    Private Sub SimpleButtonDelete_Click(sender As Object, e As EventArgs) Handles SimpleButtonDelete.Click
-        If GridView1.FocusedRowHandle < 0 Then Exit Sub
-        If XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("askdelete", cul) & "</size>", res_man.GetString("confirmdeleteion", cul), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-            GridView1.DeleteRow(GridView1.FocusedRowHandle)
+    Private Sub GridView1_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridView1.RowUpdated
+        Dim code As String = CType(e.Row, DataRowView)("DESPANSARYCODE").ToString.Trim
+        SaveGrid()
+        Common.LogPost("Dispensary Save; Dispensary Code: " & code)
+    End Sub
+
+    Private Sub GridView1_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridView1.ValidateRow
+        Dim msg As String = Common.MasterRowError(GridView1, "tblDESPANSARY", "DESPANSARYCODE", "DESPANSARYNAME", "Dispensary")
+        If msg <> "" Then e.Valid = False : e.ErrorText = "<size=10>" & msg & ","
+    End Sub
+
+    Private Sub GridControl1_EmbeddedNavigator_ButtonClick(sender As Object, e As NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick
+        If e.Button.ButtonType = NavigatorButtonType.Remove AndAlso Not Common.MasterMayDelete(ulf, GridView1, "DESPANSARYCODE", "Dispensary") Then
+            Me.Validate()
+            e.Handled = True
         End If
+    End Sub
+
+    Private Sub GridView1_EditFormPrepared(sender As Object, e As EditFormPreparedEventArgs) Handles GridView1.EditFormPrepared
+        For Each obj As Control In e.Panel.Controls
+            For Each edit As Control In obj.Controls
+                If edit.Text = "Update" Then edit.Text = Common.res_man.GetString("save", Common.cul)
+                If edit.Text = "Cancel" Then edit.Text = Common.res_man.GetString("cancel", Common.cul)
+            Next
+        Next
+        e.BindableControls(colDESPANSARYCODE).Enabled = GridView1.IsNewItemRow(GridView1.FocusedRowHandle)
+    End Sub
+
+    Private Sub GridView1_ShowingPopupEditForm(sender As Object, e As ShowingPopupEditFormEventArgs) Handles GridView1.ShowingPopupEditForm
+        For Each c As Control In e.EditForm.Controls
+            Common.SetFont(c, 9)
+        Next
+        e.EditForm.StartPosition = FormStartPosition.CenterParent
     End Sub
 End Class

@@ -577,7 +577,7 @@ Partial Public Class XtraDevice
                                 ' punches. They are also the only events that set the first-record
                                 ' time.
                                 If eachData.EventType = "Recognition" Then
-                                    If Not eachData.SubjectUID.Trim = "" Then
+                                    If Trim(eachData.SubjectUID) <> "" Then
                                         Paycodes.Add(eachData.SubjectUID)
                                         Dim ds As String
                                         ds = eachData.Timestamp.ToString("yyyy-MM-dd HH:mm:ss")

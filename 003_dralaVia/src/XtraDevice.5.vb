@@ -67,7 +67,7 @@ Partial Public Class XtraDevice
         MsgBox("btnDetails_Click")
     End Sub
 
-    Private Sub BarButtonItem7_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem7_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem7.ItemClick
         Try
             Dim selectedRows As Integer() = GridView1.GetSelectedRows()
             Dim cmn As New Common
@@ -93,7 +93,7 @@ Partial Public Class XtraDevice
         End Try
     End Sub
 
-    Private Sub BarButtonItem8_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem8_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem8.ItemClick
         Try
             Try
                 Dim selectedRows As Integer() = GridView1.GetSelectedRows()
@@ -128,7 +128,7 @@ Partial Public Class XtraDevice
 
     End Sub
 
-    Private Sub BarButtonItem9_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem9_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem9.ItemClick
         Try
             Dim selectedRows As Integer() = GridView1.GetSelectedRows()
             Dim cmn As New Common

@@ -15,18 +15,11 @@ Partial Class XtraDeviceUltra
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
-        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
-        Me.GridControl1.MainView = Me.GridView1
-        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridView1.GridControl = Me.GridControl1
-        Me.GridView1.OptionsBehavior.Editable = False
-        Me.Controls.Add(Me.GridControl1)
+        Me.Devices = New XtraDevice With {.Dock = System.Windows.Forms.DockStyle.Fill, .Name = "Devices", .UltraOnly = True}
+        Me.Controls.Add(Me.Devices)
         Me.Name = "XtraDeviceUltra"
         Me.Size = New System.Drawing.Size(900, 500)
     End Sub
 
-    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
-    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Devices As XtraDevice
 End Class

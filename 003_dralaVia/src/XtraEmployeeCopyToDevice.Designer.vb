@@ -19,6 +19,11 @@ Partial Class XtraEmployeeCopyToDevice
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SimpleButtonClose = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonExport = New DevExpress.XtraEditors.SimpleButton() With {.Name = "SimpleButtonExport", .Text = "Export", .Location = New System.Drawing.Point(10, 10), .Size = New System.Drawing.Size(95, 30)}
+        Me.GridControl2 = New DevExpress.XtraGrid.GridControl() With {.Name = "GridControl2", .Dock = System.Windows.Forms.DockStyle.Left, .Width = 330}
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView() With {.Name = "GridView2"}
+        Me.GridControl2.MainView = Me.GridView2
+        Me.GridView2.GridControl = Me.GridControl2
         Me.SuspendLayout()
         '
         'PanelControl1
@@ -42,7 +47,7 @@ Partial Class XtraEmployeeCopyToDevice
         '
         'SimpleButtonClose
         '
-        Me.SimpleButtonClose.Location = New System.Drawing.Point(590, 405)
+        Me.SimpleButtonClose.Location = New System.Drawing.Point(115, 10)
         Me.SimpleButtonClose.Size = New System.Drawing.Size(95, 30)
         Me.SimpleButtonClose.Text = "Close"
         Me.SimpleButtonClose.Name = "SimpleButtonClose"
@@ -52,10 +57,12 @@ Partial Class XtraEmployeeCopyToDevice
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(700, 450)
+        Me.ClientSize = New System.Drawing.Size(900, 450)
         Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.GridControl2)
         Me.Controls.Add(Me.PanelControl1)
         Me.PanelControl1.Controls.Add(Me.SimpleButtonClose)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonExport)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "XtraEmployeeCopyToDevice"
@@ -72,4 +79,7 @@ Partial Class XtraEmployeeCopyToDevice
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents SimpleButtonClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonExport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

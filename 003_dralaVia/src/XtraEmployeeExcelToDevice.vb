@@ -1,26 +1,14 @@
-Imports DevExpress.LookAndFeel
-Imports DevExpress.XtraEditors
-
 ''' <summary>
-''' Export images to device: the employees with a photo and the devices they can go to.
+''' Export images to device: as Export to Device, with each employee's photo (EmpImages\PAYCODE.jpg, or the file EMPPHOTO names)
+''' sent as the user's face; employees without a photo are left out.
 ''' </summary>
 Public Class XtraEmployeeExcelToDevice
-    Private ulf As UserLookAndFeel
+    Inherits XtraEmployeeCopyToDevice
 
-    Private Sub XtraEmployeeExcelToDevice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ulf = New UserLookAndFeel(Me)
-        ulf.SetSkinStyle("iMaginary")
-        XtraMessageBox.AllowHtmlText = True
-        XtraMessageBox.AllowCustomLookAndFeel = True
-        SetDefaultValue()
-    End Sub
-
-    Private Sub SetDefaultValue()
-        GridView1.Columns.Clear()
-        GridControl1.DataSource = FillTable("select PAYCODE, EMPNAME, PRESENTCARDNO from TblEmployee where ACTIVE = @p0 order by PAYCODE", "Y")
-    End Sub
-
-    Private Sub SimpleButtonClose_Click(sender As Object, e As EventArgs) Handles SimpleButtonClose.Click
-        Me.Close()
-    End Sub
+    Protected Overrides Function Photo(ByVal employee As DataRow) As Byte()
+        For Each f As String In {IO.Path.Combine("EmpImages", employee("PAYCODE").ToString.Trim & ".jpg"), employee("EMPPHOTO").ToString.Trim}
+            If f <> "" AndAlso IO.File.Exists(f) Then Return IO.File.ReadAllBytes(f)
+        Next
+        Return Nothing
+    End Function
 End Class

@@ -2,7 +2,6 @@
 Partial Class XtraHolidayEntryEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -15,112 +14,130 @@ Partial Class XtraHolidayEntryEdit
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelDateEditHDate = New DevExpress.XtraEditors.LabelControl()
         Me.DateEditHDate = New DevExpress.XtraEditors.DateEdit()
-        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelTextEditHoliday = New DevExpress.XtraEditors.LabelControl()
         Me.TextEditHoliday = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEditComp = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelTextEditOT = New DevExpress.XtraEditors.LabelControl()
         Me.TextEditOT = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelCheckedComboBoxEditComp = New DevExpress.XtraEditors.LabelControl()
+        Me.CheckedComboBoxEditComp = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LabelCheckedComboBoxEditLoc = New DevExpress.XtraEditors.LabelControl()
+        Me.CheckedComboBoxEditLoc = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.LabelCheckedComboBoxEditDept = New DevExpress.XtraEditors.LabelControl()
+        Me.CheckedComboBoxEditDept = New DevExpress.XtraEditors.CheckedComboBoxEdit()
         Me.SimpleButtonSave = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButtonClose = New DevExpress.XtraEditors.SimpleButton()
         Me.SuspendLayout()
         '
-        'LabelControl1
-        '
-        Me.LabelControl1.Location = New System.Drawing.Point(20, 24)
-        Me.LabelControl1.Size = New System.Drawing.Size(130, 18)
-        Me.LabelControl1.Text = "Date: *"
-        Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 0
-        '
         'DateEditHDate
         '
-        Me.DateEditHDate.Location = New System.Drawing.Point(160, 20)
-        Me.DateEditHDate.Size = New System.Drawing.Size(300, 24)
+        Me.LabelDateEditHDate.Location = New System.Drawing.Point(12, 20)
+        Me.LabelDateEditHDate.Size = New System.Drawing.Size(140, 18)
+        Me.LabelDateEditHDate.Text = "Date: *"
+        Me.LabelDateEditHDate.Name = "LabelDateEditHDate"
+        Me.DateEditHDate.Location = New System.Drawing.Point(162, 16)
+        Me.DateEditHDate.Size = New System.Drawing.Size(290, 24)
         Me.DateEditHDate.Name = "DateEditHDate"
         Me.DateEditHDate.TabIndex = 1
         '
-        'LabelControl2
-        '
-        Me.LabelControl2.Location = New System.Drawing.Point(20, 60)
-        Me.LabelControl2.Size = New System.Drawing.Size(130, 18)
-        Me.LabelControl2.Text = "Holiday: *"
-        Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.TabIndex = 2
-        '
         'TextEditHoliday
         '
-        Me.TextEditHoliday.Location = New System.Drawing.Point(160, 56)
-        Me.TextEditHoliday.Size = New System.Drawing.Size(300, 24)
+        Me.LabelTextEditHoliday.Location = New System.Drawing.Point(12, 52)
+        Me.LabelTextEditHoliday.Size = New System.Drawing.Size(140, 18)
+        Me.LabelTextEditHoliday.Text = "Holiday: *"
+        Me.LabelTextEditHoliday.Name = "LabelTextEditHoliday"
+        Me.TextEditHoliday.Location = New System.Drawing.Point(162, 48)
+        Me.TextEditHoliday.Size = New System.Drawing.Size(290, 24)
+        Me.TextEditHoliday.Properties.MaxLength = 50
         Me.TextEditHoliday.Name = "TextEditHoliday"
-        Me.TextEditHoliday.TabIndex = 3
-        '
-        'LabelControl3
-        '
-        Me.LabelControl3.Location = New System.Drawing.Point(20, 96)
-        Me.LabelControl3.Size = New System.Drawing.Size(130, 18)
-        Me.LabelControl3.Text = "Company Code: *"
-        Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.TabIndex = 4
-        '
-        'TextEditComp
-        '
-        Me.TextEditComp.Location = New System.Drawing.Point(160, 92)
-        Me.TextEditComp.Size = New System.Drawing.Size(300, 24)
-        Me.TextEditComp.Name = "TextEditComp"
-        Me.TextEditComp.TabIndex = 5
-        '
-        'LabelControl4
-        '
-        Me.LabelControl4.Location = New System.Drawing.Point(20, 132)
-        Me.LabelControl4.Size = New System.Drawing.Size(130, 18)
-        Me.LabelControl4.Text = "OT Factor:"
-        Me.LabelControl4.Name = "LabelControl4"
-        Me.LabelControl4.TabIndex = 6
+        Me.TextEditHoliday.TabIndex = 2
         '
         'TextEditOT
         '
-        Me.TextEditOT.Location = New System.Drawing.Point(160, 128)
-        Me.TextEditOT.Size = New System.Drawing.Size(300, 24)
+        Me.LabelTextEditOT.Location = New System.Drawing.Point(12, 84)
+        Me.LabelTextEditOT.Size = New System.Drawing.Size(140, 18)
+        Me.LabelTextEditOT.Text = "OT Factor:"
+        Me.LabelTextEditOT.Name = "LabelTextEditOT"
+        Me.TextEditOT.Location = New System.Drawing.Point(162, 80)
+        Me.TextEditOT.Size = New System.Drawing.Size(290, 24)
         Me.TextEditOT.Name = "TextEditOT"
-        Me.TextEditOT.TabIndex = 7
+        Me.TextEditOT.TabIndex = 3
+        '
+        'CheckedComboBoxEditComp
+        '
+        Me.LabelCheckedComboBoxEditComp.Location = New System.Drawing.Point(12, 116)
+        Me.LabelCheckedComboBoxEditComp.Size = New System.Drawing.Size(140, 18)
+        Me.LabelCheckedComboBoxEditComp.Text = "Company: *"
+        Me.LabelCheckedComboBoxEditComp.Name = "LabelCheckedComboBoxEditComp"
+        Me.CheckedComboBoxEditComp.Location = New System.Drawing.Point(162, 112)
+        Me.CheckedComboBoxEditComp.Size = New System.Drawing.Size(290, 24)
+        Me.CheckedComboBoxEditComp.Name = "CheckedComboBoxEditComp"
+        Me.CheckedComboBoxEditComp.TabIndex = 4
+        '
+        'CheckedComboBoxEditLoc
+        '
+        Me.LabelCheckedComboBoxEditLoc.Location = New System.Drawing.Point(12, 148)
+        Me.LabelCheckedComboBoxEditLoc.Size = New System.Drawing.Size(140, 18)
+        Me.LabelCheckedComboBoxEditLoc.Text = "Location:"
+        Me.LabelCheckedComboBoxEditLoc.Name = "LabelCheckedComboBoxEditLoc"
+        Me.CheckedComboBoxEditLoc.Location = New System.Drawing.Point(162, 144)
+        Me.CheckedComboBoxEditLoc.Size = New System.Drawing.Size(290, 24)
+        Me.CheckedComboBoxEditLoc.Name = "CheckedComboBoxEditLoc"
+        Me.CheckedComboBoxEditLoc.TabIndex = 5
+        '
+        'CheckedComboBoxEditDept
+        '
+        Me.LabelCheckedComboBoxEditDept.Location = New System.Drawing.Point(12, 180)
+        Me.LabelCheckedComboBoxEditDept.Size = New System.Drawing.Size(140, 18)
+        Me.LabelCheckedComboBoxEditDept.Text = "Department:"
+        Me.LabelCheckedComboBoxEditDept.Name = "LabelCheckedComboBoxEditDept"
+        Me.CheckedComboBoxEditDept.Location = New System.Drawing.Point(162, 176)
+        Me.CheckedComboBoxEditDept.Size = New System.Drawing.Size(290, 24)
+        Me.CheckedComboBoxEditDept.Name = "CheckedComboBoxEditDept"
+        Me.CheckedComboBoxEditDept.TabIndex = 6
         '
         'SimpleButtonSave
         '
-        Me.SimpleButtonSave.Location = New System.Drawing.Point(300, 180)
-        Me.SimpleButtonSave.Size = New System.Drawing.Size(95, 30)
+        Me.SimpleButtonSave.Location = New System.Drawing.Point(252, 220)
+        Me.SimpleButtonSave.Size = New System.Drawing.Size(100, 30)
         Me.SimpleButtonSave.Text = "Save"
         Me.SimpleButtonSave.Name = "SimpleButtonSave"
-        Me.SimpleButtonSave.TabIndex = 8
+        Me.SimpleButtonSave.TabIndex = 7
         '
         'SimpleButtonClose
         '
-        Me.SimpleButtonClose.Location = New System.Drawing.Point(390, 195)
-        Me.SimpleButtonClose.Size = New System.Drawing.Size(95, 30)
+        Me.SimpleButtonClose.Location = New System.Drawing.Point(362, 220)
+        Me.SimpleButtonClose.Size = New System.Drawing.Size(100, 30)
         Me.SimpleButtonClose.Text = "Close"
         Me.SimpleButtonClose.Name = "SimpleButtonClose"
-        Me.SimpleButtonClose.TabIndex = 9
+        Me.SimpleButtonClose.TabIndex = 8
         '
         'XtraHolidayEntryEdit
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(500, 240)
-        Me.Controls.Add(Me.LabelControl1)
+        Me.ClientSize = New System.Drawing.Size(482, 265)
+        Me.Controls.Add(Me.LabelDateEditHDate)
         Me.Controls.Add(Me.DateEditHDate)
-        Me.Controls.Add(Me.LabelControl2)
+        Me.Controls.Add(Me.LabelTextEditHoliday)
         Me.Controls.Add(Me.TextEditHoliday)
-        Me.Controls.Add(Me.LabelControl3)
-        Me.Controls.Add(Me.TextEditComp)
-        Me.Controls.Add(Me.LabelControl4)
+        Me.Controls.Add(Me.LabelTextEditOT)
         Me.Controls.Add(Me.TextEditOT)
+        Me.Controls.Add(Me.LabelCheckedComboBoxEditComp)
+        Me.Controls.Add(Me.CheckedComboBoxEditComp)
+        Me.Controls.Add(Me.LabelCheckedComboBoxEditLoc)
+        Me.Controls.Add(Me.CheckedComboBoxEditLoc)
+        Me.Controls.Add(Me.LabelCheckedComboBoxEditDept)
+        Me.Controls.Add(Me.CheckedComboBoxEditDept)
         Me.Controls.Add(Me.SimpleButtonSave)
         Me.Controls.Add(Me.SimpleButtonClose)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "XtraHolidayEntryEdit"
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -130,14 +147,18 @@ Partial Class XtraHolidayEntryEdit
 
     End Sub
 
-    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelDateEditHDate As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DateEditHDate As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelTextEditHoliday As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEditHoliday As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEditComp As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelTextEditOT As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEditOT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelCheckedComboBoxEditComp As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckedComboBoxEditComp As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LabelCheckedComboBoxEditLoc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckedComboBoxEditLoc As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents LabelCheckedComboBoxEditDept As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckedComboBoxEditDept As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents SimpleButtonSave As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButtonClose As DevExpress.XtraEditors.SimpleButton
 End Class

@@ -17,70 +17,76 @@ Partial Class XtraLeaveEncashment
     Private Sub InitializeComponent()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
-        Me.DateEditFrom = New DevExpress.XtraEditors.DateEdit()
+        Me.DateEditYear = New DevExpress.XtraEditors.DateEdit()
         Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
-        Me.DateEditTo = New DevExpress.XtraEditors.DateEdit()
+        Me.ComboBoxEditLeave = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.SimpleButtonShow = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonSave = New DevExpress.XtraEditors.SimpleButton()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.SuspendLayout()
         '
         'PanelControl1
         '
-        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
-        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
         Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.TabIndex = 0
         '
         'LabelControl1
         '
         Me.LabelControl1.Location = New System.Drawing.Point(12, 16)
-        Me.LabelControl1.Size = New System.Drawing.Size(40, 18)
-        Me.LabelControl1.Text = "From"
+        Me.LabelControl1.Size = New System.Drawing.Size(35, 18)
+        Me.LabelControl1.Text = "Year"
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 1
         '
-        'DateEditFrom
+        'DateEditYear
         '
-        Me.DateEditFrom.Location = New System.Drawing.Point(60, 12)
-        Me.DateEditFrom.Size = New System.Drawing.Size(130, 24)
-        Me.DateEditFrom.Name = "DateEditFrom"
-        Me.DateEditFrom.TabIndex = 2
+        Me.DateEditYear.Location = New System.Drawing.Point(50, 12)
+        Me.DateEditYear.Size = New System.Drawing.Size(100, 24)
+        Me.DateEditYear.Properties.Mask.EditMask = "yyyy"
+        Me.DateEditYear.Name = "DateEditYear"
+        Me.DateEditYear.TabIndex = 1
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(205, 16)
-        Me.LabelControl2.Size = New System.Drawing.Size(25, 18)
-        Me.LabelControl2.Text = "To"
+        Me.LabelControl2.Location = New System.Drawing.Point(165, 16)
+        Me.LabelControl2.Size = New System.Drawing.Size(45, 18)
+        Me.LabelControl2.Text = "Leave"
         Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.TabIndex = 3
         '
-        'DateEditTo
+        'ComboBoxEditLeave
         '
-        Me.DateEditTo.Location = New System.Drawing.Point(235, 12)
-        Me.DateEditTo.Size = New System.Drawing.Size(130, 24)
-        Me.DateEditTo.Name = "DateEditTo"
-        Me.DateEditTo.TabIndex = 4
+        Me.ComboBoxEditLeave.Location = New System.Drawing.Point(212, 12)
+        Me.ComboBoxEditLeave.Size = New System.Drawing.Size(120, 24)
+        Me.ComboBoxEditLeave.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
+        Me.ComboBoxEditLeave.Name = "ComboBoxEditLeave"
+        Me.ComboBoxEditLeave.TabIndex = 3
         '
         'SimpleButtonShow
         '
-        Me.SimpleButtonShow.Location = New System.Drawing.Point(380, 10)
+        Me.SimpleButtonShow.Location = New System.Drawing.Point(345, 10)
         Me.SimpleButtonShow.Size = New System.Drawing.Size(100, 28)
         Me.SimpleButtonShow.Text = "Show"
         Me.SimpleButtonShow.Name = "SimpleButtonShow"
-        Me.SimpleButtonShow.TabIndex = 5
+        Me.SimpleButtonShow.TabIndex = 4
+        '
+        'SimpleButtonSave
+        '
+        Me.SimpleButtonSave.Location = New System.Drawing.Point(455, 10)
+        Me.SimpleButtonSave.Size = New System.Drawing.Size(100, 28)
+        Me.SimpleButtonSave.Text = "Save"
+        Me.SimpleButtonSave.Name = "SimpleButtonSave"
+        Me.SimpleButtonSave.TabIndex = 5
         '
         'GridControl1
         '
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        Me.GridControl1.Name = "GridControl1"
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.TabIndex = 6
         '
         'XtraLeaveEncashment
         '
@@ -90,10 +96,11 @@ Partial Class XtraLeaveEncashment
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.PanelControl1)
         Me.PanelControl1.Controls.Add(Me.LabelControl1)
-        Me.PanelControl1.Controls.Add(Me.DateEditFrom)
+        Me.PanelControl1.Controls.Add(Me.DateEditYear)
         Me.PanelControl1.Controls.Add(Me.LabelControl2)
-        Me.PanelControl1.Controls.Add(Me.DateEditTo)
+        Me.PanelControl1.Controls.Add(Me.ComboBoxEditLeave)
         Me.PanelControl1.Controls.Add(Me.SimpleButtonShow)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonSave)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "XtraLeaveEncashment"
@@ -104,10 +111,11 @@ Partial Class XtraLeaveEncashment
 
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateEditFrom As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents DateEditYear As DevExpress.XtraEditors.DateEdit
     Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents DateEditTo As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ComboBoxEditLeave As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents SimpleButtonShow As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonSave As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

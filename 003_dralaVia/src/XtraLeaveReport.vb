@@ -2,12 +2,19 @@ Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' Leave reports: the leaves sanctioned in the chosen period.
+''' Leave reports: the leave posted on the processed days (tblTimeRegister.LEAVECODE / LEAVEAMOUNT; today's for the dashboard)
+''' and the year's balance per leave from tblLeaveLedger, shown and exported through XtraReportGrid.
 ''' </summary>
 Public Class XtraLeaveReport
     Private ulf As UserLookAndFeel
-    Private FromDate As Date = Now.Date
-    Private ToDate As Date = Now.Date
+    Private FromDate, ToDate As Date
+
+    Public Sub New()
+        InitializeComponent()
+        DateEditFrom.DateTime = New Date(Now.Year, Now.Month, 1)
+        DateEditTo.DateTime = Now.Date
+        ComboBoxEditType.SelectedIndex = 0
+    End Sub
 
     Private Sub XtraLeaveReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Width = NavWidth
@@ -16,54 +23,41 @@ Public Class XtraLeaveReport
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True
         XtraMessageBox.AllowCustomLookAndFeel = True
-        DateEditFrom.DateTime = FromDate
-        DateEditTo.DateTime = ToDate
-        SetGridFont(GridView1, New Font("Tahoma", 10))
+        RepPickers(CheckedComboBoxEditComp, CheckedComboBoxEditDept, CheckedComboBoxEditEmp)
     End Sub
 
-    Private Sub SimpleButtonShow_Click(sender As Object, e As EventArgs) Handles SimpleButtonShow.Click
-        FromDate = DateEditFrom.DateTime.Date
+    Private Sub SimpleButtonGenerate_Click(sender As Object, e As EventArgs) Handles SimpleButtonGenerate.Click
+        Me.Cursor = Cursors.WaitCursor
+        If ComboBoxEditType.SelectedIndex = 1 Then MonthlyXl_LeaveBalance("") Else MonthlyXl_SanctionedLeave("")
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Public Sub MonthlyXl_SanctionedLeave(ByVal strsortorder As String)
+        FromDate = If(dashBoardClick <> "", Now.Date, DateEditFrom.DateTime.Date)
+        ToDate = If(dashBoardClick <> "", Now.Date, DateEditTo.DateTime.Date)
+        Dim dt As DataTable = RepRows(FromDate, ToDate, CheckedComboBoxEditComp.EditValue, CheckedComboBoxEditDept.EditValue, CheckedComboBoxEditEmp.EditValue, "tblTimeRegister.LEAVEAMOUNT > 0")
+        RepShow("Sanctioned Leave Report " & RepPeriod(FromDate, ToDate), RepTable(dt, "Srl", "PayCode=PAYCODE", "Card No=PRESENTCARDNO", "Employee Name=EMPNAME", "Department=DEPARTMENTNAME",
+            "Date=DateOFFICE", "Leave Code=LEAVECODE", "Leave=LEAVEAMOUNT", "Status=STATUS", "Voucher No=VOUCHER_NO"), ulf)
+    End Sub
+
+    ' Per employee and leave of the To date's year: credited (Lnn_ADD), taken (Lnn), encashed (Lnn_CASH) and the balance.
+    Public Sub MonthlyXl_LeaveBalance(ByVal strsortorder As String)
         ToDate = DateEditTo.DateTime.Date
-        GridView1.Columns.Clear()
-        GridControl1.DataSource = RegisterRows("1=1")
-    End Sub
-
-    ' Attendance register rows of the period joined with the employee, limited to the employees the user may see.
-    Private Function RegisterRows(ByVal condition As String) As DataTable
-        Dim sql As String = "select TblEmployee.PAYCODE, TblEmployee.EMPNAME, TblEmployee.DEPARTMENTCODE, tblTimeRegister.DateOFFICE, tblTimeRegister.SHIFTATTENDED, " &
-            "tblTimeRegister.IN1, tblTimeRegister.OUT2, tblTimeRegister.HOURSWORKED, tblTimeRegister.LATEARRIVAL, tblTimeRegister.EARLYDEPARTURE, tblTimeRegister.OTDURATION, " &
-            "tblTimeRegister.STATUS from tblTimeRegister, TblEmployee where TblEmployee.PAYCODE = tblTimeRegister.PAYCODE and TblEmployee.ACTIVE = 'Y' " &
-            "and tblTimeRegister.DateOFFICE >= @p0 and tblTimeRegister.DateOFFICE < @p1 and " & condition
-        If Common.ReportMail And Common.whereClauseEmail <> "" Then sql &= " and " & Common.whereClauseEmail
-        Dim dt As DataTable = FillTable(sql & " order by TblEmployee.PAYCODE, tblTimeRegister.DateOFFICE", FromDate, ToDate.AddDays(1))
-        If Common.USERTYPE <> "A" Then
-            For Each r As DataRow In dt.Select()
-                If Not Common.EmpArr.Contains(r("PAYCODE").ToString.Trim) Then r.Delete()
+        Dim v As New List(Of Object) From {ToDate.Year}
+        Dim dt As DataTable = FillTable("select tblLeaveLedger.*, TblEmployee.EMPNAME, TblEmployee.PRESENTCARDNO from tblLeaveLedger, TblEmployee where TblEmployee.PAYCODE = tblLeaveLedger.PAYCODE " &
+            "and TblEmployee.ACTIVE = 'Y' and tblLeaveLedger.LYEAR = @p0" & RepAuth(v) & RepFilter(CheckedComboBoxEditComp.EditValue, CheckedComboBoxEditDept.EditValue, CheckedComboBoxEditEmp.EditValue, v) &
+            " order by TblEmployee.PAYCODE", v.ToArray)
+        Dim t As New DataTable
+        For Each c As String In {"Srl", "PayCode", "Card No", "Employee Name", "Leave", "Credited", "Taken", "Encashed", "Balance"} : t.Columns.Add(c) : Next
+        Dim lm As DataTable = FillTable("select LEAVEFIELD, LEAVECODE from tblLeaveMaster order by LEAVEFIELD")
+        For Each r As DataRow In dt.Rows
+            For Each l As DataRow In lm.Rows
+                Dim f As String = l("LEAVEFIELD").ToString.Trim
+                If Not LeaveField(f) Then Continue For
+                t.Rows.Add((t.Rows.Count + 1).ToString, r("PAYCODE").ToString.Trim, r("PRESENTCARDNO").ToString.Trim, r("EMPNAME").ToString.Trim, l("LEAVECODE").ToString.Trim,
+                    Val(r(f & "_ADD").ToString), Val(r(f).ToString), Val(r(f & "_CASH").ToString), LeaveBalance(r, f))
             Next
-            dt.AcceptChanges()
-        End If
-        Return dt
-    End Function
-
-    ' Hands the rows to XtraReportGrid, which shows them or, for e-mailed reports, writes Reports\reportName.
-    Private Sub ShowReport(ByVal title As String, ByVal rows As DataTable)
-        Common.tbl = rows
-        Common.frodatetodatetoReportGrid = title & " from " & FromDate.ToString("dd MMM yyyy") & " to " & ToDate.ToString("dd MMM yyyy")
-        Common.runningDateTime = Now.ToString("dd MMM yyyy HH:mm")
-        XtraReportGrid.ShowDialog()
-    End Sub
-
-    Private Sub SimpleButtonLeave_Click(sender As Object, e As EventArgs) Handles SimpleButtonLeave.Click
-        FromDate = DateEditFrom.DateTime.Date
-        ToDate = DateEditTo.DateTime.Date
-        MonthlyXl_SanctionedLeave("")
-    End Sub
-
-    Public Sub MonthlyXl_SanctionedLeave(ByVal where As String)
-        If FromDate = ToDate Then FromDate = New Date(ToDate.Year, ToDate.Month, 1)
-        Dim dt As DataTable = FillTable("select LeaveApplication.PayCode, TblEmployee.EMPNAME, LeaveApplication.LeaveCode, LeaveApplication.ForDate, LeaveApplication.Days, " &
-            "LeaveApplication.Reason, LeaveApplication.ApprovedDate from LeaveApplication, TblEmployee where TblEmployee.PAYCODE = LeaveApplication.PayCode " &
-            "and LeaveApplication.ForDate >= @p0 and LeaveApplication.ForDate < @p1 order by LeaveApplication.PayCode", FromDate, ToDate.AddDays(1))
-        ShowReport("Sanctioned Leave Report", dt)
+        Next
+        RepShow("Leave Balance Report for the year " & ToDate.Year, t, ulf)
     End Sub
 End Class

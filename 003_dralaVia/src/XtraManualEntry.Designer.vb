@@ -2,7 +2,6 @@
 Partial Class XtraManualEntry
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
@@ -16,151 +15,169 @@ Partial Class XtraManualEntry
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
-        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelLookUpEditEmp = New DevExpress.XtraEditors.LabelControl()
+        Me.LookUpEditEmp = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelDateEditFrom = New DevExpress.XtraEditors.LabelControl()
         Me.DateEditFrom = New DevExpress.XtraEditors.DateEdit()
-        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelDateEditTo = New DevExpress.XtraEditors.LabelControl()
         Me.DateEditTo = New DevExpress.XtraEditors.DateEdit()
         Me.SimpleButtonShow = New DevExpress.XtraEditors.SimpleButton()
-        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEditPaycode = New DevExpress.XtraEditors.TextEdit()
-        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
-        Me.TextEditTime = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelTextEditPunch = New DevExpress.XtraEditors.LabelControl()
+        Me.TextEditPunch = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelComboBoxEditInOut = New DevExpress.XtraEditors.LabelControl()
+        Me.ComboBoxEditInOut = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.SimpleButtonAdd = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonDelete = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonUpload = New DevExpress.XtraEditors.SimpleButton()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.PanelControl1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'PanelControl1
+        'LookUpEditEmp
         '
-        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
-        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
-        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.TabIndex = 0
-        '
-        'LabelControl1
-        '
-        Me.LabelControl1.Location = New System.Drawing.Point(12, 16)
-        Me.LabelControl1.Size = New System.Drawing.Size(40, 18)
-        Me.LabelControl1.Text = "From"
-        Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 1
+        Me.LabelLookUpEditEmp.Location = New System.Drawing.Point(8, 6)
+        Me.LabelLookUpEditEmp.Text = "Employee"
+        Me.LabelLookUpEditEmp.Name = "LabelLookUpEditEmp"
+        Me.LookUpEditEmp.Location = New System.Drawing.Point(8, 26)
+        Me.LookUpEditEmp.Size = New System.Drawing.Size(150, 22)
+        Me.LookUpEditEmp.Name = "LookUpEditEmp"
+        Me.LookUpEditEmp.TabIndex = 0
         '
         'DateEditFrom
         '
-        Me.DateEditFrom.Location = New System.Drawing.Point(60, 12)
-        Me.DateEditFrom.Size = New System.Drawing.Size(130, 24)
+        Me.LabelDateEditFrom.Location = New System.Drawing.Point(166, 6)
+        Me.LabelDateEditFrom.Text = "From Date"
+        Me.LabelDateEditFrom.Name = "LabelDateEditFrom"
+        Me.DateEditFrom.Location = New System.Drawing.Point(166, 26)
+        Me.DateEditFrom.Size = New System.Drawing.Size(95, 22)
         Me.DateEditFrom.Name = "DateEditFrom"
-        Me.DateEditFrom.TabIndex = 2
-        '
-        'LabelControl2
-        '
-        Me.LabelControl2.Location = New System.Drawing.Point(205, 16)
-        Me.LabelControl2.Size = New System.Drawing.Size(25, 18)
-        Me.LabelControl2.Text = "To"
-        Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.TabIndex = 3
+        Me.DateEditFrom.TabIndex = 1
         '
         'DateEditTo
         '
-        Me.DateEditTo.Location = New System.Drawing.Point(235, 12)
-        Me.DateEditTo.Size = New System.Drawing.Size(130, 24)
+        Me.LabelDateEditTo.Location = New System.Drawing.Point(269, 6)
+        Me.LabelDateEditTo.Text = "To Date"
+        Me.LabelDateEditTo.Name = "LabelDateEditTo"
+        Me.DateEditTo.Location = New System.Drawing.Point(269, 26)
+        Me.DateEditTo.Size = New System.Drawing.Size(95, 22)
         Me.DateEditTo.Name = "DateEditTo"
-        Me.DateEditTo.TabIndex = 4
+        Me.DateEditTo.TabIndex = 2
         '
         'SimpleButtonShow
         '
-        Me.SimpleButtonShow.Location = New System.Drawing.Point(380, 10)
-        Me.SimpleButtonShow.Size = New System.Drawing.Size(100, 28)
+        Me.SimpleButtonShow.Location = New System.Drawing.Point(372, 26)
+        Me.SimpleButtonShow.Size = New System.Drawing.Size(85, 26)
         Me.SimpleButtonShow.Text = "Show"
         Me.SimpleButtonShow.Name = "SimpleButtonShow"
-        Me.SimpleButtonShow.TabIndex = 5
+        Me.SimpleButtonShow.TabIndex = 3
         '
-        'LabelControl3
+        'TextEditPunch
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(500, 16)
-        Me.LabelControl3.Size = New System.Drawing.Size(60, 18)
-        Me.LabelControl3.Text = "Paycode"
-        Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.TabIndex = 6
+        Me.LabelTextEditPunch.Location = New System.Drawing.Point(465, 6)
+        Me.LabelTextEditPunch.Text = "Time (HH:mm)"
+        Me.LabelTextEditPunch.Name = "LabelTextEditPunch"
+        Me.TextEditPunch.Location = New System.Drawing.Point(465, 26)
+        Me.TextEditPunch.Size = New System.Drawing.Size(65, 22)
+        Me.TextEditPunch.Name = "TextEditPunch"
+        Me.TextEditPunch.TabIndex = 4
         '
-        'TextEditPaycode
+        'ComboBoxEditInOut
         '
-        Me.TextEditPaycode.Location = New System.Drawing.Point(565, 12)
-        Me.TextEditPaycode.Size = New System.Drawing.Size(110, 24)
-        Me.TextEditPaycode.Name = "TextEditPaycode"
-        Me.TextEditPaycode.TabIndex = 7
-        '
-        'LabelControl4
-        '
-        Me.LabelControl4.Location = New System.Drawing.Point(685, 16)
-        Me.LabelControl4.Size = New System.Drawing.Size(40, 18)
-        Me.LabelControl4.Text = "Time"
-        Me.LabelControl4.Name = "LabelControl4"
-        Me.LabelControl4.TabIndex = 8
-        '
-        'TextEditTime
-        '
-        Me.TextEditTime.Location = New System.Drawing.Point(730, 12)
-        Me.TextEditTime.Size = New System.Drawing.Size(70, 24)
-        Me.TextEditTime.Name = "TextEditTime"
-        Me.TextEditTime.TabIndex = 9
+        Me.LabelComboBoxEditInOut.Location = New System.Drawing.Point(538, 6)
+        Me.LabelComboBoxEditInOut.Text = "In/Out"
+        Me.LabelComboBoxEditInOut.Name = "LabelComboBoxEditInOut"
+        Me.ComboBoxEditInOut.Location = New System.Drawing.Point(538, 26)
+        Me.ComboBoxEditInOut.Size = New System.Drawing.Size(95, 22)
+        Me.ComboBoxEditInOut.Properties.Items.AddRange(New Object() {"I", "O"})
+        Me.ComboBoxEditInOut.Name = "ComboBoxEditInOut"
+        Me.ComboBoxEditInOut.TabIndex = 5
         '
         'SimpleButtonAdd
         '
-        Me.SimpleButtonAdd.Location = New System.Drawing.Point(810, 10)
-        Me.SimpleButtonAdd.Size = New System.Drawing.Size(80, 28)
-        Me.SimpleButtonAdd.Text = "Add"
+        Me.SimpleButtonAdd.Location = New System.Drawing.Point(641, 26)
+        Me.SimpleButtonAdd.Size = New System.Drawing.Size(85, 26)
+        Me.SimpleButtonAdd.Text = "Add Punch"
         Me.SimpleButtonAdd.Name = "SimpleButtonAdd"
-        Me.SimpleButtonAdd.TabIndex = 10
+        Me.SimpleButtonAdd.TabIndex = 6
+        '
+        'SimpleButtonDelete
+        '
+        Me.SimpleButtonDelete.Location = New System.Drawing.Point(734, 26)
+        Me.SimpleButtonDelete.Size = New System.Drawing.Size(85, 26)
+        Me.SimpleButtonDelete.Text = "Delete Punch"
+        Me.SimpleButtonDelete.Name = "SimpleButtonDelete"
+        Me.SimpleButtonDelete.TabIndex = 7
+        '
+        'SimpleButtonUpload
+        '
+        Me.SimpleButtonUpload.Location = New System.Drawing.Point(827, 26)
+        Me.SimpleButtonUpload.Size = New System.Drawing.Size(85, 26)
+        Me.SimpleButtonUpload.Text = "Excel Upload"
+        Me.SimpleButtonUpload.Name = "SimpleButtonUpload"
+        Me.SimpleButtonUpload.TabIndex = 8
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(1145, 58)
+        Me.PanelControl1.Controls.Add(Me.LabelLookUpEditEmp)
+        Me.PanelControl1.Controls.Add(Me.LookUpEditEmp)
+        Me.PanelControl1.Controls.Add(Me.LabelDateEditFrom)
+        Me.PanelControl1.Controls.Add(Me.DateEditFrom)
+        Me.PanelControl1.Controls.Add(Me.LabelDateEditTo)
+        Me.PanelControl1.Controls.Add(Me.DateEditTo)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonShow)
+        Me.PanelControl1.Controls.Add(Me.LabelTextEditPunch)
+        Me.PanelControl1.Controls.Add(Me.TextEditPunch)
+        Me.PanelControl1.Controls.Add(Me.LabelComboBoxEditInOut)
+        Me.PanelControl1.Controls.Add(Me.ComboBoxEditInOut)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonAdd)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonDelete)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonUpload)
         '
         'GridControl1
         '
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.TabIndex = 11
         '
         'XtraManualEntry
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Size = New System.Drawing.Size(900, 600)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.PanelControl1)
-        Me.PanelControl1.Controls.Add(Me.LabelControl1)
-        Me.PanelControl1.Controls.Add(Me.DateEditFrom)
-        Me.PanelControl1.Controls.Add(Me.LabelControl2)
-        Me.PanelControl1.Controls.Add(Me.DateEditTo)
-        Me.PanelControl1.Controls.Add(Me.SimpleButtonShow)
-        Me.PanelControl1.Controls.Add(Me.LabelControl3)
-        Me.PanelControl1.Controls.Add(Me.TextEditPaycode)
-        Me.PanelControl1.Controls.Add(Me.LabelControl4)
-        Me.PanelControl1.Controls.Add(Me.TextEditTime)
-        Me.PanelControl1.Controls.Add(Me.SimpleButtonAdd)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
         Me.Name = "XtraManualEntry"
+        Me.Size = New System.Drawing.Size(1145, 568)
+        Me.PanelControl1.ResumeLayout(False)
         Me.ResumeLayout(False)
-        Me.PerformLayout()
 
     End Sub
 
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelLookUpEditEmp As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LookUpEditEmp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelDateEditFrom As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DateEditFrom As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelDateEditTo As DevExpress.XtraEditors.LabelControl
     Friend WithEvents DateEditTo As DevExpress.XtraEditors.DateEdit
     Friend WithEvents SimpleButtonShow As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEditPaycode As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents TextEditTime As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelTextEditPunch As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEditPunch As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelComboBoxEditInOut As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ComboBoxEditInOut As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents SimpleButtonAdd As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonUpload As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

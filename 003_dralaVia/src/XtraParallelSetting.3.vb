@@ -233,7 +233,7 @@ Partial Public Class XtraParallelSetting
                 IsTable = True
                 Return True
             Catch ex As Exception
-                If ex.Message = "Unknown database '" & DBName & "'" Then
+                If ex.Message.EndsWith("Unknown database '" & DBName & "'") Then
                     IsDB = False
                     IsTable = False
                 Else

@@ -27,60 +27,56 @@ Partial Class XtraPayFullNFinal
         '
         'PanelControl1
         '
-        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
-        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Size = New System.Drawing.Size(900, 50)
         Me.PanelControl1.Name = "PanelControl1"
-        Me.PanelControl1.TabIndex = 0
         '
         'LabelControl1
         '
         Me.LabelControl1.Location = New System.Drawing.Point(12, 16)
-        Me.LabelControl1.Size = New System.Drawing.Size(40, 18)
-        Me.LabelControl1.Text = "From"
+        Me.LabelControl1.Size = New System.Drawing.Size(65, 18)
+        Me.LabelControl1.Text = "Left From"
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.TabIndex = 1
         '
         'DateEditFrom
         '
-        Me.DateEditFrom.Location = New System.Drawing.Point(60, 12)
+        Me.DateEditFrom.Location = New System.Drawing.Point(80, 12)
         Me.DateEditFrom.Size = New System.Drawing.Size(130, 24)
         Me.DateEditFrom.Name = "DateEditFrom"
-        Me.DateEditFrom.TabIndex = 2
+        Me.DateEditFrom.TabIndex = 1
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(205, 16)
+        Me.LabelControl2.Location = New System.Drawing.Point(225, 16)
         Me.LabelControl2.Size = New System.Drawing.Size(25, 18)
         Me.LabelControl2.Text = "To"
         Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.TabIndex = 3
         '
         'DateEditTo
         '
-        Me.DateEditTo.Location = New System.Drawing.Point(235, 12)
+        Me.DateEditTo.Location = New System.Drawing.Point(252, 12)
         Me.DateEditTo.Size = New System.Drawing.Size(130, 24)
         Me.DateEditTo.Name = "DateEditTo"
-        Me.DateEditTo.TabIndex = 4
+        Me.DateEditTo.TabIndex = 3
         '
         'SimpleButtonShow
         '
-        Me.SimpleButtonShow.Location = New System.Drawing.Point(380, 10)
+        Me.SimpleButtonShow.Location = New System.Drawing.Point(400, 10)
         Me.SimpleButtonShow.Size = New System.Drawing.Size(100, 28)
         Me.SimpleButtonShow.Text = "Show"
         Me.SimpleButtonShow.Name = "SimpleButtonShow"
-        Me.SimpleButtonShow.TabIndex = 5
+        Me.SimpleButtonShow.TabIndex = 4
         '
         'GridControl1
         '
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        Me.GridControl1.Name = "GridControl1"
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsView.ShowGroupPanel = False
-        Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.TabIndex = 6
+        Me.GridView1.OptionsBehavior.Editable = False
         '
         'XtraPayFullNFinal
         '

@@ -402,4 +402,9 @@ Partial Public Class XtraPayrollSetup
         GridLookUpEditFormulaD10.EditValue = ""
     End Sub
 
+    ' PictureEdit21 clears the TDS formula lookup beside it (D11), and "" is then saved to TDS_F.
+    Private Sub PictureEdit21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureEdit21.Click
+        GridLookUpEditFormulaD11.EditValue = ""
+    End Sub
+
 End Class

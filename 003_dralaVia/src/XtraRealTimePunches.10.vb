@@ -1,9 +1,18 @@
 Partial Public Class XtraRealTimePunches
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ' The grid row of a push punch is added where the punch is saved; these refresh the count on the UI thread.
+    ''' <summary>The punch a listener has just saved: the newest MachineRawPunch row of a known employee.</summary>
+    Private Shared Function NewestPunch() As DataRow
+        Dim t As DataTable = Common.FillTable("select top 1 MachineRawPunch.CARDNO, MachineRawPunch.PAYCODE, MachineRawPunch.INOUT, MachineRawPunch.VerifyMode, MachineRawPunch.OFFICEPUNCH, MachineRawPunch.MC_NO, MachineRawPunch.Temperature, TblEmployee.EMPNAME, EmployeeGroup.Id" &
+            " from MachineRawPunch, TblEmployee, EmployeeGroup where MachineRawPunch.PAYCODE = TblEmployee.PAYCODE and TblEmployee.EmployeeGroupId = EmployeeGroup.GroupId order by MachineRawPunch.DownloadedTime desc")
+        Return If(t.Rows.Count > 0, t.Rows(0), Nothing)
+    End Function
+
+    ' A listener saved a punch: it is shown in the grid and its employee reprocessed (SetText).
     Private Sub showData()
-        lblTotal.Text = "Total : " & GridView1.RowCount
+        Dim r As DataRow = NewestPunch()
+        If r Is Nothing Then Return
+        SetText(r("CARDNO").ToString.Trim, r("PAYCODE").ToString.Trim, r("EMPNAME").ToString.Trim, r("VerifyMode").ToString.Trim, Convert.ToDateTime(r("OFFICEPUNCH")), r("MC_NO").ToString.Trim, r("MC_NO").ToString.Trim, "", Convert.ToInt32(r("Id")))
     End Sub
 
     Private Sub insertintogrid()
@@ -26,16 +35,17 @@ Partial Public Class XtraRealTimePunches
         nonshowData()
     End Sub
 
-    ' Background jobs after a push punch: the parallel database is brought up to date.
+    ' Run on their own thread when a parallel database is set: the saved punch is copied there.
     Private Sub WorkingthreadBackground()
         Try
-            Common.LoadParallelDB()
+            Dim r As DataRow = NewestPunch()
+            If r IsNot Nothing Then Common.parallelInsert(r("CARDNO").ToString.Trim, r("PAYCODE").ToString.Trim, Convert.ToDateTime(r("OFFICEPUNCH")), r("INOUT").ToString.Trim, "N", r("EMPNAME").ToString.Trim, r("MC_NO").ToString.Trim, r("Temperature").ToString.Trim)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ProcessData()
-        sendParallel()
+        WorkingthreadBackground()
     End Sub
 
     Private Sub sendParallel()
@@ -43,5 +53,6 @@ Partial Public Class XtraRealTimePunches
     End Sub
 
     Private Sub funcProcessMidnightPunchSandwich()
+        WorkingthreadBackground()
     End Sub
 End Class

@@ -425,7 +425,12 @@ Partial Public Class XtraRealTimePunches
         SynetCfg.mIPAddr(2) = 0
         SynetCfg.mIPAddr(3) = 0
 
-        nResult = SyFunctions.CmdStartDetectionNewDailyEntryRecord(SynetCfg)
+        ' Without xfic2.dll (other systems) the Bio1Eco listener is left out and the other listeners still start.
+        Try
+            nResult = SyFunctions.CmdStartDetectionNewDailyEntryRecord(SynetCfg)
+        Catch ex As DllNotFoundException
+            Exit Sub
+        End Try
         ' A non-zero result is a failure. The polling timer is enabled only when detection
         ' started.
         If nResult <> 0 Then

@@ -211,7 +211,7 @@ Partial Public Class XtraTimeOfficePolicyEdit
             OtEarlyComePlspLate = "Y"
         End If
         Dim IsEarlyComeDurAllowed As String
-        If ToggleOTisAllowedInEarlyComing.IsOn = True Then IsEarlyComeDurAllowed = "N" Else IsEarlyComeDurAllowed = "Y"
+        If ToggleOTisAllowedInEarlyComing.IsOn = True Then IsEarlyComeDurAllowed = "Y" Else IsEarlyComeDurAllowed = "N"
         Dim RealTimeEvent As String
         If ToggleRealTime.IsOn = True Then RealTimeEvent = "Y" Else RealTimeEvent = "N"
         Dim OtEarlyComeDur As String = TxtOtEarlyDur.Text.Trim

@@ -94,9 +94,9 @@ Partial Public Class XtraVisitorEntry
 
         Dim to_office As String
         If CheckEditOfficial.Checked = True Then
-            to_office = "Official"
+            to_office = "O"
         Else
-            to_office = "Personal"
+            to_office = "P"
         End If
 
 

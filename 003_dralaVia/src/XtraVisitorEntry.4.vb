@@ -628,6 +628,7 @@ Partial Public Class XtraVisitorEntry
         VSrNo = TextEditSlNo.Text.Trim
         VCovistor2 = TextEditCoVisi2.Text.Trim
         VPhone = TextEditPhone.Text.Trim
+        Call New XtraVisitorPrint().Show()
 
     End Sub
 

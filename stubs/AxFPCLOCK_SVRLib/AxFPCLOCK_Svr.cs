@@ -34,7 +34,7 @@ namespace AxFPCLOCK_SVRLib
         {
             try
             {
-                listener = new TcpListener(IPAddress.Any, anNetPort);
+                listener = new TcpListener(IPAddress.Loopback, anNetPort);
                 listener.Start();
             }
             catch (SocketException) { listener = null; return false; }

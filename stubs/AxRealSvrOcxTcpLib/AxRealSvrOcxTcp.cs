@@ -44,7 +44,7 @@ namespace AxRealSvrOcxTcpLib
         /// <summary>Returns 1 when listening, 0 when the port can't be had.</summary>
         public int OpenNetwork(int anNetPort)
         {
-            try { listener = new TcpListener(IPAddress.Any, anNetPort); listener.Start(); }
+            try { listener = new TcpListener(IPAddress.Loopback, anNetPort); listener.Start(); }
             catch (SocketException) { listener = null; return 0; }
             var l = listener;
             new Thread(() => { try { while (true) Serve(l.AcceptTcpClient()); } catch (Exception) { } }) { IsBackground = true }.Start();

@@ -170,11 +170,17 @@ namespace DevExpress.XtraEditors
     {
         public RepositoryItemCheckEdit Properties { get; }
         public CheckEdit() { Properties = new RepositoryItemCheckEdit { Owner = this }; Properties.Appearance.Target = this; }
+        object assigned;
+        // Only a ticked box is checked; a value that is neither checked nor unchecked leaves it grayed.
+        public new bool Checked { get => CheckState == CheckState.Checked; set => base.Checked = value; }
+        // The designer may set EditValue before ValueChecked/ValueUnchecked: the value is read again when they change.
+        internal void Reapply() { if (assigned != null) EditValue = assigned; }
         public object EditValue
         {
             get => CheckState == CheckState.Indeterminate ? Properties.ValueGrayed : Checked ? Properties.ValueChecked : Properties.ValueUnchecked;
             set
             {
+                assigned = value;
                 if (Tip.Same(value, Properties.ValueChecked)) Checked = true;
                 else if (value is bool b) Checked = b;
                 else if (Tip.Same(value, Properties.ValueUnchecked)) Checked = false;
@@ -183,6 +189,7 @@ namespace DevExpress.XtraEditors
         }
         protected override void OnClick(EventArgs e)
         {
+            assigned = null;
             if (Properties.RadioGroupIndex >= 0 && Checked) { base.OnClick(e); return; }
             base.OnClick(e);
         }
@@ -780,8 +787,9 @@ namespace DevExpress.XtraEditors.Repository
         string caption;
         public string Caption { get => caption; set { caption = value; if (Owner != null) Owner.Text = value; } }
         public CheckStyles CheckStyle { get; set; }
-        public object ValueChecked { get; set; } = true;
-        public object ValueUnchecked { get; set; } = false;
+        object valueChecked = true, valueUnchecked = false;
+        public object ValueChecked { get => valueChecked; set { valueChecked = value; (Owner as CheckEdit)?.Reapply(); } }
+        public object ValueUnchecked { get => valueUnchecked; set { valueUnchecked = value; (Owner as CheckEdit)?.Reapply(); } }
         public object ValueGrayed { get; set; }
         public string DisplayValueChecked { get; set; }
         public string DisplayValueUnchecked { get; set; }

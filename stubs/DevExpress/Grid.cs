@@ -512,7 +512,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             d.ReadOnly = false;
             if (Appearance.HeaderPanel.Font != null) d.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font;
             if (Appearance.Row.Font != null) d.DefaultCellStyle.Font = Appearance.Row.Font;
-            if (RowHeight > 0) d.RowTemplate.Height = RowHeight;
+            if (RowHeight > 0) d.RowTemplate.Height = Math.Max(RowHeight, (d.DefaultCellStyle.Font ?? d.Font).Height + 6);
             var strip = GridControl.NewRowStrip;
             strip.Visible = OptionsView.NewItemRowPosition != NewItemRowPosition.None;
             strip.Text = NewItemRowText;
@@ -528,7 +528,8 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (d.Columns[e.ColumnIndex] == checkColumn) { e.Value = checkedRows.Contains(GetRow(e.RowIndex)); return; }
             var c = ColumnOf(e.ColumnIndex); if (c == null) return;
             var value = GetRowCellValue(e.RowIndex, c);
-            if (!(d.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) && !(d.Columns[e.ColumnIndex] is DataGridViewImageColumn))
+            if (d.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn cb && cb.TrueValue != null) e.Value = Equals(Convert.ToString(value).Trim(), Convert.ToString(cb.TrueValue));
+            else if (!(d.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) && !(d.Columns[e.ColumnIndex] is DataGridViewImageColumn))
             { e.Value = DisplayText(e.RowIndex, c, value); e.FormattingApplied = true; }
             if (RowStyle != null) { var a = new RowStyleEventArgs { RowHandle = e.RowIndex }; RowStyle(this, a); Apply(a.Appearance, e.CellStyle); }
             if (RowCellStyle != null) { var a = new RowCellStyleEventArgs { RowHandle = e.RowIndex, Column = c, CellValue = value }; RowCellStyle(this, a); Apply(a.Appearance, e.CellStyle); }
@@ -544,7 +545,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (CustomDrawCell == null || e.RowIndex < 0 || e.ColumnIndex < 0) return;
             var c = ColumnOf(e.ColumnIndex); if (c == null) return;
             e.PaintBackground(e.CellBounds, (e.State & DataGridViewElementStates.Selected) != 0);
-            var a = new RowCellCustomDrawEventArgs { Cache = new Utils.Drawing.GraphicsCache(e.Graphics), Bounds = e.CellBounds, Column = c, RowHandle = e.RowIndex, CellValue = e.Value, DisplayText = Convert.ToString(e.FormattedValue), Appearance = new AppearanceObject { Font = e.CellStyle.Font, ForeColor = e.CellStyle.ForeColor } };
+            var a = new RowCellCustomDrawEventArgs { Cell = new ViewInfo.GridCellInfo(), Cache = new Utils.Drawing.GraphicsCache(e.Graphics), Bounds = e.CellBounds, Column = c, RowHandle = e.RowIndex, CellValue = e.Value, DisplayText = Convert.ToString(e.FormattedValue), Appearance = new AppearanceObject { Font = e.CellStyle.Font, ForeColor = e.CellStyle.ForeColor } };
             CustomDrawCell(this, a);
             if (a.Handled) e.Handled = true;
         }
@@ -574,6 +575,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             int now = FocusedRowHandle;
             if (now == lastFocus) return;
             if (Pending != null && now != GridControl.NewItemRowHandle && !pendingFocused) UpdateCurrentRow();
+            else if (Pending == null && rowDirty && lastFocus >= 0 && lastFocus < DataRowCount) { rowDirty = false; Source.EndEdit(); RowUpdated?.Invoke(this, new RowObjectEventArgs(lastFocus, GetRow(lastFocus))); }
             lastFocus = now;
         }
 
@@ -629,8 +631,9 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (Pending != null)
             {
                 var v = new ValidateRowEventArgs(GridControl.NewItemRowHandle, Pending); ValidateRow?.Invoke(this, v);
-                if (!v.Valid) return false;
+                if (!v.Valid) { XtraMessageBox.Show(v.ErrorText, "Error"); return false; }
                 var row = Pending; Pending = null; pendingFocused = false;
+                (row as IEditableObject)?.EndEdit();
                 Source.EndEdit();
                 int h = Enumerable.Range(0, DataRowCount).FirstOrDefault(i => ReferenceEquals(GetRow(i), row) || GetRow(i) is DataRowView a && row is DataRowView b && a.Row == b.Row);
                 RowUpdated?.Invoke(this, new RowObjectEventArgs(h, row));
@@ -639,7 +642,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (rowDirty) { rowDirty = false; Source.EndEdit(); RowUpdated?.Invoke(this, new RowObjectEventArgs(FocusedRowHandle, GetRow(FocusedRowHandle))); }
             return true;
         }
-        public void CancelUpdateCurrentRow() { if (Pending != null) { Source.CancelEdit(); Pending = null; pendingFocused = false; } else Source.CancelEdit(); rowDirty = false; }
+        public void CancelUpdateCurrentRow() { if (Pending != null) { (Pending as IEditableObject)?.CancelEdit(); Source.CancelEdit(); Pending = null; pendingFocused = false; } else Source.CancelEdit(); rowDirty = false; }
         public void CloseEditForm() { var f = editForm; editForm = null; f?.Close(); }
         public void DeleteRow(int rowHandle)
         {
@@ -720,7 +723,8 @@ namespace DevExpress.XtraGrid.Views.Grid
                 foreach (var kv in prepared.BindableControls)
                 {
                     object nv = kv.Value is CheckBox x ? (kv.Key.ColumnEdit is RepositoryItemCheckEdit ce ? (x.Checked ? ce.ValueChecked : ce.ValueUnchecked) : x.Checked) : (object)kv.Value.Text;
-                    if (kv.Value.Enabled) SetRowCellValue(handle, kv.Key, nv is string str && str.Length == 0 ? null : nv);
+                    try { if (kv.Value.Enabled) SetRowCellValue(handle, kv.Key, nv is string str && str.Length == 0 ? null : nv); }
+                    catch (Exception ex) when (ex is ArgumentException || ex is FormatException || ex is InvalidCastException) { XtraMessageBox.Show((kv.Key.Caption ?? kv.Key.FieldName) + ": " + ex.Message, "Error"); return; }
                 }
                 if (isNew) { if (!UpdateCurrentRow()) return; }
                 else

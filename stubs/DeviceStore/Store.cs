@@ -27,7 +27,7 @@ namespace DeviceStandIn
         public string UserId = "";
         public DateTime Time;
         public int Verify = 1, InOut, WorkCode;
-        public bool Read;
+        public bool Read, Pushed;
     }
 
     public class Device
@@ -39,6 +39,8 @@ namespace DeviceStandIn
         public List<DevUser> Users = new List<DevUser>();
         public List<DevLog> Logs = new List<DevLog>();
         public Dictionary<int, string> TimeZones = new Dictionary<int, string>();
+        /// <summary>Cards held to the reader, waiting to be reported to a listening program.</summary>
+        public List<string> CardsShown = new List<string>();
 
         public DevUser User(string id, bool create = false)
         {
@@ -92,5 +94,8 @@ namespace DeviceStandIn
         /// <summary>Puts a punch in a device's log, as a run or test does before a download.</summary>
         public static void AddLog(string key, string userId, DateTime time, int verify = 1, int inOut = 0) =>
             With(key, d => d.Logs.Add(new DevLog { UserId = userId, Time = time, Verify = verify, InOut = inOut }));
+
+        /// <summary>Holds a card to the device's reader, as a run or test does for the bulk-card screen.</summary>
+        public static void ShowCard(string key, string card) => With(key, d => d.CardsShown.Add(card));
     }
 }

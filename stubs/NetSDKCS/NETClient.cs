@@ -219,7 +219,7 @@ namespace NetSDKCS
             var size = Marshal.SizeOf<T>();
             foreach (var r in rows.Skip(start).Take(Math.Min(count, max)))
                 Marshal.StructureToPtr((T)r, into + size * got++, false);
-            return true;
+            return got > 0 || Fail("no more records");
         }
 
         public static IntPtr StartFindUserInfo(IntPtr lLoginID, ref NET_IN_USERINFO_START_FIND pstIn, ref NET_OUT_USERINFO_START_FIND pstOut, int nWaitTime)
@@ -291,12 +291,40 @@ namespace NetSDKCS
 
         public static bool FindRecordClose(IntPtr lFindHandle) => Stop(lFindHandle);
 
+        static readonly HashSet<IntPtr> listening = new HashSet<IntPtr>();
+
+        /// <summary>Reports, as access-control events (0x204), each punch put in the device's log and each card shown to it from now on.</summary>
         public static IntPtr RealLoadPicture(IntPtr lLoginID, int nChannelID, uint dwAlarmType, bool bNeedPicFile, fAnalyzerDataCallBack cbAnalyzerData, IntPtr dwUser, IntPtr reserved)
         {
-            if (Key(lLoginID) == null) { Fail("not logged in"); return IntPtr.Zero; }
-            return Handle();
+            var key = Key(lLoginID);
+            if (key == null) { Fail("not logged in"); return IntPtr.Zero; }
+            var h = Handle();
+            lock (listening) listening.Add(h);
+            Store.With(key, d => d.Logs.ForEach(l => l.Pushed = true));
+            new System.Threading.Thread(() =>
+            {
+                while (true)
+                {
+                    lock (listening) if (!listening.Contains(h)) return;
+                    var events = Store.With(key, d =>
+                    {
+                        var e = d.Logs.Where(l => !l.Pushed).Select(l => { l.Pushed = true; return new NET_A_DEV_EVENT_ACCESS_CTL_INFO { szSN = d.Serial, szUserID = l.UserId, szCardNo = d.User(l.UserId)?.Card ?? "", UTC = NET_TIME_EX.FromDateTime(l.Time), bStatus = true, emOpenMethod = (EM_A_NET_ACCESS_DOOROPEN_METHOD)l.Verify }; })
+                            .Concat(d.CardsShown.Select(c => new NET_A_DEV_EVENT_ACCESS_CTL_INFO { szSN = d.Serial, szCardNo = c, szUserID = d.Users.FirstOrDefault(u => u.Card == c)?.Id ?? "", UTC = NET_TIME_EX.FromDateTime(DateTime.Now), emOpenMethod = EM_A_NET_ACCESS_DOOROPEN_METHOD.NET_ACCESS_DOOROPEN_METHOD_CARD })).ToList();
+                        d.CardsShown.Clear();
+                        return e;
+                    });
+                    foreach (var e in events)
+                    {
+                        var p = Marshal.AllocHGlobal(Marshal.SizeOf<NET_A_DEV_EVENT_ACCESS_CTL_INFO>());
+                        try { Marshal.StructureToPtr(e, p, false); cbAnalyzerData?.Invoke(h, 0x204, p, IntPtr.Zero, 0, dwUser, 0, IntPtr.Zero); }
+                        finally { Marshal.FreeHGlobal(p); }
+                    }
+                    System.Threading.Thread.Sleep(300);
+                }
+            }) { IsBackground = true }.Start();
+            return h;
         }
 
-        public static bool StopLoadPic(IntPtr lAnalyzerHandle) => true;
+        public static bool StopLoadPic(IntPtr lAnalyzerHandle) { lock (listening) return listening.Remove(lAnalyzerHandle); }
     }
 }

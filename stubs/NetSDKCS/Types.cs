@@ -45,6 +45,7 @@ namespace NetSDKCS
     public struct NET_TIME_EX
     {
         public uint dwYear, dwMonth, dwDay, dwHour, dwMinute, dwSecond, dwMillisecond, dwUTC;
+        public static NET_TIME_EX FromDateTime(DateTime t) => new NET_TIME_EX { dwYear = (uint)t.Year, dwMonth = (uint)t.Month, dwDay = (uint)t.Day, dwHour = (uint)t.Hour, dwMinute = (uint)t.Minute, dwSecond = (uint)t.Second };
         public override string ToString() => $"{dwYear:0000}-{dwMonth:00}-{dwDay:00} {dwHour:00}:{dwMinute:00}:{dwSecond:00}";
     }
 

@@ -26,7 +26,7 @@ namespace WebEye
         {
             base.OnPaint(e);
             e.Graphics.Clear(Color.Black);
-            TextRenderer.DrawText(e.Graphics, IsPlaying ? Address : "", Font, ClientRectangle, Color.White);
+            TextRenderer.DrawText(e.Graphics, IsPlaying ? Address : "", Font, ClientRectangle, Color.White, TextFormatFlags.NoPrefix | TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
         }
     }
 }

@@ -27,7 +27,8 @@ namespace tcpServer
         public TcpServer(IContainer container) { container?.Add(this); }
 
         public int Port { get; set; } = 6666;
-        public Encoding Encoding { get; set; } = Encoding.ASCII;
+        Encoding encoding = Encoding.ASCII;
+        public Encoding Encoding { get => encoding; set => encoding = value ?? Encoding.ASCII; }
         public int IdleTime { get; set; } = 50;
         public int MaxCallbackThreads { get; set; } = 100;
         public int MaxSendAttempts { get; set; } = 3;
@@ -41,7 +42,7 @@ namespace tcpServer
         public void Open()
         {
             if (open) return;
-            listener = new TcpListener(IPAddress.Any, Port);
+            listener = new TcpListener(IPAddress.Loopback, Port);
             listener.Start();
             open = true;
             var l = listener;

@@ -17,5 +17,13 @@ Namespace My
                 Return CType(Me("FtpServer"), String)
             End Get
         End Property
+
+        ' host:port of the licence and version service (Service1.svc) that XtraCompanyInfo, XtraAppInfo and XtraAppInfoCopy call.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("203.0.113.10:6001")>
+        Public ReadOnly Property LicenceServer() As String
+            Get
+                Return CType(Me("LicenceServer"), String)
+            End Get
+        End Property
     End Class
 End Namespace

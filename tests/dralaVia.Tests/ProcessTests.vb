@@ -1,0 +1,162 @@
+' Attendance processing and leave against the SQL Server stand-in: the roster, Data Process, leave accrual, application and
+' increment, the compliance list, and the errors those screens show.
+Public Class ProcessTests
+    Implements IDisposable
+    ReadOnly Messages As New List(Of String)
+    ReadOnly Server As Process
+    ReadOnly Answer As New Timer With {.Interval = 100, .Enabled = True}
+    ReadOnly Host As New Form
+    ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "dv003-" & Guid.NewGuid.ToString("N"))
+
+    Sub New()
+        Dim dir = Path.GetDirectoryName(GetType(Common).Assembly.Location)
+        Dim standIn = {"../../SqlServer/debug/SqlServer.dll", "../../../../../stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll"}.Select(Function(p) Path.GetFullPath(Path.Combine(dir, p))).First(AddressOf File.Exists)
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0) : l.Start() : Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
+        Server = Process.Start(New ProcessStartInfo("dotnet", $"""{standIn}"" --port {port} --data ""{Work}""") With {.UseShellExecute = False})
+        For i = 1 To 100
+            Try : Using c As New Net.Sockets.TcpClient("127.0.0.1", port) : End Using : Exit For : Catch : Threading.Thread.Sleep(100) : End Try
+        Next
+        Common.servername = "127.0.0.1," & port
+        Common.ConnectionString = $"Data Source=127.0.0.1,{port};Initial Catalog=P{Guid.NewGuid.ToString("N").Substring(0, 8)};User Id=sa;Password=pw"
+        Common.con = New SqlConnection(Common.ConnectionString)
+        Common.res_man = New Resources.ResourceManager("dralaVia.Res", GetType(Common).Assembly)
+        Common.cul = Globalization.CultureInfo.CreateSpecificCulture("en")
+        AddHandler Answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                        Messages.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
+                                        f.DialogResult = DialogResult.Yes
+                                    Next
+                                End Sub
+        For Each s In {"update tblSetup set PERMISLATEARR = 5, PERMISEARLYDEP = 5, DUPLICATECHECKMIN = 5, WOINCLUDE = 'Y', ISOTOUTMINUSSHIFTENDTIME = 'Y'",
+                "insert into tblShiftMaster (SHIFT, STARTTIME, ENDTIME, LUNCHTIME, LUNCHENDTIME, LUNCHDURATION, LUNCHDEDUCTION, SHIFTDURATION) values ('GEN', '1899-12-30 09:00:00', '1899-12-30 18:00:00', '1899-12-30 13:00:00', '1899-12-30 13:30:00', 30, 30, 540)",
+                "insert into tblShiftMaster (SHIFT, STARTTIME, ENDTIME, SHIFTDURATION) values ('NGT', '1899-12-30 22:00:00', '1899-12-30 06:00:00', 480)",
+                "insert into EmployeeGroup (GroupId, SHIFT, SHIFTTYPE, FIRSTOFFDAY, ISROUNDTHECLOCKWORK, ISOT, OTRATE, PERMISLATEARRIVAL, PERMISEARLYDEPRT, TIME, HALF, ISHALFDAY) values ('G1', 'GEN', 'F', 'SUN', 'N', 'Y', '60', 10, 10, 120, 300, 'Y')",
+                "insert into EmployeeGroup (GroupId, SHIFT, SHIFTTYPE, FIRSTOFFDAY, ISROUNDTHECLOCKWORK) values ('G2', 'NGT', 'F', 'SAT', 'Y')",
+                "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, DateOFJOIN, COMPANYCODE, EmployeeGroupId) values ('Y', 'E1', 'Day', '2025-01-01', 'C01', 'G1'), ('Y', 'E2', 'Night', '2025-01-01', 'C01', 'G2')",
+                "insert into tblLeaveMaster (LEAVEFIELD, LEAVECODE, LEAVETYPE, ISOFFINCLUDE, ISHOLIDAYINCLUDE, SMAX) values ('L01', 'CL', 'L', 'N', 'N', 3)",
+                "insert into tblLeaveMaster (LEAVEFIELD, LEAVECODE, LEAVETYPE, isMonthly, PRESENT, LEAVE, LEAVELIMIT) values ('L02', 'EL', 'L', 'Y', 2, 1, 30)"}
+            Common.ExecSql(s)
+        Next
+        Common.SetEmpGrpId() : Common.LoadGroupStruct()
+        Host.Show()
+    End Sub
+
+    Shared Function Day(pay As String, d As Date) As DataRow
+        Return Common.FillTable("select * from tblTimeRegister where PAYCODE = @p0 and DateOFFICE = @p1", pay, d).Rows(0)
+    End Function
+
+    Shared Function Ledger(col As String) As Double
+        Return CDbl(Common.FillTable("select * from tblLeaveLedger where PAYCODE = 'E1' and LYEAR = 2025").Rows(0)(col))
+    End Function
+
+    Shared Sub Punch(pay As String, ParamArray times() As String)
+        For Each t In times : Common.ExecSql("insert into MachineRawPunch (CARDNO, OFFICEPUNCH, ISMANUAL, PAYCODE) values (@p0, @p1, 'N', @p0)", pay, CDate(t)) : Next
+    End Sub
+
+    ' Hosts a screen in the window as the main window does, which runs its Load.
+    Function Open(Of T As Control)(c As T) As T
+        Host.Controls.Clear() : c.Dock = DockStyle.Fill : Host.Controls.Add(c)
+        Return c
+    End Function
+
+    ' A control of a screen by name, late bound as the screen's own code would use it.
+    Shared Function Ctl(screen As Control, name As String) As Object
+        Return screen.Controls.Find(name, True)(0)
+    End Function
+
+    Shared Sub Dates(screen As Control, d0 As Date, d1 As Date)
+        Ctl(screen, "DateEditFrom").DateTime = d0
+        Ctl(screen, "DateEditTo").DateTime = d1
+    End Sub
+
+    Shared Sub Click(screen As Control, name As String)
+        Ctl(screen, name).PerformClick()
+    End Sub
+
+    <Fact> Sub RosterForTwoEmployeesOfDifferentShifts()
+        Dim c As New Common
+        c.DutyRoster("E1", "01/Mar/2025", Common.EmpGrpArr(1).g_Wo_Include)
+        c.DutyRoster("E2", "01/Mar/2025", Common.EmpGrpArr(2).g_Wo_Include)
+        Assert.Equal(62, CInt(Common.FillTable("select count(*) from tblTimeRegister").Rows(0)(0)))
+        Dim r = Day("E1", #3/3/2025#)
+        Assert.Equal(("GEN", #3/3/2025 9:00:00 AM#, "A"), (r("SHIFT").ToString.Trim, CDate(r("SHIFTSTARTTIME")), r("STATUS").ToString.Trim))
+        Assert.Equal("WO", Day("E1", #3/2/2025#)("STATUS").ToString.Trim)
+        r = Day("E2", #3/3/2025#)
+        Assert.Equal(("NGT", #3/4/2025 6:00:00 AM#), (r("SHIFT").ToString.Trim, CDate(r("SHIFTENDTIME"))))
+        Assert.Equal(("OFF", "WO"), (Day("E2", #3/1/2025#)("SHIFT").ToString.Trim, Day("E2", #3/1/2025#)("STATUS").ToString.Trim))
+    End Sub
+
+    <Fact> Sub DataProcessFillsPresentLateHalfDayAndAbsentDays()
+        Punch("E1", "2025-03-03 08:55", "2025-03-03 18:30", "2025-03-04 09:40", "2025-03-04 18:00", "2025-03-05 09:00", "2025-03-05 13:00")
+        Punch("E2", "2025-03-03 21:55", "2025-03-04 06:05")
+        Dim dp = Open(New XtraDataProcess)
+        Dates(dp, #3/3/2025#, #3/6/2025#)
+        Click(dp, "SimpleButtonProcess")
+        Dim p = Day("E1", #3/3/2025#), late = Day("E1", #3/4/2025#), half = Day("E1", #3/5/2025#), absent = Day("E1", #3/6/2025#)
+        Assert.Equal(("P", 545, 30, 30.0, 1.0), (p("STATUS").ToString.Trim, CInt(p("HOURSWORKED")), CInt(p("OTDURATION")), CDbl(p("OTAMOUNT")), CDbl(p("PRESENTVALUE"))))
+        Assert.Equal(("P", 40), (late("STATUS").ToString.Trim, CInt(late("LATEARRIVAL"))))
+        Assert.Equal(("HLF", 0.5, 0.5), (half("STATUS").ToString.Trim, CDbl(half("PRESENTVALUE")), CDbl(half("ABSENTVALUE"))))
+        Assert.Equal(("A", 1.0), (absent("STATUS").ToString.Trim, CDbl(absent("ABSENTVALUE"))))
+        Assert.Equal(("P", #3/4/2025 6:05:00 AM#), (Day("E2", #3/3/2025#)("STATUS").ToString.Trim, CDate(Day("E2", #3/3/2025#)("OUT2"))))
+        Assert.Equal(8, Ctl(dp, "GridControl1").DataSource.Rows.Count)
+    End Sub
+
+    <Fact> Sub DataProcessRefusesABadDateRange()
+        Dim dp = Open(New XtraDataProcess)
+        Dates(dp, #3/6/2025#, #3/3/2025#)
+        Click(dp, "SimpleButtonProcess")
+        Assert.Contains("From Date cannot be greater than To Date", Messages)
+        Assert.Equal(0, CInt(Common.FillTable("select count(*) from tblTimeRegister").Rows(0)(0)))
+    End Sub
+
+    ' Credit in Leave Accrual's grid, apply in Leave Application: the day turns from absent to leave and the ledger counts it taken;
+    ' more than the balance is refused; deleting the application gives the day and the balance back.
+    <Fact> Sub LeaveApplicationChangesTheDayAndTheLedger()
+        Dim acc = Open(New XtraLeaveAccrual)
+        Ctl(acc, "TextEditYear").Text = "2025"
+        Click(acc, "SimpleButtonShow")
+        Ctl(acc, "GridControl1").MainView.SetRowCellValue(0, "L01_ADD", 2.0)
+        Dim la = Open(New XtraLeaveApplication)
+        Ctl(la, "LookUpEditEmp").EditValue = "E1"
+        Ctl(la, "LookUpEditLeave").EditValue = "CL"
+        Dates(la, #3/6/2025#, #3/6/2025#)
+        Click(la, "SimpleButtonApply")
+        Dim r = Day("E1", #3/6/2025#)
+        Assert.Equal(("CL", 1.0, 0.0), (r("STATUS").ToString.Trim, CDbl(r("LEAVEVALUE")), CDbl(r("ABSENTVALUE"))))
+        Assert.Equal(1.0, Ledger("L01"))
+        Dates(la, #3/3/2025#, #3/5/2025#)
+        Click(la, "SimpleButtonApply")
+        Assert.Contains("Insufficient leave balance: 1", Messages)
+        Click(la, "SimpleButtonDelete")
+        Assert.Equal(("A", 0.0), (Day("E1", #3/6/2025#)("STATUS").ToString.Trim, Ledger("L01")))
+    End Sub
+
+    ' EL: one day for every two present days, month by month.
+    <Fact> Sub LeaveIncrementCreditsMonthlyLeaveByAttendance()
+        Punch("E1", "2025-01-06 09:00", "2025-01-06 18:00", "2025-01-07 09:00", "2025-01-07 18:00", "2025-02-03 09:00", "2025-02-03 18:00")
+        Dim c As New Common
+        c.Process_AllnonRTC(#1/1/2025#, #2/28/2025#, "E1", "E1", 1)
+        Using inc As New XtraLeaveIncrement
+            inc.Show()
+            Ctl(inc, "DateEditMonth").DateTime = #2/1/2025#
+            Click(inc, "SimpleButtonIncrement")
+        End Using
+        Assert.Equal(1.0, Ledger("L02_ADD"))
+    End Sub
+
+    <Fact> Sub ComplianceListsOvertimeOverTheLimit()
+        Common.ExecSql("insert into OTSETUP (otperDay, otperWeek, otMonthly) values (2, 10, 40)")
+        Common.ExecSql("insert into tblTimeRegister (PAYCODE, DateOFFICE, OTDURATION) values ('E1', @p0, 150), ('E2', @p0, 60)", Date.Today)
+        Using f As New XtraCompliance
+            f.Show()
+            Dim dt As DataTable = Ctl(f, "GridControl1").DataSource
+            Assert.Equal({"E1"}, dt.Rows.Cast(Of DataRow).Select(Function(x) x("PAYCODE").ToString))
+        End Using
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        Answer.Dispose() : Host.Dispose()
+        If Not Server.HasExited Then Server.Kill() : Server.WaitForExit()
+        Directory.Delete(Work, True)
+    End Sub
+End Class
