@@ -1,79 +1,19 @@
 ' The Admin screens against the SQL Server stand-in: settings saved and read back, a bad entry each refuses, a user's rights as the
 ' main window loads them, the parallel database on a MariaDB the test starts, the licence and version requests the stand-in refuses.
 Public Class AdminTests
-    Implements IDisposable
-    ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "dv003-adm-" & Guid.NewGuid.ToString("N"))
-    ReadOnly Messages As New List(Of String)
-    ReadOnly Servers As New List(Of Process)
-    ReadOnly Answer As New Timer With {.Interval = 100, .Enabled = True}
-    ReadOnly Host As New Form
+    Inherits Fixture
 
     Sub New()
-        Directory.CreateDirectory(Work) : Environment.CurrentDirectory = Work
-        Dim port = Serve("SqlServer", "--port {0} --data """ & Work & """")
-        Common.servername = "127.0.0.1," & port
-        Common.ConnectionString = $"Data Source=127.0.0.1,{port};Initial Catalog=A{Guid.NewGuid.ToString("N").Substring(0, 8)};User Id=sa;Password=pw"
-        Common.con = New SqlConnection(Common.ConnectionString)
-        Common.res_man = New Resources.ResourceManager("dralaVia.Res", GetType(Common).Assembly) : Common.cul = Globalization.CultureInfo.CreateSpecificCulture("en")
-        Common.NavWidth = 1200 : Common.NavHeight = 800 : Common.USER_R = "admin" : Common.IsSuperAdmin = False
-        ' Message boxes are noted and answered Yes.
-        AddHandler Answer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                        Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)
-                                        If text IsNot Nothing Then Messages.Add(text) : f.DialogResult = DialogResult.Yes
-                                    Next
-                                End Sub
-        Host.Show()
+        Common.NavWidth = 1200 : Common.NavHeight = 800 : Common.IsSuperAdmin = False
     End Sub
-
-    Shared Function FreePort() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0) : l.Start() : FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
-    End Function
-
-    Function Start(exe As String, args As String, port As Integer) As Integer
-        Servers.Add(Process.Start(New ProcessStartInfo(exe, args) With {.UseShellExecute = False}))
-        For i = 1 To 150
-            Try : Using c As New Net.Sockets.TcpClient("127.0.0.1", port) : End Using : Return port : Catch : Threading.Thread.Sleep(100) : End Try
-        Next
-        Throw New Exception(exe & " did not start")
-    End Function
-
-    ' A stand-in built beside the program's output (artifacts) or in its own folder.
-    Function Serve(name As String, args As String) As Integer
-        Dim dir = Path.GetDirectoryName(GetType(Common).Assembly.Location)
-        Dim dll = {$"../../{name}/debug/{name}.dll", $"../../../../../stubs/{name}/bin/Debug/net10.0/{name}.dll"}.Select(Function(p) Path.GetFullPath(Path.Combine(dir, p))).First(AddressOf File.Exists)
-        Dim port = FreePort()
-        Return Start("dotnet", $"""{dll}"" " & String.Format(args, port), port)
-    End Function
-
-    Shared Function Ctl(Of T As Control)(screen As Control, name As String) As T
-        Return CType(screen.Controls.Find(name, True)(0), T)
-    End Function
-
-    Shared Sub Fill(screen As Control, ParamArray nameText() As String)
-        For i = 0 To nameText.Length - 1 Step 2 : Ctl(Of Control)(screen, nameText(i)).Text = nameText(i + 1) : Next
-    End Sub
-
-    Shared Sub Click(screen As Control, name As String)
-        Ctl(Of Button)(screen, name).PerformClick()
-    End Sub
-
-    Function Hosted(screen As Control) As Control
-        Host.Controls.Clear() : screen.Dock = DockStyle.Fill : Host.Controls.Add(screen)
-        Return screen
-    End Function
-
-    Shared Function Value(sql As String) As String
-        Return Common.FillTable(sql).Rows(0)(0).ToString.Trim
-    End Function
 
     <Fact> Sub CommonSettingsAreSavedAndAnUploadNeedsItsLink()
-        Dim scr = Hosted(New XtraTimeOfficePolicyNew)
+        Dim scr = Open(New XtraTimeOfficePolicyNew)
         Fill(scr, "TextEditAutoDwnDur", "5")
-        Ctl(Of DevExpress.XtraEditors.ToggleSwitch)(scr, "ToggleSwitchCanteen").IsOn = True
+        Ctl(scr, "ToggleSwitchCanteen").IsOn = True
         Click(scr, "SimpleButtonSave")
         Assert.Equal(("5", "Y", "5"), (Value("select AutoDwnDur from tblSetUp"), Value("select Canteen from tblSetUp"), Common.AutoDwnDur))
-        Ctl(Of DevExpress.XtraEditors.ToggleSwitch)(scr, "ToggleIsFENRIVO").IsOn = True
+        Ctl(scr, "ToggleIsFENRIVO").IsOn = True
         Click(scr, "SimpleButtonSave")
         Assert.Equal("Upload Link Cannot be empty", Messages.Last)
         Assert.Equal("N", Value("select IsIOCL from tblSetUp"))
@@ -82,26 +22,26 @@ Public Class AdminTests
     <Fact> Sub EarlyComingOtFlagIsSavedAsItIsShown()
         Common.ExecSql("update tblSetUp set S_END = '2000-01-01 06:00', S_OUT = '2000-01-01 23:00', ISOTEARLYCOMEPLUSLATEDEP = 'Y', ISOTEARLYCOMING = 'Y'")
         Dim frm As New XtraTimeOfficePolicyEdit : frm.Show()
-        Assert.True(Ctl(Of DevExpress.XtraEditors.ToggleSwitch)(frm, "ToggleOTisAllowedInEarlyComing").IsOn)
+        Assert.True(Ctl(frm, "ToggleOTisAllowedInEarlyComing").IsOn)
         Click(frm, "SimpleButtonSave")
         Assert.Equal("Y", Value("select ISOTEARLYCOMING from tblSetUp where SETUPID = 2"))
     End Sub
 
     <Fact> Sub SmsSettingIsSavedAndNeedsItsLink()
-        Dim scr = Hosted(New XtraSMSSetting)
+        Dim scr = Open(New XtraSMSSetting)
         Click(scr, "SimpleButton1")
         Assert.Equal("Please Enter Link.", Messages.Last)
         Fill(scr, "TextKey", "http://127.0.0.1/sms", "TextAllSms1", "Punched at")
-        Ctl(Of DevExpress.XtraEditors.ToggleSwitch)(scr, "ToggleSwitchAllPunch").IsOn = True
+        Ctl(scr, "ToggleSwitchAllPunch").IsOn = True
         Click(scr, "SimpleButton1")
         Assert.Equal(("http://127.0.0.1/sms", "Y", "Y", "Punched at"), (Value("select SMSKey from tblSMS"), Common.g_SMSApplicable, Common.g_isAllSMS, Common.g_AllContent1))
-        Click(Hosted(New XtraBulkSMS), "SimpleButton2")
+        Click(Open(New XtraBulkSMS), "SimpleButton2")
         Assert.Equal("Please select Employee or Location", Messages.Last)
     End Sub
 
     <Fact> Sub BackUpSettingIsSavedAndBacksUpThePunches()
-        Dim scr = Hosted(New XtraDBBackUpSetting)
-        Ctl(Of DevExpress.XtraEditors.CheckEdit)(scr, "CheckEditAuto").Checked = True
+        Dim scr = Open(New XtraDBBackUpSetting)
+        Ctl(scr, "CheckEditAuto").Checked = True
         Fill(scr, "TextEditPath", Path.Combine(Work, "bk"), "TextEditDays", "7", "TextEditTime", "25:99")
         Click(scr, "SimpleButtonSave")
         Assert.StartsWith("BackUp Time", Messages.Last)
@@ -116,14 +56,14 @@ Public Class AdminTests
     End Sub
 
     <Fact> Sub EmailSettingIsSavedAndReportsNeedALocation()
-        Dim scr = Hosted(New XtraReportEmailSetting)
+        Dim scr = Open(New XtraReportEmailSetting)
         Fill(scr, "TextServer", "127.0.0.1", "TextSender", "hr@acme.example", "TextUser", "hr", "TextPwd", "pw", "TextPort", "587", "TextSenderName", "HR")
         Click(scr, "SimpleButton2")
         Assert.Equal(("127.0.0.1", "587", "hr@acme.example"), (Value("select Server from tblMailSetup"), Value("select Port from tblMailSetup"), Value("select sender from tblMailSetup")))
         Click(scr, "SimpleButton1")
         Assert.Equal("Please select Location", Messages.Last)
-        Ctl(Of DevExpress.XtraEditors.PopupContainerEdit)(scr, "PopupContainerEditLocation").EditValue = "B1"
-        Ctl(Of DevExpress.XtraEditors.PopupContainerEdit)(scr, "PopupContainerEditReports").EditValue = "Daily Attendance"
+        Ctl(scr, "PopupContainerEditLocation").EditValue = "B1"
+        Ctl(scr, "PopupContainerEditReports").EditValue = "Daily Attendance"
         Click(scr, "SimpleButton1")
         Assert.Equal(("B1", "Daily Attendance", "10:00"), (Value("select BranchCode from ReportEmailSetting"), Value("select ReportType from ReportEmailSetting"), Value("select SentTime from ReportEmailSetting")))
     End Sub
@@ -134,8 +74,8 @@ Public Class AdminTests
         Click(frm, "SimpleButton1")
         Assert.Equal("User name cannot be Empty", Messages.Last)
         Fill(frm, "TextEditUsr", "clerk", "TextEditPwd", "pw1")
-        Ctl(Of DevExpress.XtraEditors.CheckEdit)(frm, "CheckEditSMS").Checked = True
-        Ctl(Of DevExpress.XtraEditors.CheckEdit)(frm, "CheckEditBackup").Checked = True
+        Ctl(frm, "CheckEditSMS").Checked = True
+        Ctl(frm, "CheckEditBackup").Checked = True
         Click(frm, "SimpleButton1")
         Common.LoadUserMgmt("clerk")
         Assert.Equal(("Y", "Y", "N", "N", "Y"), (Common.SMSSetting, Common.BackUpSetting, Common.DBSetting, Common.ParallelSetting, Common.Admin))
@@ -152,7 +92,7 @@ Public Class AdminTests
     End Sub
 
     <Fact> Sub LicenceAndVersionRequestsAreRefusedWithTheProgramsMessages()
-        CType(GetType(Common).Assembly.GetType("dralaVia.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.SettingsBase)("LicenceServer") = "127.0.0.1:" & Serve("LicenceService", "--port {0}")
+        Setting("LicenceServer", "127.0.0.1:" & Serve("dotnet", $"""{StandIn("LicenceService", "LicenceService.dll")}"" --port {{0}}"))
         Dim frm As New XtraCompanyInfo : frm.Show()
         Fill(frm, "TextEditCompanyName", "Acme", "MemoEditAddress", "1 Main Road", "TextEditCity", "Pune", "TextEditState", "MH", "TextEditPincode", "411001", "TextEditContact", "999", "TextEditEmail", "it@acme.example")
         Click(frm, "SimpleButtonVerify")
@@ -165,15 +105,15 @@ Public Class AdminTests
     ' MariaDB on the port the screen's MySQL connection string names; old_mode keeps MySql.Data's collation query working.
     <Fact> Sub ParallelMySqlDatabaseIsCreatedAndReceivesThePunches()
         Directory.CreateDirectory(Path.Combine(Work, "maria"))
-        Start("/usr/sbin/mariadbd", $"--no-defaults --datadir=""{Work}/maria"" --socket=""{Work}/maria.sock"" --port=3306 --bind-address=127.0.0.1 --skip-grant-tables --user=root --old-mode=NO_NULL_COLLATION_IDS", 3306)
-        Dim scr = Hosted(New XtraParallelSetting)
-        Ctl(Of DevExpress.XtraEditors.ToggleSwitch)(scr, "ToggleParallel").IsOn = True
-        Ctl(Of DevExpress.XtraEditors.ComboBoxEdit)(scr, "ComboDBType").EditValue = "MY SQL"
+        Serve("/usr/sbin/mariadbd", $"--no-defaults --datadir=""{Work}/maria"" --socket=""{Work}/maria.sock"" --port=3306 --bind-address=127.0.0.1 --skip-grant-tables --user=root --old-mode=NO_NULL_COLLATION_IDS", 3306)
+        Dim scr = Open(New XtraParallelSetting)
+        Ctl(scr, "ToggleParallel").IsOn = True
+        Ctl(scr, "ComboDBType").EditValue = "MY SQL"
         Fill(scr, "TextServerName", "127.0.0.1", "TextDBName", "pardb", "TextUser", "dv", "TextPwd", "pw", "TextTblName", "punches",
              "TextPresentCardNo", "cardno", "TextPunchDateTime", "punchtime", "TextDateTimeFormat", "yyyy-MM-dd HH:mm:ss", "TextName", "empname")
         Click(scr, "btnSave")
-        Assert.Contains("Cannot find Database" & vbLf & "Do you want to create Database?", Messages.Select(Function(m) m.Replace(vbCr, "")))
-        Common.ExecSql("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E1', 'Asha', '101')")
+        Assert.Contains("Cannot find Database" & vbLf & "Do you want to create Database?", Messages.Select(Function(m) m?.Replace(vbCr, "")))
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E1', 'Asha', '101')")
         Dim punch = Date.Today.AddDays(1).AddHours(9)
         Common.ExecSql("insert into MachineRawPunch (CARDNO, OFFICEPUNCH, MC_NO, INOUT, PAYCODE, ISMANUAL) values ('101', @p0, '1', 'I', 'E1', 'N')", punch)
         Click(scr, "BtnManualAdd")
@@ -184,15 +124,5 @@ Public Class AdminTests
                 Assert.Equal(("101", punch.ToString("yyyy-MM-dd HH:mm:ss"), "Asha"), (r.GetString(0), r.GetString(1), r.GetString(2)))
             End Using
         End Using
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        Answer.Dispose()
-        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Dispose() : Next
-        For Each p In Servers
-            If Not p.HasExited Then p.Kill() : p.WaitForExit()
-        Next
-        Environment.CurrentDirectory = Path.GetTempPath()
-        Directory.Delete(Work, True)
     End Sub
 End Class

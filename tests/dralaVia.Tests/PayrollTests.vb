@@ -1,45 +1,22 @@
 ' Payroll of dralaVia against the SQL Server stand-in: a month from attendance and formulas, maintenance, a loan, a report, a bad formula.
 Public Class PayrollTests
-    Implements IDisposable
-    ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "dvpay-" & Guid.NewGuid.ToString("N"))
-    ReadOnly Server As Process
-    ReadOnly Closer As New Timer With {.Interval = 100, .Enabled = True}
+    Inherits Fixture
     ReadOnly June As New Date(2024, 6, 1)
 
     Sub New()
-        Directory.CreateDirectory(Work)
-        Environment.CurrentDirectory = Work
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0) : l.Start() : Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
-        Dim dir = Path.GetDirectoryName(GetType(login).Assembly.Location)
-        Dim standIn = {"../../SqlServer/debug/SqlServer.dll", "../../../../../stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll"}.Select(Function(p) Path.Combine(dir, p)).First(AddressOf File.Exists)
-        Server = Process.Start(New ProcessStartInfo("dotnet", $"""{standIn}"" --port {port} --data sql") With {.UseShellExecute = False, .WorkingDirectory = Work})
-        Common.servername = "127.0.0.1," & port
-        Common.ConnectionString = $"Data Source=127.0.0.1,{port};Initial Catalog=Pay;User Id=sa;Password=pw;"
-        Common.con = New SqlConnection(Common.ConnectionString)
-        For i = 1 To 100
-            Try : Common.con.Open() : Common.con.Close() : Exit For : Catch : Threading.Thread.Sleep(100) : End Try
-        Next
-        AddHandler Closer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList() : f.Close() : Next
-                                End Sub
-        Common.ExecSql("insert into TblEmployee (PAYCODE, EMPNAME, DateOFJOIN) values ('E1', 'Asha', '2020-01-01'), ('E2', 'Ravi', '2020-01-01')")
-        Common.ExecSql("insert into Pay_Master (PAYCODE, VBASIC, VHRA_F, PF_ALLOWED, pfUlimit, VPaymentby) values ('E1', 30000, 'H', 'Y', 'N', 'B')")
-        Common.ExecSql("insert into Pay_Master (PAYCODE, VBASIC, VI_1, VDT_1, PF_ALLOWED) values ('E2', 15000, 1000, 'D', 'N')")
-        Common.ExecSql("insert into PAY_FORMULA (CODE, FORM) values ('H', 'BASIC * 40 / 100 * TDAYS / MON_DAY '), ('D', 'IF [ TDAYS < MON_DAY , 100 , 0 ] ')")
-        Common.ExecSql("update PAY_SETUP set PF_ALLOWED = 'Y', PFE = 12, PFLIMIT = 15000, PFREL = 'YNNNNNNNNNNNNNN', PFRND = '0'")
         ' June 2024: E1 present all 30 days, E2 present 20 and absent 10.
-        Common.ExecSql("insert into tblTimeRegister (PAYCODE, DateOFFICE, PRESENTVALUE, ABSENTVALUE) values " & String.Join(", ",
-            From d In Enumerable.Range(0, 30), p In {"E1", "E2"} Select $"('{p}', '{June.AddDays(d):yyyy-MM-dd}', {If(p = "E1" OrElse d < 20, 1, 0)}, {If(p = "E2" AndAlso d >= 20, 1, 0)})"))
+        Seed("insert into TblEmployee (PAYCODE, EMPNAME, DateOFJOIN) values ('E1', 'Asha', '2020-01-01'), ('E2', 'Ravi', '2020-01-01')",
+             "insert into Pay_Master (PAYCODE, VBASIC, VHRA_F, PF_ALLOWED, pfUlimit, VPaymentby) values ('E1', 30000, 'H', 'Y', 'N', 'B')",
+             "insert into Pay_Master (PAYCODE, VBASIC, VI_1, VDT_1, PF_ALLOWED) values ('E2', 15000, 1000, 'D', 'N')",
+             "insert into PAY_FORMULA (CODE, FORM) values ('H', 'BASIC * 40 / 100 * TDAYS / MON_DAY '), ('D', 'IF [ TDAYS < MON_DAY , 100 , 0 ] ')",
+             "update PAY_SETUP set PF_ALLOWED = 'Y', PFE = 12, PFLIMIT = 15000, PFREL = 'YNNNNNNNNNNNNNN', PFRND = '0'",
+             "insert into tblTimeRegister (PAYCODE, DateOFFICE, PRESENTVALUE, ABSENTVALUE) values " & String.Join(", ",
+                From d In Enumerable.Range(0, 30), p In {"E1", "E2"} Select $"('{p}', '{June.AddDays(d):yyyy-MM-dd}', {If(p = "E1" OrElse d < 20, 1, 0)}, {If(p = "E2" AndAlso d >= 20, 1, 0)})"))
     End Sub
 
-    Shared Function Ctl(Of T As Control)(host As Control, name As String) As T
-        Return CType(host.Controls.Find(name, True)(0), T)
-    End Function
-
-    ' Shows a payroll screen in a window, as the main window's panel does, with its month set to June.
+    ' Hosts a payroll screen as the main window's panel does, with its month set to June.
     Function Screen(uc As UserControl) As UserControl
-        Dim f As New Form : f.Controls.Add(uc) : f.Show()
-        Ctl(Of DevExpress.XtraEditors.DateEdit)(uc, "DateEditMonth").DateTime = June
+        Ctl(Open(uc), "DateEditMonth").DateTime = June
         Return uc
     End Function
 
@@ -48,7 +25,7 @@ Public Class PayrollTests
     End Function
 
     <Fact> Sub MonthIsProcessedFromAttendanceSetupAndFormulas()
-        Ctl(Of Button)(Screen(New XtraPayrollProcess), "SimpleButtonProcess").PerformClick()
+        Click(Screen(New XtraPayrollProcess), "SimpleButtonProcess")
         Assert.Equal({30000.0, 12000, 15000, 1800}, {"VSALARY", "VHRA_AMT", "AMTONPF", "VPF_AMT"}.Select(Function(c) Result("E1", c)))
         Assert.Equal({20, 10000, 666.67, 100, 0}, {"VTDAYS", "VSALARY", "VI_1_AMT", "VD_1_AMT", "VPF_AMT"}.Select(Function(c) Result("E2", c)))
         Assert.Equal({40200, 10566.67}, XtraPayrollProcess.MonthResult(June).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("NET"))))
@@ -57,18 +34,18 @@ Public Class PayrollTests
     <Fact> Sub MaintenanceWorksEditedDaysOut()
         XtraPayrollProcess.ProcessMonth(June, "")
         Dim uc = Screen(New XtraPayMaintenance)
-        Ctl(Of Button)(uc, "SimpleButtonShow").PerformClick()
-        Dim t = CType(Ctl(Of DevExpress.XtraGrid.GridControl)(uc, "GridControl1").DataSource, DataTable)
+        Click(uc, "SimpleButtonShow")
+        Dim t = CType(Ctl(uc, "GridControl1").DataSource, DataTable)
         t.Rows(1)("VPRE") = 25 : t.Rows(1)("VABS") = 5 : t.Rows(1)("VFINE") = 50
-        Ctl(Of Button)(uc, "SimpleButtonSave").PerformClick()
+        Click(uc, "SimpleButtonSave")
         Assert.Equal({25, 12500, 833.33, 50}, {"VTDAYS", "VSALARY", "VI_1_AMT", "VFINE"}.Select(Function(c) Result("E2", c)))
     End Sub
 
     <Fact> Sub LoanInstalmentIsDeductedFromTheMonth()
         Dim uc = Screen(New XtraLoanAdvance)
-        Ctl(Of ComboBox)(uc, "ComboBoxEditPaycode").SelectedItem = "E1"
-        Ctl(Of TextBox)(uc, "TextEditAmount").Text = "12000" : Ctl(Of TextBox)(uc, "TextEditInstNo").Text = "12" : Ctl(Of TextBox)(uc, "TextEditRate").Text = "12"
-        Ctl(Of Button)(uc, "SimpleButtonSave").PerformClick()
+        Ctl(uc, "ComboBoxEditPaycode").SelectedItem = "E1"
+        Ctl(uc, "TextEditAmount").Text = "12000" : Ctl(uc, "TextEditInstNo").Text = "12" : Ctl(uc, "TextEditRate").Text = "12"
+        Click(uc, "SimpleButtonSave")
         Dim s = Common.FillTable("select INST_AMT, BALANCE_AMT, INSTNO from TBLADVANCEDATA order by MON_YEAR")
         Assert.Equal(12, s.Rows.Count)
         Assert.Equal({1066.19, 11053.81, 12}, s.Rows(0).ItemArray.Select(Function(v) CDbl(v)))
@@ -81,8 +58,8 @@ Public Class PayrollTests
     <Fact> Sub SalaryRegisterShowsTheMonthsRows()
         XtraPayrollProcess.ProcessMonth(June, "")
         Dim uc = Screen(New XtraReportsPay)
-        Ctl(Of Button)(uc, "SimpleButtonShow").PerformClick()
-        Dim t = CType(Ctl(Of DevExpress.XtraGrid.GridControl)(uc, "GridControl1").DataSource, DataTable)
+        Click(uc, "SimpleButtonShow")
+        Dim t = CType(Ctl(uc, "GridControl1").DataSource, DataTable)
         Assert.Equal({"E1 Asha 40200", "E2 Ravi 10566.67"}, t.Rows.Cast(Of DataRow).Select(Function(r) $"{r("PAYCODE").Trim} {r("EMPNAME").Trim} {r("NET")}"))
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) f.Text = "Salary Register")
     End Sub
@@ -92,10 +69,10 @@ Public Class PayrollTests
         XtraPayrollProcess.ProcessMonth(June, "")
         Common.ExecSql("update Pay_Master set VBASIC = 33000 where PAYCODE = 'E1'")
         Dim uc = Screen(New XtraPayArrear)
-        Ctl(Of DevExpress.XtraEditors.DateEdit)(uc, "DateEditFrom").DateTime = June : Ctl(Of DevExpress.XtraEditors.DateEdit)(uc, "DateEditTo").DateTime = June
-        Ctl(Of Button)(uc, "SimpleButtonShow").PerformClick()
-        Ctl(Of Button)(uc, "SimpleButtonSave").PerformClick()
-        Assert.Equal("E1 4200 0 4200", String.Join(" ", Common.FillTable("select PAYCODE, ARR_GROSS, ARR_PF, ARR_NET from PAY_ARREAR").Rows(0).ItemArray.Select(Function(v) v.ToString.Trim)))
+        Ctl(uc, "DateEditFrom").DateTime = June : Ctl(uc, "DateEditTo").DateTime = June
+        Click(uc, "SimpleButtonShow")
+        Click(uc, "SimpleButtonSave")
+        Assert.Equal("E1 4200 0 4200", Rows("select PAYCODE, ARR_GROSS, ARR_PF, ARR_NET from PAY_ARREAR")(0))
     End Sub
 
     <Fact> Sub BadFormulaIsRefusedAndLeavesNoResult()
@@ -104,13 +81,5 @@ Public Class PayrollTests
         Dim ex = Assert.Throws(Of ApplicationException)(Sub() XtraPayrollProcess.ProcessMonth(June, "E2"))
         Assert.StartsWith("Formula X (BASIC * * 2) of E2 is not valid", ex.Message)
         Assert.Equal(0, Common.FillTable("select PAYCODE from PAY_RESULT").Rows.Count)
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        Closer.Dispose()
-        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Dispose() : Next
-        If Not Server.HasExited Then Server.Kill() : Server.WaitForExit()
-        Environment.CurrentDirectory = Path.GetTempPath()
-        Directory.Delete(Work, True)
     End Sub
 End Class

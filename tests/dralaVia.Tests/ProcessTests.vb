@@ -1,44 +1,18 @@
 ' Attendance processing and leave against the SQL Server stand-in: the roster, Data Process, leave accrual, application and
 ' increment, the compliance list, and the errors those screens show.
 Public Class ProcessTests
-    Implements IDisposable
-    ReadOnly Messages As New List(Of String)
-    ReadOnly Server As Process
-    ReadOnly Answer As New Timer With {.Interval = 100, .Enabled = True}
-    ReadOnly Host As New Form
-    ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "dv003-" & Guid.NewGuid.ToString("N"))
+    Inherits Fixture
 
     Sub New()
-        Dim dir = Path.GetDirectoryName(GetType(Common).Assembly.Location)
-        Dim standIn = {"../../SqlServer/debug/SqlServer.dll", "../../../../../stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll"}.Select(Function(p) Path.GetFullPath(Path.Combine(dir, p))).First(AddressOf File.Exists)
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0) : l.Start() : Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
-        Server = Process.Start(New ProcessStartInfo("dotnet", $"""{standIn}"" --port {port} --data ""{Work}""") With {.UseShellExecute = False})
-        For i = 1 To 100
-            Try : Using c As New Net.Sockets.TcpClient("127.0.0.1", port) : End Using : Exit For : Catch : Threading.Thread.Sleep(100) : End Try
-        Next
-        Common.servername = "127.0.0.1," & port
-        Common.ConnectionString = $"Data Source=127.0.0.1,{port};Initial Catalog=P{Guid.NewGuid.ToString("N").Substring(0, 8)};User Id=sa;Password=pw"
-        Common.con = New SqlConnection(Common.ConnectionString)
-        Common.res_man = New Resources.ResourceManager("dralaVia.Res", GetType(Common).Assembly)
-        Common.cul = Globalization.CultureInfo.CreateSpecificCulture("en")
-        AddHandler Answer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                        Messages.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
-                                        f.DialogResult = DialogResult.Yes
-                                    Next
-                                End Sub
-        For Each s In {"update tblSetup set PERMISLATEARR = 5, PERMISEARLYDEP = 5, DUPLICATECHECKMIN = 5, WOINCLUDE = 'Y', ISOTOUTMINUSSHIFTENDTIME = 'Y'",
+        Seed("update tblSetup set PERMISLATEARR = 5, PERMISEARLYDEP = 5, DUPLICATECHECKMIN = 5, WOINCLUDE = 'Y', ISOTOUTMINUSSHIFTENDTIME = 'Y'",
                 "insert into tblShiftMaster (SHIFT, STARTTIME, ENDTIME, LUNCHTIME, LUNCHENDTIME, LUNCHDURATION, LUNCHDEDUCTION, SHIFTDURATION) values ('GEN', '1899-12-30 09:00:00', '1899-12-30 18:00:00', '1899-12-30 13:00:00', '1899-12-30 13:30:00', 30, 30, 540)",
                 "insert into tblShiftMaster (SHIFT, STARTTIME, ENDTIME, SHIFTDURATION) values ('NGT', '1899-12-30 22:00:00', '1899-12-30 06:00:00', 480)",
                 "insert into EmployeeGroup (GroupId, SHIFT, SHIFTTYPE, FIRSTOFFDAY, ISROUNDTHECLOCKWORK, ISOT, OTRATE, PERMISLATEARRIVAL, PERMISEARLYDEPRT, TIME, HALF, ISHALFDAY) values ('G1', 'GEN', 'F', 'SUN', 'N', 'Y', '60', 10, 10, 120, 300, 'Y')",
                 "insert into EmployeeGroup (GroupId, SHIFT, SHIFTTYPE, FIRSTOFFDAY, ISROUNDTHECLOCKWORK) values ('G2', 'NGT', 'F', 'SAT', 'Y')",
                 "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, DateOFJOIN, COMPANYCODE, EmployeeGroupId) values ('Y', 'E1', 'Day', '2025-01-01', 'C01', 'G1'), ('Y', 'E2', 'Night', '2025-01-01', 'C01', 'G2')",
                 "insert into tblLeaveMaster (LEAVEFIELD, LEAVECODE, LEAVETYPE, ISOFFINCLUDE, ISHOLIDAYINCLUDE, SMAX) values ('L01', 'CL', 'L', 'N', 'N', 3)",
-                "insert into tblLeaveMaster (LEAVEFIELD, LEAVECODE, LEAVETYPE, isMonthly, PRESENT, LEAVE, LEAVELIMIT) values ('L02', 'EL', 'L', 'Y', 2, 1, 30)"}
-            Common.ExecSql(s)
-        Next
+                "insert into tblLeaveMaster (LEAVEFIELD, LEAVECODE, LEAVETYPE, isMonthly, PRESENT, LEAVE, LEAVELIMIT) values ('L02', 'EL', 'L', 'Y', 2, 1, 30)")
         Common.SetEmpGrpId() : Common.LoadGroupStruct()
-        Host.Show()
     End Sub
 
     Shared Function Day(pay As String, d As Date) As DataRow
@@ -53,31 +27,16 @@ Public Class ProcessTests
         For Each t In times : Common.ExecSql("insert into MachineRawPunch (CARDNO, OFFICEPUNCH, ISMANUAL, PAYCODE) values (@p0, @p1, 'N', @p0)", pay, CDate(t)) : Next
     End Sub
 
-    ' Hosts a screen in the window as the main window does, which runs its Load.
-    Function Open(Of T As Control)(c As T) As T
-        Host.Controls.Clear() : c.Dock = DockStyle.Fill : Host.Controls.Add(c)
-        Return c
-    End Function
-
-    ' A control of a screen by name, late bound as the screen's own code would use it.
-    Shared Function Ctl(screen As Control, name As String) As Object
-        Return screen.Controls.Find(name, True)(0)
-    End Function
-
     Shared Sub Dates(screen As Control, d0 As Date, d1 As Date)
         Ctl(screen, "DateEditFrom").DateTime = d0
         Ctl(screen, "DateEditTo").DateTime = d1
-    End Sub
-
-    Shared Sub Click(screen As Control, name As String)
-        Ctl(screen, name).PerformClick()
     End Sub
 
     <Fact> Sub RosterForTwoEmployeesOfDifferentShifts()
         Dim c As New Common
         c.DutyRoster("E1", "01/Mar/2025", Common.EmpGrpArr(1).g_Wo_Include)
         c.DutyRoster("E2", "01/Mar/2025", Common.EmpGrpArr(2).g_Wo_Include)
-        Assert.Equal(62, CInt(Common.FillTable("select count(*) from tblTimeRegister").Rows(0)(0)))
+        Assert.Equal(62, CInt(Value("select count(*) from tblTimeRegister")))
         Dim r = Day("E1", #3/3/2025#)
         Assert.Equal(("GEN", #3/3/2025 9:00:00 AM#, "A"), (r("SHIFT").ToString.Trim, CDate(r("SHIFTSTARTTIME")), r("STATUS").ToString.Trim))
         Assert.Equal("WO", Day("E1", #3/2/2025#)("STATUS").ToString.Trim)
@@ -106,7 +65,7 @@ Public Class ProcessTests
         Dates(dp, #3/6/2025#, #3/3/2025#)
         Click(dp, "SimpleButtonProcess")
         Assert.Contains("From Date cannot be greater than To Date", Messages)
-        Assert.Equal(0, CInt(Common.FillTable("select count(*) from tblTimeRegister").Rows(0)(0)))
+        Assert.Equal(0, CInt(Value("select count(*) from tblTimeRegister")))
     End Sub
 
     ' Credit in Leave Accrual's grid, apply in Leave Application: the day turns from absent to leave and the ledger counts it taken;
@@ -152,11 +111,5 @@ Public Class ProcessTests
             Dim dt As DataTable = Ctl(f, "GridControl1").DataSource
             Assert.Equal({"E1"}, dt.Rows.Cast(Of DataRow).Select(Function(x) x("PAYCODE").ToString))
         End Using
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        Answer.Dispose() : Host.Dispose()
-        If Not Server.HasExited Then Server.Kill() : Server.WaitForExit()
-        Directory.Delete(Work, True)
     End Sub
 End Class

@@ -1,62 +1,28 @@
 ' The report screens against the SQL Server stand-in on processed days written into tblTimeRegister: daily, monthly and leave
 ' reports, an empty result, the e-mailed export and the e-mail report timer.
 Public Class ReportsTests
-    Implements IDisposable
-    ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "dv003-rep-" & Guid.NewGuid.ToString("N"))
-    ReadOnly Messages As New List(Of String)
-    ReadOnly Server As Process
-    ReadOnly Answer As New Timer With {.Interval = 100, .Enabled = True}
-    ReadOnly Host As New Form
+    Inherits Fixture
 
     Sub New()
-        Dim dir = Path.GetDirectoryName(GetType(Common).Assembly.Location)
-        Dim standIn = {"../../SqlServer/debug/SqlServer.dll", "../../../../../stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll"}.Select(Function(p) Path.GetFullPath(Path.Combine(dir, p))).First(AddressOf File.Exists)
-        Dim port = FreePort()
-        Server = Process.Start(New ProcessStartInfo("dotnet", $"""{standIn}"" --port {port} --data ""{Work}""") With {.UseShellExecute = False})
-        For i = 1 To 100
-            Try : Using c As New Net.Sockets.TcpClient("127.0.0.1", port) : End Using : Exit For : Catch : Threading.Thread.Sleep(100) : End Try
-        Next
-        Common.servername = "127.0.0.1," & port
-        Common.ConnectionString = $"Data Source=127.0.0.1,{port};Initial Catalog=R{Guid.NewGuid.ToString("N").Substring(0, 8)};User Id=sa;Password=pw"
-        Common.con = New SqlConnection(Common.ConnectionString)
-        Common.USERTYPE = "A" : Common.auth_comp = "" : Common.Auth_dept = "" : Common.Auth_Branch = "" : Common.ReportMail = False
-        ' Modal boxes are noted and closed; so is the report grid, after noting its title.
-        AddHandler Answer.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                        Messages.Add(If(TypeOf f Is XtraReportGrid, "Grid " & Common.frodatetodatetoReportGrid,
-                                            f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))
-                                        f.DialogResult = DialogResult.OK
-                                    Next
-                                End Sub
-        For Each s In {"insert into tblCompany (COMPANYCODE, COMPANYNAME) values ('C01', 'Acme')",
+        Common.USERTYPE = "A" : Common.ReportMail = False
+        Seed("insert into tblCompany (COMPANYCODE, COMPANYNAME) values ('C01', 'Acme')",
                 "insert into tblDepartment (DEPARTMENTCODE, DEPARTMENTNAME) values ('D1', 'Stores'), ('D2', 'Sales')",
                 "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, COMPANYCODE, DEPARTMENTCODE, BRANCHCODE) values ('Y', 'E1', 'Asha', '101', 'C01', 'D1', 'B1'), ('Y', 'E2', 'Ravi', '102', 'C01', 'D2', 'B2')",
                 "insert into tblTimeRegister (PAYCODE, DateOFFICE, SHIFTATTENDED, SHIFTSTARTTIME, IN1, OUT2, HOURSWORKED, LATEARRIVAL, OTDURATION, STATUS, PRESENTVALUE, ABSENTVALUE) values " &
                     "('E1', '2025-03-03', 'GEN', '2025-03-03 09:00', '2025-03-03 09:15', '2025-03-03 18:30', 525, 15, 30, 'P', 1, 0), ('E1', '2025-03-04', 'GEN', '2025-03-04 09:00', NULL, NULL, 0, 0, 0, 'A', 0, 1), " &
                     "('E2', '2025-03-03', 'GEN', '2025-03-03 09:00', '2025-03-03 08:55', '2025-03-03 17:30', 485, 0, 0, 'P', 1, 0)",
-                "insert into tblTimeRegister (PAYCODE, DateOFFICE, SHIFTATTENDED, STATUS, LEAVECODE, LEAVEAMOUNT, LEAVEVALUE, PRESENTVALUE, ABSENTVALUE) values ('E2', '2025-03-04', 'GEN', 'CL', 'CL', 1, 1, 0, 0)"}
-            Common.ExecSql(s)
-        Next
-        Host.Show()
+                "insert into tblTimeRegister (PAYCODE, DateOFFICE, SHIFTATTENDED, STATUS, LEAVECODE, LEAVEAMOUNT, LEAVEVALUE, PRESENTVALUE, ABSENTVALUE) values ('E2', '2025-03-04', 'GEN', 'CL', 'CL', 1, 1, 0, 0)")
     End Sub
-
-    Shared Function FreePort() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0) : l.Start() : FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
-    End Function
-
-    Shared Function Ctl(Of T As Control)(screen As Control, name As String) As T
-        Return CType(screen.Controls.Find(name, True)(0), T)
-    End Function
 
     ' Hosts the screen as the main window does (its Load fills the pickers), sets the period and report, and clicks Generate.
     Function Run(screen As Control, fromDate As Date, toDate As Date, report As Integer, Optional setUp As Action(Of Control) = Nothing) As DataTable
-        Host.Controls.Clear() : screen.Dock = DockStyle.Fill : Host.Controls.Add(screen)
-        Ctl(Of DevExpress.XtraEditors.DateEdit)(screen, "DateEditFrom").DateTime = fromDate
-        Ctl(Of DevExpress.XtraEditors.DateEdit)(screen, "DateEditTo").DateTime = toDate
-        Ctl(Of DevExpress.XtraEditors.ComboBoxEdit)(screen, "ComboBoxEditType").SelectedIndex = report
+        Open(screen)
+        Ctl(screen, "DateEditFrom").DateTime = fromDate
+        Ctl(screen, "DateEditTo").DateTime = toDate
+        Ctl(screen, "ComboBoxEditType").SelectedIndex = report
         setUp?.Invoke(screen)
         Common.tbl = Nothing
-        Ctl(Of Button)(screen, "SimpleButtonGenerate").PerformClick()
+        Click(screen, "SimpleButtonGenerate")
         Return Common.tbl
     End Function
 
@@ -65,7 +31,7 @@ Public Class ReportsTests
     End Function
 
     <Fact> Sub DailyAttendanceOfADepartment()
-        Dim t = Run(New XtraReportsDaily, #3/3/2025#, #3/4/2025#, 0, Sub(s) Ctl(Of DevExpress.XtraEditors.CheckedComboBoxEdit)(s, "CheckedComboBoxEditDept").EditValue = "D1")
+        Dim t = Run(New XtraReportsDaily, #3/3/2025#, #3/4/2025#, 0, Sub(s) Ctl(s, "CheckedComboBoxEditDept").EditValue = "D1")
         Assert.Equal({"E1 03/03/2025 09:15 18:30 08:45 00:15 00:30 P", "E1 04/03/2025   00:00 00:00 00:00 A"}, Cells(t, "PayCode", "Date", "In", "Out", "Hours Worked", "Late Arrival", "Over Time", "Status"))
         Assert.Contains("Grid Daily Attendance Report from 03/03/2025 To 04/03/2025", Messages)
     End Sub
@@ -85,7 +51,7 @@ Public Class ReportsTests
         Dim failed As Exception = Nothing
         Dim h As Threading.ThreadExceptionEventHandler = Sub(o, e) failed = e.Exception
         AddHandler Application.ThreadException, h
-        Dim t = Run(New XtraReportsMonthly, #3/3/2025#, #3/9/2025#, 0, Sub(s) Ctl(Of CheckBox)(s, "CheckEditShort").Checked = True)
+        Dim t = Run(New XtraReportsMonthly, #3/3/2025#, #3/9/2025#, 0, Sub(s) Ctl(s, "CheckEditShort").Checked = True)
         RemoveHandler Application.ThreadException, h
         Assert.Null(failed)
         Assert.Equal({"", "PayCode", "In Time", "Out Time", "Hrs. Wkd.", "Over Time", "Status"}, t.Rows.Cast(Of DataRow).Take(7).Select(Function(r) r(" ").ToString.Split(":"c)(0).Trim))
@@ -106,15 +72,10 @@ Public Class ReportsTests
     ' server of tblMailSetup (a loopback listener that records the mail).
     <Fact> Sub ReportEmailTimerMailsTheBranchReport()
         Common.ExecSql("insert into tblTimeRegister (PAYCODE, DateOFFICE, IN1, STATUS, PRESENTVALUE) values ('E1', @p0, @p1, 'P', 1), ('E2', @p0, @p1, 'P', 1)", Date.Today, Date.Today.AddHours(9))
-        ' The timer takes the port as an Int16, below the system's ephemeral ports.
-        Dim port = 20000, smtp As Net.Sockets.TcpListener = Nothing, mail As New Text.StringBuilder
-        Do
-            port += New Random().Next(1, 500)
-            smtp = New Net.Sockets.TcpListener(Net.IPAddress.Loopback, port)
-            Try : smtp.Start() : Exit Do : Catch ex As Net.Sockets.SocketException : End Try
-        Loop
+        Dim port = FreePort(), smtp As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, port), mail As New Text.StringBuilder ' the timer takes the port as an Int16
+        smtp.Start()
         Dim receiver = Threading.Tasks.Task.Run(Sub() Receive(smtp, mail))
-        Common.ExecSql("insert into tblbranch (BRANCHCODE, BRANCHNAME, Email) values ('B1', 'North', 'north@example.com')")
+        Seed("insert into tblbranch (BRANCHCODE, BRANCHNAME, Email) values ('B1', 'North', 'north@example.com')")
         Common.ExecSql("insert into tblMailSetup (Server, sender, password, IsEnable, Port) values ('127.0.0.1', 'hr@example.com', 'x', 'N', @p0)", port.ToString)
         Common.ExecSql("insert into ReportEmailSetting (BranchCode, ReportType, SentTime) values ('B1', 'Daily Present', @p0)", Now.ToString("HH:mm"))
         Using main As New XtraMasterTest
@@ -138,11 +99,5 @@ Public Class ReportsTests
                 l = r.ReadLine()
             Loop
         End Using
-    End Sub
-
-    Sub Dispose() Implements IDisposable.Dispose
-        Answer.Dispose() : Host.Dispose()
-        If Not Server.HasExited Then Server.Kill() : Server.WaitForExit()
-        Directory.Delete(Work, True)
     End Sub
 End Class
