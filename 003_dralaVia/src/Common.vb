@@ -615,6 +615,15 @@ Partial Public Class Common
         End Try
     End Sub
 
+    ' Opens an exported file with its program (or the program named); where the system opens no documents (Mono), says where it was saved.
+    Public Shared Sub OpenExported(fileName As String, Optional program As String = Nothing)
+        Try
+            If program Is Nothing Then Process.Start(fileName) Else Process.Start(program, fileName)
+        Catch ex As System.ComponentModel.Win32Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show("<size=10>Saved as " & fileName & "</size>", "<size=9>dralaVia</size>")
+        End Try
+    End Sub
+
     Public Shared Sub GetSystemIp()
         Try
             For Each a As Net.IPAddress In Net.Dns.GetHostAddresses(Net.Dns.GetHostName())

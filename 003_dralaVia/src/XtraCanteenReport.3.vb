@@ -132,6 +132,8 @@ Partial Public Class XtraCanteenReport
                 paycode = ds.Tables(0).Rows(i).Item("paycode").ToString.Trim
                 mempname = ds.Tables(0).Rows(i).Item("empname").ToString.Trim
                 mcardno = ds.Tables(0).Rows(i).Item("presentcardno").ToString.Trim
+                ' Kept for the department page-break test on the next employee.
+                prevcat = ds.Tables(0).Rows(i).Item("DepartmentCode").ToString.Trim
                 mLunch = 0
                 mDinner = 0
                 mTiffin = 0
@@ -174,8 +176,6 @@ loop1:
 
                 mintLine = mintLine + 1
                 mblnCheckReport = True
-                ' Kept for the department page-break test on the next employee.
-                prevcat = ds.Tables(0).Rows(i).Item("DepartmentCode").ToString.Trim
             Next
             mstrLocal1.Close()
             Try
@@ -183,7 +183,7 @@ loop1:
                 ' back to Notepad.
                 System.Diagnostics.Process.Start(Me.mstrFile_Name)
             Catch ex As Exception
-                System.Diagnostics.Process.Start("notepad.exe", Me.mstrFile_Name)
+                OpenExported(Me.mstrFile_Name, "notepad.exe")
             End Try
 
         End If

@@ -170,7 +170,7 @@ Partial Public Class XtraCanteenReport
                 System.Diagnostics.Process.Start(mstrFile_Name)
 
             Catch ex As Exception
-                System.Diagnostics.Process.Start("notepad.exe", mstrFile_Name)
+                OpenExported(mstrFile_Name, "notepad.exe")
             End Try
         End If
 

@@ -353,7 +353,7 @@ Partial Public Class XtraCanteenReport
             ' that start throws, Notepad is used instead.
             Process.Start(mstrFile_Name)
         Catch ex As Exception
-            Process.Start("notepad.exe", mstrFile_Name)
+            OpenExported(mstrFile_Name, "notepad.exe")
         End Try
 
     End Sub

@@ -170,7 +170,7 @@ Partial Public Class XtraCanteenReport
         AddHandler options.CustomizeSheetHeader, AddressOf options_CustomizeSheetHeader
         GridControl1.ExportToXlsx(mstrFile_Name, options)
         ' Opens the file in whatever application is associated with .xlsx.
-        System.Diagnostics.Process.Start(mstrFile_Name)
+        OpenExported(mstrFile_Name)
     End Sub
 
     Private Sub GridView1_RowStyle(sender As Object, e As RowStyleEventArgs) Handles GridView1.RowStyle

@@ -527,10 +527,10 @@ Public Class XtraEmployee
             End If
 
             ' Values go to dtTab1 columns by position, so this list must follow the Columns.Add
-            ' order. Both dates must be present and parseable in the current culture. An empty
-            ' value makes Convert.ToDateTime throw here, and nothing in this method catches it.
+            ' order. The join date must be present and parseable in the current culture; an
+            ' empty birth date is written as an empty cell.
             ' Output is dd/MM/yyyy whatever the culture.
-            dtTab1.Rows.Add(ds.Tables(0).Rows(p).Item("presentcardno").ToString.Trim, ds.Tables(0).Rows(p).Item("paycode").ToString.Trim, ds.Tables(0).Rows(p).Item("EmpName").ToString.Trim, GuardianName, ds.Tables(0).Rows(p).Item("CompanyName").ToString.Trim, ds.Tables(0).Rows(p).Item("DepartmentName").ToString.Trim, ds.Tables(0).Rows(p).Item("GroupName").ToString.Trim, ds.Tables(0).Rows(p).Item("GradeName").ToString.Trim, ds.Tables(0).Rows(p).Item("CatagoryName").ToString.Trim, Convert.ToDateTime(ds.Tables(0).Rows(p).Item("DateOfJoin").ToString.Trim).ToString("dd/MM/yyyy"), Convert.ToDateTime(ds.Tables(0).Rows(p).Item("DateOfbirth").ToString.Trim).ToString("dd/MM/yyyy"), ds.Tables(0).Rows(p).Item("Designation").ToString.Trim, ds.Tables(0).Rows(p).Item("Sex").ToString.Trim, ds.Tables(0).Rows(p).Item("Location").ToString.Trim, ds.Tables(0).Rows(p).Item("E_MAIL1").ToString.Trim, straddress11, ds.Tables(0).Rows(p).Item("PIN").ToString.Trim, ds.Tables(0).Rows(p).Item("Mobile").ToString.Trim, ds.Tables(0).Rows(p).Item("UID").ToString.Trim, ds.Tables(0).Rows(p).Item("PAN").ToString.Trim, ds.Tables(0).Rows(p).Item("MachineCard").ToString.Trim, straddress21.Trim)
+            dtTab1.Rows.Add(ds.Tables(0).Rows(p).Item("presentcardno").ToString.Trim, ds.Tables(0).Rows(p).Item("paycode").ToString.Trim, ds.Tables(0).Rows(p).Item("EmpName").ToString.Trim, GuardianName, ds.Tables(0).Rows(p).Item("CompanyName").ToString.Trim, ds.Tables(0).Rows(p).Item("DepartmentName").ToString.Trim, ds.Tables(0).Rows(p).Item("GroupName").ToString.Trim, ds.Tables(0).Rows(p).Item("GradeName").ToString.Trim, ds.Tables(0).Rows(p).Item("CatagoryName").ToString.Trim, Convert.ToDateTime(ds.Tables(0).Rows(p).Item("DateOfJoin").ToString.Trim).ToString("dd/MM/yyyy"), If(ds.Tables(0).Rows(p).Item("DateOfbirth").ToString.Trim = "", "", Convert.ToDateTime(ds.Tables(0).Rows(p).Item("DateOfbirth").ToString.Trim).ToString("dd/MM/yyyy")), ds.Tables(0).Rows(p).Item("Designation").ToString.Trim, ds.Tables(0).Rows(p).Item("Sex").ToString.Trim, ds.Tables(0).Rows(p).Item("Location").ToString.Trim, ds.Tables(0).Rows(p).Item("E_MAIL1").ToString.Trim, straddress11, ds.Tables(0).Rows(p).Item("PIN").ToString.Trim, ds.Tables(0).Rows(p).Item("Mobile").ToString.Trim, ds.Tables(0).Rows(p).Item("UID").ToString.Trim, ds.Tables(0).Rows(p).Item("PAN").ToString.Trim, ds.Tables(0).Rows(p).Item("MachineCard").ToString.Trim, straddress21.Trim)
 
         Next
         Dim strFileToWrite As String
@@ -550,7 +550,7 @@ Public Class XtraEmployee
         Try
 
             GridControlExport.ExportToXlsx(strFileToWrite)
-            System.Diagnostics.Process.Start(strFileToWrite)
+            OpenExported(strFileToWrite)
         Catch ex As Exception
 
         End Try
@@ -772,7 +772,7 @@ Public Class XtraEmployee
         Try
 
             GridControlExport.ExportToXlsx(strFileToWrite)
-            System.Diagnostics.Process.Start(strFileToWrite)
+            OpenExported(strFileToWrite)
         Catch ex As Exception
 
         End Try

@@ -262,19 +262,19 @@ Public Class XtraReportGrid
         If (ComboType.EditValue = "Xlsx") Then
             mstrFile_Name = My.Application.Info.DirectoryPath & "\Reports\dralaVia_" + Now.ToString("yyyyMMddHHmmss") + ".xlsx"
             link.ExportToXlsx(mstrFile_Name)
-            OpenExported()
+            OpenExported(mstrFile_Name)
         ElseIf ComboType.EditValue = "Xls" Then
             mstrFile_Name = My.Application.Info.DirectoryPath & "\Reports\dralaVia_" + Now.ToString("yyyyMMddHHmmss") + ".xls"
             link.ExportToXls(mstrFile_Name)
-            OpenExported()
+            OpenExported(mstrFile_Name)
         ElseIf ComboType.EditValue = "Pdf" Then
             mstrFile_Name = My.Application.Info.DirectoryPath & "\Reports\dralaVia_" + Now.ToString("yyyyMMddHHmmss") + ".pdf"
             link.ExportToPdf(mstrFile_Name)
-            OpenExported()
+            OpenExported(mstrFile_Name)
         ElseIf ComboType.EditValue = "Csv" Then
             mstrFile_Name = My.Application.Info.DirectoryPath & "\Reports\dralaVia_" + Now.ToString("yyyyMMddHHmmss") + ".csv"
             link.ExportToCsv(mstrFile_Name)
-            OpenExported()
+            OpenExported(mstrFile_Name)
         End If
 
     End Sub
@@ -291,14 +291,6 @@ Public Class XtraReportGrid
         Dim r As RectangleF = New RectangleF(0, 0, g.ClientPageSize.Width, 70)
         g.DrawString(HeaderText, Color.Black, r, BorderSide.None)
     End Sub
-    ' Opens the exported file with its program; where the system opens no documents (Mono), says where it was saved.
-    Private Sub OpenExported()
-        Try
-            Process.Start(mstrFile_Name)
-        Catch ex As System.ComponentModel.Win32Exception
-            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Saved as " & mstrFile_Name & "</size>", "<size=9>dralaVia</size>")
-        End Try
-    End Sub
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         PreviewPrintableComponent(Me.GridControl1, Me.GridControl1.LookAndFeel)
     End Sub
@@ -314,7 +306,7 @@ Public Class XtraReportGrid
             ' Clearing the flag sends any later click through the data-aware branch with sheet
             ' header rows.
             Common.FENRIVO = False
-            OpenExported()
+            OpenExported(mstrFile_Name)
         Else : DevExpress.Export.ExportSettings.DefaultExportType = DevExpress.Export.ExportType.DataAware
             Dim options As New XlsxExportOptionsEx
 
@@ -322,7 +314,7 @@ Public Class XtraReportGrid
             AddHandler options.CustomizeSheetHeader, AddressOf options_CustomizeSheetHeader
 
             GridControl1.ExportToXlsx(mstrFile_Name, options)
-            OpenExported()
+            OpenExported(mstrFile_Name)
         End If
 
     End Sub

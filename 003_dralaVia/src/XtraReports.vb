@@ -392,7 +392,7 @@ Public Class XtraReports
         sw1.WriteLine(cont)
         sw1.Close()
         If XtraMessageBox.Show(ulf, "<size=10>File is stroted in installed location as Performance Register.txt" + vbNewLine + "Do you want to open the file?</size>", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            Diagnostics.Process.Start(".\Performance Register.txt")
+            OpenExported(".\Performance Register.txt")
         End If
     End Sub
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
@@ -431,7 +431,7 @@ Public Class XtraReports
         sw1.WriteLine(cont)
         sw1.Close()
         If XtraMessageBox.Show(ulf, "<size=10>File is stroted in installed location as Performance Register.csv" + vbNewLine + "Do you want to open the file?</size>", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            Diagnostics.Process.Start(".\Performance Register.csv")
+            OpenExported(".\Performance Register.csv")
         End If
     End Sub
 End Class

@@ -42,7 +42,7 @@ Public Class XtraVisitorGrid
     filepath = My.Application.Info.DirectoryPath & "\Reports\" & "DalveLor_Visitor.xlsx"
     ' Every export writes the same file under Reports, replacing the previous one.
     GridControl1.ExportToXlsx(filepath)
-    System.Diagnostics.Process.Start(filepath)
+    OpenExported(filepath)
   End Sub
 
   Private Sub GridView1_EditFormShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.EditFormShowingEventArgs) Handles GridView1.EditFormShowing

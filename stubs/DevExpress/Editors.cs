@@ -398,7 +398,7 @@ namespace DevExpress.XtraEditors
             var c = PopupContent();
             if (c == null || !Opening()) return;
             var host = new ToolStripControlHost(c) { AutoSize = false, Size = c.Size, Margin = Padding.Empty, Padding = Padding.Empty };
-            c.Visible = true;
+            c.Visible = true; c.Location = Point.Empty;
             drop = new ToolStripDropDown { Padding = Padding.Empty };
             drop.Items.Add(host);
             drop.Closed += (s, e) => { drop.Items.Clear(); EditValue = Result(EditValue); };
@@ -824,7 +824,9 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemPopupContainerEdit : RepositoryItemButtonEdit
     {
-        public PopupContainerControl PopupControl { get; set; }
+        PopupContainerControl popup;
+        // Like the real control, the container only shows inside the popup.
+        public PopupContainerControl PopupControl { get => popup; set { popup = value; if (value != null) value.Visible = false; } }
     }
 
     public class RepositoryItemCheckedComboBoxEdit : RepositoryItemButtonEdit

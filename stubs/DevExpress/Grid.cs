@@ -306,6 +306,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public abstract int FocusedRowHandle { get; set; }
         internal static string DefaultText(GridColumn c, object value) => c.DisplayFormat.FormatType != FormatType.None ? c.DisplayFormat.GetDisplayText(value)
                 : c.ColumnEdit is RepositoryItemTextEdit te && te.DisplayFormat.FormatType != FormatType.None ? te.DisplayFormat.GetDisplayText(value)
+                : c.ColumnEdit is RepositoryItemTextEdit me && me.Mask.UseMaskAsDisplayFormat && me.Mask.EditMask.Length > 0 && value is DateTime t ? t.ToString(me.Mask.EditMask)
                 : value == null || value is DBNull ? "" : value is DateTime d && d.TimeOfDay == TimeSpan.Zero ? d.ToShortDateString() : Convert.ToString(value);
         internal string DisplayText(int rowHandle, GridColumn c, object value)
         {

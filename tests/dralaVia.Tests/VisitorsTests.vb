@@ -35,6 +35,11 @@ Public Class VisitorsTests
         Ctl(uc, "CheckText").Checked = False : Ctl(uc, "CheckEditA").Checked = True
         Click(uc, "SimpleButton1")
         Assert.Equal({"001 E1 00000001 Asha  001 001 000 0002"}, Common.tbl.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+        Dim reports = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "Reports"))
+        Ctl(uc, "CheckText").Checked = True
+        Click(uc, "SimpleButton1")
+        Dim srp = reports.GetFiles("*.SRP").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Contains(File.ReadAllLines(srp.FullName), Function(l) l.StartsWith("001  E1"))
         Ctl(uc, "DateEdit2").DateTime = Now.AddMonths(2)
         Click(uc, "SimpleButton1")
         Assert.Equal("Date difference cannot be more than one month", Messages.Last)
