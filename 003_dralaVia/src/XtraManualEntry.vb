@@ -3,7 +3,8 @@ Imports DevExpress.XtraEditors
 
 ''' <summary>
 ''' Manual entry: an employee's punches of the chosen days; a manual punch (MachineRawPunch, ISMANUAL 'Y', as
-''' XtraManualPunchUpload writes them) is added or removed and the employee's days are processed again.
+''' XtraManualPunchUpload writes them) is added or removed and the employee's days from the day before (a night shift's
+''' out punch) are processed again.
 ''' </summary>
 Public Class XtraManualEntry
     Private ulf As UserLookAndFeel
@@ -56,7 +57,7 @@ Public Class XtraManualEntry
         If IsParallel = "Y" Then parallelInsert(If(IsNumeric(card), Convert.ToDouble(card).ToString, card), pay, t, If(inOut, "N"), "Y", emp.Rows(0)("EMPNAME").ToString.Trim, "0", "0")
         LogPost("Manual Punch Add; Paycode: " & pay & " Punch: " & t.ToString("yyyy-MM-dd HH:mm"))
         Call New Common().Remove_Duplicate_Punches(t, pay, 0)
-        ReprocessEmp(pay, t.Date, If(t.Date > Now.Date, t.Date, Now.Date))
+        ReprocessEmp(pay, t.Date.AddDays(-1), If(t.Date > Now.Date, t.Date, Now.Date))
         LoadGrid()
     End Sub
 
@@ -72,7 +73,7 @@ Public Class XtraManualEntry
         ExecSql("delete from MachineRawPunch where CARDNO = @p0 and OFFICEPUNCH = @p1", row("CARDNO").ToString.Trim, t)
         ExecSql("delete from MachineRawPunchAll where CARDNO = @p0 and OFFICEPUNCH = @p1", row("CARDNO").ToString.Trim, t)
         LogPost("Manual Punch Delete; Paycode: " & pay & " Punch: " & t.ToString("yyyy-MM-dd HH:mm"))
-        ReprocessEmp(pay, t.Date, If(t.Date > Now.Date, t.Date, Now.Date))
+        ReprocessEmp(pay, t.Date.AddDays(-1), If(t.Date > Now.Date, t.Date, Now.Date))
         LoadGrid()
     End Sub
 

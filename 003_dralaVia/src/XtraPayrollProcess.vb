@@ -236,7 +236,7 @@ Public Class XtraPayrollProcess
         Dim res As DataTable = FillTable("select * from PAY_RESULT where 1 = 0")
         For Each m As DataRow In PayMasters(paycode).Rows
             If Not IsDBNull(m("DateOFJOIN")) AndAlso CDate(m("DateOFJOIN")) >= m2 Then Continue For
-            If Not IsDBNull(m("Leavingdate")) AndAlso CDate(m("Leavingdate")) < m1 Then Continue For
+            If IsDate(m("Leavingdate")) AndAlso CDate(m("Leavingdate")).Year > 1900 AndAlso CDate(m("Leavingdate")) < m1 Then Continue For
             Dim pay As String = m("PAYCODE").ToString.Trim, r As DataRow = res.NewRow
             CopyRates(r, m)
             r("PAYCODE") = pay : r("MON_YEAR") = m1 : r("VTOTAL_DAY") = Date.DaysInMonth(m1.Year, m1.Month)
