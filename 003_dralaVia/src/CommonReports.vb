@@ -101,6 +101,11 @@ Partial Public Class Common
             XtraMessageBox.Show(ulf, "<size=10>No Data Available For this Report.</size>", "<size=9>dralaVia</size>")
             Return False
         End If
+        ' A mailed report named in the same second as the last branch's one (still held open by its attachment) gets its own name.
+        Dim n As Integer = 1, stem As String = IO.Path.GetFileNameWithoutExtension(reportName)
+        Do While ReportMail AndAlso IO.File.Exists(My.Application.Info.DirectoryPath & "\Reports\" & reportName)
+            reportName = stem & "_" & n & IO.Path.GetExtension(reportName) : n += 1
+        Loop
         If Len(Trim(CommonReport.g_CompanyNames)) = 0 Then CommonReport.GetCompanies()
         tbl = rows
         frodatetodatetoReportGrid = title

@@ -831,6 +831,8 @@ CREATE TABLE [tblDivision] (
   [LastModifiedBy] varchar(50),
   [LastModifiedDate] datetime
 );
+-- No screen adds a division; the canteen reports join tblDivision without a condition, so one row must be there.
+INSERT INTO [tblDivision] ([DivisionCode], [DivisionName]) VALUES ('001', 'Main');
 CREATE TABLE [InstallSystemInfo] (
   [MAC] varchar(500),
   [ComName] varchar(500),
@@ -1410,6 +1412,8 @@ CREATE TABLE [tblBank] (
 CREATE TABLE [tblMealSettings] (
   [Allowed] char(1)
 );
+-- XtraCanteenTimeSlab updates the one row (nothing inserts it).
+INSERT INTO [tblMealSettings] ([Allowed]) VALUES ('N');
 CREATE TABLE [EmployeeGroupLeaveLedger] (
   [GroupId] varchar(3),
   [LYEAR] decimal(4,0),

@@ -46,7 +46,7 @@ Public Class XtraAppInfo
 
             If XtraMessageBox.Show(ulf, "<size=10>Newer Version Is Available. " & vbCrLf & "Do you wish to download " & ver & "?</size>", "<size=9>Confirm</size>", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
             Application.Exit()
-            Process.Start(My.Application.Info.DirectoryPath & "\dralaViaUpdater.exe")
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "dralaViaUpdater.exe"))
         Else
 
             If msg = "" Then

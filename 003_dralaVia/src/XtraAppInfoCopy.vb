@@ -47,7 +47,7 @@ Public Class XtraAppInfoCopy
             If result = System.Windows.Forms.DialogResult.No Then Exit Sub
             ' Application.Exit does not stop this method, so the updater still starts.
             Application.Exit()
-            Process.Start(My.Application.Info.DirectoryPath + "\dralaViaUpdater.exe")
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "dralaViaUpdater.exe"))
         Else
             ' An empty errMsg means the check succeeded and the versions matched.
             If errMsg = "" Then

@@ -113,7 +113,7 @@ Partial Public Class XtraCanteenReport
                     Else
                         f_pagecontrol = False
                     End If
-                    mstrLocal1.WriteLine(Space(2) & Space(40), g_CompanyNames)
+                    mstrLocal1.WriteLine(Space(2) & Space(40) & g_CompanyNames)
                     mstrLocal1.WriteLine()
                     mstrLocal1.WriteLine("Page No." & mintPageNo)
                     mstrLocal1.WriteLine(Space(47) & "Run Date & Time : " & _
@@ -443,6 +443,7 @@ LoopCat:
         ' The cursor is restored before the modal dialog, so it does not stay busy while the grid
         ' is open.
         Me.Cursor = Cursors.Default
+        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
 
     End Sub

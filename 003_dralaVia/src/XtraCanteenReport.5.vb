@@ -173,6 +173,7 @@ Partial Public Class XtraCanteenReport
         Next intRecCount
         Me.Cursor = Cursors.Default
 
+        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
     End Sub
     ''' <summary>
@@ -506,6 +507,7 @@ Partial Public Class XtraCanteenReport
         Next intRecCount
         Me.Cursor = Cursors.Default
 
+        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
     End Sub
 End Class

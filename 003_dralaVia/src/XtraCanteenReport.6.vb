@@ -176,6 +176,7 @@ Partial Public Class XtraCanteenReport
 
         Me.Cursor = Cursors.Default
 
+        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
 
     End Sub

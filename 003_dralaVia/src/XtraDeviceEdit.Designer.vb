@@ -28,7 +28,7 @@ Partial Class XtraDeviceEdit
         Me.SimpleButtonCancel = New DevExpress.XtraEditors.SimpleButton()
         Me.SuspendLayout()
         Me.TextEditID.Properties.MaxLength = 3
-        Me.ComboBoxEditType.Properties.Items.AddRange(New Object() {"Bio-1/3/4/5/6/7/ATF-203/ATF-395/ACR-872", "ZK(TFT)", "Bio-1Pro/ATF305Pro/ATF686Pro", "Bio1Eco", "EF45", "F9", "ATF686n", "TF-01", "VF", "Bio-2", "AI Series", "TrueFace", "HKSeries", "Ultra800", "IriGoPlus"})
+        Me.ComboBoxEditType.Properties.Items.AddRange(New Object() {"Bio-1/3/4/5/6/7/ATF-203/ATF-395/ACR-872", "ZK(TFT)", "Bio-1Pro/ATF305Pro/ATF686Pro", "Bio1Eco", "EF45", "F9", "ATF686n", "TF-01", "VF", "Bio-2", "Bio2+", "AI Series", "TrueFace", "HKSeries", "Ultra800", "IriGoPlus"})
         Me.ComboBoxEditProtocol.Properties.Items.AddRange(New Object() {"TCP/IP", "USB"})
         Me.ComboBoxEditInOut.Properties.Items.AddRange(New Object() {"IN", "OUT", "Both", "Device"})
         Me.ComboBoxEditPurpose.Properties.Items.AddRange(New Object() {"Attendance", "Canteen"})

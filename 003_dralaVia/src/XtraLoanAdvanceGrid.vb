@@ -197,6 +197,7 @@ Public Class XtraLoanAdvanceGrid
                         DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Adjust Amount not equal to Balance Amount</size>", "<size=9>Error</size>")
                         Exit Sub
                     End If
+                    amt = instAmt + cashAmt + balanceAmt
                 End If
 
                 ' For an advance, the installment and the cash are both taken off. Example: 2000 -

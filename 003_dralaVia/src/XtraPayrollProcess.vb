@@ -96,7 +96,7 @@ Public Class XtraPayrollProcess
             Return If(Setup.Table.Columns.Contains(c), Setup(c).ToString.Trim, "")
         End Function
         Public Function Rel(c As String, i As Integer) As Boolean
-            Return S(c).Length > i AndAlso S(c)(i) = "Y"c
+            Return S(c).Length > i AndAlso S(c)(i) = "1"c
         End Function
     End Class
 

@@ -398,6 +398,7 @@ Public Class login
                 XtraMessageBox.Show(ulf, "<size=10>Your Trial Period has expired</size>", "<size=9>dralaVia</size>")
                 Me.Hide()
                 XtraCompanyInfo.ShowDialog()
+                If license.TrialExpired Then End ' its Close ends the program with Application.Exit, which Mono does not finish from inside this Load
             End If
         ElseIf ApplicationType = "C" Then
             Query11 = "select * from dralaViaSystemInfo"

@@ -50,7 +50,7 @@ Public Class XtraUpdate
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message.ToString.Trim & "</size>", "<size=10>Update Failed</size>")
             Application.Exit()
-            Process.Start(My.Application.Info.DirectoryPath & "\dralaVia.exe")
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "dralaVia.exe"))
             Exit Sub
         End Try
         Try
@@ -100,12 +100,12 @@ Public Class XtraUpdate
             ProgressBarControl1.Visible = False
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Updated Successfully</size>", "<size=10>dralaVia</size>")
             Application.Exit()
-            Process.Start(My.Application.Info.DirectoryPath & "\dralaVia.exe")
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "dralaVia.exe"))
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message.ToString.Trim & "</size>", "<size=10>Error</size>")
             Application.Exit()
-            Process.Start(My.Application.Info.DirectoryPath & "\dralaVia.exe")
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "dralaVia.exe"))
         End Try
     End Sub
 

@@ -119,13 +119,13 @@ namespace AxFP_CLOCKLib
             return Dev(d => d.User(S(dwEnrollNumber), true).Name = name);
         }
 
-        public bool GetUserInfoLongID(int dwMachineNumber, ref object userName, ref object cardText, ref object privilege, ref object cardNumber, ref object enable, params object[] rest)
+        public bool GetUserInfoLongID(int dwMachineNumber, ref object userName, ref object name, ref object privilege, ref object cardNumber, ref object enable, params object[] rest)
         {
             DevUser u = null;
             var id = S(userName);
             Dev(d => u = d.User(id) ?? (entries != null && userPos > 0 && userPos <= entries.Count ? entries[userPos - 1].u : null));
             if (u == null) return false;
-            userName = u.Id; cardText = u.Card; cardNumber = u.Card; privilege = u.Privilege; enable = u.Enabled ? 1 : 0;
+            userName = u.Id; name = u.Name; cardNumber = u.Card; privilege = u.Privilege; enable = u.Enabled ? 1 : 0;
             return true;
         }
 

@@ -152,6 +152,16 @@ namespace DevExpress.XtraEditors
             if (Properties.Mask.MaskType == Mask.MaskType.Numeric && !char.IsControl(e.KeyChar) && !char.IsDigit(e.KeyChar) && e.KeyChar != '.' && e.KeyChar != '-') e.Handled = true;
             base.OnKeyPress(e);
         }
+        // A date/time mask lets only a value of its format out of the editor ("0800" becomes "08:00"); anything else goes back to what was there.
+        string entered;
+        protected override void OnEnter(EventArgs e) { entered = Text; base.OnEnter(e); }
+        protected override void OnValidating(CancelEventArgs e)
+        {
+            var m = Properties.Mask.EditMask;
+            if (Properties.Mask.MaskType == Mask.MaskType.DateTime && m.Length > 0 && entered != null && Text != entered)
+                Text = DateTime.TryParseExact(Text.Trim(), new[] { m, m.Replace(":", "") }, System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, out var d) ? d.ToString(m) : entered;
+            base.OnValidating(e);
+        }
     }
 
     public class MemoEdit : TextEdit
@@ -242,7 +252,7 @@ namespace DevExpress.XtraEditors
         public DateTime DateTime { get => editValue is DateTime d ? d : DateTime.MinValue; set => EditValue = value; }
         protected override void OnValueChanged(EventArgs e)
         {
-            if (!setting) { editValue = Value; Show(Value); EditValueChanged?.Invoke(this, EventArgs.Empty); }
+            if (!setting) { editValue = Properties.Mask.EditMask.IndexOfAny(new[] { 'H', 'h' }) < 0 ? Value.Date + (editValue is DateTime p ? p.TimeOfDay : TimeSpan.Zero) : Value; Show(editValue); EditValueChanged?.Invoke(this, EventArgs.Empty); }
             base.OnValueChanged(e);
         }
     }
@@ -429,7 +439,7 @@ namespace DevExpress.XtraEditors
                 foreach (var row in cm.List)
                 {
                     var v = Field(row, p.ValueMember); var t = Field(row, p.DisplayMember);
-                    list.Items.Add(new Item { Value = v, Text = Convert.ToString(t) }, cur.Contains(Convert.ToString(v)));
+                    list.Items.Add(new Item { Value = v, Text = Convert.ToString(t) }, cur.Contains(Convert.ToString(v).Trim()));
                 }
             list.Width = Math.Max(Width, 120);
             return list;

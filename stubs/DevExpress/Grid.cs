@@ -462,7 +462,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             d.SelectionChanged += (s, e) => { if (!building && !CheckMode) SelectionChanged?.Invoke(this, new SelectionChangedEventArgs()); };
             d.CellFormatting += Formatting;
             d.CellPainting += Painting;
-            d.CellContentClick += (s, e) => { if (e.RowIndex >= 0 && d.Columns[e.ColumnIndex] == checkColumn) { ToggleCheck(e.RowIndex); } };
+            d.CellClick += (s, e) => { if (e.RowIndex >= 0 && d.Columns[e.ColumnIndex] == checkColumn) { ToggleCheck(e.RowIndex); } };
             d.ColumnHeaderMouseClick += (s, e) => { if (d.Columns[e.ColumnIndex] == checkColumn) { bool all = checkedRows.Count < DataRowCount; checkedRows.Clear(); if (all) for (int i = 0; i < DataRowCount; i++) checkedRows.Add(GetRow(i)); d.Invalidate(); SelectionChanged?.Invoke(this, new SelectionChangedEventArgs()); } };
             d.CellMouseClick += (s, e) => { if (e.RowIndex >= 0 && e.ColumnIndex >= 0) RowCellClick?.Invoke(this, new RowCellClickEventArgs(e, e.RowIndex, ColumnOf(e.ColumnIndex))); };
             d.CellDoubleClick += (s, e) => { DoubleClick?.Invoke(this, EventArgs.Empty); if (e.RowIndex >= 0 && (EditFormMode || !Editable)) ShowEditForm(); };
@@ -543,6 +543,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         void Painting(object s, DataGridViewCellPaintingEventArgs e)
         {
+            if (e.RowIndex >= 0 && e.RowIndex < DataRowCount && e.ColumnIndex >= 0 && Dgv.Columns[e.ColumnIndex] == checkColumn) { e.PaintBackground(e.CellBounds, (e.State & DataGridViewElementStates.Selected) != 0); ControlPaint.DrawCheckBox(e.Graphics, e.CellBounds.X + (e.CellBounds.Width - 13) / 2, e.CellBounds.Y + (e.CellBounds.Height - 13) / 2, 13, 13, checkedRows.Contains(GetRow(e.RowIndex)) ? ButtonState.Checked : ButtonState.Normal); e.Handled = true; return; }
             if (CustomDrawCell == null || e.RowIndex < 0 || e.ColumnIndex < 0) return;
             var c = ColumnOf(e.ColumnIndex); if (c == null) return;
             e.PaintBackground(e.CellBounds, (e.State & DataGridViewElementStates.Selected) != 0);
@@ -636,7 +637,9 @@ namespace DevExpress.XtraGrid.Views.Grid
                 var row = Pending; Pending = null; pendingFocused = false;
                 (row as IEditableObject)?.EndEdit();
                 Source.EndEdit();
+                try { if (Dgv != null) Source.ResetBindings(false); } catch (InvalidOperationException) { } // Mono's grid shows a committed new row twice
                 int h = Enumerable.Range(0, DataRowCount).FirstOrDefault(i => ReferenceEquals(GetRow(i), row) || GetRow(i) is DataRowView a && row is DataRowView b && a.Row == b.Row);
+                if (Dgv != null) FocusedRowHandle = h;
                 RowUpdated?.Invoke(this, new RowObjectEventArgs(h, row));
                 return true;
             }
@@ -703,7 +706,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 Control ed;
                 if (c.ColumnEdit is RepositoryItemCheckEdit ce) ed = new CheckBox { Checked = XtraEditors.Tip.Same(v, ce.ValueChecked) || v is bool b && b };
                 else if (c.ColumnEdit is RepositoryItemComboBox cb) { var x = new ComboBox { Dock = DockStyle.Fill }; x.Items.AddRange(cb.Items.ToArray()); x.Text = Convert.ToString(v); ed = x; }
-                else { var t = new TextBox { Dock = DockStyle.Fill, Text = v == null || v is DBNull ? "" : Convert.ToString(v) }; if (c.ColumnEdit is RepositoryItemTextEdit te) { if (te.MaxLength > 0) t.MaxLength = te.MaxLength; t.CharacterCasing = te.CharacterCasing; } ed = t; }
+                else { var t = new TextBox { Dock = DockStyle.Fill, Text = v == null || v is DBNull ? "" : v is DateTime dt && c.ColumnEdit is RepositoryItemTimeEdit tm ? dt.ToString(tm.Mask.EditMask.Length > 0 ? tm.Mask.EditMask : "HH:mm") : Convert.ToString(v) }; if (c.ColumnEdit is RepositoryItemTextEdit te) { if (te.MaxLength > 0) t.MaxLength = te.MaxLength; t.CharacterCasing = te.CharacterCasing; } ed = t; }
                 ed.Enabled = !c.OptionsColumn.ReadOnly;
                 table.Controls.Add(new Label { Text = c.OptionsEditForm.Caption ?? c.Caption, AutoSize = true, Anchor = AnchorStyles.Left });
                 table.Controls.Add(ed);
@@ -724,6 +727,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 foreach (var kv in prepared.BindableControls)
                 {
                     object nv = kv.Value is CheckBox x ? (kv.Key.ColumnEdit is RepositoryItemCheckEdit ce ? (x.Checked ? ce.ValueChecked : ce.ValueUnchecked) : x.Checked) : (object)kv.Value.Text;
+                    if (kv.Key.ColumnEdit is RepositoryItemTimeEdit && GetRowCellValue(handle, kv.Key) is DateTime old && TimeSpan.TryParse(kv.Value.Text, out var tod)) nv = old.Date + tod; // a time editor keeps the date part
                     try { if (kv.Value.Enabled) SetRowCellValue(handle, kv.Key, nv is string str && str.Length == 0 ? null : nv); }
                     catch (Exception ex) when (ex is ArgumentException || ex is FormatException || ex is InvalidCastException) { XtraMessageBox.Show((kv.Key.Caption ?? kv.Key.FieldName) + ": " + ex.Message, "Error"); return; }
                 }

@@ -279,6 +279,7 @@ namespace DevExpress.XtraCharts
             var s = series.FirstOrDefault(); if (s == null) return;
             var g = e.Graphics; g.SmoothingMode = SmoothingMode.AntiAlias;
             var r = PieBounds; double total = s.Points.Sum(p => Math.Max(0, p.Value)); float start = -90;
+            if (Doughnut(s)) using (var hole = new GraphicsPath()) { var h = r; h.Inflate(-r.Width / 4, -r.Height / 4); hole.AddEllipse(h); g.ExcludeClip(new Region(hole)); }
             for (int i = 0; i < s.Points.Count; i++)
             {
                 var p = s.Points[i];
@@ -288,7 +289,6 @@ namespace DevExpress.XtraCharts
                 using (var b = new SolidBrush(c)) if (sweep > 0) g.FillPie(b, r, start, Math.Min(sweep, 359.99f));
                 start += sweep;
             }
-            if (Doughnut(s)) { var hole = r; hole.Inflate(-r.Width / 4, -r.Height / 4); using (var b = new SolidBrush(BackColor)) g.FillEllipse(b, hole); }
         }
 
         public ChartHitInfo CalcHitInfo(Point pt)

@@ -20,6 +20,15 @@ namespace WebEye
             (IsPlaying ? StreamStarted : StreamFailed)?.Invoke(this, EventArgs.Empty);
         }
 
+        // The frame the control shows now (the stand-in's stream picture).
+        public Bitmap GetCurrentFrame()
+        {
+            if (!IsPlaying) throw new InvalidOperationException("The stream is not playing.");
+            var b = new Bitmap(Math.Max(1, Width), Math.Max(1, Height));
+            DrawToBitmap(b, new Rectangle(0, 0, b.Width, b.Height));
+            return b;
+        }
+
         public void Stop() { IsPlaying = false; Invalidate(); StreamStopped?.Invoke(this, EventArgs.Empty); }
 
         protected override void OnPaint(PaintEventArgs e)

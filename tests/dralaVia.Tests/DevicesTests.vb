@@ -26,6 +26,9 @@ Public Class DevicesTests
             Dim fill = fillEdit : fillEdit = Nothing
             fill?.Invoke(f)
             f.BeginInvoke(New Action(AddressOf CType(Ctl(f, If(fill Is Nothing, "SimpleButtonCancel", "SimpleButtonSave")), Button).PerformClick))
+        ElseIf TypeOf f Is XtraTimeZoneEditZK Then
+            fillEdit(f)
+            f.BeginInvoke(New Action(AddressOf CType(Ctl(f, "btnTZCreate"), Button).PerformClick))
         Else
             MyBase.Answer(f)
         End If
@@ -132,6 +135,47 @@ Public Class DevicesTests
             Click(f, "btnDownloadFinger")
         End Using
         Assert.Equal({"3 000000000001 Asha 6 TPL-6"}, Common.FillTable("select EMachineNumber, EnrollNumber, UserName, FingerNumber, Template from fptable").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(x) x.ToString.Trim))))
+    End Sub
+
+    ' Export to Device: a ticked employee goes up to the ticked clocks as a user under its card number.
+    <Fact> Sub EmployeeGoesUpToTheClocks()
+        Device("3", "10.0.0.3", "ZK(TFT)") : Device("5", "10.0.0.5", "TF-01")
+        Using f As New XtraEmployeeCopyToDevice
+            f.Show()
+            View(f, "GridControl1").SelectAll() : View(f, "GridControl2").SelectRow(0)
+            Click(f, "SimpleButtonExport")
+        End Using
+        Assert.Equal({"Asha", "Asha"}, {"10.0.0.3", "10.0.0.5"}.Select(Function(ip) Store.With(ip, Function(dev) dev.User("1")?.Name)))
+        Assert.Contains("2 uploaded", Messages)
+    End Sub
+
+    ' Time zones (Bio Pro): a zone read from a ZK clock is edited in its dialog and written back to the clock.
+    <Fact> Sub TimeZoneOfAZKClockIsEdited()
+        Device("3", "10.0.0.3", "ZK(TFT)") : Common.USERTYPE = "A"
+        fillEdit = Sub(f)
+                       Ctl(f, "TxtSunStrtTime").Text = "09:00" : Ctl(f, "TxtSunEndTime").Text = "18:00"
+                   End Sub
+        Using f As New XtraTimeZoneZK
+            f.Show()
+            View(f, "GridControl1").SelectRow(0)
+            Click(f, "btnGetTZ")
+            Dim v = View(f, "GridControl3")
+            v.FocusedRowHandle = 1
+            v.GetType().GetMethod("ShowEditForm", R.NonPublic Or R.Instance).Invoke(v, Nothing)
+        End Using
+        Assert.StartsWith("09001800", Store.With("10.0.0.3", Function(dev) dev.TimeZones(2)))
+    End Sub
+
+    ' Import From Device: a TF-01 clock's users become employees under their own names.
+    <Fact> Sub UsersOfAClockBecomeEmployees()
+        Device("5", "10.0.0.5", "TF-01")
+        Store.With("10.0.0.5", Sub(dev) dev.User("7", True).Name = "Ravi") : Common.loadDevice()
+        Using f As New XtraEmployeeCopyFromDevice
+            f.Show()
+            View(f, "GridControl1").SelectRow(0)
+            Click(f, "btnUploadFinger")
+        End Using
+        Assert.Equal("Ravi", Common.FillTable("select EMPNAME from TblEmployee where PRESENTCARDNO = '000000000007'").Rows(0)(0).ToString.Trim)
     End Sub
 
     ' EF45 through the UMX client (002) and the UMX terminal stand-in: a log without a user is passed over, the others are kept.

@@ -45,8 +45,10 @@ Public Class MastersTests
     <InlineData("XtraCompany", "tblCompany", "COMPANYCODE", "COMPANYNAME")>
     <InlineData("XtraDeparment", "tblDepartment", "DEPARTMENTCODE", "DEPARTMENTNAME")>
     <InlineData("XtraDespansary", "tblDESPANSARY", "DESPANSARYCODE", "DESPANSARYNAME")>
+    <InlineData("XtraGrade", "tblGrade", "GradeCode", "GradeName")>
+    <InlineData("XtraBankMaster", "tblBank", "BANKCODE", "BANKNAME")>
     Sub MasterGridAddsEditsDeletesAndRefusesBadCodes(screen As String, table As String, code As String, name As String)
-        Common.ExecSql($"delete from {table}")
+        Common.ExecSql($"delete from {table}") : Common.GrdDel = "Y"
         Dim s = Open(CType(Activator.CreateInstance(GetType(Common).Assembly.GetType("dralaVia." & screen)), Control))
         Dim grid = Ctl(s, "GridControl1"), v = grid.MainView
         Assert.True(AddRow(v, code, "A1", name, "First") And AddRow(v, code, "A2", name, "Second"))
@@ -144,5 +146,66 @@ Public Class MastersTests
         Dim r = Common.FillTable("select * from tblTimeRegister where DateOFFICE = @p0", D).Rows(0)
         Assert.Equal((90, 150.0, "Y"), (CInt(r("OTDURATION")), CDbl(r("OTAMOUNT")), r("OTApprove").ToString))
         Assert.Single(Messages)
+    End Sub
+
+    <Fact> Sub PayrollEmployeeDialogSavesThePayMasterRow()
+        XtraEmployeePayroll.EmpId = "E1"
+        For Each basic In {"x", "20000"}
+            Dim f As New S : f.Show()
+            Dim v = Ctl(f, "GridControl1").MainView
+            v.SetRowCellValue(v.LocateByValue("Field", "VBASIC"), "Value", basic) : Ctl(f, "SimpleButtonSave").PerformClick()
+        Next
+        Assert.Equal({"Invalid value for VBASIC"}, Messages)
+        Assert.Equal(20000, CDbl(Value("select VBASIC from Pay_Master where PAYCODE = 'E1'")))
+    End Sub
+
+    <Fact> Sub QuickUpdatedValidityEndingTodayIsListedAsExpiring()
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, ValidityEndDate) values ('Y', 'E2', 'Bob', '2', '2099-12-31')")
+        XtraEmployee.EmpQuickList.Add("E1")
+        Dim q As New XtraEmployeeQuickEdit : q.Show()
+        CType(Ctl(q, "DateEditValidTo"), DateTimePicker).Value = Now : Ctl(q, "SimpleButtonSave").PerformClick()
+        XtraEmployee.EmpQuickList.Clear()
+        Dim f As New XtraEmployeeExperiedValidity : f.Show()
+        Dim v = Ctl(f, "GridControl2").MainView
+        Assert.Equal({"E1"}, Enumerable.Range(0, v.DataRowCount).Select(Function(h) v.GetRowCellValue(h, "PAYCODE").ToString.Trim))
+    End Sub
+
+    <Fact> Sub BulkDeleteRemovesTheChosenPaycodes()
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E2', 'Bob', '2'), ('Y', 'E3', 'Cy', '3')")
+        Common.USERTYPE = "A"
+        Dim b As New XtraBulkDelete : b.Show()
+        Ctl(b, "CheckEdit6").Checked = True : Ctl(b, "PopupContainerEdit1").EditValue = "E2,E3"
+        Ctl(b, "SimpleDelete").PerformClick()
+        Assert.Equal({"E1"}, Rows("select PAYCODE from TblEmployee"))
+        Assert.Equal("1", Value("select count(*) from tblEmployeeShiftMaster"))
+    End Sub
+
+    ' Each dialog shown, filled and saved; an empty BrId/CatId adds, a code edits.
+    Sub Dialog(f As Form, save As String, ParamArray nameText() As String)
+        f.Show() : Fill(f, nameText) : Click(f, save) : f.Dispose()
+    End Sub
+
+    <Fact> Sub LocationAndCategoryDialogsAddEditAndRefuseDuplicates()
+        Common.ExecSql("delete from tblbranch") : Common.ExecSql("delete from tblCatagory")
+        XtraBranch.BrId = "" : XtraCategory.CatId = ""
+        For Each c In {"A1", "A2", "A1", ""}
+            Dialog(New XtraBranchEdit, "SimpleButton1", "TextLocCode", c, "TextName", "N" & c)
+            If c <> "" Then Dialog(New XtraCategoryEdit, "SimpleButton1", "TextEdit1", c, "TextEdit2", "N" & c)
+        Next
+        XtraBranch.BrId = "A2" : Dialog(New XtraBranchEdit, "SimpleButton1", "TextName", "Two")
+        XtraCategory.CatId = "A2" : Dialog(New XtraCategoryEdit, "SimpleButton1", "TextEdit2", "Two")
+        Assert.Equal({"A1 NA1", "A2 Two"}, Rows("select BRANCHCODE, BRANCHNAME from tblbranch order by BRANCHCODE"))
+        Assert.Equal({"A1 NA1", "A2 Two"}, Rows("select CAT, CATAGORYNAME from tblCatagory order by CAT"))
+        Assert.Equal(3, Messages.Where(Function(m) m IsNot Nothing AndAlso (m.StartsWith("Dup") OrElse m.Contains("cannot be empty"))).Count)
+    End Sub
+
+    <Fact> Sub ShiftGridWorksOutTheDurationOfANightShift()
+        Dim s = Open(New XtraShift), v = Ctl(s, "GridControl1").MainView
+        v.AddNewRow()
+        For Each x In {("SHIFT", "NHT"), ("STARTTIME", "22:00"), ("ENDTIME", "06:00")} : v.SetRowCellValue(v.FocusedRowHandle, x.Item1, x.Item2) : Next
+        Assert.True(v.UpdateCurrentRow())
+        Assert.Equal("480", Value("select SHIFTDURATION from tblShiftMaster where SHIFT = 'NHT'"))
+        v.AddNewRow() : v.SetRowCellValue(v.FocusedRowHandle, "SHIFT", "GEN")
+        Assert.False(v.UpdateCurrentRow())
     End Sub
 End Class

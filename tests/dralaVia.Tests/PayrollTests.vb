@@ -9,7 +9,7 @@ Public Class PayrollTests
              "insert into Pay_Master (PAYCODE, VBASIC, VHRA_F, PF_ALLOWED, pfUlimit, VPaymentby) values ('E1', 30000, 'H', 'Y', 'N', 'B')",
              "insert into Pay_Master (PAYCODE, VBASIC, VI_1, VDT_1, PF_ALLOWED) values ('E2', 15000, 1000, 'D', 'N')",
              "insert into PAY_FORMULA (CODE, FORM) values ('H', 'BASIC * 40 / 100 * TDAYS / MON_DAY '), ('D', 'IF [ TDAYS < MON_DAY , 100 , 0 ] ')",
-             "update PAY_SETUP set PF_ALLOWED = 'Y', PFE = 12, PFLIMIT = 15000, PFREL = 'YNNNNNNNNNNNNNN', PFRND = '0'",
+             "update PAY_SETUP set PF_ALLOWED = 'Y', PFE = 12, PFLIMIT = 15000, PFREL = '100000000000000', PFRND = '0'",
              "insert into tblTimeRegister (PAYCODE, DateOFFICE, PRESENTVALUE, ABSENTVALUE) values " & String.Join(", ",
                 From d In Enumerable.Range(0, 30), p In {"E1", "E2"} Select $"('{p}', '{June.AddDays(d):yyyy-MM-dd}', {If(p = "E1" OrElse d < 20, 1, 0)}, {If(p = "E2" AndAlso d >= 20, 1, 0)})"))
     End Sub
@@ -53,6 +53,21 @@ Public Class PayrollTests
         XtraPayrollProcess.ProcessMonth(June, "E1")
         Assert.Equal(1066.19, Result("E1", "VADVANCE"))
         Assert.Equal(39133.81, CDbl(XtraPayrollProcess.MonthResult(June).Rows(0)("NET")))
+    End Sub
+
+    ' XtraLoanAdvanceGrid: a loan's balance paid in cash at July settles it (no later months, nothing left).
+    <Fact> Sub LoanSettledInCashLeavesNoBalance()
+        Dim uc = Screen(New XtraLoanAdvance)
+        Ctl(uc, "ComboBoxEditPaycode").SelectedItem = "E1"
+        Fill(uc, "TextEditAmount", "12000", "TextEditInstNo", "12", "TextEditRate", "12")
+        Click(uc, "SimpleButtonSave")
+        XtraLoanAdvance.IDNO = "1" : XtraLoanAdvance.LAPaycode = "E1" : XtraLoanAdvance.loanType = "L"
+        Dim g As New XtraLoanAdvanceGrid
+        g.Show()
+        Ctl(g, "GridControl1").MainView.FocusedRowHandle = 1
+        Ctl(g, "CheckEditCash").Checked = True : Ctl(g, "TextEdit1").Text = "10098.16"
+        Click(g, "SimpleButtonSave")
+        Assert.Equal({"1066.19 10098.16 0.00"}, Rows("select INST_AMT, CASH_AMT, BALANCE_AMT from TBLADVANCEDATA where MON_YEAR > '2024-06-01'"))
     End Sub
 
     <Fact> Sub SalaryRegisterShowsTheMonthsRows()

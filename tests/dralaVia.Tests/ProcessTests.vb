@@ -60,12 +60,40 @@ Public Class ProcessTests
         Assert.Equal(8, Ctl(dp, "GridControl1").DataSource.Rows.Count)
     End Sub
 
+    ' The main window's data-process timer, for a user with the AutoProcess right: the employees of tblEmployeeShiftMaster, to today.
+    <Fact> Sub AutoProcessTimerProcessesTodaysPunches()
+        Seed("insert into tblEmployeeShiftMaster (PAYCODE, CARDNO, ISROUNDTHECLOCKWORK) values ('E1', 'E1', 'N')")
+        Punch("E1", Date.Today.ToString("yyyy-MM-dd 09:00"), Date.Today.ToString("yyyy-MM-dd 18:00"))
+        Dim ap = Common.AutoProcess, dd = Common.AutoDwnDur, f = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Common.AutoProcess = "Y" : Common.AutoDwnDur = "0"
+        Try
+            Using main As New XtraMasterTest
+                GetType(XtraMasterTest).GetMethod("TimerDataProcess_Tick", f).Invoke(main, {Nothing, EventArgs.Empty})
+                CType(GetType(XtraMasterTest).GetField("components", f).GetValue(main), IDisposable).Dispose()
+            End Using
+        Finally
+            Common.AutoProcess = ap : Common.AutoDwnDur = dd
+        End Try
+        Assert.Equal(510, CInt(Day("E1", Date.Today)("HOURSWORKED")))
+    End Sub
+
     <Fact> Sub DataProcessRefusesABadDateRange()
         Dim dp = Open(New XtraDataProcess)
         Dates(dp, #3/6/2025#, #3/3/2025#)
         Click(dp, "SimpleButtonProcess")
         Assert.Contains("From Date cannot be greater than To Date", Messages)
         Assert.Equal(0, CInt(Value("select count(*) from tblTimeRegister")))
+    End Sub
+
+    ' Leave Master's edit dialog: a new leave takes the next field, an edit keeps it.
+    <Fact> Sub LeaveMasterAddsAndEditsALeave()
+        For Each x In {("", "SL"), ("L03", "SX")}
+            XtraLeaveMaster.LEAVEFIELD = x.Item1
+            Using f As New XtraLeaveMasterEdit
+                f.Show() : Ctl(f, "TextEdit2").Text = x.Item2 : Click(f, "SimpleButton1")
+            End Using
+        Next
+        Assert.Equal({"L01 CL", "L02 EL", "L03 SX"}, Rows("select LEAVEFIELD, LEAVECODE from tblLeaveMaster order by LEAVEFIELD"))
     End Sub
 
     ' Credit in Leave Accrual's grid, apply in Leave Application: the day turns from absent to leave and the ledger counts it taken;

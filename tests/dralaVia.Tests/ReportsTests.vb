@@ -63,41 +63,66 @@ Public Class ReportsTests
         Assert.Equal({"E2 Ravi 04/03/2025 CL 1 CL"}, Cells(t, "PayCode", "Employee Name", "Date", "Leave Code", "Leave", "Status"))
     End Sub
 
+    ' Reports > Customised saves the ticked columns (a new layout is a TEXT file); Daily > Customised writes the days by it.
+    <Fact> Sub CustomisedLayoutWritesTheTextFile()
+        Dim edit = Open(New XtraCustomisedReportEdit)
+        Ctl(edit, "CheckStatus").Checked = True : Ctl(edit, "CheckEmpPay").Checked = True
+        Click(edit, "SimpleButton1")
+        Run(New XtraReportsDaily, #3/4/2025#, #3/4/2025#, 6)
+        Dim saved = Messages.Last.Replace("Report saved as ", "")
+        Assert.Equal({"STATUS,Paycode", "A,E1", "CL,E2"}, File.ReadAllLines(saved))
+    End Sub
+
     <Fact> Sub NoProcessedDaysGiveNoReport()
         Assert.Null(Run(New XtraReportsDaily, #3/10/2025#, #3/10/2025#, 0))
         Assert.Contains("No Data Available For this Report.", Messages)
     End Sub
 
-    ' The e-mail timer's run: the branch's daily reports written to Reports\ and mailed to the branch address at the SMTP
-    ' server of tblMailSetup (a loopback listener that records the mail).
+    ' The e-mail timer's run: each branch's daily report written to Reports\ and mailed to the branch address at the SMTP
+    ' server of tblMailSetup (a loopback listener that records the mail); a report named like a file still held open gets its own name.
     <Fact> Sub ReportEmailTimerMailsTheBranchReport()
         Common.ExecSql("insert into tblTimeRegister (PAYCODE, DateOFFICE, IN1, STATUS, PRESENTVALUE) values ('E1', @p0, @p1, 'P', 1), ('E2', @p0, @p1, 'P', 1)", Date.Today, Date.Today.AddHours(9))
         Dim port = FreePort(), smtp As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, port), mail As New Text.StringBuilder ' the timer takes the port as an Int16
         smtp.Start()
         Dim receiver = Threading.Tasks.Task.Run(Sub() Receive(smtp, mail))
-        Seed("insert into tblbranch (BRANCHCODE, BRANCHNAME, Email) values ('B1', 'North', 'north@example.com')")
+        Seed("insert into tblbranch (BRANCHCODE, BRANCHNAME, Email) values ('B1', 'North', 'north@example.com'), ('B2', 'South', 'south@example.com')")
         Common.ExecSql("insert into tblMailSetup (Server, sender, password, IsEnable, Port) values ('127.0.0.1', 'hr@example.com', 'x', 'N', @p0)", port.ToString)
-        Common.ExecSql("insert into ReportEmailSetting (BranchCode, ReportType, SentTime) values ('B1', 'Daily Present', @p0)", Now.ToString("HH:mm"))
+        Common.ExecSql("insert into ReportEmailSetting (BranchCode, ReportType, SentTime) values ('B1,B2', 'Daily Present', @p0)", Now.ToString("HH:mm"))
+        Dim failed As Exception = Nothing
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(o, e) failed = e.Exception
+        AddHandler Application.ThreadException, h
+        Dim reports = Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "Reports")).FullName
+        Dim held = Enumerable.Range(0, 10).Select(Function(k) File.Open(Path.Combine(reports, "DailyPresent" & Now.AddSeconds(k).ToString("yyyyMMddHHmmss") & ".xlsx"),
+            FileMode.Create, FileAccess.ReadWrite, FileShare.Read)).ToList ' as a sent attachment holds it
         Using main As New XtraMasterTest
             GetType(XtraMasterTest).GetMethod("TimerReportEmail_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {Nothing, EventArgs.Empty})
         End Using
+        RemoveHandler Application.ThreadException, h
+        For Each f In held : f.Dispose() : File.Delete(f.Name) : Next
+        Assert.Null(failed)
         smtp.Stop()
         receiver.Wait(5000)
-        Assert.Equal({"E1"}, Cells(Common.tbl, "PayCode"))
-        Assert.True(File.Exists(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "Reports", Common.reportName)))
+        Assert.Equal({"E2"}, Cells(Common.tbl, "PayCode"))
+        Assert.True(File.Exists(Path.Combine(reports, Common.reportName)))
         Assert.Contains("To: north@example.com", mail.ToString)
+        Assert.Contains("To: south@example.com", mail.ToString)
         Assert.Contains("Subject: Daily Present", mail.ToString)
     End Sub
 
-    ' Takes one SMTP session and keeps the message text.
+    ' Takes the SMTP sessions until the listener stops and keeps the message text.
     Shared Sub Receive(smtp As Net.Sockets.TcpListener, mail As Text.StringBuilder)
-        Using c = smtp.AcceptTcpClient(), r As New StreamReader(c.GetStream()), w As New StreamWriter(c.GetStream()) With {.AutoFlush = True, .NewLine = vbCrLf}
-            w.WriteLine("220 test")
-            Dim l = r.ReadLine(), data = False
-            Do Until l Is Nothing
-                If data AndAlso l <> "." Then mail.AppendLine(l) Else data = l = "DATA" : w.WriteLine(If(data, "354 go", If(l = "QUIT", "221 bye", "250 ok")))
-                l = r.ReadLine()
-            Loop
-        End Using
+        Do
+            Dim c As Net.Sockets.TcpClient
+            Try : c = smtp.AcceptTcpClient() : Catch : Exit Do : End Try
+            Using n = c.GetStream(), r As New StreamReader(n), w As New StreamWriter(n) With {.AutoFlush = True, .NewLine = vbCrLf}
+                w.WriteLine("220 test")
+                Dim l = r.ReadLine(), data = False
+                Do Until l Is Nothing
+                    If data AndAlso l <> "." Then mail.AppendLine(l) Else data = l = "DATA" : w.WriteLine(If(data, "354 go", If(l = "QUIT", "221 bye", "250 ok")))
+                    If l = "QUIT" Then Exit Do
+                    l = r.ReadLine()
+                Loop
+            End Using
+        Loop
     End Sub
 End Class

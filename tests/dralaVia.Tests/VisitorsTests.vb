@@ -6,7 +6,7 @@ Public Class VisitorsTests
     Sub New()
         Seed("insert into EmployeeGroup (GroupId, GroupName, SHIFT, SHIFTTYPE) values ('001', 'General', 'GEN', 'F')",
                 "insert into tblCompany (COMPANYCODE, COMPANYNAME) values ('001', 'Acme')", "insert into tblDepartment (DEPARTMENTCODE, DEPARTMENTNAME) values ('001', 'Stores')",
-                "insert into tblCatagory (CAT, CATAGORYNAME) values ('001', 'Staff')", "insert into tblDivision (DivisionCode, DivisionName) values ('001', 'Main')",
+                "insert into tblCatagory (CAT, CATAGORYNAME) values ('001', 'Staff')",
                 "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, COMPANYCODE, DEPARTMENTCODE, CAT, DATEOFJOIN) values ('Y', 'E1', 'Asha', '00000001', '001', '001', '001', '2024-01-01')")
         Common.auth_comp = "001" : Common.SetEmpGrpId() : Common.LoadGroupStruct() : Common.loadEmp()
     End Sub
@@ -27,6 +27,17 @@ Public Class VisitorsTests
         Assert.Equal({"01 B"}, Slab("01", "08:00", "09:30"))
         Assert.Equal({"01 B"}, Slab("02", "09:00", "10:00"))
         Assert.Equal("Time slab already defined", Messages.Last)
+        Dim uc = Open(New XtraCanteenTimeSlab)
+        Ctl(uc, "ToggleSwitch1").IsOn = True : Click(uc, "SimpleButton2")
+        Assert.Equal("Y", Value("select Allowed from tblMealSettings"))
+    End Sub
+
+    <Fact> Sub MealMenuOfTheDayIsSaved()
+        Dim uc = Open(New XtraCanteenMealMenu)
+        Click(uc, "SimpleButton1")
+        Assert.Equal("Please Add menu Items", Messages.Last)
+        Ctl(uc, "TextEdit1").Text = "Idli" : Click(uc, "SimpleButton2") : Click(uc, "SimpleButton1")
+        Assert.Equal({"Idli B"}, Rows("select tblmenu_item, tblmenu_mealtype from tblmenu"))
     End Sub
 
     <Fact> Sub CanteenReportCountsMealsOfTheMonth()
@@ -40,6 +51,7 @@ Public Class VisitorsTests
         Click(uc, "SimpleButton1")
         Dim srp = reports.GetFiles("*.SRP").OrderBy(Function(f) f.LastWriteTime).Last()
         Assert.Contains(File.ReadAllLines(srp.FullName), Function(l) l.StartsWith("001  E1"))
+        Assert.Contains(File.ReadAllLines(srp.FullName), Function(l) l.Trim = "Acme")
         Ctl(uc, "DateEdit2").DateTime = Now.AddMonths(2)
         Click(uc, "SimpleButton1")
         Assert.Equal("Date difference cannot be more than one month", Messages.Last)
@@ -52,6 +64,12 @@ Public Class VisitorsTests
         Click(uc, "SimpleButtonSave")
         Return uc
     End Function
+
+    <Fact> Sub CameraTakesTheVisitorsPicture()
+        Dim f As New TakePictureDialog : f.Show()
+        Ctl(f, "TextEditCamera").Text = "rtsp://127.0.0.1/cam" : Click(f, "SimpleButtonStart") : Click(f, "SimpleButtonTake") : Click(f, "SimpleButtonOK")
+        Assert.NotNull(f.Image)
+    End Sub
 
     <Fact> Sub VisitorComesInWithAPassAndGoesOut()
         Visitor("")

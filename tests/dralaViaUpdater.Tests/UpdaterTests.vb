@@ -1,7 +1,7 @@
-' Started as dralaVia.exe by the updater: leaves a mark beside itself and ends.
+' Started as dralaVia.exe by the updater: leaves a mark beside itself and ends; like dralaVia it needs an assembly from its own folder.
 Module StandIn
     Sub Main()
-        File.WriteAllText(Reflection.Assembly.GetEntryAssembly().Location & ".started", "")
+        File.WriteAllText(Reflection.Assembly.GetEntryAssembly().Location & ".started", GetType(XtraUpdate).Name)
     End Sub
 End Module
 
