@@ -109,7 +109,6 @@ Partial Public Class Common
         If Len(Trim(CommonReport.g_CompanyNames)) = 0 Then CommonReport.GetCompanies()
         tbl = rows
         frodatetodatetoReportGrid = title
-        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
         Return True
     End Function

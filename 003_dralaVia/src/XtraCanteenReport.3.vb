@@ -443,7 +443,6 @@ LoopCat:
         ' The cursor is restored before the modal dialog, so it does not stay busy while the grid
         ' is open.
         Me.Cursor = Cursors.Default
-        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
 
     End Sub

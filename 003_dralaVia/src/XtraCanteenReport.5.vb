@@ -173,7 +173,6 @@ Partial Public Class XtraCanteenReport
         Next intRecCount
         Me.Cursor = Cursors.Default
 
-        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
     End Sub
     ''' <summary>
@@ -507,7 +506,6 @@ Partial Public Class XtraCanteenReport
         Next intRecCount
         Me.Cursor = Cursors.Default
 
-        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
     End Sub
 End Class

@@ -176,7 +176,6 @@ Partial Public Class XtraCanteenReport
 
         Me.Cursor = Cursors.Default
 
-        runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         XtraReportGrid.ShowDialog()
 
     End Sub

@@ -41,6 +41,7 @@ Public Class XtraReportGrid
         ' Copied into the shared field because the shared header routines and the print header
         ' read the date-range text from there.
         fromdatetodatetext = Common.frodatetodatetoReportGrid
+        Common.runningDateTime = Now.ToString("dd/MM/yyyy HH:mm")
         ' Clears old columns so binding Common.tbl builds a fresh column set. The index-based
         ' width settings below rely on that order.
         GridView1.Columns.Clear()
