@@ -105,6 +105,8 @@ namespace DevExpress.XtraEditors
 
     public class PopupContainerControl : Panel, ISupportInitialize
     {
+        // Like the real control, the container only shows inside its editor's popup.
+        public PopupContainerControl() { Visible = false; }
         public void BeginInit() { }
         public void EndInit() { }
     }
@@ -152,12 +154,13 @@ namespace DevExpress.XtraEditors
             if (Properties.Mask.MaskType == Mask.MaskType.Numeric && !char.IsControl(e.KeyChar) && !char.IsDigit(e.KeyChar) && e.KeyChar != '.' && e.KeyChar != '-') e.Handled = true;
             base.OnKeyPress(e);
         }
-        // A date/time mask lets only a value of its format out of the editor ("0800" becomes "08:00"); anything else goes back to what was there.
+        // A date/time mask lets only a value of its format out of the editor ("0800" becomes "08:00"), a RegEx mask only text it matches; anything else goes back to what was there.
         string entered;
         protected override void OnEnter(EventArgs e) { entered = Text; base.OnEnter(e); }
         protected override void OnValidating(CancelEventArgs e)
         {
             var m = Properties.Mask.EditMask;
+            if (entered != null && Text != entered && Properties.Refuses(Text)) Text = entered;
             if (Properties.Mask.MaskType == Mask.MaskType.DateTime && m.Length > 0 && entered != null && Text != entered)
                 Text = DateTime.TryParseExact(Text.Trim(), new[] { m, m.Replace(":", "") }, System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, out var d) ? d.ToString(m) : entered;
             base.OnValidating(e);
@@ -306,7 +309,8 @@ namespace DevExpress.XtraEditors
     {
         object editValue; internal bool binding;
         public event EventHandler EditValueChanged;
-        protected LookUpEditBase() { DropDownStyle = ComboBoxStyle.DropDownList; }
+        // A BindingContext of its own: lookups sharing one table keep their own selections.
+        protected LookUpEditBase() { DropDownStyle = ComboBoxStyle.DropDownList; BindingContext = new BindingContext(); }
         internal void Bind(object source, string display, string value)
         {
             binding = true;
@@ -725,6 +729,7 @@ namespace DevExpress.XtraEditors.Repository
         public DefaultBoolean AllowNullInput { get; set; }
         public FormatInfo DisplayFormat { get; } = new FormatInfo();
         public FormatInfo EditFormat { get; } = new FormatInfo();
+        internal bool Refuses(string text) => Mask.MaskType == MaskType.RegEx && text.Length > 0 && !Regex.IsMatch(text, "^(?:" + Mask.EditMask + ")$");
     }
 
     public class RepositoryItemMemoEdit : RepositoryItemTextEdit { }
@@ -834,9 +839,7 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RepositoryItemPopupContainerEdit : RepositoryItemButtonEdit
     {
-        PopupContainerControl popup;
-        // Like the real control, the container only shows inside the popup.
-        public PopupContainerControl PopupControl { get => popup; set { popup = value; if (value != null) value.Visible = false; } }
+        public PopupContainerControl PopupControl { get; set; }
     }
 
     public class RepositoryItemCheckedComboBoxEdit : RepositoryItemButtonEdit

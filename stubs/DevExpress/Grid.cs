@@ -306,7 +306,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public abstract int FocusedRowHandle { get; set; }
         internal static string DefaultText(GridColumn c, object value) => c.DisplayFormat.FormatType != FormatType.None ? c.DisplayFormat.GetDisplayText(value)
                 : c.ColumnEdit is RepositoryItemTextEdit te && te.DisplayFormat.FormatType != FormatType.None ? te.DisplayFormat.GetDisplayText(value)
-                : c.ColumnEdit is RepositoryItemTextEdit me && me.Mask.UseMaskAsDisplayFormat && me.Mask.EditMask.Length > 0 && value is DateTime t ? t.ToString(me.Mask.EditMask)
+                : c.ColumnEdit is RepositoryItemTextEdit me && (me.Mask.UseMaskAsDisplayFormat || me is RepositoryItemTimeEdit) && me.Mask.EditMask.Length > 0 && value is DateTime t ? t.ToString(me.Mask.EditMask)
                 : value == null || value is DBNull ? "" : value is DateTime d && d.TimeOfDay == TimeSpan.Zero ? d.ToShortDateString() : Convert.ToString(value);
         internal string DisplayText(int rowHandle, GridColumn c, object value)
         {
@@ -706,7 +706,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 Control ed;
                 if (c.ColumnEdit is RepositoryItemCheckEdit ce) ed = new CheckBox { Checked = XtraEditors.Tip.Same(v, ce.ValueChecked) || v is bool b && b };
                 else if (c.ColumnEdit is RepositoryItemComboBox cb) { var x = new ComboBox { Dock = DockStyle.Fill }; x.Items.AddRange(cb.Items.ToArray()); x.Text = Convert.ToString(v); ed = x; }
-                else { var t = new TextBox { Dock = DockStyle.Fill, Text = v == null || v is DBNull ? "" : v is DateTime dt && c.ColumnEdit is RepositoryItemTimeEdit tm ? dt.ToString(tm.Mask.EditMask.Length > 0 ? tm.Mask.EditMask : "HH:mm") : Convert.ToString(v) }; if (c.ColumnEdit is RepositoryItemTextEdit te) { if (te.MaxLength > 0) t.MaxLength = te.MaxLength; t.CharacterCasing = te.CharacterCasing; } ed = t; }
+                else { var t = new TextBox { Dock = DockStyle.Fill, Text = v == null || v is DBNull ? "" : v is DateTime dt && c.ColumnEdit is RepositoryItemTimeEdit tm ? dt.ToString(tm.Mask.EditMask.Length > 0 ? tm.Mask.EditMask : "HH:mm") : Convert.ToString(v) }; if (c.ColumnEdit is RepositoryItemTextEdit te) { if (te.MaxLength > 0) t.MaxLength = te.MaxLength; t.CharacterCasing = te.CharacterCasing; var shown = t.Text; t.Validating += (s, e) => { if (te.Refuses(t.Text)) t.Text = shown; }; } ed = t; }
                 ed.Enabled = !c.OptionsColumn.ReadOnly;
                 table.Controls.Add(new Label { Text = c.OptionsEditForm.Caption ?? c.Caption, AutoSize = true, Anchor = AnchorStyles.Left });
                 table.Controls.Add(ed);

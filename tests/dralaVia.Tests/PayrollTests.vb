@@ -31,6 +31,14 @@ Public Class PayrollTests
         Assert.Equal({40200, 10566.67}, XtraPayrollProcess.MonthResult(June).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("NET"))))
     End Sub
 
+    ' XtraPayrollSetup: the formula boxes share PAY_FORMULA, yet each box's pick is saved to its own column.
+    <Fact> Sub PayrollSetupSavesEachFormulaBoxsOwnCode()
+        Dim uc = Open(New XtraPayrollSetup)
+        Ctl(uc, "GridLookUpEditFormulaE1").EditValue = "H" : Ctl(uc, "GridLookUpEditFormulaD1").EditValue = "D"
+        Click(uc, "SimpleButtonSave")
+        Assert.Equal({"H D"}, Rows("select VIT_1, VDT_1 from PAY_SETUP"))
+    End Sub
+
     <Fact> Sub MaintenanceWorksEditedDaysOut()
         XtraPayrollProcess.ProcessMonth(June, "")
         Dim uc = Screen(New XtraPayMaintenance)
