@@ -1367,7 +1367,7 @@ Partial Public Class XtraDevice
             ' The device list is reloaded only when every device succeeded, so the grid shows the
             ' new LastDownloaded and Status values.
             Common.loadDevice()
-            GridControl1.DataSource = Common.MachineNonAdmin
+            GridControl1.DataSource = If(UltraOnly, Common.MachineNonAdminUltra, Common.MachineNonAdmin)
             Application.DoEvents()
             XtraMessageBox.Show(ulf, "<size=10>Download data success</size>", "Success")
         End If

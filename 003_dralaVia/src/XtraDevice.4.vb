@@ -1563,7 +1563,7 @@ M10:
         ' Reloads and rebinds so the grid shows the stored status and counts instead of the values
         ' set during the loop.
         Common.loadDevice()
-        GridControl1.DataSource = Common.MachineNonAdmin
+        GridControl1.DataSource = If(UltraOnly, Common.MachineNonAdminUltra, Common.MachineNonAdmin)
         Application.DoEvents()
         Me.Cursor = Cursors.Default
     End Sub

@@ -238,7 +238,7 @@ Partial Public Class XtraRealTimePunches
                             End If
 
                             If Common.IsParallel = "Y" Then
-                                Dim p_thread As New Thread(AddressOf WorkingthreadBackground)
+                                Dim p_thread As New Thread(Sub() WorkingthreadBackground(userId, OfficePunch))
                                 p_thread.Start()
                                 p_thread.IsBackground = True
                             End If
@@ -276,7 +276,7 @@ Partial Public Class XtraRealTimePunches
                         Catch ex As Exception
                         End Try
 
-                        Dim d_showData As New invokeDelegate(AddressOf showData)
+                        Dim d_showData As New invokeDelegate(Sub() showData(userId, OfficePunch))
                         Invoke(d_showData)
                     Else
 

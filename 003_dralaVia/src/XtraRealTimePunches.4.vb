@@ -272,7 +272,7 @@ Partial Public Class XtraRealTimePunches
                         ' It runs as a background thread so it does not keep the process alive on
                         ' exit.
                         If Common.IsParallel = "Y" Then
-                            Dim ThreadProcessData As New Thread(AddressOf ProcessData)
+                            Dim ThreadProcessData As New Thread(Sub() ProcessData(enrollNumber, logTime))
                             ThreadProcessData.Start()
                             ThreadProcessData.IsBackground = True
                         End If
@@ -319,7 +319,7 @@ Partial Public Class XtraRealTimePunches
 
                     ' Invoke runs the grid update on the UI thread and waits until it finishes,
                     ' because this callback can arrive on a terminal thread.
-                    Dim mi As New invokeDelegate(AddressOf insertintogrid)
+                    Dim mi As New invokeDelegate(Sub() insertintogrid(enrollNumber, logTime))
                     Me.Invoke(mi)
                 Else
                     Dim dd As New invokeDelegate(AddressOf Empnotavailable)

@@ -270,7 +270,7 @@ Partial Public Class XtraRealTimePunches
                     End If
                 End If
                 If Common.IsParallel = "Y" Then
-                    Dim thdmxPunch As New System.Threading.Thread(AddressOf funcProcessMidnightPunchSandwich)
+                    Dim thdmxPunch As New System.Threading.Thread(Sub() funcProcessMidnightPunchSandwich(aEnrollNumber, adtLog))
                     thdmxPunch.Start()
                     thdmxPunch.IsBackground = True
                 End If

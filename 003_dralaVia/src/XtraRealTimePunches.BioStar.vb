@@ -239,7 +239,7 @@ Partial Public Class XtraRealTimePunches
                 End If
 
                 If IsParallel = "Y" Then
-                    Dim parallelThread As New Thread(AddressOf sendParallel)
+                    Dim parallelThread As New Thread(Sub() sendParallel(EnrollNumberFormat, PunchTimeText))
                     parallelThread.Start()
                     parallelThread.IsBackground = True
                 End If
@@ -281,7 +281,7 @@ Partial Public Class XtraRealTimePunches
 
             ' Invoke runs ProcessDB on the form's thread and waits for it. It runs even if the
             ' inserts or the SMS failed, because those errors are caught above.
-            invoker = New invokeDelegate(AddressOf ProcessDB)
+            invoker = New invokeDelegate(Sub() ProcessDB(EnrollNumberFormat, PunchTimeText))
             Me.Invoke(invoker)
 
         Else

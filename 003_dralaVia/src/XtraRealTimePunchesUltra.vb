@@ -50,6 +50,7 @@ Public Class XtraRealTimePunchesUltra
         PictureEdit1.Height = SidePanel1.Height
         Application.DoEvents()
         Cn = New Common
+        Common.loadEmp()
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         DevExpress.XtraEditors.XtraMessageBox.AllowHtmlText = True

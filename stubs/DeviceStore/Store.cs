@@ -41,6 +41,8 @@ namespace DeviceStandIn
         public Dictionary<int, string> TimeZones = new Dictionary<int, string>();
         /// <summary>Cards held to the reader, waiting to be reported to a listening program.</summary>
         public List<string> CardsShown = new List<string>();
+        /// <summary>What an LED board at this address shows (stubs/LedDll).</summary>
+        public string Board = "";
 
         public DevUser User(string id, bool create = false)
         {

@@ -187,9 +187,11 @@ Public Class DevicesTests
         Assert.Equal({"000000000001 08:30 6 E1", "000000000001 17:45 6 E1"}, Punches())
     End Sub
 
-    ' A terminal's push to the real-time HTTP listener is saved and shown.
+    ' A terminal's push to the real-time HTTP listener is saved and shown, though a punch saved before it bears the same or a
+    ' later DownloadedTime (kept to the second: two pushes in one second).
     <Fact> Sub PushedPunchShowsInTheGridAndTheDatabase()
         Device("4", "10.0.0.4", "AI Series", 0, "AI0042")
+        Seed($"insert into MachineRawPunch (CARDNO, OFFICEPUNCH, MC_NO, PAYCODE, DownloadedTime) values ('000000000001', '2025-03-03 09:14:00', '4', 'E1', '{Now.AddMinutes(1):yyyy-MM-dd HH:mm:ss}')")
         Dim port = FreePort()
         ' The other listeners take any free port (0).
         Common.ExecSql("update tblSetup set BioPort = 0, ZKPort = 0, Ultra800Port = 0, Bio1EcoPort = 0, TF01Port = 0, TWIR102Port = 0, Bio2Port = 0, AIPort = @p0", port)
@@ -208,6 +210,33 @@ Public Class DevicesTests
             Assert.Equal({"000000000001", "E1", "Asha", "09:15"}, {1, 2, 3, 6}.Select(Function(i) v.GetRowCellValue(h, v.Columns(i)).ToString))
             f.Close()
         End Using
-        Assert.Equal({"000000000001 09:15 4 E1"}, Punches())
+        Assert.Equal({"000000000001 09:14 4 E1", "000000000001 09:15 4 E1"}, Punches())
+    End Sub
+
+    ' The TrueFace monitor in a fresh session (Master > Employee not opened): a terminal's punch is saved and shown.
+    <Fact> Sub TrueFacePunchIsSavedAndShownInAFreshSession()
+        Common.EmpNonAdminGrp = New DataTable
+        Device("2", "10.0.0.12", "TrueFace", 37777, Store.With("10.0.0.12", Function(dev) dev.Serial))
+        Using f As New XtraRealTimePunchesUltra
+            f.Show()
+            Try
+                Store.AddLog("10.0.0.12", "1", #3/3/2025 9:15:00 AM#)
+                Dim v = View(f, "GridControl1"), until = Now.AddSeconds(10)
+                While Ctl(f, "lblTotal").Text = "Total : 0" AndAlso Now < until : Application.DoEvents() : End While
+                Assert.Equal({"000000000001 09:15 2 E1"}, Punches())
+                Assert.Equal("Asha", v.GetRowCellValue(v.GetRowHandle(v.DataRowCount), "Name"))
+            Finally
+                NetSDKCS.NETClient.StopLoadPic(GetType(XtraRealTimePunchesUltra).GetField("m_RealLoadID", R.NonPublic Or R.Instance).GetValue(f))
+            End Try
+        End Using
+    End Sub
+
+    ' Device > Device Management > Ultra/TrueFace: after All Logs the list still holds the Ultra family only.
+    <Fact> Sub UltraListStaysUltraAfterAllLogs()
+        Device("2", "10.0.0.2", "TrueFace", 37777) : Device("5", "10.0.0.5", "TF-01")
+        Dim d = CType(Ctl(Open(New XtraDeviceUltra), "Devices"), XtraDevice), v = View(d, "GridControl1")
+        v.SelectRow(0)
+        Press(d, "BarButtonOldLogs")
+        Assert.Equal({"2"}, Enumerable.Range(0, v.RowCount).Select(Function(h) v.GetRowCellValue(h, "ID_NO").ToString.Trim))
     End Sub
 End Class
