@@ -33,6 +33,7 @@ Partial Class XtraDataMaintenance
         Me.LabelTextEditOut2 = New DevExpress.XtraEditors.LabelControl()
         Me.TextEditOut2 = New DevExpress.XtraEditors.TextEdit()
         Me.SimpleButtonSave = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonUpload = New DevExpress.XtraEditors.SimpleButton()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.PanelControl1.SuspendLayout()
@@ -134,6 +135,14 @@ Partial Class XtraDataMaintenance
         Me.SimpleButtonSave.Name = "SimpleButtonSave"
         Me.SimpleButtonSave.TabIndex = 9
         '
+        'SimpleButtonUpload
+        '
+        Me.SimpleButtonUpload.Location = New System.Drawing.Point(1008, 26)
+        Me.SimpleButtonUpload.Size = New System.Drawing.Size(85, 26)
+        Me.SimpleButtonUpload.Text = "Upload"
+        Me.SimpleButtonUpload.Name = "SimpleButtonUpload"
+        Me.SimpleButtonUpload.TabIndex = 10
+        '
         'PanelControl1
         '
         Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
@@ -157,6 +166,7 @@ Partial Class XtraDataMaintenance
         Me.PanelControl1.Controls.Add(Me.LabelTextEditOut2)
         Me.PanelControl1.Controls.Add(Me.TextEditOut2)
         Me.PanelControl1.Controls.Add(Me.SimpleButtonSave)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonUpload)
         '
         'GridControl1
         '
@@ -203,6 +213,7 @@ Partial Class XtraDataMaintenance
     Friend WithEvents LabelTextEditOut2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TextEditOut2 As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButtonSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonUpload As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
     Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
 End Class

@@ -84,4 +84,9 @@ Public Class XtraDataMaintenance
         LoadGrid()
         GridView1.FocusedRowHandle = h
     End Sub
+
+    Private Sub SimpleButtonUpload_Click(sender As Object, e As EventArgs) Handles SimpleButtonUpload.Click
+        XtraRosterUpload.ShowDialog()
+        LoadGrid()
+    End Sub
 End Class

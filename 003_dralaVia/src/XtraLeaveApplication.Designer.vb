@@ -29,6 +29,7 @@ Partial Class XtraLeaveApplication
         Me.TextEditReason = New DevExpress.XtraEditors.TextEdit()
         Me.SimpleButtonApply = New DevExpress.XtraEditors.SimpleButton()
         Me.SimpleButtonDelete = New DevExpress.XtraEditors.SimpleButton()
+        Me.SimpleButtonUpload = New DevExpress.XtraEditors.SimpleButton()
         Me.LabelControlBalance = New DevExpress.XtraEditors.LabelControl()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
@@ -140,6 +141,14 @@ Partial Class XtraLeaveApplication
         Me.SimpleButtonDelete.TabIndex = 8
         Me.SimpleButtonDelete.Text = "Delete"
         '
+        'SimpleButtonUpload
+        '
+        Me.SimpleButtonUpload.Location = New System.Drawing.Point(775, 8)
+        Me.SimpleButtonUpload.Name = "SimpleButtonUpload"
+        Me.SimpleButtonUpload.Size = New System.Drawing.Size(80, 28)
+        Me.SimpleButtonUpload.TabIndex = 9
+        Me.SimpleButtonUpload.Text = "Upload"
+        '
         'LabelControlBalance
         '
         Me.LabelControlBalance.Location = New System.Drawing.Point(775, 50)
@@ -181,6 +190,7 @@ Partial Class XtraLeaveApplication
         Me.PanelControl1.Controls.Add(Me.TextEditReason)
         Me.PanelControl1.Controls.Add(Me.SimpleButtonApply)
         Me.PanelControl1.Controls.Add(Me.SimpleButtonDelete)
+        Me.PanelControl1.Controls.Add(Me.SimpleButtonUpload)
         Me.PanelControl1.Controls.Add(Me.LabelControlBalance)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
@@ -204,6 +214,7 @@ Partial Class XtraLeaveApplication
     Friend WithEvents TextEditReason As DevExpress.XtraEditors.TextEdit
     Friend WithEvents SimpleButtonApply As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents SimpleButtonDelete As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButtonUpload As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelControlBalance As DevExpress.XtraEditors.LabelControl
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
     Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl

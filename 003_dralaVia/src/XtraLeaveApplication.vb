@@ -55,49 +55,54 @@ Public Class XtraLeaveApplication
         Return True
     End Function
 
+    Private Sub SimpleButtonApply_Click(sender As Object, e As EventArgs) Handles SimpleButtonApply.Click
+        Me.Cursor = Cursors.WaitCursor
+        Dim err As String = ApplyLeave(Pay(), Convert.ToString(LookUpEditLeave.EditValue).Trim, DateEditFrom.DateTime.Date, DateEditTo.DateTime.Date, ComboBoxEditHalf.SelectedIndex, TextEditReason.Text.Trim)
+        Me.Cursor = Cursors.Default
+        If err <> "" AndAlso Refuse(err) Then Exit Sub
+        LoadGrid()
+        XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("msgsuccess", cul) & "</size>", "<size=9>dralaVia</size>")
+    End Sub
+
     ' The days of the range the leave counts on (week offs and holidays only when Leave Master includes them), their amount
     ' (a half day 0.5) within the sanction limits (SMIN/SMAX) and, for a leave of type L, within the ledger's balance.
-    Private Sub SimpleButtonApply_Click(sender As Object, e As EventArgs) Handles SimpleButtonApply.Click
-        Dim pay As String = Me.Pay(), lc As String = Convert.ToString(LookUpEditLeave.EditValue).Trim
-        Dim d0 As Date = DateEditFrom.DateTime.Date, d1 As Date = DateEditTo.DateTime.Date
-        If pay = "" AndAlso Refuse("Employee " & res_man.GetString("cannot_be_empty", cul)) Then Exit Sub
-        If lc = "" AndAlso Refuse("Leave Code " & res_man.GetString("cannot_be_empty", cul)) Then Exit Sub
-        If d0 > d1 AndAlso Refuse("From Date cannot be greater than To Date") Then Exit Sub
+    ' Returns why a leave is refused, or "" once applied (XtraLeaveUpload posts a sheet's rows through it too).
+    Friend Shared Function ApplyLeave(ByVal pay As String, ByVal lc As String, ByVal d0 As Date, ByVal d1 As Date, ByVal halfIndex As Integer, ByVal reason As String) As String
+        If pay = "" Then Return "Employee " & res_man.GetString("cannot_be_empty", cul)
+        If lc = "" Then Return "Leave Code " & res_man.GetString("cannot_be_empty", cul)
+        If d0 > d1 Then Return "From Date cannot be greater than To Date"
         Dim lm As DataRow = FillTable("select * from tblLeaveMaster where LEAVECODE = @p0", lc).Rows(0)
         Dim f As String = lm("LEAVEFIELD").ToString.Trim, lt As String = lm("LEAVETYPE").ToString.Trim
-        Dim amt As Double = If(ComboBoxEditHalf.SelectedIndex > 0, 0.5, 1), cn As New Common, days As New List(Of Date)
-        Me.Cursor = Cursors.WaitCursor
+        Dim amt As Double = If(halfIndex > 0, 0.5, 1), cn As New Common, days As New List(Of Date)
         cn.ProcessEmployee(pay, d0, d1)
-        Me.Cursor = Cursors.Default
         For Each r As DataRow In FillTable("select DateOFFICE, STATUS, LEAVECODE from tblTimeRegister where PAYCODE = @p0 and DateOFFICE >= @p1 and DateOFFICE <= @p2 order by DateOFFICE", pay, d0, d1).Rows
             Dim st As String = r("STATUS").ToString.Trim
-            If r("LEAVECODE").ToString.Trim <> "" AndAlso Refuse("Leave already applied on " & CDate(r("DateOFFICE")).ToString("dd/MM/yyyy")) Then Exit Sub
+            If r("LEAVECODE").ToString.Trim <> "" Then Return "Leave already applied on " & CDate(r("DateOFFICE")).ToString("dd/MM/yyyy")
             If (st = "WO" OrElse st = "POW") AndAlso lm("ISOFFINCLUDE").ToString.Trim <> "Y" Then Continue For
             If (st = "HLD" OrElse st = "POH") AndAlso lm("ISHOLIDAYINCLUDE").ToString.Trim <> "Y" Then Continue For
             days.Add(CDate(r("DateOFFICE")))
         Next
         Dim total As Double = days.Count * amt
-        If total = 0 AndAlso Refuse("No working day between From Date and To Date") Then Exit Sub
-        If Val(lm("SMAX").ToString) > 0 AndAlso total > Val(lm("SMAX").ToString) AndAlso Refuse("Leave cannot be more than " & Val(lm("SMAX").ToString) & " days") Then Exit Sub
-        If total < Val(lm("SMIN").ToString) AndAlso Refuse("Leave cannot be less than " & Val(lm("SMIN").ToString) & " days") Then Exit Sub
+        If total = 0 Then Return "No working day between From Date and To Date"
+        If Val(lm("SMAX").ToString) > 0 AndAlso total > Val(lm("SMAX").ToString) Then Return "Leave cannot be more than " & Val(lm("SMAX").ToString) & " days"
+        If total < Val(lm("SMIN").ToString) Then Return "Leave cannot be less than " & Val(lm("SMIN").ToString) & " days"
         Dim ledger As DataRow = If(lt = "L" AndAlso LeaveField(f), LeaveLedger(pay, d0.Year), Nothing)
-        If ledger IsNot Nothing AndAlso total > LeaveBalance(ledger, f) AndAlso Refuse("Insufficient leave balance: " & LeaveBalance(ledger, f)) Then Exit Sub
+        If ledger IsNot Nothing AndAlso total > LeaveBalance(ledger, f) Then Return "Insufficient leave balance: " & LeaveBalance(ledger, f)
 
         Dim voucher As Double = 0
         For Each r As DataRow In FillTable("select VOUCHER_NO from LeaveApplication").Rows : voucher = Math.Max(voucher, Val(r(0).ToString)) : Next
-        Dim v As String = (voucher + 1).ToString, half As String = If(ComboBoxEditHalf.SelectedIndex = 1, "First", If(ComboBoxEditHalf.SelectedIndex = 2, "Second", ""))
+        Dim v As String = (voucher + 1).ToString, half As String = If(halfIndex = 1, "First", If(halfIndex = 2, "Second", ""))
         ExecSql("insert into LeaveApplication (VOUCHER_NO, PayCode, LeaveCode, ForDate, Days, AppliedFor, HalfType, Reason, ApprovedDate, LastModifiedBy, LastModifiedDate) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p8)",
-            v, pay, lc, d0, total.ToString, If(amt < 1, "Half Day", "Full Day"), half, TextEditReason.Text.Trim, Now, USER_R)
+            v, pay, lc, d0, total.ToString, If(amt < 1, "Half Day", "Full Day"), half, reason, Now, USER_R)
         For Each d As Date In days
             ExecSql("update tblTimeRegister set LEAVECODE = @p0, LEAVETYPE = @p1, LEAVEAMOUNT = @p2, FIRSTHALFLEAVECODE = @p3, SECONDHALFLEAVECODE = @p4, VOUCHER_NO = @p5, LEAVEAPRDate = @p6, REASON = @p7 where PAYCODE = @p8 and DateOFFICE = @p9",
-                lc, lt, amt, If(half = "First", lc, Nothing), If(half = "Second", lc, Nothing), v, Now, TextEditReason.Text.Trim, pay, d)
+                lc, lt, amt, If(half = "First", lc, Nothing), If(half = "Second", lc, Nothing), v, Now, reason, pay, d)
         Next
         If ledger IsNot Nothing Then ExecSql("update tblLeaveLedger set " & f & " = @p0 where PAYCODE = @p1 and LYEAR = @p2", Val(ledger(f).ToString) + total, pay, d0.Year)
         cn.ProcessEmployee(pay, d0, d1)
         LogPost("Leave Application; Paycode:" & pay & " Leave:" & lc & " " & d0.ToString("yyyy-MM-dd") & " to " & d1.ToString("yyyy-MM-dd"))
-        LoadGrid()
-        XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("msgsuccess", cul) & "</size>", "<size=9>dralaVia</size>")
-    End Sub
+        Return ""
+    End Function
 
     ' Deletes the focused application: its days lose the leave, the ledger gets the days back, and the days are processed again.
     Private Sub SimpleButtonDelete_Click(sender As Object, e As EventArgs) Handles SimpleButtonDelete.Click
@@ -120,5 +125,10 @@ Public Class XtraLeaveApplication
         LogPost("Leave Application Delete; Paycode:" & pay & " Voucher:" & v)
         LoadGrid()
         XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("deletesuccess", cul) & "</size>", "<size=9>dralaVia</size>")
+    End Sub
+
+    Private Sub SimpleButtonUpload_Click(sender As Object, e As EventArgs) Handles SimpleButtonUpload.Click
+        XtraLeaveUpload.ShowDialog()
+        LoadGrid()
     End Sub
 End Class

@@ -254,109 +254,18 @@ Public Class XtraLeaveUpload
                     Exit Sub
                 End If
 
-                Dim datejoining As DateTime
-
-                Dim ENd1, start1 As DateTime
-
-                datejoining = (ENd1.ToString("yyyy-MM-dd") + " 00:00:00")
-
-                XtraMasterTest.LabelControlStatus.Text = "Uploading Roster " & Paycode & " " & datejoining.ToString("dd/MM/yyyy")
+                XtraMasterTest.LabelControlStatus.Text = "Uploading Leave " & Paycode & " " & StartDate.ToString("dd/MM/yyyy")
                 Application.DoEvents()
-                Dim Dtshift As DataSet
-                sSql = "select shift, StartTime,EndTime  from tblshiftmaster where Shift =@Shift "
-                Dtshift = New DataSet
-                If Common.servername = "Access" Then
-                    dr = New OleDbDataAdapter(sSql, Common.con1)
-                    dr.SelectCommand.Parameters.AddWithValue("@Shift", If(ShiftName, ""))
-                    dr.Fill(Dtshift)
-                Else
-                    s = New SqlClient.SqlDataAdapter(sSql, Common.con)
-                    s.SelectCommand.Parameters.AddWithValue("@Shift", If(ShiftName, ""))
-                    s.Fill(Dtshift)
-                End If
-
-                Try
-
-                    If ShiftName = "OFF" Then
-                        ' OFF marks the day as a weekly off with every other day value set to
-                        ' zero; any other shift takes its times from tblshiftmaster and sets
-                        ' status 'A' so the reprocessing step recomputes the day.
-                        sSql = "update tbltimeregister set ManualRoster='Y', Status='WO', Wo_Value=1, leavevalue=0, PresentValue=0, AbsentValue=0, Holiday_Value=0, WBR_Flag='1', shift='OFF', shiftattended='OFF',FLAG='1' " & _
-                            "where dateoffice=@DateOffice AND  paycode=@Paycode"
-                    Else
-                        SHIFT_STARTTIME = Convert.ToDateTime(Dtshift.Tables(0).Rows(0)("StartTime")).ToString("yyyy-MM-dd HH:mm:ss") & " "
-                        SHIFT_ENDTIME = Convert.ToDateTime(Dtshift.Tables(0).Rows(0)("EndTime")).ToString("yyyy-MM-dd HH:mm:ss") & " "
-                        sSql = "update tbltimeregister set  ManualRoster='Y', shiftstarttime=@ShiftStartTime,shiftendtime=@ShiftEndTime,  shift=@Shift,shiftattended=@ShiftAttended,FLAG='1',status='A' " & _
-                            " where dateoffice=@DateOffice AND  paycode=@Paycode"
-                    End If
-
-                    If Common.servername = "Access" Then
-                        ' Any open connection is closed first so that Open does not fail on a
-                        ' connection that is already open.
-                        If Common.con1.State = ConnectionState.Open Then
-                            Common.con1.Close()
-                        End If
-                        Common.con1.Open()
-                        cmd1 = New OleDbCommand(sSql, Common.con1)
-                        ' OleDb binds parameters by position, not name, so they must be added in
-                        ' the same order as the placeholders in the SQL: shift start, shift end,
-                        ' shift, shift attended, date, paycode.
-                        If ShiftName <> "OFF" Then
-                            cmd1.Parameters.AddWithValue("@ShiftStartTime", SHIFT_STARTTIME)
-                            cmd1.Parameters.AddWithValue("@ShiftEndTime", SHIFT_ENDTIME)
-                            cmd1.Parameters.AddWithValue("@Shift", ShiftName)
-                            cmd1.Parameters.AddWithValue("@ShiftAttended", ShiftName)
-                        End If
-                        cmd1.Parameters.AddWithValue("@DateOffice", ENd1.ToString("yyyy-MM-dd"))
-                        cmd1.Parameters.AddWithValue("@Paycode", Paycode)
-                        cmd1.ExecuteNonQuery()
-                        Common.con1.Close()
-                    Else
-                        If Common.con.State = ConnectionState.Open Then
-                            Common.con.Close()
-                        End If
-                        Common.con.Open()
-                        cmd = New SqlCommand(sSql, Common.con)
-                        If ShiftName <> "OFF" Then
-                            cmd.Parameters.AddWithValue("@ShiftStartTime", SHIFT_STARTTIME)
-                            cmd.Parameters.AddWithValue("@ShiftEndTime", SHIFT_ENDTIME)
-                            cmd.Parameters.AddWithValue("@Shift", ShiftName)
-                            cmd.Parameters.AddWithValue("@ShiftAttended", ShiftName)
-                        End If
-                        cmd.Parameters.AddWithValue("@DateOffice", ENd1.ToString("yyyy-MM-dd"))
-                        cmd.Parameters.AddWithValue("@Paycode", Paycode)
-                        cmd.ExecuteNonQuery()
-                        Common.con.Close()
-                    End If
-                Catch ex As Exception
-
-                End Try
-
-                ' K is never changed, so the first ledger row for this paycode and year decides
-                ' both the round-the-clock choice and the group Id.
-                If DtLeaveLedger.Tables(0).Rows(K)("ISROUNDTHECLOCKWORK").ToString = "Y" Then
-
-
-                    ' The round-the-clock path starts processing one day earlier than the non-RTC
-                    ' path; both run through today.
-                    comclass.Process_AllRTC(ENd1.AddDays(-1), Now.Date, Paycode, Paycode, DtLeaveLedger.Tables(0).Rows(K)("Id"))
-
-                Else
-
-                    comclass.Process_AllnonRTC(ENd1, Now.Date, Paycode, Paycode, DtLeaveLedger.Tables(0).Rows(K)("Id"))
-                    ' EmpGrpArr is indexed by the ledger's group Id; multi-shift groups ("M") get
-                    ' a further pass after the normal one.
-                    If Common.EmpGrpArr(DtLeaveLedger.Tables(0).Rows(K)("Id")).SHIFTTYPE = "M" Then
-                        comclass.Process_AllnonRTCMulti(ENd1, Now.Date, Paycode, Paycode, DtLeaveLedger.Tables(0).Rows(K)("Id"))
-                    End If
-
-                End If
+                ' The row is posted as Leave Application posts a leave (its checks, the days, the ledger, processing); a
+                ' refusal stops the upload at this row with the paycode shown.
+                Dim Refusal As String = XtraLeaveApplication.ApplyLeave(Paycode, LeaveCode, StartDate, EndDate, 0, "")
+                If Refusal <> "" Then Throw New Exception(Refusal)
 
 1:
                 i = i + 1
             End While
             ' The upload is logged once, only after every row has gone through.
-            Common.LogPost("Roster Excel Upload")
+            Common.LogPost("Leave Excel Upload")
         Catch ex As Exception
             ' Any other error stops the upload at the current row; the paycode shown tells the
             ' user where it stopped, and earlier rows stay applied.

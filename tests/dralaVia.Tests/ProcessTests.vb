@@ -32,6 +32,19 @@ Public Class ProcessTests
         Ctl(screen, "DateEditTo").DateTime = d1
     End Sub
 
+    ' Rows from row 2 of a sample sheet beside the program, saved and uploaded with the given screen.
+    Function Upload(f As Form, sample As String, ParamArray data()() As Object) As String
+        Dim xl As New Microsoft.Office.Interop.Excel.Application, file = Path.Combine(Work, sample & "x")
+        xl.Workbooks.Open(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), sample))
+        For r = 0 To data.Length - 1
+            For c = 0 To data(r).Length - 1 : xl.Cells(r + 2, c + 1) = data(r)(c) : Next
+        Next
+        xl.ActiveWorkbook.SaveAs(file) : xl.Quit()
+        f.Show() : Ctl(f, "TextEdit1").Text = file
+        Click(f, "SimpleButton1")
+        Return Messages.Last
+    End Function
+
     <Fact> Sub RosterForTwoEmployeesOfDifferentShifts()
         Dim c As New Common
         c.DutyRoster("E1", "01/Mar/2025", Common.EmpGrpArr(1).g_Wo_Include)
@@ -43,6 +56,15 @@ Public Class ProcessTests
         r = Day("E2", #3/3/2025#)
         Assert.Equal(("NGT", #3/4/2025 6:00:00 AM#), (r("SHIFT").ToString.Trim, CDate(r("SHIFTENDTIME"))))
         Assert.Equal(("OFF", "WO"), (Day("E2", #3/1/2025#)("SHIFT").ToString.Trim, Day("E2", #3/1/2025#)("STATUS").ToString.Trim))
+    End Sub
+
+    ' A roster sheet: the day takes the new shift and is processed with it; a row with a bad date stops the upload.
+    <Fact> Sub RosterUploadChangesTheDaysShift()
+        Seed("insert into tblEmployeeShiftMaster (PAYCODE, CARDNO, ISROUNDTHECLOCKWORK) values ('E1', 'E1', 'N')")
+        Call New Common().DutyRoster("E1", "01/Mar/2025", Common.EmpGrpArr(1).g_Wo_Include)
+        Assert.StartsWith(" Paycode: E1" & vbNewLine, Upload(New XtraRosterUpload, "RosterUpload.xls", {"E1", #3/3/2025#, "NGT"}, {"E1", "3rd March", "GEN"}))
+        Dim r = Day("E1", #3/3/2025#)
+        Assert.Equal(("NGT", "Y", #3/3/2025 10:00:00 PM#), (r("SHIFT").ToString.Trim, r("ManualRoster").ToString, CDate(r("SHIFTSTARTTIME"))))
     End Sub
 
     <Fact> Sub DataProcessFillsPresentLateHalfDayAndAbsentDays()
@@ -116,6 +138,14 @@ Public Class ProcessTests
         Assert.Contains("Insufficient leave balance: 1", Messages)
         Click(la, "SimpleButtonDelete")
         Assert.Equal(("A", 0.0), (Day("E1", #3/6/2025#)("STATUS").ToString.Trim, Ledger("L01")))
+    End Sub
+
+    ' A leave sheet: the row is applied as Leave Application applies it (the day, the ledger); an unknown leave code stops the upload.
+    <Fact> Sub LeaveUploadAppliesTheSheetsLeave()
+        Seed("insert into tblLeaveLedger (PAYCODE, LYEAR, L01_ADD, L01) values ('E1', 2025, 2, 0)")
+        Assert.Equal("Leave Code Not Found:  XX", Upload(New XtraLeaveUpload, "LeaveUpload.xls", {"E1", #3/6/2025#, #3/6/2025#, "CL", "Casual"}, {"E1", #3/7/2025#, #3/7/2025#, "XX", "?"}).Trim)
+        Dim r = Day("E1", #3/6/2025#)
+        Assert.Equal(("CL", 1.0, 1.0), (r("STATUS").ToString.Trim, CDbl(r("LEAVEVALUE")), Ledger("L01")))
     End Sub
 
     ' EL: one day for every two present days, month by month.
