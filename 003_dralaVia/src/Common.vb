@@ -123,6 +123,9 @@ Public Class CommonReport
                 MsgBox("No Data Available For this Report.", MsgBoxStyle.Critical, "dralaVia")
                 Exit Sub
             End If
+            ' The days of each employee together, in date order.
+            records.Tables(0).DefaultView.Sort = "PayCode, DateOffice"
+            records.Tables.Add(records.Tables(0).DefaultView.ToTable("Sorted")) : records.Tables.RemoveAt(0)
 
 
         Else
@@ -149,6 +152,8 @@ Public Class CommonReport
         For cntr = 0 To records.Tables(0).Rows.Count - 1
             ' Counter variable
             Dim intColCntr = 0
+            ' A further day of the employee goes on in the same block.
+            If records.Tables(0).Rows(cntr).Item("paycode").ToString.Trim = strPayCode Then GoTo SameEmployee
 
             If (fnewgroup = True) Or (LineNo > 58) Or (Left(strsortorder, 10) = "Department" And PrevDeptCode <> records.Tables(0).Rows(cntr).Item("DepartmentCode") And op = True) Then
                 If fnewgroup = False Then
@@ -194,9 +199,10 @@ Public Class CommonReport
             Dim dtOfficeDate As Date
             Dim TmpDate As Date
             TmpDate = startdate
+SameEmployee:
             dtOfficeDate = Convert.ToDateTime(records.Tables(0).Rows(cntr).Item("DATEOFFICE").ToString.Trim)
             Dim dayNo As Integer
-            For dayNo = 0 To enddate.Subtract(startdate).Days
+            Do While TmpDate < dtOfficeDate
                 o = o & Space(5) & Space(2)
                 s = s & Space(5) & Space(2)
                 x = x & Space(5) & Space(2)
@@ -210,7 +216,7 @@ Public Class CommonReport
                 cb = cb & Space(5) & Space(2)
 
                 TmpDate = DateAdd("d", 1, TmpDate)
-            Next dayNo
+            Loop
 
             Present_t = Present_t + records.Tables(0).Rows(cntr).Item("PRESENTVALUE").ToString.Trim
             Absent_t = Absent_t + records.Tables(0).Rows(cntr).Item("ABSENTVALUE").ToString.Trim
@@ -228,12 +234,24 @@ Public Class CommonReport
             Else
                 o = o & Convert.ToDateTime(records.Tables(0).Rows(cntr).Item("In1").ToString).ToString("HH:mm") & IIf(records.Tables(0).Rows(cntr).Item("IN1MANNUAL").ToString.Trim = "" Or records.Tables(0).Rows(cntr).Item("IN1MANNUAL").ToString.Trim = "N", " ", "*") & Space(1)
             End If
+            If records.Tables(0).Rows(cntr).Item("Out2").ToString.Trim = "" Then
+                y = y & Space(5) & IIf(records.Tables(0).Rows(cntr).Item("OUT2MANNUAL").ToString.Trim = "" Or records.Tables(0).Rows(cntr).Item("OUT2MANNUAL").ToString.Trim = "N", " ", "*") & Space(1)
+            Else
+                y = y & Convert.ToDateTime(records.Tables(0).Rows(cntr).Item("Out2").ToString).ToString("HH:mm") & IIf(records.Tables(0).Rows(cntr).Item("OUT2MANNUAL").ToString.Trim = "" Or records.Tables(0).Rows(cntr).Item("OUT2MANNUAL").ToString.Trim = "N", " ", "*") & Space(1)
+            End If
+            cb = cb & RepHm(records.Tables(0).Rows(cntr).Item("LATEARRIVAL")) & Space(2)
+            ao = ao & RepHm(records.Tables(0).Rows(cntr).Item("HOURSWORKED")) & Space(2)
+            ar = ar & RepHm(records.Tables(0).Rows(cntr).Item("OtDuration")) & Space(2)
+            bh = bh & Left(records.Tables(0).Rows(cntr).Item("Status").ToString.Trim & Space(6), 6) & Space(1)
+            by = by & Left(records.Tables(0).Rows(cntr).Item("SHIFTATTENDED").ToString.Trim & Space(6), 6) & Space(1)
             Dim Obdur As Double
             If records.Tables(0).Rows(cntr).Item("OUTWORKDURATION").ToString.Trim = "" Or records.Tables(0).Rows(cntr).Item("OUTWORKDURATION").ToString.Trim = "0" Then
                 as1 = as1 & Space(5) & Space(2)
             Else
-
+                as1 = as1 & RepHm(records.Tables(0).Rows(cntr).Item("OUTWORKDURATION")) & Space(2)
             End If
+            TmpDate = DateAdd("d", 1, TmpDate)
+            If cntr < records.Tables(0).Rows.Count - 1 AndAlso records.Tables(0).Rows(cntr + 1).Item("paycode").ToString.Trim = strPayCode Then Continue For
 
             objWriter.WriteLine(Space(2) & "" & "")
 
@@ -245,7 +263,7 @@ Public Class CommonReport
 
             objWriter.WriteLine(Space(2) & "" & "")
 
-            objWriter.WriteLine(Space(2) & "PayCode : " & strPayCode & " Card No. : " & m & " Name : " & f & "  Present " & Present_t & "  Absent " & Absent_t & "  Holiday ")
+            objWriter.WriteLine(Space(2) & "PayCode : " & strPayCode & " Card No. : " & m & " Name : " & f & "  Present " & Present_t & "  Absent " & Absent_t & "  Holiday " & holiday_t)
             objWriter.WriteLine(Space(2) & "" & "")
 
             objWriter.WriteLine(Space(2) & "In  Time   " & o)

@@ -116,15 +116,18 @@ Partial Public Class Common
 
     ' Credits the year's accrued leave up to upTo (Leave Master: "Is Accrual", "Monthly Leave Accrual", Present/Leave, Max Accrual
     ' Limit, Carried/Fixed): LEAVE days for every PRESENT days present (LEAVE a month when PRESENT is 0), counted over the year, or
-    ' month by month for monthly leaves; a carried leave adds last year's balance; at most LEAVELIMIT.
+    ' month by month for monthly leaves, from the month of joining in the year of joining; a carried leave adds last year's balance;
+    ' at most LEAVELIMIT.
     Friend Shared Sub AccrueLeave(ByVal pay As String, ByVal year As Integer, ByVal upTo As Date, ByVal monthly As Boolean)
         LeaveLedger(pay, year)
         Dim prev As DataTable = FillTable("select * from tblLeaveLedger where PAYCODE = @p0 and LYEAR = @p1", pay, year - 1)
+        Dim join As Object = FillTable("select DateOFJOIN from TblEmployee where PAYCODE = @p0", pay).Rows(0)(0)
         For Each lm As DataRow In FillTable("select * from tblLeaveMaster").Rows
             Dim f As String = Col(lm, "LEAVEFIELD"), per As Double = Val(Col(lm, "PRESENT")), days As Double = Val(Col(lm, "LEAVE"))
             If Not LeaveField(f) OrElse If(monthly, Col(lm, "isMonthly") <> "Y", Col(lm, "ISLEAVEACCRUAL") <> "Y" OrElse Col(lm, "isMonthly") = "Y") Then Continue For
             Dim total As Double = If(Col(lm, "FIXED") = "N" AndAlso prev.Rows.Count > 0, Math.Max(0, LeaveBalance(prev.Rows(0), f)), 0)
             Dim m As New Date(year, 1, 1), last As Date = If(upTo.Year > year, New Date(year, 12, 31), upTo.Date)
+            If IsDate(join) AndAlso CDate(join) > m Then m = New Date(CDate(join).Year, CDate(join).Month, 1)
             Do While m <= last
                 Dim e As Date = If(monthly, m.AddMonths(1), last.AddDays(1))
                 Dim pres As Double = Val(FillTable("select sum(PRESENTVALUE) from tblTimeRegister where PAYCODE = @p0 and DateOFFICE >= @p1 and DateOFFICE < @p2", pay, m, If(e > last, last.AddDays(1), e)).Rows(0)(0).ToString)

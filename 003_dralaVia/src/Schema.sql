@@ -198,6 +198,7 @@ CREATE TABLE [TBLADVANCE] (
   [INTREST_RATE] decimal(5,2),
   PRIMARY KEY ([PAYCODE], [IDNO])
 );
+-- No screen sets DivisionCode: it takes the one division (tblDivision below), on which the monthly text register (Common.vb) joins.
 CREATE TABLE [TblEmployee] (
   [ACTIVE] char(1),
   [PAYCODE] char(12) NOT NULL,
@@ -225,7 +226,7 @@ CREATE TABLE [TblEmployee] (
   [BLOODGROUP] char(3),
   [EMPPHOTO] char(100),
   [EMPSIGNATURE] char(100),
-  [DivisionCode] char(3),
+  [DivisionCode] char(3) DEFAULT '001',
   [GradeCode] char(3),
   [Leavingdate] datetime,
   [LeavingReason] char(35),
@@ -1459,6 +1460,8 @@ CREATE TABLE [tblDESPANSARY] (
 CREATE TABLE [ReportType] (
   [ReportType] varchar(100)
 );
+-- Email Setting lists these rows to choose from; TimerReportEmail (XtraMasterTest.5.vb) mails the reports of these names.
+INSERT INTO [ReportType] ([ReportType]) VALUES ('Daily Attendance'), ('Daily Late Arrival'), ('Daily Absenteeism'), ('Daily Present'), ('Daily Performance');
 
 -- login.vb reads the highest SETUPID row of tblSetup right after the log-in; without one row the program cannot start.
 INSERT INTO [tblSetup] ([SETUPID], [PERMISLATEARR], [PERMISEARLYDEP], [DUPLICATECHECKMIN], [ISOVERSTAY], [ISOTOUTMINUSSHIFTENDTIME], [ISOTWRKGHRSMINUSSHIFTHRS], [ISOTEARLYCOMEPLUSLATEDEP], [ISOTALL], [ISOTEARLYCOMING], [OTEARLYDUR], [OTLATECOMINGDUR], [OTRESTRICTENDDUR], [OTEARLYDEPARTUREDUR], [DEDUCTWOOT], [DEDUCTHOLIDAYOT], [ISPRESENTONWOPRESENT], [ISPRESENTONHLDPRESENT], [MAXWRKDURATION], [TIME1], [CHECKLATE], [CHECKEARLY], [TIME], [HALF], [SHORT], [ISAUTOABSENT], [AUTOSHIFT_LOW], [AUTOSHIFT_UP], [ISAUTOSHIFT], [ISHALFDAY], [ISSHORT], [TWO], [WOINCLUDE], [IsOutWork], [NightShiftFourPunch], [LinesPerPage], [SkipAfterDepartment], [meals_rate], [INOUT], [SMART], [ISHELP], [ATT_ACC], [OTROUND], [PREWO], [ISAWA], [ISPREWO], [LeaveFinancialYear], [Online], [AutoDownload], [MIS], [OwMinus], [LateVerification], [TIME_1], [SHORT1], [isNepali], [canteen], [visitor], [CreateEmpPunchDwnld], [StartRealTime], [AllowSeconds], [iDMS], [IsBioSecurity], [IsIOCL], [IsTWAccess], [IsWDMS], [IsZKAccess], [OnlineStartUp], [TWCloud])

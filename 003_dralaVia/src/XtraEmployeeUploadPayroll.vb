@@ -424,7 +424,7 @@ Public Class XtraEmployeeUploadPayroll
                         ' Each rate is followed by its flag, which is 'P' when the amount is above
                         ' zero and blank otherwise. Values must stay in the same order as the
                         ' column list above.
-                        strquery = strquery & DA & ",'" & IIf(DA > 0, "P", "") & "'," & MEDICAL & ",'" & IIf(MEDICAL > 0, "P", "") & "'," & CONVEYANCE & ",'" & IIf(CONVEYANCE > 0, "P", "") & "'," & HRA & ",'" & IIf(HRA > 0, "P", "") & "',0,'',"
+                        strquery = strquery & DA & ",'" & IIf(DA > 0, "P", "") & "'," & HRA & ",'" & IIf(HRA > 0, "P", "") & "'," & CONVEYANCE & ",'" & IIf(CONVEYANCE > 0, "P", "") & "'," & MEDICAL & ",'" & IIf(MEDICAL > 0, "P", "") & "',0,'',"
                         ' The ten values from here down to SalaryDeposit fill VI_1 to VI_10 in
                         ' order, each followed by a blank VIT flag. Adding, removing or reordering
                         ' a value shifts every later column.

@@ -161,6 +161,18 @@ Public Class ProcessTests
         Assert.Equal(1.0, Ledger("L02_ADD"))
     End Sub
 
+    ' SL: a day a month, for a November joiner from November only.
+    <Fact> Sub LeaveIncrementCreditsFromTheMonthOfJoining()
+        Seed("update TblEmployee set DateOFJOIN = '2025-11-01' where PAYCODE = 'E1'",
+             "insert into tblLeaveMaster (LEAVEFIELD, LEAVECODE, LEAVETYPE, isMonthly, PRESENT, LEAVE) values ('L03', 'SL', 'L', 'Y', 0, 1)")
+        Using inc As New XtraLeaveIncrement
+            inc.Show()
+            Ctl(inc, "DateEditMonth").DateTime = #12/1/2025#
+            Click(inc, "SimpleButtonIncrement")
+        End Using
+        Assert.Equal(2.0, Ledger("L03_ADD"))
+    End Sub
+
     <Fact> Sub ComplianceListsOvertimeOverTheLimit()
         Common.ExecSql("insert into OTSETUP (otperDay, otperWeek, otMonthly) values (2, 10, 40)")
         Common.ExecSql("insert into tblTimeRegister (PAYCODE, DateOFFICE, OTDURATION) values ('E1', @p0, 150), ('E2', @p0, 60)", Date.Today)

@@ -46,6 +46,20 @@ Public Class ReportsTests
         Assert.Equal(23, t.Rows.Count)
     End Sub
 
+    ' Monthly > Text File (CommonReport's register): a block per employee, each day's values under its column, totals of its days.
+    <Fact> Sub MonthlyTextRegisterHasABlockPerEmployee()
+        Seed("insert into tblCatagory (CAT, CATAGORYNAME) values ('C', 'Staff')", "insert into tblGrade (GradeCode, GradeName) values ('G', 'One')",
+             "update TblEmployee set CAT = 'C', GradeCode = 'G'",
+             "update tblTimeRegister set LEAVEVALUE = coalesce(LEAVEVALUE, 0), HOLIDAY_VALUE = 0, WO_VALUE = 0, OTAMOUNT = 0, HOURSWORKED = coalesce(HOURSWORKED, 0), OTDURATION = coalesce(OTDURATION, 0)")
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "Reports")) ' as the build makes it beside the program
+        Run(New XtraReportsMonthly, #3/3/2025#, #3/4/2025#, 0, Sub(s) Ctl(s, "CheckEditText").Checked = True)
+        Dim lines = File.ReadAllLines(Messages.Last.Replace("Report saved as ", "")).Select(Function(l) l.Trim).ToList
+        Assert.Equal({"PayCode : E1 Card No. : 101 Name : Asha  Present 1  Absent 1  Holiday 0", "PayCode : E2 Card No. : 102 Name : Ravi  Present 1  Absent 0  Holiday 0"},
+                     lines.Where(Function(l) l.StartsWith("PayCode")))
+        Assert.Equal({"In  Time   09:15", "Out Time   18:30", "Late       00:15  00:00", "Hrs. Wkd.  08:45  00:00", "Out Work", "Over Time  00:30  00:00", "Status     P      A", "Shift Att. GEN    GEN"},
+                     lines.Skip(lines.FindIndex(Function(l) l.StartsWith("PayCode : E1")) + 2).Take(8))
+    End Sub
+
     ' XtraReportGrid merges every short register's heading over the first ten columns; a week has eight.
     <Fact> Sub ShortRegisterOfAWeekShowsInTheGrid()
         Dim failed As Exception = Nothing

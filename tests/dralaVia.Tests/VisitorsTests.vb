@@ -119,6 +119,8 @@ Public Class VisitorsTests
     <Fact> Sub PayrollUploadSetsPayOfKnownEmployeesOnly()
         Dim pay = Function(code As String) {code, 20000, 1000, 1250, 1600, 5000}.Concat(Enumerable.Repeat(Of Object)(0, 20)).Concat({"Y", "N", "N", "N", "2024-04-01", "PF" & code, "", "Y"}).ToArray
         Assert.Equal(" Not Added In Employee Master. PayCode  : E9", Upload(New XtraEmployeeUploadPayroll, pay("E1"), pay("E9")))
-        Assert.Equal({"E1 20000.00 1000.00 5000.00 28850.00 PFE1"}, Rows("select Pay_Master.PAYCODE, VBASIC, VDA_RATE, VHRA_RATE, VGross, PFNO from Pay_Master, TblEmployee where TblEmployee.PAYCODE = Pay_Master.PAYCODE"))
+        Assert.Equal({"E1 20000.00 1000.00 1250.00 1600.00 5000.00 28850.00 PFE1"}, Rows("select Pay_Master.PAYCODE, VBASIC, VDA_RATE, VHRA_RATE, VCONV_RATE, VMED_RATE, VGross, PFNO from Pay_Master, TblEmployee where TblEmployee.PAYCODE = Pay_Master.PAYCODE"))
+        Dim sample = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PayrollUpload.xls")).Worksheets(1)
+        Assert.Equal({"Basic", "DA", "HRA", "Conveyance", "Medical"}, Enumerable.Range(2, 5).Select(Function(c) sample.Cells(1, c).Value))
     End Sub
 End Class
