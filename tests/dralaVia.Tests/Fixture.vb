@@ -137,6 +137,19 @@ Public MustInherit Class Fixture
         For i = 0 To nameText.Length - 1 Step 2 : Ctl(screen, nameText(i)).Text = nameText(i + 1) : Next
     End Sub
 
+    ' Writes the rows from row 2 of a new workbook, or of a sample sheet beside the program, and uploads it with the given screen.
+    Function Upload(f As Form, sample As String, ParamArray data()() As Object) As String
+        Dim xl As New Microsoft.Office.Interop.Excel.Application, file = Path.Combine(Work, Guid.NewGuid.ToString("N") & ".xlsx")
+        If sample = "" Then xl.Workbooks.Add() Else xl.Workbooks.Open(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), sample))
+        For row = 0 To data.Length - 1
+            For c = 0 To data(row).Length - 1 : xl.Cells(row + 2, c + 1) = data(row)(c) : Next
+        Next
+        xl.ActiveWorkbook.SaveAs(file) : xl.Quit()
+        f.Show() : Ctl(f, "TextEdit1").Text = file
+        Click(f, "SimpleButton1")
+        Return Messages.Last
+    End Function
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Answerer.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form).Append(Host).ToList() ' with their timers: XtraMasterTest's Dispose leaves its components

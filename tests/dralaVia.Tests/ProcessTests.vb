@@ -32,19 +32,6 @@ Public Class ProcessTests
         Ctl(screen, "DateEditTo").DateTime = d1
     End Sub
 
-    ' Rows from row 2 of a sample sheet beside the program, saved and uploaded with the given screen.
-    Function Upload(f As Form, sample As String, ParamArray data()() As Object) As String
-        Dim xl As New Microsoft.Office.Interop.Excel.Application, file = Path.Combine(Work, sample & "x")
-        xl.Workbooks.Open(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), sample))
-        For r = 0 To data.Length - 1
-            For c = 0 To data(r).Length - 1 : xl.Cells(r + 2, c + 1) = data(r)(c) : Next
-        Next
-        xl.ActiveWorkbook.SaveAs(file) : xl.Quit()
-        f.Show() : Ctl(f, "TextEdit1").Text = file
-        Click(f, "SimpleButton1")
-        Return Messages.Last
-    End Function
-
     <Fact> Sub RosterForTwoEmployeesOfDifferentShifts()
         Dim c As New Common
         c.DutyRoster("E1", "01/Mar/2025", Common.EmpGrpArr(1).g_Wo_Include)

@@ -89,20 +89,8 @@ Public Class VisitorsTests
         Assert.Equal("17:30", Value("select OUTTIME from tblVisitorTransaction"))
     End Sub
 
-    ' Writes the rows from row 2 of a new workbook and uploads it with the given screen.
-    Function Upload(f As Form, ParamArray data()() As Object) As String
-        Dim xl As New Microsoft.Office.Interop.Excel.Application, book = xl.Workbooks.Add(), file = Path.Combine(Work, Guid.NewGuid.ToString("N") & ".xlsx")
-        For r = 0 To data.Length - 1
-            For c = 0 To data(r).Length - 1 : xl.Cells(r + 2, c + 1) = data(r)(c) : Next
-        Next
-        book.SaveAs(file) : xl.Quit()
-        f.Show() : Ctl(f, "TextEdit1").Text = file
-        Click(f, "SimpleButton1")
-        Return Messages.Last
-    End Function
-
     Function Employees(ParamArray data()() As Object) As String()
-        Upload(New XtraEmployeeUpload, data)
+        Upload(New XtraEmployeeUpload, "", data)
         Return Rows("select PAYCODE, PRESENTCARDNO, EMPNAME, COMPANYCODE from TblEmployee order by PAYCODE")
     End Function
 
@@ -118,7 +106,7 @@ Public Class VisitorsTests
 
     <Fact> Sub PayrollUploadSetsPayOfKnownEmployeesOnly()
         Dim pay = Function(code As String) {code, 20000, 1000, 1250, 1600, 5000}.Concat(Enumerable.Repeat(Of Object)(0, 20)).Concat({"Y", "N", "N", "N", "2024-04-01", "PF" & code, "", "Y"}).ToArray
-        Assert.Equal(" Not Added In Employee Master. PayCode  : E9", Upload(New XtraEmployeeUploadPayroll, pay("E1"), pay("E9")))
+        Assert.Equal(" Not Added In Employee Master. PayCode  : E9", Upload(New XtraEmployeeUploadPayroll, "", pay("E1"), pay("E9")))
         Assert.Equal({"E1 20000.00 1000.00 1250.00 1600.00 5000.00 28850.00 PFE1"}, Rows("select Pay_Master.PAYCODE, VBASIC, VDA_RATE, VHRA_RATE, VCONV_RATE, VMED_RATE, VGross, PFNO from Pay_Master, TblEmployee where TblEmployee.PAYCODE = Pay_Master.PAYCODE"))
         Dim sample = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PayrollUpload.xls")).Worksheets(1)
         Assert.Equal({"Basic", "DA", "HRA", "Conveyance", "Medical"}, Enumerable.Range(2, 5).Select(Function(c) sample.Cells(1, c).Value))
