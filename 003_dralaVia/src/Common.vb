@@ -201,7 +201,6 @@ Public Class CommonReport
             TmpDate = startdate
 SameEmployee:
             dtOfficeDate = Convert.ToDateTime(records.Tables(0).Rows(cntr).Item("DATEOFFICE").ToString.Trim)
-            Dim dayNo As Integer
             Do While TmpDate < dtOfficeDate
                 o = o & Space(5) & Space(2)
                 s = s & Space(5) & Space(2)
