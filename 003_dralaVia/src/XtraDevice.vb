@@ -81,11 +81,8 @@ Partial Class XtraDevice
 
     Dim m_FindUserID As IntPtr
 
-    ''' <summary>
-    ''' Like AttlogList, this is Nothing until a list is assigned.
-    ''' </summary>
-    Dim userInfoList As List(Of NET_ACCESS_USER_INFO)
-    Dim QueryNum As Integer
+    Dim userInfoList As New List(Of NET_ACCESS_USER_INFO)()
+    Dim QueryNum As Integer = 10
 
     ''' <summary>
     ''' Nothing until assigned.

@@ -79,6 +79,7 @@ Public Class XtraEmployeeEdit
 
     Private Sub SimpleButtonSave_Click(sender As Object, e As EventArgs) Handles SimpleButtonSave.Click
         Dim pay As String = TextEditPaycode.Text.Trim, card As String = TextEditCard.Text.Trim
+        If IsNumeric(card) Then card = Convert.ToInt64(card).ToString("000000000000") : TextEditCard.Text = card
         For Each l As Control In {TextEditPaycode, TextEditCard, TextEditName, LookUpEditComp, LookUpEditLoc, LookUpEditDept, LookUpEditCat, LookUpEditGrade, LookUpEditGroup, DateEditJoin}
             If Convert.ToString(If(TypeOf l Is TextEdit, l.Text, CObj(l).EditValue)).Trim = "" Then
                 XtraMessageBox.Show(ulf, "<size=10>" & Controls("Label" & l.Name).Text.TrimEnd(" "c, "*"c, ":"c) & " " & res_man.GetString("cannot_be_empty", cul) & "</size>", "<size=9>Error</size>")

@@ -12,7 +12,11 @@ Partial Public Class XtraRealTimePunches
     Private Sub showData(ByVal card As String, ByVal punch As DateTime)
         Dim r As DataRow = SavedPunch(card, punch)
         If r Is Nothing Then Return
-        SetText(r("CARDNO").ToString.Trim, r("PAYCODE").ToString.Trim, r("EMPNAME").ToString.Trim, r("VerifyMode").ToString.Trim, Convert.ToDateTime(r("OFFICEPUNCH")), r("MC_NO").ToString.Trim, r("MC_NO").ToString.Trim, "", Convert.ToInt32(r("Id")))
+        ' The device's serial and LED board, as the listeners read them from tblMachine.
+        Dim m As DataTable = Common.FillTable("select MAC_ADDRESS, LEDIP from tblMachine where ID_NO = @p0", r("MC_NO").ToString.Trim)
+        Dim serial As String = r("MC_NO").ToString.Trim, led As String = ""
+        If m.Rows.Count > 0 Then serial = m.Rows(0)("MAC_ADDRESS").ToString.Trim : led = m.Rows(0)("LEDIP").ToString.Trim
+        SetText(r("CARDNO").ToString.Trim, r("PAYCODE").ToString.Trim, r("EMPNAME").ToString.Trim, r("VerifyMode").ToString.Trim, Convert.ToDateTime(r("OFFICEPUNCH")), serial, r("MC_NO").ToString.Trim, led, Convert.ToInt32(r("Id")))
     End Sub
 
     Private Sub insertintogrid(ByVal card As String, ByVal punch As DateTime)

@@ -231,6 +231,14 @@ Public Class DevicesTests
         End Using
     End Sub
 
+    ' Device Status: a TrueFace terminal's users are counted page by page into tblMachine.
+    <Fact> Sub DeviceStatusCountsTheUsersOfATrueFace()
+        Device("2", "10.0.0.2", "TrueFace", 37777)
+        For Each id In {"1", "2"} : Store.With("10.0.0.2", Sub(dev) dev.User(id, True)) : Next
+        Press(DeviceList(), "BarButtonItem6")
+        Assert.Equal("2", Value("select UserCount from tblMachine"))
+    End Sub
+
     ' Device > Device Management > Ultra/TrueFace: after All Logs the list still holds the Ultra family only.
     <Fact> Sub UltraListStaysUltraAfterAllLogs()
         Device("2", "10.0.0.2", "TrueFace", 37777) : Device("5", "10.0.0.5", "TF-01")

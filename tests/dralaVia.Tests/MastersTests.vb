@@ -108,6 +108,13 @@ Public Class MastersTests
         Assert.Equal({"D1", "D2", "D2"}, Common.FillTable("select DEPARTMENTCODE from TblEmployee order by PAYCODE").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString.Trim))
     End Sub
 
+    ' A numeric User Number is kept as the upload keeps it and the device paths look it up: padded to 12 digits.
+    <Fact> Sub NumericUserNumberIsStoredPadded()
+        XtraEmployee.EmpId = ""
+        Save(New XtraEmployeeEdit, ("TextEditPaycode", "E2"), ("TextEditCard", "3"), ("TextEditName", "Ravi"))
+        Assert.Equal(("000000000003", "000000000003"), (Value("select PRESENTCARDNO from TblEmployee where PAYCODE = 'E2'"), Value("select CARDNO from tblEmployeeShiftMaster where PAYCODE = 'E2'")))
+    End Sub
+
     <Fact> Sub ManualEntryAddsAndDeletesPunchesAndProcessesTheDay()
         Dim m = Open(New XtraManualEntry)
         Ctl(m, "LookUpEditEmp").EditValue = "E1" : Ctl(m, "DateEditFrom").DateTime = D : Ctl(m, "DateEditTo").DateTime = D
