@@ -543,7 +543,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         void Painting(object s, DataGridViewCellPaintingEventArgs e)
         {
-            if (e.RowIndex >= 0 && e.RowIndex < DataRowCount && e.ColumnIndex >= 0 && Dgv.Columns[e.ColumnIndex] == checkColumn) { e.PaintBackground(e.CellBounds, (e.State & DataGridViewElementStates.Selected) != 0); ControlPaint.DrawCheckBox(e.Graphics, e.CellBounds.X + (e.CellBounds.Width - 13) / 2, e.CellBounds.Y + (e.CellBounds.Height - 13) / 2, 13, 13, checkedRows.Contains(GetRow(e.RowIndex)) ? ButtonState.Checked : ButtonState.Normal); e.Handled = true; return; }
+            var box = e.ColumnIndex >= 0 ? Dgv.Columns[e.ColumnIndex] as DataGridViewCheckBoxColumn : null; // Mono's check-box cell leaves a value such as "Y" unticked, so the grid draws its check boxes
+            if (e.RowIndex >= 0 && e.RowIndex < DataRowCount && box != null && (box == checkColumn || box.TrueValue != null))
+            {
+                bool on = box == checkColumn ? checkedRows.Contains(GetRow(e.RowIndex)) : Equals(Convert.ToString(GetRowCellValue(e.RowIndex, ColumnOf(e.ColumnIndex))).Trim(), Convert.ToString(box.TrueValue));
+                e.Paint(e.CellBounds, DataGridViewPaintParts.Background | DataGridViewPaintParts.Border | DataGridViewPaintParts.SelectionBackground); ControlPaint.DrawCheckBox(e.Graphics, e.CellBounds.X + (e.CellBounds.Width - 13) / 2, e.CellBounds.Y + (e.CellBounds.Height - 13) / 2, 13, 13, on ? ButtonState.Checked : ButtonState.Normal); e.Handled = true; return;
+            }
             if (CustomDrawCell == null || e.RowIndex < 0 || e.ColumnIndex < 0) return;
             var c = ColumnOf(e.ColumnIndex); if (c == null) return;
             e.PaintBackground(e.CellBounds, (e.State & DataGridViewElementStates.Selected) != 0);
