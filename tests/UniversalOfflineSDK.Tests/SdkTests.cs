@@ -81,6 +81,11 @@ public class SdkTests : IDisposable
         Assert.Equal(1, Total(r.FindRecords(new FindRecordsParam { personId = "-1" })));
         Ok(r.NewDeleteRecords(new NewDeleteRecordsParam { personId = "7" }));
         Assert.Equal(0, Total(r.FindRecords(new FindRecordsParam())));
+        // Without a model, records of failed matches are found and deleted too.
+        new WebClient().DownloadString($"http://{ip}:8090/stub/identify?personId=9");
+        Assert.Equal(1, Total(r.NewFindRecords(new NewFindRecordsParam { personId = "-1", length = 10 })));
+        Ok(r.NewDeleteRecords(new NewDeleteRecordsParam { personId = "-1" }));
+        Assert.Equal(0, Total(r.FindRecords(new FindRecordsParam())));
     }
 
     [Fact]

@@ -96,7 +96,7 @@ namespace UniversalOfflineSDK
                 "&length=",
                 newFindRecordsParam.length,
                 "&model=",
-                newFindRecordsParam.model,
+                newFindRecordsParam.model == int.MinValue ? (object)string.Empty : newFindRecordsParam.model,
                 "&order=",
                 HttpUtility.UrlEncode(newFindRecordsParam.order),
                 "&index=",
@@ -151,7 +151,7 @@ namespace UniversalOfflineSDK
                 "&endTime=",
                 HttpUtility.UrlEncode(findRecordsParam.endTime),
                 "&model=",
-                findRecordsParam.model
+                findRecordsParam.model == int.MinValue ? (object)string.Empty : findRecordsParam.model
             });
         }
 
@@ -198,7 +198,7 @@ namespace UniversalOfflineSDK
                 "&endTime=",
                 HttpUtility.UrlEncode(newDeleteRecordsParam.endTime),
                 "&model=",
-                newDeleteRecordsParam.model
+                newDeleteRecordsParam.model == int.MinValue ? (object)string.Empty : newDeleteRecordsParam.model
             });
         }
 
@@ -506,7 +506,7 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// 比对成功模式： 为空获取所有数据 0 比对成功，1 比对失败
         /// </summary>
-        public int model;
+        public int model = int.MinValue;
 
         /// <summary>
         /// 排序： 为空获取全部 DESC 倒序，ASC 正序
@@ -543,7 +543,7 @@ namespace UniversalOfflineSDK
         /// <summary>
         ///  比对模式：为空表示删除所有数据，0 比对成功，1 比对失败
         /// </summary>
-        public int model;
+        public int model = int.MinValue;
     }
 
     /// <summary>
