@@ -311,10 +311,9 @@ namespace AlraTo.UMXClient
                 return null;
             }
 
-            using (MemoryStream ms = new MemoryStream(arr))
-            {
-                return Image.FromStream(ms);
-            }
+            // The stream must stay open for as long as the image is used.
+            MemoryStream ms = new MemoryStream(arr);
+            return Image.FromStream(ms);
         }
 
         /// <summary>
