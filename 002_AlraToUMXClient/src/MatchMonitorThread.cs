@@ -102,12 +102,10 @@ namespace AlraTo.UMXClient
                         // decoded twice: once for the array and once for the stream.
                         foundMatchDataEventArgs.LeftEye8bitBmpByteArray = System.Convert.FromBase64String(json_data.LeftEye);
                         // On this framework, GDI+ may need the source stream to stay open for an
-                        // Image's lifetime. Disposing the stream here can make later use of the
-                        // image fail.
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.LeftEye)))
-                        {
-                            foundMatchDataEventArgs.LeftEye = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        // Image's lifetime. Disposing the stream can make later use of the
+                        // image fail, so the stream is left open here.
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.LeftEye));
+                        foundMatchDataEventArgs.LeftEye = System.Drawing.Image.FromStream(memoryStream);
 
                         // Quality metrics are set only when the image is present. Otherwise they
                         // stay null even if the packet carries scores.
@@ -118,10 +116,8 @@ namespace AlraTo.UMXClient
                     if (json_data.RightEye != null && json_data.RightEye.Length > 0)
                     {
                         foundMatchDataEventArgs.RightEye8bitBmpByteArray = System.Convert.FromBase64String(json_data.RightEye);
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.RightEye)))
-                        {
-                            foundMatchDataEventArgs.RightEye = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.RightEye));
+                        foundMatchDataEventArgs.RightEye = System.Drawing.Image.FromStream(memoryStream);
 
                         foundMatchDataEventArgs.RightEyeImageQualityMetrics = new ImageQualityMetrics(json_data.RightEyeUsableIrisArea,
                                                     json_data.RightEyeQualityScore,
@@ -137,10 +133,8 @@ namespace AlraTo.UMXClient
                         // left null.
                         foundMatchDataEventArgs.IrisOffFace24bitBmpByteArray = null;
 
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.IrisOffFace)))
-                        {
-                            foundMatchDataEventArgs.IrisOffFace = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.IrisOffFace));
+                        foundMatchDataEventArgs.IrisOffFace = System.Drawing.Image.FromStream(memoryStream);
                     }
 
                     // Now do the same for the four faces off and on
@@ -148,10 +142,8 @@ namespace AlraTo.UMXClient
                     if (json_data.FarOffFace != null && json_data.FarOffFace.Length > 0)
                     {
                         foundMatchDataEventArgs.FarOffFace24bitBmpByteArray = System.Convert.FromBase64String(json_data.FarOffFace);
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.FarOffFace)))
-                        {
-                            foundMatchDataEventArgs.FarOffFace = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.FarOffFace));
+                        foundMatchDataEventArgs.FarOffFace = System.Drawing.Image.FromStream(memoryStream);
 
                         foundMatchDataEventArgs.FarOffFaceFeatureInfo = new FaceFeatureInfo(
                                                     json_data.FarOffFaceEyeWidth,
@@ -170,10 +162,8 @@ namespace AlraTo.UMXClient
                     if (json_data.FarOnFace != null && json_data.FarOnFace.Length > 0)
                     {
                         foundMatchDataEventArgs.FarOnFace8bitBmpByteArray = System.Convert.FromBase64String(json_data.FarOnFace);
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.FarOnFace)))
-                        {
-                            foundMatchDataEventArgs.FarOnFace = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.FarOnFace));
+                        foundMatchDataEventArgs.FarOnFace = System.Drawing.Image.FromStream(memoryStream);
                         foundMatchDataEventArgs.FarOnFaceFeatureInfo = new FaceFeatureInfo(
                                                     json_data.FarOnFaceEyeWidth,
                                                     json_data.FarOnFaceFeatureSize,
@@ -188,10 +178,8 @@ namespace AlraTo.UMXClient
                     if (json_data.NearOffFace != null && json_data.NearOffFace.Length > 0)
                     {
                         foundMatchDataEventArgs.NearOffFace24bitBmpByteArray = System.Convert.FromBase64String(json_data.NearOffFace);
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.NearOffFace)))
-                        {
-                            foundMatchDataEventArgs.NearOffFace = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.NearOffFace));
+                        foundMatchDataEventArgs.NearOffFace = System.Drawing.Image.FromStream(memoryStream);
                         foundMatchDataEventArgs.NearOffFaceFeatureInfo = new FaceFeatureInfo(
                                                     json_data.NearOffFaceEyeWidth,
                                                     json_data.NearOffFaceFeatureSize,
@@ -206,10 +194,8 @@ namespace AlraTo.UMXClient
                     if (json_data.NearOnFace != null && json_data.NearOnFace.Length > 0)
                     {
                         foundMatchDataEventArgs.NearOnFace8bitBmpByteArray = System.Convert.FromBase64String(json_data.NearOnFace);
-                        using (System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.NearOnFace)))
-                        {
-                            foundMatchDataEventArgs.NearOnFace = System.Drawing.Image.FromStream(memoryStream);
-                        }
+                        System.IO.MemoryStream memoryStream = new System.IO.MemoryStream(System.Convert.FromBase64String(json_data.NearOnFace));
+                        foundMatchDataEventArgs.NearOnFace = System.Drawing.Image.FromStream(memoryStream);
                         foundMatchDataEventArgs.NearOnFaceFeatureInfo = new FaceFeatureInfo(
                                                     json_data.NearOnFaceEyeWidth,
                                                     json_data.NearOnFaceFeatureSize,
