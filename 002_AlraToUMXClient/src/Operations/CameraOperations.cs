@@ -329,27 +329,20 @@ namespace AlraTo.UMXClient.Operations
                     // string throws NullReferenceException, which then goes to HandleException.
                     if (previewResponse.LeftEye.Length > 0)
                     {
-                        using (MemoryStream leftEyeStream = new MemoryStream(Convert.FromBase64String(previewResponse.LeftEye)))
-                        {
-                            // The image is built inside a using block that disposes its stream as
-                            // soon as FromStream returns. GDI+ can need the stream for later
-                            // access to the image.
-                            imageCapture.LeftEye = System.Drawing.Image.FromStream(leftEyeStream);
-                        }
+                        MemoryStream leftEyeStream = new MemoryStream(Convert.FromBase64String(previewResponse.LeftEye));
+                        // The stream is left open after FromStream returns, because GDI+ can
+                        // need the stream for later access to the image.
+                        imageCapture.LeftEye = System.Drawing.Image.FromStream(leftEyeStream);
                     }
                     if (previewResponse.RightEye.Length > 0)
                     {
-                        using (MemoryStream rightEyeStream = new MemoryStream(Convert.FromBase64String(previewResponse.RightEye)))
-                        {
-                            imageCapture.RightEye = System.Drawing.Image.FromStream(rightEyeStream);
-                        }
+                        MemoryStream rightEyeStream = new MemoryStream(Convert.FromBase64String(previewResponse.RightEye));
+                        imageCapture.RightEye = System.Drawing.Image.FromStream(rightEyeStream);
                     }
                     if (previewResponse.FaceImage.Length > 0)
                     {
-                        using (MemoryStream faceImageStream = new MemoryStream(Convert.FromBase64String(previewResponse.FaceImage)))
-                        {
-                            imageCapture.FaceImage = System.Drawing.Image.FromStream(faceImageStream);
-                        }
+                        MemoryStream faceImageStream = new MemoryStream(Convert.FromBase64String(previewResponse.FaceImage));
+                        imageCapture.FaceImage = System.Drawing.Image.FromStream(faceImageStream);
                     }
                     imageCapture.AvgDistance = previewResponse.AvgDistance;
                     imageCapture.LeftBoundary = previewResponse.LeftBoundary;
@@ -414,17 +407,13 @@ namespace AlraTo.UMXClient.Operations
                         // The FaceOff base64 is decoded twice: once to keep the raw bytes and once
                         // to feed the Image stream.
                         imageCapture.FaceOff24bitBmpByteArray = Convert.FromBase64String(selectedFacePreviewResponse.FaceOff);
-                        using (MemoryStream leftEyeStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOff)))
-                        {
-                            imageCapture.FaceOff = System.Drawing.Image.FromStream(leftEyeStream);
-                        }
+                        MemoryStream leftEyeStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOff));
+                        imageCapture.FaceOff = System.Drawing.Image.FromStream(leftEyeStream);
                     }
                     if (selectedFacePreviewResponse.FaceOn.Length > 0)
                     {
-                        using (MemoryStream rightEyeStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOn)))
-                        {
-                            imageCapture.FaceOn = System.Drawing.Image.FromStream(rightEyeStream);
-                        }
+                        MemoryStream rightEyeStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOn));
+                        imageCapture.FaceOn = System.Drawing.Image.FromStream(rightEyeStream);
                     }
                 }
 
