@@ -282,10 +282,9 @@ namespace AlraTo.UMXClient.Operations
                 // not fail the fetch.
                 try
                 {
-                    using (MemoryStream matchedImageStream = new MemoryStream(Convert.FromBase64String(logEntry.MatchedFaceImage)))
-                    {
-                        log.MatchedFaceImage = System.Drawing.Image.FromStream(matchedImageStream);
-                    }
+                    // The stream must stay open for the lifetime of the image.
+                    MemoryStream matchedImageStream = new MemoryStream(Convert.FromBase64String(logEntry.MatchedFaceImage));
+                    log.MatchedFaceImage = System.Drawing.Image.FromStream(matchedImageStream);
                 }
                 catch (Exception)
                 {
