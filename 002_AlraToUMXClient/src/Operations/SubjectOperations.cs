@@ -43,9 +43,9 @@ namespace AlraTo.UMXClient.Operations
                         {
                             users.Add(ConvertUserInfoData(data));
                         }
-                        hasMore = info.HasMore;
-                        // Page advances only after a page with items; the loop trusts HasMore to
-                        // turn false.
+                        hasMore = info.HasMore && info.Items.Length > 0;
+                        // Page advances only after a page with items; the loop stops when HasMore
+                        // is false or the page is empty.
                         page++;
                     }
                     else
