@@ -103,7 +103,7 @@ namespace AlraTo.UMXClient
 
                         // read file data into buffer and keep position
                         int bytesRead = bytesToUpload.Read(bytesToUpload_URLEncode, 0, readSize);
-                        if (bytesRead > 0)
+                        if (bytesRead > 0 || !inBufferRequired)
                         {
                             if (inBufferRequired == true)
                             {

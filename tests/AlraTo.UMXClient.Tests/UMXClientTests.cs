@@ -145,6 +145,11 @@ public class UMXClientTests : IDisposable
         _client.UploadFW(second, false);
         Assert.True(done.WaitOne(10000));
         Assert.Equal(File.ReadAllBytes(second), Convert.FromBase64String((string)_device.State["firmware"]));
+        // A file of exactly one chunk (3/4 of the 1 MiB buffer) ends with an empty last piece.
+        File.WriteAllBytes(first, Enumerable.Repeat((byte)3, 786432).ToArray());
+        _client.UploadFW(first, false);
+        Assert.True(done.WaitOne(10000));
+        Assert.Equal(File.ReadAllBytes(first), Convert.FromBase64String((string)_device.State["firmware"]));
     }
 
     // G13: a face feature object holding no array failed with ArgumentNullException.
