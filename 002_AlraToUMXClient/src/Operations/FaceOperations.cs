@@ -47,7 +47,7 @@ namespace AlraTo.UMXClient.Operations
                         {
                             processedEntities.Add(ConvertFaceData(processedEntity));
                         }
-                        hasMore = processedEntitiesFromClient.HasMore;
+                        hasMore = processedEntitiesFromClient.HasMore && processedEntitiesFromClient.Items.Length > 0;
                         pageIndex++;
                     }
                     else

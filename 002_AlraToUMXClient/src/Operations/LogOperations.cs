@@ -61,7 +61,7 @@ namespace AlraTo.UMXClient.Operations
                         {
                             logs.Add(ConvertLogEntry(logEntry));
                         }
-                        hasMore = logEntries.HasMore;
+                        hasMore = logEntries.HasMore && logEntries.Items.Length > 0;
                         pageIndex++;
                     }
                     else
@@ -100,7 +100,7 @@ namespace AlraTo.UMXClient.Operations
                         {
                             logs.Add(ConvertLogEntry(logEntry));
                         }
-                        hasMore = logEntries.HasMore;
+                        hasMore = logEntries.HasMore && logEntries.Items.Length > 0;
                         pageIndex++;
                     }
                     else

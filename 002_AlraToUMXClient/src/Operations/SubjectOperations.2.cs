@@ -41,7 +41,7 @@ namespace AlraTo.UMXClient.Operations
 		}
 
 		/// <summary>
-		/// Pages are fetched from 1 upward until HasMore is false; a null response or null Items
+		/// Pages are fetched from 1 upward until HasMore is false; an empty page, a null response or null Items
 		/// ends the loop early and keeps the users already gathered.
 		/// </summary>
 		public List<User> GetUserList()
@@ -66,7 +66,7 @@ namespace AlraTo.UMXClient.Operations
 						{
 							users.Add(ConvertUserSimpleData(item));
 						}
-						hasMore = commonCollectionResponse.HasMore;
+						hasMore = commonCollectionResponse.HasMore && commonCollectionResponse.Items.Length > 0;
 						page++;
 					}
 					else
@@ -106,7 +106,7 @@ namespace AlraTo.UMXClient.Operations
 						{
 							subjects.Add(ConvertSubjectData(item));
 						}
-						hasMore = commonCollectionResponse.HasMore;
+						hasMore = commonCollectionResponse.HasMore && commonCollectionResponse.Items.Length > 0;
 						page++;
 					}
 					else

@@ -4,7 +4,7 @@ namespace AlraTo.UMXClient.Packets
 {
 	/// <summary>
 	/// Generic page envelope; HasMore drives the paging loops in SubjectOperations, which stop when
-	/// it is false or Items is null.
+	/// it is false or Items is null or empty.
 	/// </summary>
 	[DataContract]
 	internal class CommonCollectionResponse<TItem>
