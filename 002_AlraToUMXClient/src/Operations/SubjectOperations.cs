@@ -1,235 +1,347 @@
 using System;
 using System.Collections.Generic;
 using AlraTo.UMXClient.Entities;
-using AlraTo.UMXClient.Packets;
-using System.ServiceModel;
-using System.ServiceModel.Description;
-using System.ServiceModel.Channels;
-using System.ServiceModel.Web;
-
 
 namespace AlraTo.UMXClient.Operations
 {
-    /// <summary>
-    /// User record operations; converts between the public UserInfo entity and the UserInfoData
-    /// wire packet.
-    /// </summary>
-    class UserInfoOperations : OperationsBase
-    {
-        public UserInfoOperations(UMXLockingConnection emaLockingConnection)
-        {
-            this._emaLockingConnection = emaLockingConnection;
-        }
+	/// <summary>
+	/// Subject and user operations sent through one shared locked connection; each public call
+	/// checks the connection first.
+	/// </summary>
+	internal class SubjectOperations : OperationsBase
+	{
+		public SubjectOperations(UMXLockingConnection emaLockingConnection)
+		{
+			_emaLockingConnection = emaLockingConnection;
+		}
 
-        /// <summary>
-        /// Fetches pages starting at 1 until the terminal reports no more or returns an empty page.
-        /// </summary>
-        public List<UserInfo> GetAllUserInfo()
-        {
-            List<UserInfo> users = new List<UserInfo>();
-            CheckConnection();
-            try
-            {
-                int page = 1;
-                bool hasMore = true;
-                while (hasMore)
-                {
-                    CommonCollectionResponse<UserInfoData> info = this._emaLockingConnection.Client.GetAllUserInfo(this._emaLockingConnection.Lock, page);
-                    // A null response or null Items ends the loop, so a terminal that never sets
-                    // HasMore cannot spin forever with nulls.
-                    if (info != null && info.Items != null)
-                    {
-                        foreach (UserInfoData data in info.Items)
-                        {
-                            users.Add(ConvertUserInfoData(data));
-                        }
-                        hasMore = info.HasMore && info.Items.Length > 0;
-                        // Page advances only after a page with items; the loop stops when HasMore
-                        // is false or the page is empty.
-                        page++;
-                    }
-                    else
-                    {
-                        hasMore = false;
-                    }
-                }
+		#region Public Methods
 
-            }
-            catch (Exception e)
-            {
-                this._emaLockingConnection.HandleException(e);
-            }
+		public int GetRecordVersion()
+		{
+			CheckConnection();
 
-            // If a page fails after earlier ones succeeded, HandleException throws and the partial
-            // list is discarded.
-            return users;
-        }
+			try
+			{
 
-        /// <summary>
-        /// An unknown uuid becomes ArgumentException; connection faults go to HandleException.
-        /// </summary>
-        public UserInfo GetUserInfoByUUID(string uuid)
-        {
-            UserInfo userInfo = null;
-            CheckConnection();
-            try
-            {
-                UserInfoData data = this._emaLockingConnection.Client.GetUserInfoByUUID(this._emaLockingConnection.Lock, uuid);
-                userInfo = ConvertUserInfoData(data);
-            }
-            catch (System.ServiceModel.EndpointNotFoundException e)
-            {
-                if (e.InnerException.Message.Contains("404"))
-                {
-                    throw new ArgumentException("UserInfo uuid " + uuid + " does not exist");
-                }
-                else
-                {
-                    this._emaLockingConnection.HandleException(e);
-                }
-            }
-            catch (Exception e)
-            {
-                this._emaLockingConnection.HandleException(e);
-            }
-            return userInfo;
-        }
+				// Client calls pass the connection Lock so requests go through the shared
+				// connection.
+				AlraTo.UMXClient.Packets.SubjectRecordVersionData data = _emaLockingConnection.Client.GetSubjectRecordVersion(_emaLockingConnection.Lock);
 
-        /// <summary>
-        /// Lookup by card number, with the same 404 handling as by uuid.
-        /// </summary>
-        public UserInfo GetUserInfoByCard(string card)
-        {
-            UserInfo userInfo = null;
-            CheckConnection();
-            try
-            {
-                UserInfoData data = this._emaLockingConnection.Client.GetUserInfoByCard(this._emaLockingConnection.Lock, card);
-                userInfo = ConvertUserInfoData(data);
-            }
-            catch (System.ServiceModel.EndpointNotFoundException e)
-            {
-                if (e.InnerException.Message.Contains("404"))
-                {
-                    throw new ArgumentException("UserInfo card " + card + " does not exist");
-                }
-                else
-                {
-                    this._emaLockingConnection.HandleException(e);
-                }
-            }
-            catch (Exception e)
-            {
-                this._emaLockingConnection.HandleException(e);
-            }
-            return userInfo;
-        }
+				return data.RecordVersion;
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
 
-        /// <summary>
-        /// A duplicate uuid makes the terminal answer 409, seen here as a ProtocolException
-        /// message, and becomes ArgumentException.
-        /// </summary>
-        public void AddUserInfo(UserInfo userInfo) {
-            CheckConnection();
-            try {
-                this._emaLockingConnection.Client.AddUserInfo(this._emaLockingConnection.Lock, ConvertUserInfo(userInfo));
-            } catch (System.ServiceModel.ProtocolException e) {
-                if (e.Message.Contains("409"))
-                {
-                    throw new ArgumentException("UserInfo uuid " + userInfo.UUID + " already exists");
-                }
-                else
-                {
-                    this._emaLockingConnection.HandleException(e);
-                }
-            } catch (Exception e) {
-                this._emaLockingConnection.HandleException(e);
-            }
-        }
+			// Reached only when HandleException returns instead of throwing; -1 marks that no
+			// version was read.
+			return -1;
+		}
 
-        /// <summary>
-        /// Deleting an unknown uuid is reported, not ignored.
-        /// </summary>
-        public void DeleteUserInfoByUUID(string uuid)
-        {
-            CheckConnection();
-            try {
-                this._emaLockingConnection.Client.DeleteUserInfoByUUID(this._emaLockingConnection.Lock, uuid);
-            } catch (System.ServiceModel.EndpointNotFoundException e) {
-                if (e.InnerException.Message.Contains("404"))
-                {
-                    throw new ArgumentException("UserInfo uuid " + uuid + " does not exist");
-                }
-                else
-                {
-                    this._emaLockingConnection.HandleException(e);
-                }
-            } catch (Exception e) {
-                base._emaLockingConnection.HandleException(e);
-            }
-        }
+		/// <summary>
+		/// Pages are fetched from 1 upward until HasMore is false; an empty page, a null response or null Items
+		/// ends the loop early and keeps the users already gathered.
+		/// </summary>
+		public List<User> GetUserList()
+		{
+			CheckConnection();
 
-        /// <summary>
-        /// The uuid in the URL comes from the record itself, so it is also the key being updated.
-        /// </summary>
-        public void UpdateUserInfoByUUID(UserInfo userInfo) {
-            CheckConnection();
-            try{
-                this._emaLockingConnection.Client.UpdateUserInfoByUUID(this._emaLockingConnection.Lock, userInfo.UUID, ConvertUserInfo(userInfo));
-            } catch (System.ServiceModel.EndpointNotFoundException e) {
-                if (e.InnerException.Message.Contains("404"))
-                {
-                    throw new ArgumentException("UserInfo uuid " + userInfo.UUID + " does not exist");
-                }
-                else
-                {
-                    this._emaLockingConnection.HandleException(e);
-                }
-            } catch (Exception e) {
-                this._emaLockingConnection.HandleException(e);
-            }
-        }
+			List<User> users = new List<User>();
 
-        /// <summary>
-        /// Field-by-field copy; a new field in either type must be added here and in
-        /// ConvertUserInfoData.
-        /// </summary>
-        private UserInfoData ConvertUserInfo(UserInfo userInfo)
-        {
-            UserInfoData tmpUserInfo = new UserInfoData();
-            tmpUserInfo.UserUUID = userInfo.UUID;
-            tmpUserInfo.Card = userInfo.Card;
-            tmpUserInfo.Pin = userInfo.Pin;
-            tmpUserInfo.Admin = userInfo.Admin;
-            tmpUserInfo.GroupIndex = userInfo.GroupIndex;
-            tmpUserInfo.ByPassCard = userInfo.ByPassCard;
-            tmpUserInfo.Indivisual = userInfo.Indivisual;
-            tmpUserInfo.ThreeOutStatus = userInfo.ThreeOutStatus;
-            tmpUserInfo.ThreeOutAccessAllowed = userInfo.ThreeOutAccessAllowed;
-            tmpUserInfo.JobCode = userInfo.JobCode;
-            tmpUserInfo.TimeScheduleCode = userInfo.TimeScheduleCode;
-            tmpUserInfo.APBStatus = userInfo.APBStatus;
-            tmpUserInfo.Message = userInfo.Message;
-            return tmpUserInfo;
-        }
+			try
+			{
+				int page = 1;
+				// Fixed page size of 1000 users per request.
+				int pageSize = 1000;
+				bool hasMore = true;
 
-        private UserInfo ConvertUserInfoData(UserInfoData userInfoData)
-        {
-            UserInfo tmpUserInfo = new UserInfo();
-            tmpUserInfo.UUID = userInfoData.UserUUID;
-            tmpUserInfo.Card = userInfoData.Card;
-            tmpUserInfo.Pin = userInfoData.Pin;
-            tmpUserInfo.Admin = userInfoData.Admin;
-            tmpUserInfo.GroupIndex = userInfoData.GroupIndex;
-            tmpUserInfo.ByPassCard = userInfoData.ByPassCard;
-            tmpUserInfo.Indivisual = userInfoData.Indivisual;
-            tmpUserInfo.ThreeOutStatus = userInfoData.ThreeOutStatus;
-            tmpUserInfo.ThreeOutAccessAllowed = userInfoData.ThreeOutAccessAllowed;
-            tmpUserInfo.JobCode = userInfoData.JobCode;
-            tmpUserInfo.TimeScheduleCode = userInfoData.TimeScheduleCode;
-            tmpUserInfo.APBStatus = userInfoData.APBStatus;
-            tmpUserInfo.Message = userInfoData.Message;
-            return tmpUserInfo;
-        }
-    }
+				while (hasMore)
+				{
+					var commonCollectionResponse = _emaLockingConnection.Client.GetUserList(_emaLockingConnection.Lock, page, pageSize);
+					if (commonCollectionResponse != null && commonCollectionResponse.Items != null)
+					{
+						foreach (var item in commonCollectionResponse.Items)
+						{
+							users.Add(ConvertUserSimpleData(item));
+						}
+						hasMore = commonCollectionResponse.HasMore && commonCollectionResponse.Items.Length > 0;
+						page++;
+					}
+					else
+					{
+						hasMore = false;
+					}
+				}
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+
+			return users;
+		}
+
+		/// <summary>
+		/// Same paging as GetUserList but without a page size, so the server picks the size.
+		/// </summary>
+		public List<Subject> GetSubjects()
+		{
+			List<Subject> subjects = new List<Subject>();
+
+			CheckConnection();
+
+			try
+			{
+				int page = 1;
+				bool hasMore = true;
+
+				while (hasMore)
+				{
+					var commonCollectionResponse = _emaLockingConnection.Client.GetSubjects(_emaLockingConnection.Lock, page);
+					if (commonCollectionResponse != null && commonCollectionResponse.Items != null)
+					{
+						foreach (var item in commonCollectionResponse.Items)
+						{
+							subjects.Add(ConvertSubjectData(item));
+						}
+						hasMore = commonCollectionResponse.HasMore && commonCollectionResponse.Items.Length > 0;
+						page++;
+					}
+					else
+					{
+						hasMore = false;
+					}
+				}
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+
+			return subjects;
+		}
+
+		public Subject GetSubject(string subjectUID)
+		{
+			Subject subject = null;
+
+			CheckConnection();
+
+			try
+			{
+				AlraTo.UMXClient.Packets.SubjectData subjectData = _emaLockingConnection.Client.GetSubject(_emaLockingConnection.Lock, subjectUID);
+
+				subject = ConvertSubjectData(subjectData);
+			}
+			catch (System.ServiceModel.EndpointNotFoundException ex)
+			{
+				// A 404 inside the wrapped error means the subject is missing, which is reported
+				// to the caller as an ArgumentException.
+				if (ex.InnerException.Message.Contains("404"))
+				{
+					throw new ArgumentException("Subject " + subjectUID + " does not exist");
+				}
+
+				_emaLockingConnection.HandleException(ex);
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+
+			// Stays null when the error is handled without throwing.
+			return subject;
+		}
+
+		public void VacuumService()
+		{
+			CheckConnection();
+
+			try
+			{
+				_emaLockingConnection.Client.VacuumService(_emaLockingConnection.Lock);
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+		}
+
+		/// <summary>
+		/// Returns the UUID the server reports as holding a duplicate template; an empty string
+		/// when the call fails and HandleException returns.
+		/// </summary>
+		public string IsExistTemplate(Subject subject)
+		{
+			CheckConnection();
+
+			try
+			{
+				AlraTo.UMXClient.Packets.DupUUIDResponse response = _emaLockingConnection.Client.IsExistTemplate(_emaLockingConnection.Lock, ConvertSubject(subject));
+
+				return response.duplicateUUID;
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+			return "";
+		}
+		public void AddSubject(Subject subject)
+		{
+			CheckConnection();
+
+			try
+			{
+				_emaLockingConnection.Client.AddSubject(_emaLockingConnection.Lock, ConvertSubject(subject));
+			}
+			catch (System.ServiceModel.ProtocolException ex)
+			{
+				// The conflict status shows up in the protocol exception message, so an existing
+				// subject is found by text match.
+				if (ex.Message.Contains("409"))
+				{
+					throw new ArgumentException("Subject " + subject.SubjectUID + " already exists");
+				}
+
+				_emaLockingConnection.HandleException(ex);
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+		}
+
+		public void DeleteSubject(string subjectUID)
+		{
+			CheckConnection();
+
+			try
+			{
+				_emaLockingConnection.Client.DeleteSubject(_emaLockingConnection.Lock, subjectUID);
+			}
+			catch (System.ServiceModel.EndpointNotFoundException ex)
+			{
+				if (ex.InnerException.Message.Contains("404"))
+				{
+					throw new ArgumentException("Subject " + subjectUID + " does not exist");
+				}
+
+				_emaLockingConnection.HandleException(ex);
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+		}
+
+		public void UpdateSubject(Subject subject)
+		{
+			CheckConnection();
+
+			try
+			{
+				// The subject UID is sent both as the key and inside the body.
+				_emaLockingConnection.Client.UpdateSubject(_emaLockingConnection.Lock, subject.SubjectUID, ConvertSubject(subject));
+			}
+			catch (System.ServiceModel.EndpointNotFoundException ex)
+			{
+				if (ex.InnerException.Message.Contains("404"))
+				{
+					throw new ArgumentException("Subject " + subject.SubjectUID + " does not exist");
+				}
+
+				_emaLockingConnection.HandleException(ex);
+			}
+			catch (Exception ex)
+			{
+				_emaLockingConnection.HandleException(ex);
+			}
+		}
+		#endregion
+
+		#region Private Methods
+		private Packets.SubjectData ConvertSubject(Subject subject)
+		{
+			Packets.SubjectData subjectData = new Packets.SubjectData();
+
+			subjectData.UserUUID = subject.SubjectUID;
+			// RecordVersion is always sent as 0 from this client.
+			subjectData.RecordVersion = 0;
+			subjectData.FirstName = subject.FirstName;
+			subjectData.LastName = subject.LastName;
+			subjectData.WiegandFacility = subject.WiegandFacility;
+			subjectData.WiegandSite = subject.WiegandSite;
+			subjectData.WiegandCode = subject.WiegandCode;
+			subjectData.WiegandCustom = subject.WiegandCustom;
+
+			// A missing side template leaves that field unset rather than sending empty Base64.
+			if (subject.EnrolTemplate != null)
+			{
+				if (subject.EnrolTemplate.LeftEyeTemplate != null)
+				{
+					subjectData.LeftEyeTemplate = Convert.ToBase64String(subject.EnrolTemplate.LeftEyeTemplate);
+				}
+				if (subject.EnrolTemplate.RightEyeTemplate != null)
+				{
+					subjectData.RightEyeTemplate = Convert.ToBase64String(subject.EnrolTemplate.RightEyeTemplate);
+				}
+			}
+
+			subjectData.MatchUntil = subject.MatchUntil;
+
+			subjectData.AccessAllowed = subject.AccessAllowed;
+
+			return subjectData;
+		}
+
+		private User ConvertUserSimpleData(Packets.UserSimpleData userSimpleData)
+		{
+			User user = new User();
+
+			user.UserUUID = userSimpleData.UserUUID;
+			user.UserName = userSimpleData.UserName;
+
+			return user;
+		}
+
+		private Subject ConvertSubjectData(Packets.SubjectData subjectData)
+		{
+			Subject subject = new Subject();
+
+			subject.SubjectUID = subjectData.UserUUID;
+			subject.FirstName = subjectData.FirstName;
+			subject.LastName = subjectData.LastName;
+			subject.WiegandFacility = subjectData.WiegandFacility;
+			subject.WiegandSite = subjectData.WiegandSite;
+			subject.WiegandCode = subjectData.WiegandCode;
+			subject.WiegandCustom = subjectData.WiegandCustom;
+			subject.EnrolTemplate = CreateEnrolTemplate(subjectData.LeftEyeTemplate, subjectData.RightEyeTemplate);
+			subject.AccessAllowed = subjectData.AccessAllowed;
+			subject.MatchUntil = subjectData.MatchUntil;
+
+			return subject;
+		}
+
+		private Entities.EnrolTemplate CreateEnrolTemplate(string leftEyeTemplateAsBase64, string rightEyeTemplateAsBase64)
+		{
+			Byte[] leftEyeTemplate = null;
+			// Null or empty strings yield a null template side, so a missing eye round-trips as
+			// null, not an empty array.
+			if (leftEyeTemplateAsBase64 != null && leftEyeTemplateAsBase64.Length > 0)
+			{
+				leftEyeTemplate = Convert.FromBase64String(leftEyeTemplateAsBase64);
+			}
+			Byte[] rightEyeTemplate = null;
+			if (rightEyeTemplateAsBase64 != null && rightEyeTemplateAsBase64.Length > 0)
+			{
+				rightEyeTemplate = Convert.FromBase64String(rightEyeTemplateAsBase64);
+			}
+
+			return new EnrolTemplate(leftEyeTemplate, rightEyeTemplate);
+		}
+		#endregion
+	}
 }
