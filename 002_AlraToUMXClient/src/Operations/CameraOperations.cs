@@ -407,13 +407,13 @@ namespace AlraTo.UMXClient.Operations
                         // The FaceOff base64 is decoded twice: once to keep the raw bytes and once
                         // to feed the Image stream.
                         imageCapture.FaceOff24bitBmpByteArray = Convert.FromBase64String(selectedFacePreviewResponse.FaceOff);
-                        MemoryStream leftEyeStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOff));
-                        imageCapture.FaceOff = System.Drawing.Image.FromStream(leftEyeStream);
+                        MemoryStream faceOffStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOff));
+                        imageCapture.FaceOff = System.Drawing.Image.FromStream(faceOffStream);
                     }
                     if (selectedFacePreviewResponse.FaceOn.Length > 0)
                     {
-                        MemoryStream rightEyeStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOn));
-                        imageCapture.FaceOn = System.Drawing.Image.FromStream(rightEyeStream);
+                        MemoryStream faceOnStream = new MemoryStream(Convert.FromBase64String(selectedFacePreviewResponse.FaceOn));
+                        imageCapture.FaceOn = System.Drawing.Image.FromStream(faceOnStream);
                     }
                 }
 
