@@ -84,13 +84,13 @@ namespace AlraTo.UMXClient
                     string fileReady = "";
                     while (!bw.CancellationPending)
                     {
-                        byte[] bytesToUpload_URLEncode;
+                        byte[] chunk;
                         // A full-size chunk is sent as a middle piece; the first shorter remainder
                         // becomes the final piece.
                         if (totalBytesToUpload - position >= REST_UPLOAD_BUFFER_SIZE)
                         {
                             readSize = REST_UPLOAD_BUFFER_SIZE;
-                            bytesToUpload_URLEncode = new byte[REST_UPLOAD_BUFFER_SIZE];
+                            chunk = new byte[REST_UPLOAD_BUFFER_SIZE];
                         }
                         else
                         {
@@ -98,22 +98,22 @@ namespace AlraTo.UMXClient
                             // the total file size.
                             inBufferRequired = false;
                             readSize = totalBytesToUpload - position;
-                            bytesToUpload_URLEncode = new byte[readSize];
+                            chunk = new byte[readSize];
                         }
 
                         // read file data into buffer and keep position
-                        int bytesRead = bytesToUpload.Read(bytesToUpload_URLEncode, 0, readSize);
+                        int bytesRead = bytesToUpload.Read(chunk, 0, readSize);
                         if (bytesRead > 0 || !inBufferRequired)
                         {
                             if (inBufferRequired == true)
                             {
                                 if (!_forceupgrade)
                                 {
-                                    _configOperations.SendDataForUpdateFW(Convert.ToBase64String(bytesToUpload_URLEncode), readSize.ToString());
+                                    _configOperations.SendDataForUpdateFW(Convert.ToBase64String(chunk), readSize.ToString());
                                 }
                                 else
                                 {
-                                    _configOperations.SendDataForForceUpdateFW(Convert.ToBase64String(bytesToUpload_URLEncode), readSize.ToString());
+                                    _configOperations.SendDataForForceUpdateFW(Convert.ToBase64String(chunk), readSize.ToString());
                                 }
                             }
                             else
@@ -122,12 +122,12 @@ namespace AlraTo.UMXClient
                                 {
                                     // Only the final call returns FileData; its file text decides
                                     // success or failure.
-                                    FileData fd = _configOperations.SendLastDataForUpdateFW(Convert.ToBase64String(bytesToUpload_URLEncode), readSize.ToString(), fileSize);
+                                    FileData fd = _configOperations.SendLastDataForUpdateFW(Convert.ToBase64String(chunk), readSize.ToString(), fileSize);
                                     fileReady = fd.file;
                                 }
                                 else
                                 {
-                                    FileData fd = _configOperations.SendLastDataForForceUpdateFW(Convert.ToBase64String(bytesToUpload_URLEncode), readSize.ToString(), fileSize);
+                                    FileData fd = _configOperations.SendLastDataForForceUpdateFW(Convert.ToBase64String(chunk), readSize.ToString(), fileSize);
                                     fileReady = fd.file;
                                 }
                             }
