@@ -121,7 +121,7 @@ public class UMXClientTests : IDisposable
         Assert.True(_client.IsConnected());
     }
 
-    // G6: a 404 on an update arrives as EndpointNotFoundException, as on Get and Delete.
+    // A 404 on an update arrives as EndpointNotFoundException, as on Get and Delete.
     [Fact]
     public void UpdateOfMissingRecord_ThrowsArgumentException_AndKeepsConnection()
     {
@@ -131,7 +131,7 @@ public class UMXClientTests : IDisposable
         Assert.True(_client.IsConnected());
     }
 
-    // G10: a second UploadFW sent the first file again.
+    // A second UploadFW sent the first file again.
     [Fact]
     public void UploadFW_SecondUploadSendsTheSecondFile()
     {
@@ -152,7 +152,7 @@ public class UMXClientTests : IDisposable
         Assert.Equal(File.ReadAllBytes(first), Convert.FromBase64String((string)_device.State["firmware"]));
     }
 
-    // G13: a face feature object holding no array failed with ArgumentNullException.
+    // A face feature object holding no array failed with ArgumentNullException.
     [Fact]
     public void AddFace_WithEmptyFeature()
     {
