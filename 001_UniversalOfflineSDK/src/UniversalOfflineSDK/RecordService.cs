@@ -113,12 +113,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg NewFindRecords(NewFindRecordsParam newFindRecordsParam)
         {
             string api = this.GetAbsoluteURL("newFindRecords");
-            string dataJson = this.GetDataString(newFindRecordsParam);
+            string dataString = this.GetDataString(newFindRecordsParam);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.HttpGet(api, dataJson, null, out errorInfo, out responseData);
+            success = client.HttpGet(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -135,23 +135,23 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// 新版删除记录参数拼接字符串
         /// </summary>
-        /// <param name="findRecordsParam"></param>
+        /// <param name="newDeleteRecordsParam"></param>
         /// <returns></returns>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-        private string GetDataString(NewDeleteRecordsParam findRecordsParam)
+        private string GetDataString(NewDeleteRecordsParam newDeleteRecordsParam)
         {
             return string.Concat(new object[]
             {
                 "pass=",
                 HttpUtility.UrlEncode(this.Pass),
                 "&personId=",
-                HttpUtility.UrlEncode(findRecordsParam.personId),
+                HttpUtility.UrlEncode(newDeleteRecordsParam.personId),
                 "&startTime=",
-                HttpUtility.UrlEncode(findRecordsParam.startTime),
+                HttpUtility.UrlEncode(newDeleteRecordsParam.startTime),
                 "&endTime=",
-                HttpUtility.UrlEncode(findRecordsParam.endTime),
+                HttpUtility.UrlEncode(newDeleteRecordsParam.endTime),
                 "&model=",
-                findRecordsParam.model == int.MinValue ? (object)string.Empty : findRecordsParam.model
+                newDeleteRecordsParam.model == int.MinValue ? (object)string.Empty : newDeleteRecordsParam.model
             });
         }
 
@@ -164,12 +164,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg NewDeleteRecords(NewDeleteRecordsParam newDeleteRecordsParam)
         {
             string api = this.GetAbsoluteURL("newDeleteRecords");
-            string dataJson = this.GetDataString(newDeleteRecordsParam);
+            string dataString = this.GetDataString(newDeleteRecordsParam);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.PostForm(api, dataJson, null, out errorInfo, out responseData);
+            success = client.PostForm(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -185,7 +185,7 @@ namespace UniversalOfflineSDK
         /// <param name="newDeleteRecordsParam"></param>
         /// <returns></returns>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-        private string GetDataString2(NewDeleteRecordsParam newDeleteRecordsParam)
+        private string GetDataStringByUnixTime(NewDeleteRecordsParam newDeleteRecordsParam)
         {
             return string.Concat(new object[]
             {
@@ -211,12 +211,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg NewDeleteRecordsByUnixTime(NewDeleteRecordsParam newDeleteRecordsParam)
         {
             string api = this.GetAbsoluteURL("newDeleteRecordsByUnixTime");
-            string dataJson = this.GetDataString2(newDeleteRecordsParam);
+            string dataString = this.GetDataStringByUnixTime(newDeleteRecordsParam);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.PostForm(api, dataJson, null, out errorInfo, out responseData);
+            success = client.PostForm(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -264,12 +264,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg FindRecords(FindRecordsParam findRecordsParam)
         {
             string api = this.GetAbsoluteURL("findRecords");
-            string dataJson = this.GetDataString(findRecordsParam);
+            string dataString = this.GetDataString(findRecordsParam);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.HttpGet(api, dataJson, null, out errorInfo, out responseData);
+            success = client.HttpGet(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -300,12 +300,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg DeleteRecords(string time)
         {
             string api = this.GetAbsoluteURL("deleteRecords");
-            string dataJson = this.GetDataString(time);
+            string dataString = this.GetDataString(time);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.PostForm(api, dataJson, null, out errorInfo, out responseData);
+            success = client.PostForm(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -321,7 +321,7 @@ namespace UniversalOfflineSDK
         /// <param name="time"></param>
         /// <returns></returns>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-        private string GetDataString1(string time)
+        private string GetDataStringByUnixTime(string time)
         {
             return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&unixTime=" + HttpUtility.UrlEncode(time);
         }
@@ -335,12 +335,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg DeleteRecordsByUnixTime(string unixTime)
         {
             string api = this.GetAbsoluteURL("deleteRecordsByUnixTime");
-            string dataJson = this.GetDataString1(unixTime);
+            string dataString = this.GetDataStringByUnixTime(unixTime);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.PostForm(api, dataJson, null, out errorInfo, out responseData);
+            success = client.PostForm(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -388,12 +388,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg FindICRecords(FindICRecordsParam findICRecordsParam)
         {
             string api = this.GetAbsoluteURL("findICRecords");
-            string dataJson = this.GetDataString(findICRecordsParam);
+            string dataString = this.GetDataString(findICRecordsParam);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.HttpGet(api, dataJson, null, out errorInfo, out responseData);
+            success = client.HttpGet(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -409,7 +409,7 @@ namespace UniversalOfflineSDK
         /// <param name="time">yyyy-MM-dd HHmmss 的正则，如：2019年03月15日17点04分05秒，传入数据为20190315170405</param> 
         /// <returns></returns>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-        private string GetDataString2(string time)
+        private string GetICDataString(string time)
         {
             return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&time=" + HttpUtility.UrlEncode(time);
         }
@@ -423,12 +423,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg DeleteICRecords(string time)
         {
             string api = this.GetAbsoluteURL("deleteICRecords");
-            string dataJson = this.GetDataString2(time);
+            string dataString = this.GetICDataString(time);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.PostForm(api, dataJson, null, out errorInfo, out responseData);
+            success = client.PostForm(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
@@ -444,7 +444,7 @@ namespace UniversalOfflineSDK
         /// <param name="time"></param>
         /// <returns></returns>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
-        private string GetDataString3(string time)
+        private string GetICDataStringByUnixTime(string time)
         {
             return "pass=" + HttpUtility.UrlEncode(this.Pass) + "&unixTime=" + HttpUtility.UrlEncode(time);
         }
@@ -458,12 +458,12 @@ namespace UniversalOfflineSDK
         public ResponseMsg DeleteICRecordsByUnixTime(string time)
         {
             string api = this.GetAbsoluteURL("deleteICRecordsByUnixTime");
-            string dataJson = this.GetDataString3(time);
+            string dataString = this.GetICDataStringByUnixTime(time);
             HttpClientHelper client = new HttpClientHelper();
             bool success;
             string errorInfo;
             string responseData;
-            success = client.PostForm(api, dataJson, null, out errorInfo, out responseData);
+            success = client.PostForm(api, dataString, null, out errorInfo, out responseData);
             ResponseMsg responseMsg = new ResponseMsg
             {
                 IsSuccess = success,
