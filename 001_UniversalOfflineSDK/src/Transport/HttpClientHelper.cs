@@ -192,13 +192,13 @@ namespace Transport
                 }
 
                 //接收HTTP响应
-                using (var result1 = (HttpWebResponse)httpRequest.GetResponse())
+                using (var response = (HttpWebResponse)httpRequest.GetResponse())
                 {
-                    using (var stream1 = result1.GetResponseStream())
+                    using (var responseStream = response.GetResponseStream())
                     {
-                        using (var stream2 = new StreamReader(stream1, Encoding.UTF8))
+                        using (var respStream = new StreamReader(responseStream, Encoding.UTF8))
                         {
-                            result = stream2.ReadToEnd();
+                            result = respStream.ReadToEnd();
                             retValue = true;
                         }
                     }
