@@ -339,7 +339,7 @@ namespace Transport
                         using (var respStream =
                             new StreamReader(response.GetResponseStream(), Encoding.UTF8))
                         {
-                            result = respStream.ReadToEnd().ToString();
+                            result = respStream.ReadToEnd();
                             retValue = true;
                         }
                     }
@@ -441,7 +441,7 @@ namespace Transport
                         using (var respStream =
                             new StreamReader(response.GetResponseStream(), Encoding.UTF8))
                         {
-                            result = respStream.ReadToEnd().ToString();
+                            result = respStream.ReadToEnd();
                             retValue = true;
                         }
                     }
