@@ -100,35 +100,29 @@ namespace UniversalOfflineSDK
                         '-'
                     });
                     DeviceClass item = new DeviceClass();
-                    int num = array.Length;
-                    if (num >= 1)
+                    if (array.Length >= 1)
                     {
                         item.IP = array[0];
                     }
-                    num = array.Length;
-                    if (num >= 2)
+                    if (array.Length >= 2)
                     {
                         item.SN = array[1];
                     }
-                    num = array.Length;
-                    if (num >= 3)
+                    if (array.Length >= 3)
                     {
                         item.Name = array[2];
                     }
 
-                    num = array.Length;
-                    if (num >= 4)
+                    if (array.Length >= 4)
                     {
                         item.IsPwd = Convert.ToBoolean(array[3]);
                     }
-                    num = array.Length;
-                    if (num >= 5)
+                    if (array.Length >= 5)
                     {
                         item.Version = array[4];
                     }
 
-                    num = array.Length;
-                    if (num >= 6)
+                    if (array.Length >= 6)
                     {
                         item.Version += array[5];
                     }
