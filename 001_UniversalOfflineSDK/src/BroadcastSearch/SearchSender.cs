@@ -50,9 +50,9 @@ namespace BroadcastSearch
             this.IsReady = false;
             try
             {
-                IPEndPoint local = new IPEndPoint(IPAddress.Parse(localIP), NetworkSettings.TcpPort);
+                IPEndPoint local = new IPEndPoint(IPAddress.Parse(localIP), NetworkSettings.BroadcastSearchSourcePort);
                 this._client = new UdpClient(local);
-                this._serverpoint = new IPEndPoint(IPAddress.Broadcast, NetworkSettings.HttpPort);
+                this._serverpoint = new IPEndPoint(IPAddress.Broadcast, NetworkSettings.BroadcastSearchPort);
                 this._server = new UdpListener();
                 this._server.DataReceived += new Action<string>(this.OnServerData);
                 this.IsReady = true;

@@ -11,7 +11,7 @@ namespace NetworkConfig
         public static string SecondaryMulticastIp = "239.255.255.100";//获取识别机信息组播地址
         public static int SecondaryMulticastPort = 37010;//获取识别机信息端口
         public static string ProtocolVersion = "V1.0";
-        public static int HttpPort = 8080;
-        public static int TcpPort = 7014;
+        public static int BroadcastSearchPort = 8080;
+        public static int BroadcastSearchSourcePort = 7014;
     }
 }

@@ -31,7 +31,7 @@ namespace UdpListening
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
         public UdpListener()
         {
-            this.client = new UdpClient(NetworkSettings.HttpPort);
+            this.client = new UdpClient(NetworkSettings.BroadcastSearchPort);
             this._thread = new System.Threading.Thread(
                  new System.Threading.ThreadStart(this.Listen)
                 );
@@ -45,7 +45,7 @@ namespace UdpListening
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
         public void Listen()
         {
-            IPEndPoint point = new IPEndPoint(IPAddress.Any, NetworkSettings.HttpPort);
+            IPEndPoint point = new IPEndPoint(IPAddress.Any, NetworkSettings.BroadcastSearchPort);
             try
             {
                 while (true)
