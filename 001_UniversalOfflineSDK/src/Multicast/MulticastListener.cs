@@ -88,7 +88,6 @@ namespace Multicast
                 {
                     client?.DropMulticastGroup(IPAddress.Parse(NetworkSettings.PrimaryMulticastIp));
                     client?.Close();//关掉socket,否则会有异常
-                    client.Close();//关掉socket,否则会有异常
                     client = null;
                 }
             }
