@@ -164,7 +164,7 @@ namespace UniversalOfflineSDK
             string _configString;
             // If serialization fails, the method returns at once without contacting the device.
             // IsSuccess is false, ResponseData is empty, and SDKErrorInfo names the failure.
-            if (serialize.TrySerialize<SetConfigParam>(out _configString, setConfigParam) == true)
+            if (serialize.TrySerialize<SetConfigParam>(out _configString, setConfigParam))
             {
                 // The device receives the serialized JSON inside the config form field, next to
                 // the stored password.
@@ -990,9 +990,8 @@ namespace UniversalOfflineSDK
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetFTP(string username, string password)
         {
-            string url = null;
             string contentStr = Content_SetFTP(username, password);
-            url = Url_Head("setFTP");
+            string url = Url_Head("setFTP");
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";
             // This setter is sent through HttpGet, so the FTP credentials travel in the parameter
