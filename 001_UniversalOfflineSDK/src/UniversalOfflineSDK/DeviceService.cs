@@ -726,11 +726,11 @@ namespace UniversalOfflineSDK
         {
             // The body is built first and the device URL second. The order has no effect because
             // the two values are independent.
-            string url2 = ContentStr_SetImgRegCallBack(url, base64Enable);
+            string contentStr = ContentStr_SetImgRegCallBack(url, base64Enable);
             string _url = Url_Head("setImgRegCallBack");
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";
-            var flag = rct.PostForm(_url, url2, null, out ErrorInfo, out jsonStr);
+            var flag = rct.PostForm(_url, contentStr, null, out ErrorInfo, out jsonStr);
             ResponseMsg responseMsg = new ResponseMsg { IsSuccess = flag, SDKErrorInfo = ErrorInfo, ResponseData = jsonStr };
             return responseMsg;
         }
@@ -941,11 +941,11 @@ namespace UniversalOfflineSDK
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetCardRegCallBack(string url)
         {
-            string url2 = ContentStr_setCardRegCallBack(url);
+            string contentStr = ContentStr_setCardRegCallBack(url);
             string _url = Url_Head("setCardRegCallBack");
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";
-            var flag = rct.PostForm(_url, url2, null, out ErrorInfo, out jsonStr);
+            var flag = rct.PostForm(_url, contentStr, null, out ErrorInfo, out jsonStr);
             ResponseMsg responseMsg = new ResponseMsg { IsSuccess = flag, SDKErrorInfo = ErrorInfo, ResponseData = jsonStr };
             return responseMsg;
         }
