@@ -24,10 +24,10 @@ namespace HttpServer.Controller
 			{
 				// Any failure here, including a null body, leads to the parameter-error reply and
 				// a 403.
-				string test = Convert.ToString(obj).ToString();
+				string json = Convert.ToString(obj);
 				
 				//  执行完毕刷新列表
-				GlobalAction.ShowMsg?.Invoke(test, "注册照片记录上报");
+				GlobalAction.ShowMsg?.Invoke(json, "注册照片记录上报");
 
 				ResponseCallClass upload = new ResponseCallClass();
 

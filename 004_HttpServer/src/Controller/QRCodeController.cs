@@ -24,10 +24,10 @@ namespace HttpServer.Controller
 			try
 			{
 				// The body is bound as object so any JSON shape is accepted and shown unchanged.
-				string test = Convert.ToString(obj).ToString();
+				string json = Convert.ToString(obj);
 
 				//  执行完毕刷新列表
-				GlobalAction.ShowMsg?.Invoke(test, "二维码回调");
+				GlobalAction.ShowMsg?.Invoke(json, "二维码回调");
 
 				upload.result = 1;
 				upload.success = true;

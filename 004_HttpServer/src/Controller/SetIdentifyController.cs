@@ -24,10 +24,10 @@ namespace HttpServer.Controller
 			try
 			{
 				// A failure to read or show the body falls through to the failure reply.
-				string test = Convert.ToString(obj).ToString();
+				string json = Convert.ToString(obj);
 
 				//  执行完毕刷新列表
-				GlobalAction.ShowMsg?.Invoke(test, "识别记录上报");
+				GlobalAction.ShowMsg?.Invoke(json, "识别记录上报");
 
 				upload.result = 1;
 				upload.success = true;
