@@ -27,18 +27,18 @@ namespace HttpServer.Controller
             try
             {
                 var json = Convert.ToString(obj);
-                var tskres=JsonConvert.DeserializeObject<TaskResultData>(json);
+                var taskResult=JsonConvert.DeserializeObject<TaskResultData>(json);
                 GlobalAction.ShowMsg?.Invoke(json, "任务结果上报");
 
-                var task = GlobalAction.TaskList.FirstOrDefault(a=>a.TaskNo==tskres.taskNo && !a.Result);
+                var task = GlobalAction.TaskList.FirstOrDefault(a=>a.TaskNo==taskResult.taskNo && !a.Result);
                 if (task != null)
                 {
                     task.Result = true;
                 }
 
-                var task2 = GlobalAction.TaskList.FirstOrDefault(a => !a.Result);
+                var nextTask = GlobalAction.TaskList.FirstOrDefault(a => !a.Result);
                 ResponseClass result = new ResponseClass() { result = true };
-                if (task2==null)
+                if (nextTask==null)
                 {
                     result = new ResponseClass() { result = false };
                 }

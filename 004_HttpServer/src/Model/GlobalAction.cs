@@ -29,14 +29,14 @@ namespace HttpServer.Model
         {
             // The payload is stored as serialized JSON text, so later edits to the passed object
             // do not reach the queued task.
-            var tt = new TaskInfoData
+            var task = new TaskInfoData
             {
                 TaskNo = taskNo,
                 JsonStr = JsonConvert.SerializeObject(data)
             };
             // TaskList is a plain shared list with no locking; concurrent requests adding or
             // removing tasks must not touch it at the same time.
-            TaskList.Add(tt);
+            TaskList.Add(task);
         }
         /// <summary>
         /// 获取json
