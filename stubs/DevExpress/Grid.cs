@@ -499,7 +499,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             foreach (var c in Columns.Where(c => c.Visible).OrderBy(c => c.Order))
             {
                 DataGridViewColumn col = c.ColumnEdit is RepositoryItemCheckEdit || c.ColumnEdit is RepositoryItemToggleSwitch ? new DataGridViewCheckBoxColumn()
-                    : c.ColumnEdit is RepositoryItemPictureEdit ? (DataGridViewColumn)new DataGridViewImageColumn { ImageLayout = DataGridViewImageCellLayout.Zoom }
+                    : c.ColumnEdit is RepositoryItemPictureEdit ? new DataGridViewImageColumn { ImageLayout = DataGridViewImageCellLayout.Zoom }
                     : new DataGridViewTextBoxColumn();
                 if (col is DataGridViewCheckBoxColumn cb && c.ColumnEdit is RepositoryItemCheckEdit ce) { cb.TrueValue = ce.ValueChecked; cb.FalseValue = ce.ValueUnchecked; }
                 col.Tag = c; col.HeaderText = c.Caption; col.Width = Math.Max(20, c.Width); col.Name = c.Name ?? c.FieldName;
@@ -731,7 +731,7 @@ namespace DevExpress.XtraGrid.Views.Grid
                 int handle = isNew ? GridControl.NewItemRowHandle : h;
                 foreach (var kv in prepared.BindableControls)
                 {
-                    object nv = kv.Value is CheckBox x ? (kv.Key.ColumnEdit is RepositoryItemCheckEdit ce ? (x.Checked ? ce.ValueChecked : ce.ValueUnchecked) : x.Checked) : (object)kv.Value.Text;
+                    object nv = kv.Value is CheckBox x ? (kv.Key.ColumnEdit is RepositoryItemCheckEdit ce ? (x.Checked ? ce.ValueChecked : ce.ValueUnchecked) : x.Checked) : kv.Value.Text;
                     if (kv.Key.ColumnEdit is RepositoryItemTimeEdit && GetRowCellValue(handle, kv.Key) is DateTime old && TimeSpan.TryParse(kv.Value.Text, out var tod)) nv = old.Date + tod; // a time editor keeps the date part
                     try { if (kv.Value.Enabled) SetRowCellValue(handle, kv.Key, nv is string str && str.Length == 0 ? null : nv); }
                     catch (Exception ex) when (ex is ArgumentException || ex is FormatException || ex is InvalidCastException) { XtraMessageBox.Show((kv.Key.Caption ?? kv.Key.FieldName) + ": " + ex.Message, "Error"); return; }
@@ -758,7 +758,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             var cols = Columns.Where(c => c.Visible).OrderBy(c => c.Order).ToList();
             var rows = new List<object[]>();
             for (int h = 0; h < DataRowCount; h++)
-                rows.Add(cols.Select(c => { var v = GetRowCellValue(h, c); var t = DisplayText(h, c, v); return v == null || v is DBNull || t != DefaultText(c, v) ? (object)t : v; }).ToArray());
+                rows.Add(cols.Select(c => { var v = GetRowCellValue(h, c); var t = DisplayText(h, c, v); return v == null || v is DBNull || t != DefaultText(c, v) ? t : v; }).ToArray());
             return (cols, rows);
         }
         internal void Export(string path, string format, XtraPrinting.XlsxExportOptionsEx options)
