@@ -487,7 +487,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
 
         GridColumn ColumnOf(int dgvIndex) => Dgv.Columns[dgvIndex].Tag as GridColumn;
-        DataGridViewColumn DgvColumn(GridColumn c) => Dgv?.Columns.Cast<DataGridViewColumn>().FirstOrDefault(x => x.Tag == c);
         bool Editable => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
 
         internal override void LayoutChanged()
