@@ -74,8 +74,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetUrl(string requestName)
         {
-            string url = "http://" + DeviceIP + ":8090/" + requestName;
-            return url;
+            return "http://" + DeviceIP + ":8090/" + requestName;
         }
 
         /// <summary>
@@ -87,8 +86,7 @@ namespace UniversalOfflineSDK
         {
             // The person field carries the serialized JSON of the create or update parameters as a
             // single form value.
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&person=" + HttpUtility.UrlEncode(responseJson);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&person=" + HttpUtility.UrlEncode(responseJson);
         }
 
         /// <summary>
@@ -117,8 +115,7 @@ namespace UniversalOfflineSDK
                 id = idList[0];
             }
 
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&id=" + HttpUtility.UrlEncode(id);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&id=" + HttpUtility.UrlEncode(id);
         }
 
         /// <summary>
@@ -128,8 +125,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedByPersonID(string personId)
         {
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId);
         }
 
         /// <summary>
@@ -139,8 +135,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedById(string id)
         {
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&id=" + HttpUtility.UrlEncode(id);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&id=" + HttpUtility.UrlEncode(id);
         }
 
         /// <summary>
@@ -154,8 +149,7 @@ namespace UniversalOfflineSDK
         {
             // The integers are appended in their decimal form. For example, personId "p1", length
             // 10 and index 0 give "personId=p1&length=10&index=0".
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId) + "&length=" + length + "&index=" + index;
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId) + "&length=" + length + "&index=" + index;
         }
 
         /// <summary>
@@ -173,8 +167,7 @@ namespace UniversalOfflineSDK
 
             // Permission-group IDs and person IDs are each sent as one comma-separated field. For
             // example, ["a","b"] and ["p1"] give passtime "a,b" and personId "p1".
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(passtime) + "&personId=" + HttpUtility.UrlEncode(personId);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(passtime) + "&personId=" + HttpUtility.UrlEncode(personId);
         }
 
         /// <summary>
@@ -184,8 +177,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedTemporary(string responseJson)
         {
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(responseJson);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(responseJson);
         }
 
         /// <summary>
@@ -195,8 +187,7 @@ namespace UniversalOfflineSDK
         /// <returns></returns>
         private string GetURLEncodedByPersonId(string personID)
         {
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personID);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personID);
         }
 
         /// <summary>
@@ -209,8 +200,7 @@ namespace UniversalOfflineSDK
         {
             // The caller's value goes into a field named time, not passtime, for the
             // permissionsCreate request.
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&time=" + HttpUtility.UrlEncode(passtime) + "&personId=" + HttpUtility.UrlEncode(personId);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&time=" + HttpUtility.UrlEncode(passtime) + "&personId=" + HttpUtility.UrlEncode(personId);
         }
 
         /// <summary>
@@ -222,8 +212,7 @@ namespace UniversalOfflineSDK
         {
             // The start and end times are passed through as the caller's strings, with no parsing
             // or ordering check here.
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.personId) + "&startTime=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.startTime) + "&endTime=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.endTime);
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.personId) + "&startTime=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.startTime) + "&endTime=" + HttpUtility.UrlEncode(PersonPermissionTimeParam.endTime);
         }
 
         /// <summary>
@@ -237,8 +226,7 @@ namespace UniversalOfflineSDK
         {
             // This builds the same field layout as GetURLEncodedWithLIPageParm. Here it is used
             // for the permission paging query.
-            string url = "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId) + "&length=" + length + "&index=" + index;
-            return url;
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&personId=" + HttpUtility.UrlEncode(personId) + "&length=" + length + "&index=" + index;
         }
 
         #endregion
