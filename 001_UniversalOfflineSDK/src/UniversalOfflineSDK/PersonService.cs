@@ -246,8 +246,7 @@ namespace UniversalOfflineSDK
             JsonHelper jsonHelper = new JsonHelper();
             // If serialization fails, the method returns with IsSuccess false and never contacts
             // the device.
-            bool bo = jsonHelper.TrySerialize<PersonCreateParam>(out string responseJson, personCreateParam);
-            if (bo)
+            if (jsonHelper.TrySerialize<PersonCreateParam>(out string responseJson, personCreateParam))
             {
                 urlencoded = GetURLEncoded(responseJson);
             }
@@ -328,8 +327,7 @@ namespace UniversalOfflineSDK
             JsonHelper jsonHelper = new JsonHelper();
             // All fields of PersonUpdateParam are serialized, including integer permissions left
             // at their default of 0.
-            bool bo = jsonHelper.TrySerialize<PersonUpdateParam>(out string responseJson, personUpdateParam);
-            if (bo)
+            if (jsonHelper.TrySerialize<PersonUpdateParam>(out string responseJson, personUpdateParam))
             {
                 urlencoded = GetURLEncoded(responseJson);
             }
@@ -468,8 +466,7 @@ namespace UniversalOfflineSDK
             JsonHelper jsonHelper = new JsonHelper();
             // The flattened object is serialized to JSON, and that whole JSON text becomes the
             // value of the passtime form field.
-            bool bo = jsonHelper.TrySerialize<PersonCreatePasstimeTemporaryParam>(out string responseJson, PersonCreatePasstimeTemporaryParam);
-            if (bo)
+            if (jsonHelper.TrySerialize<PersonCreatePasstimeTemporaryParam>(out string responseJson, PersonCreatePasstimeTemporaryParam))
             {
                 // This uses the string overload, which writes "pass=...&passtime=<json>". The
                 // other overload writes separate personId, startTime and endTime fields.
