@@ -1460,7 +1460,7 @@ CREATE TABLE [tblDESPANSARY] (
 CREATE TABLE [ReportType] (
   [ReportType] varchar(100)
 );
--- Email Setting lists these rows to choose from; TimerReportEmail (XtraMasterTest.5.vb) mails the reports of these names.
+-- Email Setting lists these rows to choose from; TimerReportEmail (XtraMasterTest.Timers.vb) mails the reports of these names.
 INSERT INTO [ReportType] ([ReportType]) VALUES ('Daily Attendance'), ('Daily Late Arrival'), ('Daily Absenteeism'), ('Daily Present'), ('Daily Performance');
 
 -- login.vb reads the highest SETUPID row of tblSetup right after the log-in; without one row the program cannot start.
