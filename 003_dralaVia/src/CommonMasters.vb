@@ -30,7 +30,7 @@ Partial Public Class Common
         Return True
     End Function
 
-    ' Processes one employee's days again as the punch upload and holiday screens do (XtraManualPunchUpload.vb:218-238): round-the-clock
+    ' Processes one employee's days again as the punch upload and holiday screens do (XtraManualPunchUpload): round-the-clock
     ' work from the day before, machine In/Out mode, and the multi-shift pass for SHIFTTYPE "M".
     Public Shared Sub ReprocessEmp(ByVal paycode As String, ByVal fromDate As Date, ByVal toDate As Date)
         Dim dt As DataTable = FillTable("select tblEmployeeShiftMaster.ISROUNDTHECLOCKWORK, EmployeeGroup.Id from tblEmployeeShiftMaster, TblEmployee, EmployeeGroup where TblEmployee.PAYCODE = tblEmployeeShiftMaster.PAYCODE and TblEmployee.EmployeeGroupId = EmployeeGroup.GroupId and TblEmployee.PAYCODE = @p0", paycode)

@@ -1,7 +1,7 @@
 Partial Public Class Common
     ' Attendance processing: tblTimeRegister rows per employee and day from the group (EmployeeGroup), the shift (tblShiftMaster),
     ' the policy (newest tblSetUp row), holidays, leave and the punches in MachineRawPunch (ISMANUAL = 'Y' for manual ones).
-    ' Durations are minutes, as tblShiftMaster and the reports hold them (XtraShift.vb:512-528, XtraReports.vb:203).
+    ' Durations are minutes, as tblShiftMaster and the reports hold them (XtraShift, XtraReports).
     Private prSetupRow As DataRow
     Private ReadOnly prShifts As New Dictionary(Of String, DataRow)(StringComparer.OrdinalIgnoreCase)
 
@@ -81,7 +81,7 @@ Partial Public Class Common
         PrAbsentSMS(sms.Rows(0), Now.Date, Now.AddMinutes(-Val(Col(sms.Rows(0), "AbsentSMSAfter"))))
     End Sub
 
-    ' One employee over a date range, by the member the callers choose (XtraHolidayEntry.vb:169-188): In/Out mode,
+    ' One employee over a date range, by the member the callers choose (XtraHolidayEntry): In/Out mode,
     ' round the clock from the day before, else the day and then the multi-shift pass.
     Friend Sub ProcessEmployee(ByVal pay As String, ByVal fromDate As Date, ByVal toDate As Date)
         Dim g As DataTable = FillTable("select EmployeeGroup.Id, EmployeeGroup.SHIFTTYPE, EmployeeGroup.ISROUNDTHECLOCKWORK from TblEmployee, EmployeeGroup where TblEmployee.PAYCODE = @p0 and TblEmployee.EmployeeGroupId = EmployeeGroup.GroupId", pay)
@@ -293,7 +293,7 @@ Partial Public Class Common
         End If
 
         ' Status: no punch A; one-sided MIS (P with INONLY, A with tblSetUp.MIS); below TIME A; up to HALF HLF (ISHALFDAY);
-        ' up to SHORT SRT (ISSHORT); else P, and HLF past CHECKLATE late or CHECKEARLY early (tblSetUp, XtraTimeOfficePolicyNew.vb:148-150).
+        ' up to SHORT SRT (ISSHORT); else P, and HLF past CHECKLATE late or CHECKEARLY early (tblSetUp, XtraTimeOfficePolicyNew).
         Dim stat As String = "A", pv As Double = 0, av As Double = 1, lv, hv, wv As Double
         If n > 0 AndAlso Not complete Then
             If Col(grp, "INONLY") = "Y" Then
@@ -394,7 +394,7 @@ Partial Public Class Common
     End Function
 
     ' Mark WO as absent: with tblSetUp.ISPREWO when the six days before hold fewer than PREWO present days,
-    ' with ISAWA when the days before and after are both absent (XtraTimeOfficePolicyEdit.Designer.vb:1175-1208).
+    ' with ISAWA when the days before and after are both absent (XtraTimeOfficePolicyEdit).
     Private Sub PrWeekOffRules(ByVal pay As String, ByVal fromDate As Date, ByVal toDate As Date)
         Dim s As DataRow = PrSetup()
         If Col(s, "ISPREWO") <> "Y" AndAlso Col(s, "ISAWA") <> "Y" Then Exit Sub

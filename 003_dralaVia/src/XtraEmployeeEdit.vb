@@ -12,7 +12,7 @@ Public Class XtraEmployeeEdit
     Private ulf As UserLookAndFeel
     Dim EmpCode As String, OldGroup As String
 
-    ' The group's columns that tblEmployeeShiftMaster holds per employee (XtraEmployeeUpload.vb:719).
+    ' The group's columns that tblEmployeeShiftMaster holds per employee, as XtraEmployeeUpload writes them.
     Const ShiftCols As String = "SHIFT, SHIFTTYPE, SHIFTPATTERN, SHIFTREMAINDAYS, LASTSHIFTPERFORMED, INONLY, ISPUNCHALL, ISTIMELOSSALLOWED, ALTERNATE_OFF_DAYS, CDAYS, " &
         "ISROUNDTHECLOCKWORK, ISOT, OTRATE, FIRSTOFFDAY, SECONDOFFTYPE, HALFDAYSHIFT, SECONDOFFDAY, PERMISLATEARRIVAL, PERMISEARLYDEPRT, ISAUTOSHIFT, ISOUTWORK, " &
         "MAXDAYMIN, ISOS, AUTH_SHIFTS, [TIME], [SHORT], HALF, ISHALFDAY, ISSHORT, TWO"

@@ -1,6 +1,6 @@
 Partial Public Class XtraFringerDataMgmt
     Inherits DevExpress.XtraEditors.XtraForm
-    ' The clicked template row's enroll number and name (XtraFringerDataMgmt.UserList.vb).
+    ' The double-clicked template row's enroll number and name (GridControl2_DoubleClick).
     Dim EnrollNumber, UserName As String
 
     ''' <summary>F9 clocks take the FK-series enroll data as the Bio clocks do.</summary>
