@@ -221,13 +221,13 @@ Public Class MonitoringLogs
 End Class
 
 ''' <summary>One punch of the real-time HTTP record callback.</summary>
-Public Class az
+Public Class RecordCallbackPunch
     ''' <summary>Card, paycode, punch time, in/out, name and machine number of the punch.</summary>
-    Public mw, mx, my, mz, na, nb As String
+    Public CardNo, Paycode, PunchTime, InOut, EmpName, MachineNo As String
 
     ''' <summary>Copies the punch to the parallel database (run on its own thread).</summary>
-    Public Sub nd()
-        Common.parallelInsert(mw, mx, Convert.ToDateTime(my), mz, "N", na, nb, "0")
+    Public Sub CopyToParallel()
+        Common.parallelInsert(CardNo, Paycode, Convert.ToDateTime(PunchTime), InOut, "N", EmpName, MachineNo, "0")
     End Sub
 End Class
 

@@ -202,7 +202,7 @@ Partial Public Class XtraRealTimePunches
     ByVal idCard As String, ByVal icCard As String, ByVal datetime As String, ByVal recogtype As String) As Integer
 
         Try
-            Dim punchRec As New az
+            Dim punchRec As New RecordCallbackPunch
 
             Dim con As SqlConnection
             Dim conA As OleDbConnection
@@ -216,15 +216,15 @@ Partial Public Class XtraRealTimePunches
                 con = New SqlConnection(Common.ConnectionString)
             End If
 
-            punchRec.mw = sWorksn
+            punchRec.CardNo = sWorksn
 
-            If punchRec.mw = "" Then
+            If punchRec.CardNo = "" Then
                 ' A record with no work serial is refused with -1. Every other path returns 0,
                 ' even when a step inside fails.
                 Return -1
             End If
 
-            punchRec.my = datetime
+            punchRec.PunchTime = datetime
 
 
             paycode = ""
@@ -234,19 +234,19 @@ Partial Public Class XtraRealTimePunches
             Catch ex As Exception
                 toml = ""
             End Try
-            PunchTime = Convert.ToDateTime(punchRec.my.ToString)
+            PunchTime = Convert.ToDateTime(punchRec.PunchTime.ToString)
 
-            If IsNumeric(punchRec.mw) = True Then
+            If IsNumeric(punchRec.CardNo) = True Then
                 ' Numeric card numbers are padded to twelve digits, so "1234" becomes
                 ' "000000001234". The count query, the employee lookup and both inserts all use
                 ' this form, so PRESENTCARDNO must be stored padded the same way.
-                machinerawpunchT = Convert.ToInt64(punchRec.mw).ToString("000000000000")
+                machinerawpunchT = Convert.ToInt64(punchRec.CardNo).ToString("000000000000")
             Else
-                machinerawpunchT = punchRec.mw
+                machinerawpunchT = punchRec.CardNo
             End If
 
-            punchRec.nb = ""
-            punchRec.mz = ""
+            punchRec.MachineNo = ""
+            punchRec.InOut = ""
 
             LEDIP = ""
             machine = dev
@@ -263,15 +263,15 @@ Partial Public Class XtraRealTimePunches
             End If
 
             If ds.Tables(0).Rows.Count > 0 Then
-                punchRec.nb = ds.Tables(0).Rows(0)("ID_NO").ToString.Trim
-                punchRec.mz = ds.Tables(0).Rows(0)("IN_OUT").ToString.Trim
+                punchRec.MachineNo = ds.Tables(0).Rows(0)("ID_NO").ToString.Trim
+                punchRec.InOut = ds.Tables(0).Rows(0)("IN_OUT").ToString.Trim
                 LEDIP = ds.Tables(0).Rows(0)("LEDIP").ToString.Trim
             End If
 
 
             ' Only devices whose IN_OUT is "B" derive direction from history. Any other value from
             ' tblMachine is stored as it is, and an unknown MAC leaves it empty.
-            If punchRec.mz = "B" Then
+            If punchRec.InOut = "B" Then
                 Dim ds1 As DataSet = New DataSet
 
                 Dim sSql As String
@@ -279,26 +279,26 @@ Partial Public Class XtraRealTimePunches
                     sSql = "select count (CARDNO) from MachineRawPunch where CARDNO = @card and FORMAT(OFFICEPUNCH, 'yyyy-MM-dd') = @day"
                     Dim adp As New OleDbDataAdapter(sSql, Common.con1)
                     adp.SelectCommand.Parameters.AddWithValue("@card", machinerawpunchT)
-                    adp.SelectCommand.Parameters.AddWithValue("@day", Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd"))
+                    adp.SelectCommand.Parameters.AddWithValue("@day", Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd"))
                     adp.Fill(ds1)
                 Else
                     sSql = "select count (CARDNO) from MachineRawPunch where CARDNO = @card and convert(varchar, OFFICEPUNCH, 23) = @day"
                     Dim adp As New SqlDataAdapter(sSql, con)
                     adp.SelectCommand.Parameters.AddWithValue("@card", machinerawpunchT)
-                    adp.SelectCommand.Parameters.AddWithValue("@day", Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd"))
+                    adp.SelectCommand.Parameters.AddWithValue("@day", Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd"))
                     adp.Fill(ds1)
                 End If
 
                 If ds1.Tables(0).Rows(0)(0) = 0 Then
-                    punchRec.mz = "I"
+                    punchRec.InOut = "I"
                 Else
                     ' Shared devices alternate by today's punch count for the card. An even count,
                     ' including zero, gives "I" and an odd count gives "O". For example, three
                     ' earlier punches today make this one "O".
                     If ds1.Tables(0).Rows(0)(0) Mod 2 = 0 Then
-                        punchRec.mz = "I"
+                        punchRec.InOut = "I"
                     Else
-                        punchRec.mz = "O"
+                        punchRec.InOut = "O"
                     End If
                 End If
             End If
@@ -315,27 +315,27 @@ Partial Public Class XtraRealTimePunches
                 adap.Fill(ds)
             End If
 
-            punchRec.mx = ""
-            punchRec.na = ""
+            punchRec.Paycode = ""
+            punchRec.EmpName = ""
             ' Only a card found in tblemployee is stored. An unknown card is shown as "Not
             ' registered" and nothing is written.
             If ds.Tables(0).Rows.Count > 0 Then
-                punchRec.na = ds.Tables(0).Rows(0)("EMPNAME").ToString.Trim
+                punchRec.EmpName = ds.Tables(0).Rows(0)("EMPNAME").ToString.Trim
                 ' When the employee row has no name, the name sent by the device is used instead.
-                If punchRec.na = "" Then punchRec.na = sName
-                punchRec.mx = ds.Tables(0).Rows(0)("Paycode").ToString.Trim
+                If punchRec.EmpName = "" Then punchRec.EmpName = sName
+                punchRec.Paycode = ds.Tables(0).Rows(0)("Paycode").ToString.Trim
                 empId = CInt(ds.Tables(0).Rows(0)("Id"))
 
                 sql = "insert into MachineRawPunch ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE]) values(@card,@punch,'N', 'N','',@mcno,@inout,@paycode ) "
                 ' MachineRawPunch always gets the time cut to the minute, so 09:15:42 is stored as
                 ' 09:15:00. MachineRawPunchAll below keeps 09:15:42 only when AllowSeconds is "Y".
-                Dim punchValue As String = Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd HH:mm:00")
+                Dim punchValue As String = Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm:00")
                 Dim gr As String = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE]) values(@card,@punch,'N', 'N','',@mcno,@inout,@paycode ) "
                 Dim punchAllValue As String = ""
                 If Common.AllowSeconds = "Y" Then
-                    punchAllValue = Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd HH:mm:ss")
+                    punchAllValue = Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm:ss")
                 Else
-                    punchAllValue = Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd HH:mm:00")
+                    punchAllValue = Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm:00")
                 End If
                 Try
 
@@ -348,13 +348,13 @@ Partial Public Class XtraRealTimePunches
                         ' stop the second.
                         Try
                             cmd1 = New OleDbCommand(sql, Common.con1)
-                            AddRawPunchParameters(cmd1, machinerawpunchT, punchValue, punchRec.nb, punchRec.mz, punchRec.mx)
+                            AddRawPunchParameters(cmd1, machinerawpunchT, punchValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd1.ExecuteNonQuery()
                         Catch ex As Exception
                         End Try
                         Try
                             cmd1 = New OleDbCommand(gr, Common.con1)
-                            AddRawPunchParameters(cmd1, machinerawpunchT, punchAllValue, punchRec.nb, punchRec.mz, punchRec.mx)
+                            AddRawPunchParameters(cmd1, machinerawpunchT, punchAllValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd1.ExecuteNonQuery()
                         Catch ex As Exception
                         End Try
@@ -368,13 +368,13 @@ Partial Public Class XtraRealTimePunches
                         End If
                         Try
                             cmd = New SqlCommand(sql, con)
-                            AddRawPunchParameters(cmd, machinerawpunchT, punchValue, punchRec.nb, punchRec.mz, punchRec.mx)
+                            AddRawPunchParameters(cmd, machinerawpunchT, punchValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
                         End Try
                         Try
                             cmd = New SqlCommand(gr, con)
-                            AddRawPunchParameters(cmd, machinerawpunchT, punchAllValue, punchRec.nb, punchRec.mz, punchRec.mx)
+                            AddRawPunchParameters(cmd, machinerawpunchT, punchAllValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
                         End Try
@@ -384,7 +384,7 @@ Partial Public Class XtraRealTimePunches
                     End If
 
                     If Common.IsParallel = "Y" Then
-                        Dim FUN_CALL As New System.Threading.Thread(AddressOf punchRec.nd)
+                        Dim FUN_CALL As New System.Threading.Thread(AddressOf punchRec.CopyToParallel)
                         FUN_CALL.Start()
                         FUN_CALL.IsBackground = True
                     End If
@@ -404,21 +404,21 @@ Partial Public Class XtraRealTimePunches
                                     Dim smstemplate As String = ""
 
                                     If Common.g_DeviceWiseInOut = "Y" Then
-                                        If punchRec.mz = "I" Then
-                                            smsmessage = Common.g_InContent1 & " " & Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd HH:mm") & " " & Common.g_InContent2
+                                        If punchRec.InOut = "I" Then
+                                            smsmessage = Common.g_InContent1 & " " & Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm") & " " & Common.g_InContent2
                                             smstemplate = Common.InTemplate
-                                        ElseIf punchRec.mz = "O" Then
-                                            smsmessage = Common.g_OutContent1 & " " & Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd HH:mm") & " " & Common.g_OutContent2
+                                        ElseIf punchRec.InOut = "O" Then
+                                            smsmessage = Common.g_OutContent1 & " " & Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm") & " " & Common.g_OutContent2
                                             smstemplate = Common.OutTemplate
                                         End If
                                     Else
-                                        smsmessage = Common.g_AllContent1 & " " & Convert.ToDateTime(punchRec.my.ToString).ToString("yyyy-MM-dd HH:mm") & " " & Common.g_AllContent2
+                                        smsmessage = Common.g_AllContent1 & " " & Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm") & " " & Common.g_AllContent2
                                         smstemplate = Common.AllTemplate
                                     End If
 
                                     ' The employee name is always put in front of the message
                                     ' text.
-                                    smsmessage = punchRec.na & " " & smsmessage
+                                    smsmessage = punchRec.EmpName & " " & smsmessage
 
 
                                     Cn.sendSMS(ds.Tables(0).Rows(0)("TELEPHONE1").ToString.Trim, smsmessage, smstemplate)
@@ -430,9 +430,9 @@ Partial Public Class XtraRealTimePunches
 
                 Catch ex As Exception
                 End Try
-                SetText(machinerawpunchT, punchRec.mx, punchRec.na, toml, Convert.ToDateTime(punchRec.my.ToString), machine, punchRec.nb, LEDIP, empId)
+                SetText(machinerawpunchT, punchRec.Paycode, punchRec.EmpName, toml, Convert.ToDateTime(punchRec.PunchTime.ToString), machine, punchRec.MachineNo, LEDIP, empId)
             Else
-                SetText(machinerawpunchT, "", "Not registered", toml, Convert.ToDateTime(punchRec.my.ToString), machine, punchRec.nb, LEDIP, empId)
+                SetText(machinerawpunchT, "", "Not registered", toml, Convert.ToDateTime(punchRec.PunchTime.ToString), machine, punchRec.MachineNo, LEDIP, empId)
             End If
         Catch ex As Exception
         End Try
