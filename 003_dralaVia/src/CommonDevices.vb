@@ -309,7 +309,7 @@ Partial Public Class Common
                 If Not (clock.SetIPAddress(ip, 5005, 0) AndAlso clock.OpenCommPort(n)) Then Return False
                 Try
                     If Not clock.SetUserName(0, n, id, n, CObj(name)) Then Return False
-                    If card <> "" Then clock.SetEnrollData(n, id, n, 11, 0, Nothing, card)
+                    If card <> "" Then clock.SetEnrollData(n, id, n, XtraFringerDataMgmt.BACKUP_CARD, 0, Nothing, card)
                     If photo Is Nothing Then Return True
                     Dim h As GCHandle = GCHandle.Alloc(photo, GCHandleType.Pinned)
                     Try
