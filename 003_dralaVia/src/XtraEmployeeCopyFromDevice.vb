@@ -836,7 +836,7 @@ Public Class XtraEmployeeCopyFromDevice
                         For dwIndex As Integer = 0 To 1024 * 10 - 1
                             Marshal.WriteByte(lpOutBuffer, dwIndex, 0)
                         Next
-                        Dim dwState As Integer = 1000
+                        Dim dwState As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
                         Dim dwJSONSize As UInteger = 0
                         While (True)
                             dwState = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, struUserInfoSearchCondJSON, CUInt(StrJSON.Length), lpOutBuffer, 1024 * 10, dwJSONSize)

@@ -349,7 +349,7 @@ Partial Public Class XtraFaceDataMgmt
                                                 Marshal.WriteByte(ptrDelUserInfo, j, 0)
                                             Next
 
-                                            Dim dwState As Integer = 1000
+                                            Dim dwState As Integer = CHCNetSDK.NET_SDK_GET_NEXT_STATUS_SUCCESS
 
                                             ' The poll loop only repeats on state 1001, sleeping
                                             ' 10 ms between reads. State 1000 parses the JSON in
@@ -364,13 +364,13 @@ Partial Public Class XtraFaceDataMgmt
 
                                                 Dim strDelTime As String = Marshal.PtrToStringAnsi(ptrDelUserInfo)
 
-                                                If dwState = 1001 Then
+                                                If dwState = CHCNetSDK.NET_SDK_GET_NEXT_STATUS_NEED_WAIT Then
                                                     Thread.Sleep(10)
                                                     Continue While
 
-                                                ElseIf dwState = 1003 Then
+                                                ElseIf dwState = CHCNetSDK.NET_SDK_GET_NEXT_STATUS_FAILED Then
 
-                                                ElseIf dwState = 1000 Then
+                                                ElseIf dwState = CHCNetSDK.NET_SDK_GET_NEXT_STATUS_SUCCESS Then
                                                     Dim deleteProcessCfg As New CUserInfoDetailDeleteProcessCfg
                                                     deleteProcessCfg = JsonConvert.DeserializeObject(Of CUserInfoDetailDeleteProcessCfg)(strDelTime)
 
@@ -405,7 +405,7 @@ Partial Public Class XtraFaceDataMgmt
                                                     ' again.
                                                     Exit While
 
-                                                ElseIf dwState = 1002 Then
+                                                ElseIf dwState = CHCNetSDK.NET_SDK_GET_NEXT_STATUS_FINISH Then
 
                                                     Exit While
 

@@ -386,7 +386,7 @@ Partial Public Class XtraFaceDataMgmt
                             For i3 As Integer = 0 To 10240 - 1
                                 Marshal.WriteByte(ptUserInfoSearch, i3, 0)
                             Next
-                            Dim dwState As Int32 = 1000
+                            Dim dwState As Int32 = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
                             Dim dwReturned As UInt32 = 0
 
                             While True
@@ -395,12 +395,12 @@ Partial Public Class XtraFaceDataMgmt
                                 ' The buffer is read before the state is checked, but it is only
                                 ' parsed when the state is 1000.
                                 Dim strSearchInfoResult As String = Marshal.PtrToStringAnsi(ptUserInfoSearch)
-                                If dwState = 1001 Then ' NET_SDK_CONFIG_STATUS_NEEDWAIT
+                                If dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                                     Thread.Sleep(10)
                                     Continue While
-                                ElseIf dwState = 1003 Then
+                                ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
                                     Continue While
-                                ElseIf dwState = 1000 Then
+                                ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
                                     Dim userinfo As New AscDemo.CUserInfoSearchCfg()
                                     ' The reply is either a user search result or a response
                                     ' status object. A missing UserInfoSearch means it was the
@@ -439,10 +439,10 @@ Partial Public Class XtraFaceDataMgmt
                                         pos += 10
                                     End If
                                     Exit While
-                                ElseIf dwState = 1002 Then
+                                ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH Then
                                     bFlag = False
                                     Exit While
-                                ElseIf dwState = 1004 Then
+                                ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                                     bFlag = False
                                     Exit While
                                 Else

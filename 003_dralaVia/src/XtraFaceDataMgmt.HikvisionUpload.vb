@@ -56,21 +56,21 @@ Partial Public Class XtraFaceDataMgmt
 
         ' Any return value not handled below ends the loop, so only a 1001 result keeps it
         ' running.
-        Dim iLastErr = 1000
+        Dim iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
         Dim dwSTATUS_SIZE As UInt32 = 0
 
         While (True)
             iLastErr = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, input, CUInt(userInfoCfgMsg.Length), pOutBuffer, 1024, dwSTATUS_SIZE)
             Dim ResponseMsg = Marshal.PtrToStringAnsi(pOutBuffer)
 
-            If (iLastErr = 1001) Then
+            If (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT) Then
                 ' A 1001 result sends the same message again after 10 ms; there is no retry limit,
                 ' so this waits as long as the device keeps answering 1001.
                 Thread.Sleep(10)
                 Continue While
-            ElseIf (iLastErr = 1003) Then
+            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED) Then
                 Exit While
-            ElseIf (iLastErr = 1000) Then
+            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS) Then
                 ' process the parameters
                 Dim Json As New AscDemo.CResponseStatus
                 ' The output buffer was zeroed first, so PtrToStringAnsi stops at the end of the
@@ -83,9 +83,9 @@ Partial Public Class XtraFaceDataMgmt
 
                 End If
                 Exit While
-            ElseIf (iLastErr = 1002) Then
+            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH) Then
                 Exit While
-            ElseIf (iLastErr = 1004) Then
+            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION) Then
                 Exit While
             Else
                 Exit While
@@ -346,7 +346,7 @@ Partial Public Class XtraFaceDataMgmt
         ' The first four bytes of the buffer hold the status code.
         Dim dwStatus As UInteger = CType(Marshal.ReadInt32(lpBuffer), UInteger)
 
-        If (dwStatus = 1001) Then
+        If (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_PROCESSING) Then
             Dim Item As New System.Windows.Forms.ListViewItem
             Item.Text = "SUCC"
             Dim strTemp As String
@@ -360,7 +360,7 @@ Partial Public Class XtraFaceDataMgmt
             ' Both 1001 and 1002 post message 1002 to the window, so a failed card is followed by
             ' the next one just as a successful card is.
             AscDemo.CHCNetSDK.PostMessage(pUserData, 1002, 0, 0)
-        ElseIf (dwStatus = 1002) Then
+        ElseIf (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_FAILED) Then
             Dim Item As New System.Windows.Forms.ListViewItem
             Item.Text = "FAIL"
             Dim strTemp As String
@@ -374,7 +374,7 @@ Partial Public Class XtraFaceDataMgmt
             Dim strCardNo As String = Me.m_struSelSendCardCfg.dwEmployeeNo
 
             AscDemo.CHCNetSDK.PostMessage(pUserData, 1002, 0, 0)
-        ElseIf (dwStatus = 1000) Then
+        ElseIf (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_SUCCESS) Then
 
             Dim Item As New System.Windows.Forms.ListViewItem
             Item.Text = "SUCC"
@@ -383,7 +383,7 @@ Partial Public Class XtraFaceDataMgmt
 
             ' 1000 and 1003 both post message 1001, which ends the session on the window side.
             AscDemo.CHCNetSDK.PostMessage(pUserData, 1001, 0, 0)
-        ElseIf (dwStatus = 1003) Then
+        ElseIf (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_EXCEPTION) Then
 
             Dim Item As New System.Windows.Forms.ListViewItem
             Item.Text = "FAIL"
@@ -451,7 +451,7 @@ Partial Public Class XtraFaceDataMgmt
 
         If (dwType = 0) Then
             Dim dwStatus As UInteger = CType(Marshal.ReadInt32(lpBuffer), UInteger)
-            If (dwStatus = 1001) Then
+            If (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_PROCESSING) Then
                 Dim strTemp As String
                 strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1}", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
 
@@ -464,7 +464,7 @@ Partial Public Class XtraFaceDataMgmt
                 SendNextFingerPrint()
 
 
-            ElseIf (dwStatus = 1002) Then
+            ElseIf (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_FAILED) Then
 
                 Dim Item As New System.Windows.Forms.ListViewItem
                 Item.Text = "FAIL"
@@ -472,7 +472,7 @@ Partial Public Class XtraFaceDataMgmt
 
                 SendNextFingerPrint()
 
-            ElseIf (dwStatus = 1000) Then
+            ElseIf (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_SUCCESS) Then
                 Dim Item As New System.Windows.Forms.ListViewItem
                 Item.Text = "SUCC"
                 Item.SubItems.Add("SetFingerPrint SUCCESS")
@@ -485,7 +485,7 @@ Partial Public Class XtraFaceDataMgmt
                 ' nothing.
                 AscDemo.CHCNetSDK.PostMessage(pUserData, 1001, 0, 0)
 
-            ElseIf (dwStatus = 1003) Then
+            ElseIf (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_EXCEPTION) Then
                 Dim Item As New System.Windows.Forms.ListViewItem
                 Item.Text = "FAIL"
                 Item.SubItems.Add("SetFingerPrint EXCEPTION")

@@ -254,7 +254,7 @@ Partial Public Class XtraFaceDataMgmt
         Dim ptrFaceData As IntPtr = Marshal.AllocHGlobal(CType(struSearchFace.dwSize, Integer))
         Marshal.StructureToPtr(struSearchFace, ptrFaceData, False)
         ' Any value returned other than SUCCESS or FAILED also ends the loop at once.
-        Dim dwState As Integer = 1000 '设置状态，循环之前要至于1000（NET_SDK_CONFIG_STATUS_PROGRESS）,结果处理需要根据返回值来判断
+        Dim dwState As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS '设置状态，循环之前要至于1000（NET_SDK_CONFIG_STATUS_PROGRESS）,结果处理需要根据返回值来判断
 
         Dim dwReturn As UInteger = 0
         ' This loop runs at most once because every branch exits. Any state other than SUCCESS

@@ -718,7 +718,7 @@ Partial Public Class XtraFaceDataMgmt
                                         Marshal.WriteByte(sendOutBuffer, b, 0)
                                     Next
                                     ' The starting value 1000 is overwritten by the first send.
-                                    Dim iSendLoop As Integer = 1000
+                                    Dim iSendLoop As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
                                     Dim dwState As UInt32 = 0
                                     While True                          '*******loop begin*******
                                         iSendLoop = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetFaceCfgHandle, ptrFaceDataCfg, struFaceDataCfg.dwSize, sendOutBuffer, 1024, dwState)

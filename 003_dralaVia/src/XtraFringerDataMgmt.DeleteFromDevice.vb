@@ -1090,7 +1090,7 @@ Partial Public Class XtraFringerDataMgmt
                                         For i1 As Integer = 0 To 1023
                                             Marshal.WriteByte(struserinfoDeleteProcess, i1, 0)
                                         Next
-                                        status = 1000
+                                        status = CHCNetSDK.NET_SDK_GET_NEXT_STATUS_SUCCESS
 
                                         ' Polls the delete-process status until the device reports
                                         ' something other than NEED_WAIT, sleeping 10 ms between

@@ -1391,7 +1391,7 @@ CloseBio1Eco:
                                 For i As Integer = 0 To (1024 * 10) - 1
                                     Marshal.WriteByte(input, i, &H0)
                                 Next
-                                Dim STATUS As Integer = 1000
+                                Dim STATUS As Integer = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
                                 Dim dwState As UInteger = 0
 
                                 While True
@@ -1401,11 +1401,11 @@ CloseBio1Eco:
                                     ' Status 1001 waits 10 ms and resends, and 1003 resends at
                                     ' once. Status 1000 parses the reply and leaves the inner
                                     ' loop. Every other status ends the search for this device.
-                                    If STATUS = 1001 Then
+                                    If STATUS = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                                         System.Threading.Thread.Sleep(10)
-                                    ElseIf STATUS = 1003 Then
+                                    ElseIf STATUS = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
 
-                                    ElseIf STATUS = 1000 Then
+                                    ElseIf STATUS = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
 
                                         Dim m_CGet As New AscDemo.CUserInfoSearchCfg()
                                         m_CGet = JsonConvert.DeserializeObject(Of AscDemo.CUserInfoSearchCfg)(xmlStr)
@@ -1449,10 +1449,10 @@ CloseBio1Eco:
 
                                         End If
                                         Exit While
-                                    ElseIf STATUS = 1002 Then
+                                    ElseIf STATUS = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH Then
                                         bCountinue = False
                                         Exit While
-                                    ElseIf STATUS = 1004 Then
+                                    ElseIf STATUS = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                                         bCountinue = False
                                         Exit While
                                     Else

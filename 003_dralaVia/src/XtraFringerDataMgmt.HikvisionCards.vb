@@ -53,7 +53,7 @@ Partial Public Class XtraFringerDataMgmt
         Dim ptrOutBuffer As IntPtr = Marshal.AllocHGlobal(CInt(uOutBuffer.dwSize))
         Marshal.StructureToPtr(uOutBuffer, ptrOutBuffer, False)
 
-        Dim dwState As Integer = 1000 'Return success
+        Dim dwState As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS 'Return success
 
         Dim dwReturned As UInteger = 0
         ' Every branch exits, so exactly one request is made. Only state 1000 reads the reply, and
@@ -62,10 +62,10 @@ Partial Public Class XtraFringerDataMgmt
             dwState = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lGetFaceCfgHandle,
             ptrInBuffer, strInBuffer.Length, ptrOutBuffer, CType(Marshal.SizeOf(uOutBuffer), UInteger), dwReturned)
 
-            If (dwState = 1000) Then
+            If (dwState = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS) Then
                 ProcessFaceData(ptrOutBuffer, CardNo, Name, Privilege, Password, serialNo)
                 Exit While
-            ElseIf (dwState = 1003) Then
+            ElseIf (dwState = CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED) Then
                 Exit While
             Else
                 Exit While
@@ -132,11 +132,11 @@ Partial Public Class XtraFringerDataMgmt
 
             ' State 1001 is the only one that repeats the request, after a 10 ms pause. All other
             ' states leave the loop.
-            If dwState = 1001 Then
+            If dwState = CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                 Threading.Thread.Sleep(10)
-            ElseIf (dwState = 1003) Then
+            ElseIf (dwState = CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED) Then
                 Exit While
-            ElseIf (dwState = 1000) Then
+            ElseIf (dwState = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS) Then
                 Dim struCardInfoSearchCfg As CCardInfoSearchCfg = New CCardInfoSearchCfg
                 struCardInfoSearchCfg = JsonConvert.DeserializeObject(Of CCardInfoSearchCfg)(strOutBuffer)
 
@@ -247,7 +247,7 @@ Partial Public Class XtraFringerDataMgmt
                 ' Only the first reply with state 1000 is processed, so at most maxResults (10)
                 ' cards are written per employee.
                 Exit While
-            ElseIf (dwState = 1004) Then
+            ElseIf (dwState = CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION) Then
                 Exit While
             Else
                 Exit While

@@ -130,27 +130,27 @@ Partial Public Class XtraFringerDataMgmt
         For i As Integer = 0 To 1023
             Marshal.WriteByte(ptrJsonData, i, 0)
         Next
-        dwState = 1000
+        dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
         dwReturned = 0
         While True
             dwState = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, ptrJsonUserInfo, CUInt(strJsonUserInfo.Length), ptrJsonData, 1024, dwReturned)
             Dim strJsonData As String = Marshal.PtrToStringAnsi(ptrJsonData)
             ' 1001 is the only state that retries, polling every 10 ms. Every other state ends the
             ' loop after one pass.
-            If dwState = 1001 Then
+            If dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                 System.Threading.Thread.Sleep(10)
-            ElseIf dwState = 1003 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
                 Exit While
-            ElseIf dwState = 1000 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
                 Dim JsonResponseStatus As New AscDemo.CResponseStatus()
                 JsonResponseStatus = JsonConvert.DeserializeObject(Of AscDemo.CResponseStatus)(strJsonData)
                 If JsonResponseStatus.statusCode = 1 Then
                 Else
                 End If
                 Exit While
-            ElseIf dwState = 1002 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH Then
                 Exit While
-            ElseIf dwState = 1004 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                 Exit While
             Else
                 Exit While
@@ -187,18 +187,18 @@ Partial Public Class XtraFringerDataMgmt
         While True
             dwState = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetCardCfgHandle, ptrJsonCardInfo, CUInt(strJsonCardInfo.Length), ptrJsonData, 1024, dwReturned)
             Dim strJsonData As String = Marshal.PtrToStringAnsi(ptrJsonData)
-            If dwState = 1001 Then
+            If dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                 System.Threading.Thread.Sleep(10)
-            ElseIf dwState = 1003 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
                 Exit While
-            ElseIf dwState = 1000 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
                 Dim JsonResponseStatus As New AscDemo.CResponseStatus()
                 JsonResponseStatus = JsonConvert.DeserializeObject(Of AscDemo.CResponseStatus)(strJsonData)
                 If JsonResponseStatus.statusCode = 1 Then
                 Else
                 End If
                 Exit While
-            ElseIf dwState = 1004 Then
+            ElseIf dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                 Exit While
             Else
                 Exit While

@@ -1931,11 +1931,11 @@ Partial Public Class XtraFringerDataMgmt
                                         ' stopped below.
                                         sendStatus = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetFingerPrintCfgHandle, fpJsonPtr, CUInt(fpJson.Length), fpOutPtr, 1024, outLength)
                                         Dim statusJson As String = Marshal.PtrToStringAnsi(fpOutPtr)
-                                        If sendStatus = 1001 Then
+                                        If sendStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                                             Thread.Sleep(10)
-                                        ElseIf sendStatus = 1003 Then
+                                        ElseIf sendStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
                                             Exit While
-                                        ElseIf sendStatus = 1000 Then
+                                        ElseIf sendStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
                                             Dim fpStatus As New CFingerPrintStatusCfg()
                                             fpStatus = JsonConvert.DeserializeObject(Of CFingerPrintStatusCfg)(statusJson)
                                             If fpStatus.FingerPrintStatus Is Nothing Then
@@ -1943,7 +1943,7 @@ Partial Public Class XtraFringerDataMgmt
                                                 responseStatus = JsonConvert.DeserializeObject(Of CResponseStatus)(statusJson)
                                             End If
                                             Exit While
-                                        ElseIf sendStatus = 1004 Then
+                                        ElseIf sendStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                                             Exit While
                                         Else
                                             Exit While
@@ -2027,7 +2027,7 @@ Partial Public Class XtraFringerDataMgmt
                                         For byteIndex = 0 To 1023
                                             Marshal.WriteByte(faceOutPtr, byteIndex, 0)
                                         Next
-                                        Dim faceStatus As Integer = 1000
+                                        Dim faceStatus As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
                                         Dim faceOutLength As UInteger = 0
                                         While True
                                             ' Same status handling as the fingerprint pass: 1001
@@ -2035,15 +2035,15 @@ Partial Public Class XtraFringerDataMgmt
                                             ' loop.
                                             faceStatus = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetFaceCfgHandle, cfgPtr, jsonDataCfg.dwSize, faceOutPtr, 1024, faceOutLength)
                                             Dim faceStatusJson As String = Marshal.PtrToStringAnsi(faceOutPtr)
-                                            If faceStatus = 1001 Then
+                                            If faceStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                                                 Thread.Sleep(10)
-                                            ElseIf faceStatus = 1003 Then
+                                            ElseIf faceStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
                                                 Exit While
-                                            ElseIf faceStatus = 1000 Then
+                                            ElseIf faceStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
                                                 Dim faceResponse As New CResponseStatus()
                                                 faceResponse = JsonConvert.DeserializeObject(Of CResponseStatus)(faceStatusJson)
                                                 Exit While
-                                            ElseIf faceStatus = 1004 Then
+                                            ElseIf faceStatus = CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                                                 Exit While
                                             Else
                                                 Exit While

@@ -542,7 +542,7 @@ Public Class XtraTimeZoneUltra
             Marshal.WriteByte(ptrOutBuffer, i, 0)
         Next
 
-        Dim iState As Integer = 1000
+        Dim iState As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
 
         Dim dwReturned As UInt32 = 0
         While True
@@ -550,20 +550,20 @@ Public Class XtraTimeZoneUltra
             ' every other state ends the loop with the reply unread.
             iState = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, ptrJsonData, CUInt(strJsonData.Length), ptrOutBuffer, 1024, dwReturned)
             Dim strTemp As String = Marshal.PtrToStringAnsi(ptrOutBuffer)
-            If iState = 1001 Then
+            If iState = CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT Then
                 Thread.Sleep(10)
                 Continue While
-            ElseIf iState = 1003 Then
+            ElseIf iState = CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED Then
                 Exit While
-            ElseIf iState = 1000 Then
+            ElseIf iState = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS Then
                 Dim m_Status As New CResponseStatus
                 m_Status = JsonConvert.DeserializeObject(Of CResponseStatus)(strTemp)
                 If Not m_Status.statusCode = 1 Then
                 End If
                 Exit While
-            ElseIf iState = 1002 Then
+            ElseIf iState = CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH Then
                 Exit While
-            ElseIf iState = 1004 Then
+            ElseIf iState = CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION Then
                 Exit While
             Else
                 Exit While

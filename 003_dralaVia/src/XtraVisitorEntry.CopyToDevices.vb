@@ -420,7 +420,7 @@ Partial Public Class XtraVisitorEntry
             Marshal.WriteByte(pBuffer, i, CType(0, Byte))
         Next
 
-        Dim dwState As Integer = 1000
+        Dim dwState As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
         Dim dwOutLen As UInteger = 0
         Dim errorss As String = ""
         While True
@@ -508,7 +508,7 @@ Partial Public Class XtraVisitorEntry
         For i = 0 To 1023
             Marshal.WriteByte(pBuffer, i, CType(0, Byte))
         Next
-        Dim dwState As Integer = 1000
+        Dim dwState As Integer = CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
         Dim dwOutBuffSize As UInteger = 0
         While True
             dwState = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, ptrStrCond, CType(strInBuffer.Length, UInteger), pBuffer, 1024, dwOutBuffSize)
