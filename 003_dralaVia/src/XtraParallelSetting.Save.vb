@@ -279,8 +279,8 @@ Partial Public Class XtraParallelSetting
                 Return False
             End Try
         ElseIf DBType = "Oracle" Then
-            connString = "Data Source=(DESCRIPTION=(ADDRESS=(PROTOCOL=TCP)(HOST=" & TextServerName.Text.Trim & ")(PORT=1522))(CONNECT_DATA=(SERVICE_NAME=" & TextDBName.Text.Trim & ")));user id=" & TextUser.Text.ToString & ";password=" & TextPwd.Text.ToString & ";"
-            connString = "Data Source=(DESCRIPTION=(ADDRESS=(PROTOCOL=TCP)(HOST=" & TextServerName.Text.Trim & ")(PORT=1521))(CONNECT_DATA=(SERVICE_NAME=" & TextDBName.Text.Trim & ")));user id=" & TextUser.Text.ToString & ";password=" & TextPwd.Text.ToString & ";"
+            connString = "Data Source=(DESCRIPTION=(ADDRESS=(PROTOCOL=TCP)(HOST=" & TextServerName.Text.Trim & ")(PORT=1522))(CONNECT_DATA=(SERVICE_NAME=" & TextDBName.Text.Trim & ")));user id=" & TextUser.Text & ";password=" & TextPwd.Text & ";"
+            connString = "Data Source=(DESCRIPTION=(ADDRESS=(PROTOCOL=TCP)(HOST=" & TextServerName.Text.Trim & ")(PORT=1521))(CONNECT_DATA=(SERVICE_NAME=" & TextDBName.Text.Trim & ")));user id=" & TextUser.Text & ";password=" & TextPwd.Text & ";"
             IsDB = True
             IsTable = False
             Try
@@ -293,7 +293,7 @@ Partial Public Class XtraParallelSetting
                 Dim fs As New FileStream("parallel.txt", FileMode.OpenOrCreate, FileAccess.Write)
                 Dim sw As New StreamWriter(fs)
                 sw.BaseStream.Seek(0, SeekOrigin.End)
-                sw.WriteLine(vbNewLine & ex.Message & ", " & connString.Replace(";password=" & TextPwd.Text.ToString & ";", ";password=*****;"))
+                sw.WriteLine(vbNewLine & ex.Message & ", " & connString.Replace(";password=" & TextPwd.Text & ";", ";password=*****;"))
                 sw.Flush()
                 sw.Close()
                 Return False

@@ -62,7 +62,7 @@ Public Class XtraRosterUpload
         While vnode.HasChildNodes
             stmp = ""
             For Each xatr As XmlAttribute In vnode.Attributes
-                stmp = stmp & xatr.Value.ToString.ToString & ","
+                stmp = stmp & xatr.Value & ","
             Next
             outfilewriter.WriteLine(stmp)
             For Each xnod As XmlNode In vnode
@@ -73,7 +73,7 @@ Public Class XtraRosterUpload
         While Not vnode.HasChildNodes
             stmp = ""
             For Each xatr As XmlAttribute In vnode.Attributes
-                stmp = stmp & xatr.Value.ToString.ToString & ","
+                stmp = stmp & xatr.Value & ","
             Next
             outfilewriter.WriteLine(stmp)
             Exit Sub
@@ -89,7 +89,7 @@ Public Class XtraRosterUpload
             Dim c As Int32
             ' The input is also copied as XML into a ".out" file next to it. Any failure, such as
             ' an .xlsx that is not XML, is ignored and the Excel import goes ahead.
-            Dim outfile As New FileStream(TextEdit1.Text.ToString & ".out", FileMode.OpenOrCreate)
+            Dim outfile As New FileStream(TextEdit1.Text & ".out", FileMode.OpenOrCreate)
             doc = New XmlDocument()
             ' DTDs and external entities referenced by the file are not resolved while loading.
             doc.XmlResolver = Nothing

@@ -103,7 +103,7 @@ Partial Public Class XtraTimeOfficePolicyNew
             Try
                 ' Every occurrence of DB in the connection string is replaced by the typed iDMS
                 ' database name.
-                Dim str As String = ConnectionString.Replace(DB, TextEditiDMSDB.Text.ToString.Trim)
+                Dim str As String = ConnectionString.Replace(DB, TextEditiDMSDB.Text.Trim)
                 Dim conn As New SqlClient.SqlConnection(str)
                 ' 'N' marks attendance from that midnight onward as not yet taken, so it is
                 ' imported again.

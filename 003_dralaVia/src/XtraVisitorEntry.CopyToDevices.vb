@@ -85,8 +85,8 @@ Partial Public Class XtraVisitorEntry
                             Dim Name As String = ""
                             Dim i As Integer = 0
 
-                            PIN2 = TextEditCard.Text.ToString.Trim
-                            Name = TextEditName.Text.ToString.Trim
+                            PIN2 = TextEditCard.Text.Trim
+                            Name = TextEditName.Text.Trim
                             Dim ds As New DataSet
                             Dim sPIN2 As String
                             Dim enrollName As String
@@ -158,7 +158,7 @@ Partial Public Class XtraVisitorEntry
                         Dim i As Integer = 0
                         Dim uid1 As String = ""
 
-                        PIN2 = TextEditCard.Text.ToString.Trim
+                        PIN2 = TextEditCard.Text.Trim
                         Try
                             ' Same leading-zero rule as the HKSeries branch, so "00123" is
                             ' uploaded as 123.
@@ -170,7 +170,7 @@ Partial Public Class XtraVisitorEntry
 
                             PIN2 = uid1
 
-                            Name = TextEditName.Text.ToString.Trim
+                            Name = TextEditName.Text.Trim
                             Dim ds As New DataSet
                             Dim sPIN2 As String
                             Dim enrollName As String
