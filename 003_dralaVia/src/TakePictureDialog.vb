@@ -37,8 +37,7 @@ Public Class TakePictureDialog
     Private Sub SimpleButtonTake_Click(sender As Object, e As EventArgs) Handles SimpleButtonTake.Click
         Try
             ' WebEye's GetCurrentFrame, called late-bound.
-            Dim player As Object = StreamPlayerControl1
-            PictureEdit1.Image = player.GetCurrentFrame()
+            PictureEdit1.Image = CObj(StreamPlayerControl1).GetCurrentFrame()
         Catch ex As Exception
             XtraMessageBox.Show(ulf, "<size=10>No picture from the camera: " & ex.Message & "</size>", "<size=9>Error</size>")
         End Try

@@ -54,8 +54,7 @@ Public Class DevicesTests
 
     ' Clicks a toolbar item of the screen, as the user does.
     Shared Sub Press(screen As Object, item As String)
-        Dim b = GetType(DevExpress.XtraBars.BarItem)
-        b.GetMethod("Click", R.NonPublic Or R.Instance).Invoke(screen.GetType().GetProperty(item, R.NonPublic Or R.Instance).GetValue(screen), Nothing)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("Click", R.NonPublic Or R.Instance).Invoke(screen.GetType().GetProperty(item, R.NonPublic Or R.Instance).GetValue(screen), Nothing)
     End Sub
 
     Shared Function View(screen As Control, grid As String) As DevExpress.XtraGrid.Views.Grid.GridView

@@ -31,8 +31,7 @@ Public Class StartTests
     End Function
 
     <Fact> Sub FreshDatabaseIsRecordedAndRunsItsTrial()
-        Dim frm = Start()
-        Assert.True(frm.Visible)
+        Assert.True(Start().Visible)
         Assert.Equal(Date.Today, CDate(Table("select InstalledDate from InstallSystemInfo").Rows(0)(0)).Date)
         Assert.Equal("1", Value("select count(*) from dralaViaSystemInfo"))
         Assert.Equal(4, File.ReadAllLines("License.lic").Length)
@@ -41,8 +40,7 @@ Public Class StartTests
     End Sub
 
     <Fact> Sub BuiltInAdminOpensTheMainWindow()
-        Dim main = LogIn("admin", "superadmin", Start())
-        Assert.NotNull(main)
+        Assert.NotNull(LogIn("admin", "superadmin", Start()))
         Assert.True(Common.IsSuperAdmin)
         Assert.Equal("A", Common.USERTYPE)
         Assert.Equal("Y", Common.Admin)

@@ -80,8 +80,7 @@ Public Class VisitorsTests
         Dim until = Now.AddSeconds(10)
         Do Until Directory.GetFiles(Work, "document_*.png").Any() OrElse Now > until : Application.DoEvents() : Threading.Thread.Sleep(50) : Loop
         Assert.Single(Directory.GetFiles(Work, "document_*.png"))
-        Dim grid = Open(New XtraVisitorGrid)
-        Assert.Equal(1, CType(Ctl(grid, "GridControl1").DataSource, DataTable).Rows.Count)
+        Assert.Equal(1, CType(Ctl(Open(New XtraVisitorGrid), "GridControl1").DataSource, DataTable).Rows.Count)
         XtraVisitorGrid.VISIT_NO = visit(0)
         Dim out As New XtraVisitorOut : out.Show()
         Ctl(out, "TextEditOutTime").Text = "17:30"
