@@ -1118,16 +1118,16 @@ Partial Public Class XtraDevice
                     Application.DoEvents()
                     ' Matches by LOCATION, not ID_NO. Every tblMachine row with this address is
                     ' updated. The Online update and the TrueFace update below match the same way.
-                    Dim fsdfsdf = "update tblmachine set Status='" & strOffline & "' where location=@p0"
-                    Dim fsdfsdfValues As New List(Of Object) From {ipaddress}
+                    Dim offlineSql = "update tblmachine set Status='" & strOffline & "' where location=@p0"
+                    Dim offlineValues As New List(Of Object) From {ipaddress}
                     If Common.servername = "Access" Then
                         If Common.con1.State <> ConnectionState.Open Then
                             Common.con1.Open()
                         End If
                         Try
                             Dim cmd1 As OleDbCommand
-                            cmd1 = New OleDbCommand(fsdfsdf, Common.con1)
-                            AddStatusQueryParameters(cmd1, fsdfsdfValues)
+                            cmd1 = New OleDbCommand(offlineSql, Common.con1)
+                            AddStatusQueryParameters(cmd1, offlineValues)
                             cmd1.ExecuteNonQuery()
                         Catch ex As Exception
                         End Try
@@ -1140,8 +1140,8 @@ Partial Public Class XtraDevice
                         End If
                         Try
                             Dim cmd1 As SqlCommand
-                            cmd1 = New SqlCommand(fsdfsdf, Common.con)
-                            AddStatusQueryParameters(cmd1, fsdfsdfValues)
+                            cmd1 = New SqlCommand(offlineSql, Common.con)
+                            AddStatusQueryParameters(cmd1, offlineValues)
                             cmd1.ExecuteNonQuery()
                         Catch exx As Exception
                         End Try
@@ -1383,16 +1383,16 @@ Partial Public Class XtraDevice
                     ' When both reads fail, nothing is written. The stored status then keeps its
                     ' old value even though the grid shows Online.
                     If struserCount.Trim() <> "" Then
-                        Dim sfdfds = "update tblmachine set " + struserCount + ", Status='" & strOnline & "' where location=@p0"
-                        Dim sfdfdsValues As New List(Of Object) From {ipaddress}
+                        Dim onlineSql = "update tblmachine set " + struserCount + ", Status='" & strOnline & "' where location=@p0"
+                        Dim onlineValues As New List(Of Object) From {ipaddress}
                         If Common.servername = "Access" Then
                             If Common.con1.State <> ConnectionState.Open Then
                                 Common.con1.Open()
                             End If
                             Try
                                 Dim cmd1 As OleDbCommand
-                                cmd1 = New OleDbCommand(sfdfds, Common.con1)
-                                AddStatusQueryParameters(cmd1, sfdfdsValues)
+                                cmd1 = New OleDbCommand(onlineSql, Common.con1)
+                                AddStatusQueryParameters(cmd1, onlineValues)
                                 cmd1.ExecuteNonQuery()
                             Catch ex As Exception
                             End Try
@@ -1405,8 +1405,8 @@ Partial Public Class XtraDevice
                             End If
                             Try
                                 Dim cmd1 As SqlCommand
-                                cmd1 = New SqlCommand(sfdfds, Common.con)
-                                AddStatusQueryParameters(cmd1, sfdfdsValues)
+                                cmd1 = New SqlCommand(onlineSql, Common.con)
+                                AddStatusQueryParameters(cmd1, onlineValues)
                                 cmd1.ExecuteNonQuery()
                             Catch exx As Exception
                             End Try
@@ -1522,16 +1522,16 @@ M10:
                 userCount = countquery.ToString()
 
                 Application.DoEvents()
-                Dim fgdf = "update tblmachine set Status=@p0,UserCount=@p1   where location=@p2"
-                Dim fgdfValues As New List(Of Object) From {FingerPrintStatus, userCount.Trim, ipaddress}
+                Dim statusSql = "update tblmachine set Status=@p0,UserCount=@p1   where location=@p2"
+                Dim statusValues As New List(Of Object) From {FingerPrintStatus, userCount.Trim, ipaddress}
                 If Common.servername = "Access" Then
                     If Common.con1.State <> ConnectionState.Open Then
                         Common.con1.Open()
                     End If
                     Try
                         Dim cmd1 As OleDbCommand
-                        cmd1 = New OleDbCommand(fgdf, Common.con1)
-                        AddStatusQueryParameters(cmd1, fgdfValues)
+                        cmd1 = New OleDbCommand(statusSql, Common.con1)
+                        AddStatusQueryParameters(cmd1, statusValues)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
                     End Try
@@ -1544,8 +1544,8 @@ M10:
                     End If
                     Dim cmd1 As SqlCommand
                     Try
-                        cmd1 = New SqlCommand(fgdf, Common.con)
-                        AddStatusQueryParameters(cmd1, fgdfValues)
+                        cmd1 = New SqlCommand(statusSql, Common.con)
+                        AddStatusQueryParameters(cmd1, statusValues)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
                     End Try

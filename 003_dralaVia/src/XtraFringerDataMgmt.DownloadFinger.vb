@@ -903,9 +903,9 @@ CloseBio1Eco:
 
                         Dim response As HttpWebResponse = request.GetResponse
                         Using streamReader = New StreamReader(response.GetResponseStream())
-                            Dim bvv = streamReader.ReadToEnd()
+                            Dim responseText = streamReader.ReadToEnd()
                             Dim myperson As New FaceUltra800
-                            myperson = JsonConvert.DeserializeObject(Of FaceUltra800)(bvv)
+                            myperson = JsonConvert.DeserializeObject(Of FaceUltra800)(responseText)
 
                             If myperson.msg = "Photo query success" Then
                                 ' The photo is written only when the device returned a feature

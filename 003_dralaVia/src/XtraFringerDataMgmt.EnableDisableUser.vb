@@ -580,13 +580,13 @@ Partial Public Class XtraFringerDataMgmt
         ' terminal in their own message box. Distinct lists an address added twice only once, e.g.
         ' "A","A","B" is shown as "A,B".
         Dim array1 = items.Distinct().ToArray()
-        Dim dfdf = ""
+        Dim failedAddresses = ""
         If array1.Length > 0 Then
             For i As Integer = 0 To array1.Length - 1
-                dfdf = dfdf + "," + array1(i)
+                failedAddresses = failedAddresses + "," + array1(i)
             Next
-            dfdf = dfdf.TrimStart(",")
-            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & dfdf & " failed to download data</size>", "Failed")
+            failedAddresses = failedAddresses.TrimStart(",")
+            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & failedAddresses & " failed to download data</size>", "Failed")
         Else
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Task Completed</size>", "Success")
         End If
