@@ -277,8 +277,7 @@ Public Class XtraBulkDelete
                 ' selectpopupdropdown sets it to "". If nothing was chosen, the split yields one
                 ' empty code, so the loop runs once with an empty paycode.
                 Dim strpaycode() As String = Me.PopupContainerEdit1.EditValue.ToString.Split(",")
-                Dim abc As Integer = strpaycode.Length - 1
-                For i = 0 To abc
+                For i = 0 To strpaycode.Length - 1
                     Dim empPaycode As String = strpaycode(i).Trim
                     XtraMasterTest.LabelControlStatus.Text = "Deleting Employee " + strpaycode(i).Trim
                     Application.DoEvents()
@@ -394,8 +393,7 @@ Public Class XtraBulkDelete
                     ' Each code is trimmed so the ", " separator does not reach the query
                     ' parameters.
                     Dim arrcc As New List(Of String)
-                    Dim abc As Integer = strcc.Length - 1
-                    For i = 0 To abc
+                    For i = 0 To strcc.Length - 1
                         arrcc.Add(strcc(i).Trim)
                     Next
                     Dim ccParams As New List(Of String)
@@ -428,8 +426,7 @@ Public Class XtraBulkDelete
 
                     Dim strdeptcode() As String = Me.PopupContainerEdit1.EditValue.ToString.Split(",")
                     Dim arrdeptcode As New List(Of String)
-                    Dim abc As Integer = strdeptcode.Length - 1
-                    For i = 0 To abc
+                    For i = 0 To strdeptcode.Length - 1
                         arrdeptcode.Add(strdeptcode(i).Trim)
                     Next
                     Dim deptParams As New List(Of String)
@@ -458,8 +455,7 @@ Public Class XtraBulkDelete
 
                     Dim strlocationcode() As String = Me.PopupContainerEdit1.EditValue.ToString.Split(",")
                     Dim arrlocationcode As New List(Of String)
-                    Dim abc As Integer = strlocationcode.Length - 1
-                    For i = 0 To abc
+                    For i = 0 To strlocationcode.Length - 1
                         arrlocationcode.Add(strlocationcode(i).Trim)
                     Next
                     Dim locationParams As New List(Of String)
