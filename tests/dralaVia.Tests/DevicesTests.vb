@@ -1,7 +1,5 @@
 ' Devices of dralaVia against the stand-in devices (DeviceStore) and the SQL Server stand-in: the device list's add, edit and
 ' delete, log downloads into MachineRawPunch, a template up to a device and back, and the real-time push listener.
-Imports DeviceStandIn
-Imports R = System.Reflection.BindingFlags
 
 Public Class DevicesTests
     Inherits Fixture

@@ -1,6 +1,5 @@
 ' What every test class shares: one SQL Server stand-in for the run, a fresh database and working folder per test with Common
 ' pointed at it, a shown window that hosts the screens, a timer that notes and answers modal boxes, stand-ins stopped at the end.
-Imports R = System.Reflection.BindingFlags
 
 <CollectionDefinition("dralaVia")>
 Public Class SqlStandIn
