@@ -231,27 +231,27 @@ Partial Public Class Common
             End Sub, clear, pur, operationType, location, fileName)
     End Function
 
-    Public Function funcGetGeneralLogData(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal timeZone As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal score As Long, ByVal newVal As Integer, ByVal clear As Boolean,
+    Public Function funcGetGeneralLogData(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal connectTimeOut As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal licence As Long, ByVal newVal As Integer, ByVal clear As Boolean,
                                           ByVal inout As Object, ByVal pur As Object, ByVal operationType As String, ByVal location As Object, ByVal fileName As String, ByVal flag As Boolean) As String
-        Return DownloadFK(machineNo, ip, port, CInt(timeZone), CInt(score), newVal, clear, True, pur, operationType, location, fileName)
+        Return DownloadFK(machineNo, ip, port, CInt(connectTimeOut), CInt(licence), newVal, clear, True, pur, operationType, location, fileName)
     End Function
 
-    Public Function funcGetGeneralLogData_VF(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal timeZone As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal score As Long, ByVal newVal As Integer, ByVal clear As Boolean,
+    Public Function funcGetGeneralLogData_VF(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal connectTimeOut As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal licence As Long, ByVal newVal As Integer, ByVal clear As Boolean,
                                              ByVal inout As Object, ByVal pur As Object, ByVal operationType As String, ByVal location As Object, ByVal fileName As String, ByVal flag As Boolean) As String
-        Return DownloadFK(machineNo, ip, port, CInt(timeZone), CInt(score), newVal, clear, True, pur, operationType, location, fileName)
+        Return DownloadFK(machineNo, ip, port, CInt(connectTimeOut), CInt(licence), newVal, clear, True, pur, operationType, location, fileName)
     End Function
 
-    Public Function funcGetGeneralLogData_f9(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal timeZone As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal score As Long, ByVal newVal As Integer, ByVal clear As Boolean,
+    Public Function funcGetGeneralLogData_f9(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal connectTimeOut As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal licence As Long, ByVal newVal As Integer, ByVal clear As Boolean,
                                              ByVal inout As Object, ByVal pur As Object, ByVal operationType As String, ByVal location As Object, ByVal fileName As String, ByVal flag As Boolean) As String
-        Return DownloadFK(machineNo, ip, port, CInt(timeZone), CInt(score), newVal, clear, False, pur, operationType, location, fileName)
+        Return DownloadFK(machineNo, ip, port, CInt(connectTimeOut), CInt(licence), newVal, clear, False, pur, operationType, location, fileName)
     End Function
 
-    Public Function funcGetGeneralLogData_ATF686n(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal timeZone As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal score As Long, ByVal newVal As Integer, ByVal clear As Boolean,
+    Public Function funcGetGeneralLogData_ATF686n(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal connectTimeOut As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal licence As Long, ByVal newVal As Integer, ByVal clear As Boolean,
                                                   ByVal inout As Object, ByVal pur As Object, ByVal operationType As String, ByVal location As Object, ByVal fileName As String, ByVal flag As Boolean) As String
         Dim h As Integer
         Return DownloadDeviceLog(
             Function()
-                h = mdlFunction_Atf686n.ST_ConnectNet(machineNo, ip, port, CInt(timeZone), 0, 0, CInt(score))
+                h = mdlFunction_Atf686n.ST_ConnectNet(machineNo, ip, port, CInt(connectTimeOut), 0, 0, CInt(licence))
                 If h <= 0 Then Return False
                 mdlFunction_Atf686n.ST_EnableDevice(h, 0)
                 Return True
@@ -269,7 +269,7 @@ Partial Public Class Common
             End Sub, clear, pur, operationType, location, fileName)
     End Function
 
-    Public Function funcGetGeneralLogData_TF01(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal timeZone As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal score As Long, ByVal newVal As Integer, ByVal clear As Boolean,
+    Public Function funcGetGeneralLogData_TF01(ByVal machineNo As Integer, ByVal ip As String, ByVal port As Integer, ByVal connectTimeOut As Long, ByVal card As Long, ByVal timeOut As Integer, ByVal licence As Long, ByVal newVal As Integer, ByVal clear As Boolean,
                                                ByVal inout As Object, ByVal pur As Object, ByVal operationType As String, ByVal location As Object, ByVal fileName As String, ByVal flag As Boolean, ByVal clock As AxFP_CLOCKLib.AxFP_CLOCK) As String
         Return DownloadDeviceLog(
             Function() clock.SetIPAddress(ip, port, 0) AndAlso clock.OpenCommPort(machineNo) AndAlso clock.EnableDevice(machineNo, 0), Nothing,
