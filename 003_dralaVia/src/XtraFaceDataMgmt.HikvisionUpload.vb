@@ -56,21 +56,21 @@ Partial Public Class XtraFaceDataMgmt
 
         ' Any return value not handled below ends the loop, so only a 1001 result keeps it
         ' running.
-        Dim iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
+        Dim dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
         Dim dwSTATUS_SIZE As UInt32 = 0
 
         While (True)
-            iLastErr = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, input, CUInt(userInfoCfgMsg.Length), pOutBuffer, 1024, dwSTATUS_SIZE)
+            dwState = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, input, CUInt(userInfoCfgMsg.Length), pOutBuffer, 1024, dwSTATUS_SIZE)
             Dim ResponseMsg = Marshal.PtrToStringAnsi(pOutBuffer)
 
-            If (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT) Then
+            If (dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT) Then
                 ' A 1001 result sends the same message again after 10 ms; there is no retry limit,
                 ' so this waits as long as the device keeps answering 1001.
                 Thread.Sleep(10)
                 Continue While
-            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED) Then
+            ElseIf (dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED) Then
                 Exit While
-            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS) Then
+            ElseIf (dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS) Then
                 ' process the parameters
                 Dim Json As New AscDemo.CResponseStatus
                 ' The output buffer was zeroed first, so PtrToStringAnsi stops at the end of the
@@ -83,9 +83,9 @@ Partial Public Class XtraFaceDataMgmt
 
                 End If
                 Exit While
-            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH) Then
+            ElseIf (dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FINISH) Then
                 Exit While
-            ElseIf (iLastErr = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION) Then
+            ElseIf (dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION) Then
                 Exit While
             Else
                 Exit While
