@@ -254,7 +254,7 @@ Public Class XtraEmployeePayroll
 
         ' Cancels the grid's inline edit form so that editing happens in the S dialog instead.
         e.Allow = False
-        S.ShowDialog()
+        XtraEmployeePaySetup.ShowDialog()
 
         ' Reloads after the dialog closes so that edited pay values show.
         setEmpGrid()

@@ -158,7 +158,7 @@ Public Class MastersTests
     <Fact> Sub PayrollEmployeeDialogSavesThePayMasterRow()
         XtraEmployeePayroll.EmpId = "E1"
         For Each basic In {"x", "20000"}
-            Dim f As New S : f.Show()
+            Dim f As New XtraEmployeePaySetup : f.Show()
             Dim v = Ctl(f, "GridControl1").MainView
             v.SetRowCellValue(v.LocateByValue("Field", "VBASIC"), "Value", basic) : Ctl(f, "SimpleButtonSave").PerformClick()
         Next

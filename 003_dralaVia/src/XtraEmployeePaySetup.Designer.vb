@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class S
+Partial Class XtraEmployeePaySetup
     Inherits DevExpress.XtraEditors.XtraForm
 
     'Form overrides dispose to clean up the component list.
@@ -54,7 +54,7 @@ Partial Class S
         Me.GridView1.Name = "GridView1"
         Me.GridView1.OptionsView.ShowGroupPanel = False
         '
-        'S
+        'XtraEmployeePaySetup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -65,7 +65,7 @@ Partial Class S
         Me.PanelControl1.Controls.Add(Me.SimpleButtonClose)
         Me.LookAndFeel.SkinName = "iMaginary"
         Me.LookAndFeel.UseDefaultLookAndFeel = False
-        Me.Name = "S"
+        Me.Name = "XtraEmployeePaySetup"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Employee Pay Setup"
         Me.ResumeLayout(False)

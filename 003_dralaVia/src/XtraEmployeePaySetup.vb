@@ -5,11 +5,11 @@ Imports DevExpress.XtraEditors
 ''' Pay setup of the employee chosen in XtraEmployeePayroll (XtraEmployeePayroll.EmpId): its Pay_Master row, one field a line; a new
 ''' employee starts from PAY_SETUP's earnings, deductions and allowances. Formula fields take a PAY_FORMULA code.
 ''' </summary>
-Public Class S
+Public Class XtraEmployeePaySetup
     Private ulf As UserLookAndFeel
     Private pm As DataTable
 
-    Private Sub S_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraEmployeePaySetup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True
