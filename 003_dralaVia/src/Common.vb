@@ -664,6 +664,14 @@ Partial Public Class Common
         Next
     End Sub
 
+    ' Empties a panel or page and disposes the screens it held, so a screen replaced on each visit frees its handles.
+    Public Shared Sub ClearAndDispose(ByVal host As Control)
+        For i As Integer = host.Controls.Count - 1 To 0 Step -1
+            host.Controls(i).Dispose()
+        Next
+        host.Controls.Clear()
+    End Sub
+
     Public Shared Function GetInt(ByVal s As String) As Integer
         Dim v As Integer
         Integer.TryParse(Trim(s), v)
