@@ -10,7 +10,7 @@ Public Structure AttProcessDataClass
     ''' case-sensitively.
     ''' </summary>
     Public Overloads Function Equals(ByVal other As AttProcessDataClass) As Boolean Implements IEquatable(Of AttProcessDataClass).Equals
-        Return paycode.Equals(other.paycode) AndAlso GrpId.Equals(other.GrpId) AndAlso ISROUNDTHECLOCKWORK.Equals(other.ISROUNDTHECLOCKWORK)
+        Return String.Equals(paycode, other.paycode, StringComparison.Ordinal) AndAlso String.Equals(GrpId, other.GrpId, StringComparison.Ordinal) AndAlso String.Equals(ISROUNDTHECLOCKWORK, other.ISROUNDTHECLOCKWORK, StringComparison.Ordinal)
     End Function
 
 End Structure
