@@ -256,7 +256,7 @@ Namespace CYNOTRADataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        PayCode, LeaveCode, ForDate, Days, AppliedFor, HalfType, Reason,"& _ 
+            Me._commandCollection(0).CommandText = "SELECT        VOUCHER_NO, PayCode, LeaveCode, ForDate, Days, AppliedFor, HalfType, Reason,"& _ 
                 " ApprovedDate, LastModifiedBy, LastModifiedDate"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            LeaveAp"& _ 
                 "plication"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
