@@ -139,8 +139,7 @@ Public Class DeviceApiClient
         Dim response = _client.GetAsync($"{_baseUrl}/api/deviceconfig").Result
         Dim result = response.Content.ReadAsStringAsync().Result
 
-        Dim versionResponse = JsonConvert.DeserializeObject(Of IRISModel.VersionResponse)(result)
-        Return versionResponse.Content.VersionName
+        Return result
     End Function
 
 #End Region
