@@ -269,7 +269,7 @@ Class SyFunctions
     Public Shared Function CmdStartDetectionNewDailyEntryRecord(ByRef nc As SyNetCfg) As Integer
     End Function
     <DllImport("xfic2.dll", CharSet:=CharSet.Unicode, CallingConvention:=CallingConvention.StdCall)>
-    Public Shared Function CmdEndDetectionNewDailyEntryRecord() As Object
+    Public Shared Function CmdEndDetectionNewDailyEntryRecord() As Integer
     End Function
     ''' <summary>
     ''' bh has no &lt;In(), Out()&gt;. Because UInt16 is blittable, the array is pinned and passed
@@ -288,7 +288,7 @@ Class SyFunctions
 
     ' setup convertion functions between user type and some infomaiton.
     <DllImport("xfic2.dll", CharSet:=CharSet.Unicode, CallingConvention:=CallingConvention.StdCall)>
-    Public Shared Function DecodeSyUserType(ByVal ut As Byte, ByRef power As Byte, ByRef isTemp As Byte, ByRef hasCPF As Byte) As Object
+    Public Shared Function DecodeSyUserType(ByVal ut As Byte, ByRef power As Byte, ByRef isTemp As Byte, ByRef hasCPF As Byte) As Integer
     End Function
     ''' <summary>
     ''' ut is the output. The other three values are packed into it, the reverse of
@@ -346,10 +346,10 @@ Class SyFunctions
                                                 ByRef LogCnt As Integer) As Integer
 
     ''' <summary>
-    ''' A Declare with no Ansi, Unicode or Auto keyword marshals String as ANSI. So wcsDevName is
-    ''' not sent as UTF-16, unlike the port string of OpenCom.
+    ''' A Declare with no Ansi, Unicode or Auto keyword marshals String as ANSI. This one uses the
+    ''' Unicode keyword, so wcsDevName is sent as UTF-16, like the port string of OpenCom.
     ''' </summary>
-    Public Declare Function CmdOpenDeviceByUsb Lib "xfic2.dll" (ByVal wcsDevName As String, ByVal devAddr As UInteger, ByVal password As UInteger, ByVal traceIO As Byte) As Integer
+    Public Declare Unicode Function CmdOpenDeviceByUsb Lib "xfic2.dll" (ByVal wcsDevName As String, ByVal devAddr As UInteger, ByVal password As UInteger, ByVal traceIO As Byte) As Integer
 
     ''' <summary>
     ''' A Boolean return is marshaled as a 4-byte Win32 BOOL, and any nonzero value reads as True.
