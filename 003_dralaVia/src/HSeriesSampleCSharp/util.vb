@@ -1,6 +1,6 @@
 Namespace HSeriesSampleCSharp
 Friend Class util
-    Public Declare Function MessageBox Lib "user32.dll" Alias "MessageBox" (ByVal hWnd As IntPtr, ByVal text As String, ByVal caption As String, ByVal type As UInteger) As Integer
+    Public Declare Function MessageBox Lib "user32.dll" Alias "MessageBoxA" (ByVal hWnd As IntPtr, ByVal text As String, ByVal caption As String, ByVal type As UInteger) As Integer
     Public Declare Sub Sleep Lib "kernel32.dll" (ByVal dwMilliseconds As Integer)
 
     Public Shared gstrNoDevice As String = "No Device"
