@@ -111,7 +111,7 @@ Public Class DeviceApi
     End Function
 
     Public Function GetUser(jobNo As String) As DeviceUserRecord
-        Dim response = _client.GetAsync($"{_baseUrl}/api/user/query?jobNo={jobNo}").Result
+        Dim response = _client.GetAsync($"{_baseUrl}/api/user/query?jobNo={Uri.EscapeDataString(jobNo)}").Result
         Dim responseText = response.Content.ReadAsStringAsync().Result
         Dim result = JsonConvert.DeserializeObject(Of UserQueryResponse)(responseText)
 
