@@ -23,13 +23,13 @@ Friend Class SimulateDateDiff
 
         Select Case intervalType
             Case DateInterval.Day, DateInterval.DayOfYear
-                ' CLng rounds to nearest with ties to even rather than truncating: 1.5 days gives
-                ' 2, and so does 2.5.
-                Return CLng((dateTwo - dateOne).TotalDays)
+                ' Math.Truncate cuts off the fraction toward zero rather than rounding: 1.5 days gives
+                ' 1, and so does 1.9.
+                Return CLng(Math.Truncate((dateTwo - dateOne).TotalDays))
             Case DateInterval.Hour
-                Return CLng((dateTwo - dateOne).TotalHours)
+                Return CLng(Math.Truncate((dateTwo - dateOne).TotalHours))
             Case DateInterval.Minute
-                Return CLng((dateTwo - dateOne).TotalMinutes)
+                Return CLng(Math.Truncate((dateTwo - dateOne).TotalMinutes))
             Case DateInterval.Month
                 yearOne = dateOne.Year
                 yearTwo = dateTwo.Year
@@ -45,9 +45,9 @@ Friend Class SimulateDateDiff
 
                 Return (4 * (dateTwo.Year - dateOne.Year)) + (quarterTwo - quarterOne)
             Case DateInterval.Second
-                Return CLng((dateTwo - dateOne).TotalSeconds)
+                Return CLng(Math.Truncate((dateTwo - dateOne).TotalSeconds))
             Case DateInterval.Weekday
-                Return CLng((dateTwo - dateOne).TotalDays / 7)
+                Return CLng(Math.Truncate((dateTwo - dateOne).TotalDays / 7))
             Case DateInterval.WeekOfYear
                 Dim tempDateOne As Date = dateOne
                 Dim tempDateTwo As Date = dateTwo
