@@ -14,9 +14,9 @@ Public Class XtraAddBulkCard
     Private m_ID As Integer = 1
     ''' <summary>
     ''' Held in a field so the delegate passed to native code is not garbage-collected while the
-    ''' subscription is active. Being Shared, opening a second form replaces it for both.
+    ''' subscription is active. Each form keeps its own delegate.
     ''' </summary>
-    Private Shared m_AnalyzerDataCallBack As fAnalyzerDataCallBack
+    Private m_AnalyzerDataCallBack As fAnalyzerDataCallBack
     Private m_UserInfo As New NET_ACCESS_USER_INFO
     Public SelectDoorsList As New List(Of Integer)
     Private m_CardInfo As New NET_ACCESS_CARD_INFO
@@ -116,7 +116,6 @@ Public Class XtraAddBulkCard
 
                     ' Insert card for the user
                     InsertCard(cardNo, userInfo.szUserID)
-                    UpdateStatus($"Added Card - {cardNo} To Device. Please Show Another Card...")
                     Return 1
             End Select
 
@@ -224,9 +223,14 @@ Public Class XtraAddBulkCard
 
             Dim CardInfoList As NET_ACCESS_CARD_INFO() = {cardInfo}
             Dim failCodes As NET_EM_FAILCODE() = New NET_EM_FAILCODE(0) {}
-            NETClient.InsertOperateAccessCardService(DeviceLogin, CardInfoList, failCodes, 5000)
+            If NETClient.InsertOperateAccessCardService(DeviceLogin, CardInfoList, failCodes, 5000) Then
+                UpdateStatus($"Added Card - {cardNo} To Device. Please Show Another Card...")
+            Else
+                UpdateStatus($"Unable To Add Card - {cardNo}. Show Another Card...")
+            End If
         Catch ex As Exception
             Debug.WriteLine("InsertCard Error: " & ex.Message)
+            UpdateStatus($"Unable To Add Card - {cardNo}. Show Another Card...")
         End Try
     End Sub
 
@@ -302,6 +306,11 @@ Public Class XtraAddBulkCard
             m_RealLoadID = IntPtr.Zero
         End If
         SimpleButton2.Text = "Start"
+    End Sub
+
+    Private Sub XtraAddBulkCard_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' The delegate lives with this form, so the subscription ends when the form closes.
+        StopListening()
     End Sub
 
     Private Sub HandleDeviceNotConnected()
