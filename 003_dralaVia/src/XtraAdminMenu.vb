@@ -37,60 +37,60 @@ Public Class XtraAdminMenu
     ''' </summary>
     Private Sub NavigationPane1_SelectedPageIndexChanged(sender As Object, e As EventArgs) Handles NavigationPane1.SelectedPageIndexChanged
         If NavigationPane1.SelectedPageIndex = 0 Then
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim userCtrl As UserControl = New XtraTimeOfficePolicyNew
             userCtrl.Dock = DockStyle.Fill
             Me.NavigationPage1.Controls.Add(userCtrl)
             userCtrl.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 1 Then
-            NavigationPage2.Controls.Clear()
+            ClearAndDispose(NavigationPage2)
             Dim userCtrl As UserControl = New XtraDataProcess
             userCtrl.Dock = DockStyle.Fill
             NavigationPage2.Controls.Add(userCtrl)
             userCtrl.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 3 Then
-            NavigationPage4.Controls.Clear()
+            ClearAndDispose(NavigationPage4)
             Dim userCtrl As UserControl = New XtraDBSetting
             userCtrl.Dock = DockStyle.Fill
             Me.NavigationPage4.Controls.Add(userCtrl)
             userCtrl.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 4 Then
-            NavigationPage5.Controls.Clear()
+            ClearAndDispose(NavigationPage5)
             Dim userCtrl As UserControl = New XtraSMSSetting
             userCtrl.Dock = DockStyle.Fill
             NavigationPage5.Controls.Add(userCtrl)
             userCtrl.Show()
 
         ElseIf NavigationPane1.SelectedPageIndex = 5 Then
-            NavigationPage6.Controls.Clear()
+            ClearAndDispose(NavigationPage6)
             Dim userCtrl As UserControl = New XtraBulkSMS
             userCtrl.Dock = DockStyle.Fill
             NavigationPage6.Controls.Add(userCtrl)
             userCtrl.Show()
 
         ElseIf NavigationPane1.SelectedPageIndex = 6 Then
-            NavigationPage7.Controls.Clear()
+            ClearAndDispose(NavigationPage7)
             Dim userCtrl As UserControl = New XtraReportEmailSetting
             userCtrl.Dock = DockStyle.Fill
             NavigationPage7.Controls.Add(userCtrl)
             userCtrl.Show()
 
         ElseIf NavigationPane1.SelectedPageIndex = 7 Then
-            NavigationPage8.Controls.Clear()
+            ClearAndDispose(NavigationPage8)
             Dim userCtrl As UserControl = New XtraUserMgmt
             userCtrl.Dock = DockStyle.Fill
             NavigationPage8.Controls.Add(userCtrl)
             userCtrl.Show()
 
         ElseIf NavigationPane1.SelectedPageIndex = 8 Then
-            NavigationPage9.Controls.Clear()
+            ClearAndDispose(NavigationPage9)
             Dim userCtrl As UserControl = New XtraDBBackUpSetting
             userCtrl.Dock = DockStyle.Fill
             NavigationPage9.Controls.Add(userCtrl)
             userCtrl.Show()
 
         ElseIf NavigationPane1.SelectedPageIndex = 9 Then
-            NavigationPage10.Controls.Clear()
+            ClearAndDispose(NavigationPage10)
             Dim userCtrl As UserControl = New XtraParallelSetting
             userCtrl.Dock = DockStyle.Fill
             NavigationPage10.Controls.Add(userCtrl)
