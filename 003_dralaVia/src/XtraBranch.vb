@@ -236,29 +236,38 @@ Public Class XtraBranch
                 If con1.State <> ConnectionState.Open Then
                     con1.Open()
                 End If
-                cmd1 = New OleDbCommand(cmdtext, con1)
-                cmd1.Parameters.AddWithValue("@branchcode", Branch)
-                cmd1.ExecuteNonQuery()
-                If con1.State <> ConnectionState.Closed Then
-                    con1.Close()
-                End If
+                Try
+                    cmd1 = New OleDbCommand(cmdtext, con1)
+                    cmd1.Parameters.AddWithValue("@branchcode", Branch)
+                    cmd1.ExecuteNonQuery()
+                Finally
+                    If con1.State <> ConnectionState.Closed Then
+                        con1.Close()
+                    End If
+                End Try
 
             Else
                 If con.State <> ConnectionState.Open Then
                     con.Open()
                 End If
-                cmd = New SqlCommand(cmdtext, con)
-                cmd.Parameters.AddWithValue("@branchcode", Branch)
-                cmd.ExecuteNonQuery()
-                If con.State <> ConnectionState.Closed Then
-                    con.Close()
-                End If
+                Try
+                    cmd = New SqlCommand(cmdtext, con)
+                    cmd.Parameters.AddWithValue("@branchcode", Branch)
+                    cmd.ExecuteNonQuery()
+                Finally
+                    If con.State <> ConnectionState.Closed Then
+                        con.Close()
+                    End If
+                End Try
             End If
 
             LogPost("Location Delete; Location ID: " & Branch)
             ' The record is deleted directly in the database, so the grid is reloaded to reflect
             ' it.
             LoadLocGrid()
+            If USERTYPE = "H" Then
+                e.Handled = True
+            End If
 
         End If
 
