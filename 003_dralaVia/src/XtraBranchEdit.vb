@@ -33,6 +33,7 @@ Public Class XtraBranchEdit
                 SetFormValue()
             End If
         Catch ex As Exception
+            BranchId = ""
             SetDefaultValue()
         End Try
     End Sub
@@ -115,7 +116,7 @@ Public Class XtraBranchEdit
         If TextEmail.Text.Trim <> "" Then
             emails = TextEmail.Text.Trim.Split(",")
             For i = 0 To emails.Length - 1
-                If emailaddresscheck(emails(i)) = False Then
+                If emailaddresscheck(emails(i).Trim) = False Then
                     XtraMessageBox.Show(ulf, "<size=10>Invalid Email Id</size>", "<size=9>Error</size>")
                     TextEmail.Select()
                     Exit Sub
@@ -127,7 +128,7 @@ Public Class XtraBranchEdit
         Dim sSQL1 As String
         Dim sSQLValues() As String
         Dim sSQL1Values() As String = New String() {}
-        If BranchId.Length = 0 Or BranchId Is Nothing Then
+        If BranchId Is Nothing OrElse BranchId.Length = 0 Then
             Dim branch As DataSet = New DataSet()
 
             sSQL = "select branchcode from tblbranch where branchcode = @p0"
