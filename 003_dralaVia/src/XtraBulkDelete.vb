@@ -166,7 +166,7 @@ Public Class XtraBulkDelete
     End Sub
 
     Private Sub SimpleDelete_Click(sender As Object, e As EventArgs) Handles SimpleDelete.Click
-        ' The wait cursor is reset to Default only when the whole run finishes.
+        ' The wait cursor is reset to Default when the whole run finishes or a delete fails.
         Me.Cursor = Cursors.WaitCursor
         Dim delAllEmp As String = "delete  from TblEmployee"
         Dim delAllEmpshift As String = "delete from tblEmployeeShiftMaster"
@@ -193,71 +193,88 @@ Public Class XtraBulkDelete
                 If Not con1.State = ConnectionState.Open Then
                     con1.Open()
                 End If
-                cmd1 = New OleDbCommand(delAllEmp, con1)
-                ' Each statement commits on its own. If one throws, tables already emptied stay
-                ' emptied, the later statements do not run, and the close below is skipped.
+                Dim tran1 As OleDbTransaction = con1.BeginTransaction()
+                Try
+                cmd1 = New OleDbCommand(delAllEmp, con1, tran1)
+                ' All statements run in one transaction. If one throws, the deletes are rolled
+                ' back and the connection is still closed below.
                 cmd1.ExecuteNonQuery()
-                cmd1 = New OleDbCommand(delAllEmpshift, con1)
+                cmd1 = New OleDbCommand(delAllEmpshift, con1, tran1)
                 cmd1.ExecuteNonQuery()
-                cmd1 = New OleDbCommand(delAllEmpLeave, con1)
+                cmd1 = New OleDbCommand(delAllEmpLeave, con1, tran1)
                 cmd1.ExecuteNonQuery()
-                cmd1 = New OleDbCommand(delAllEmpTimeReg, con1)
-                cmd1.ExecuteNonQuery()
-
-
-                cmd1 = New OleDbCommand(deldatalogtable, con1)
+                cmd1 = New OleDbCommand(delAllEmpTimeReg, con1, tran1)
                 cmd1.ExecuteNonQuery()
 
-                cmd1 = New OleDbCommand(delleaveapplication, con1)
+
+                cmd1 = New OleDbCommand(deldatalogtable, con1, tran1)
+                cmd1.ExecuteNonQuery()
+
+                cmd1 = New OleDbCommand(delleaveapplication, con1, tran1)
                 cmd1.ExecuteNonQuery()
 
 
                 'delemp salary
 
-                cmd1 = New OleDbCommand(delempsalassign, con1)
+                cmd1 = New OleDbCommand(delempsalassign, con1, tran1)
                 cmd1.ExecuteNonQuery()
-                cmd1 = New OleDbCommand(delempsalresult, con1)
+                cmd1 = New OleDbCommand(delempsalresult, con1, tran1)
                 cmd1.ExecuteNonQuery()
 
                 'del shift temp
-                cmd1 = New OleDbCommand(delprocdate, con1)
+                cmd1 = New OleDbCommand(delprocdate, con1, tran1)
                 cmd1.ExecuteNonQuery()
-
+                tran1.Commit()
+                Catch
+                    tran1.Rollback()
+                    Me.Cursor = Cursors.Default
+                    Throw
+                Finally
                 If Not con1.State = ConnectionState.Closed Then
                     con1.Close()
                 End If
+                End Try
             Else
                 If Not con.State = ConnectionState.Open Then
                     con.Open()
                 End If
-                cmd = New SqlCommand(delAllEmp, con)
+                Dim tran As SqlTransaction = con.BeginTransaction()
+                Try
+                cmd = New SqlCommand(delAllEmp, con, tran)
                 cmd.ExecuteNonQuery()
-                cmd = New SqlCommand(delAllEmpshift, con)
+                cmd = New SqlCommand(delAllEmpshift, con, tran)
                 cmd.ExecuteNonQuery()
-                cmd = New SqlCommand(delAllEmpLeave, con)
+                cmd = New SqlCommand(delAllEmpLeave, con, tran)
                 cmd.ExecuteNonQuery()
-                cmd = New SqlCommand(delAllEmpTimeReg, con)
+                cmd = New SqlCommand(delAllEmpTimeReg, con, tran)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand(deldatalogtable, con)
+                cmd = New SqlCommand(deldatalogtable, con, tran)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand(delleaveapplication, con)
+                cmd = New SqlCommand(delleaveapplication, con, tran)
                 cmd.ExecuteNonQuery()
 
                 'delemp salary
-                cmd = New SqlCommand(delempsalassign, con)
+                cmd = New SqlCommand(delempsalassign, con, tran)
                 cmd.ExecuteNonQuery()
 
-                cmd = New SqlCommand(delempsalresult, con)
+                cmd = New SqlCommand(delempsalresult, con, tran)
                 cmd.ExecuteNonQuery()
 
                 'del shift temp
-                cmd = New SqlCommand(delprocdate, con)
+                cmd = New SqlCommand(delprocdate, con, tran)
                 cmd.ExecuteNonQuery()
+                tran.Commit()
+                Catch
+                    tran.Rollback()
+                    Me.Cursor = Cursors.Default
+                    Throw
+                Finally
                 If Not con.State = ConnectionState.Closed Then
                     con.Close()
                 End If
+                End Try
             End If
 
             ' The relative path is resolved against the process working directory. Every file in
@@ -344,38 +361,47 @@ Public Class XtraBulkDelete
                         If Not con.State = ConnectionState.Open Then
                             con.Open()
                         End If
-                        cmd = New SqlCommand(delAllEmp, con)
+                        Dim tran As SqlTransaction = con.BeginTransaction()
+                        Try
+                        cmd = New SqlCommand(delAllEmp, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
-                        cmd = New SqlCommand(delAllEmpshift, con)
+                        cmd = New SqlCommand(delAllEmpshift, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
-                        cmd = New SqlCommand(delAllEmpLeave, con)
+                        cmd = New SqlCommand(delAllEmpLeave, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
-                        cmd = New SqlCommand(delAllEmpTimeReg, con)
+                        cmd = New SqlCommand(delAllEmpTimeReg, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
-                        cmd = New SqlCommand(deldatalogtable, con)
+                        cmd = New SqlCommand(deldatalogtable, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
-                        cmd = New SqlCommand(delleaveapplication, con)
+                        cmd = New SqlCommand(delleaveapplication, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
                         'delemp salary
-                        cmd = New SqlCommand(delempsalassign, con)
+                        cmd = New SqlCommand(delempsalassign, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
-                        cmd = New SqlCommand(delempsalresult, con)
+                        cmd = New SqlCommand(delempsalresult, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
+                        tran.Commit()
+                        Catch
+                            tran.Rollback()
+                            Me.Cursor = Cursors.Default
+                            Throw
+                        Finally
                         If Not con.State = ConnectionState.Closed Then
                             con.Close()
                         End If
+                        End Try
                     End If
 
 
@@ -549,38 +575,47 @@ Public Class XtraBulkDelete
                         If Not con.State = ConnectionState.Open Then
                             con.Open()
                         End If
-                        cmd = New SqlCommand(delAllEmp, con)
+                        Dim tran As SqlTransaction = con.BeginTransaction()
+                        Try
+                        cmd = New SqlCommand(delAllEmp, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
-                        cmd = New SqlCommand(delAllEmpshift, con)
+                        cmd = New SqlCommand(delAllEmpshift, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
-                        cmd = New SqlCommand(delAllEmpLeave, con)
+                        cmd = New SqlCommand(delAllEmpLeave, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
-                        cmd = New SqlCommand(delAllEmpTimeReg, con)
+                        cmd = New SqlCommand(delAllEmpTimeReg, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
-                        cmd = New SqlCommand(deldatalogtable, con)
+                        cmd = New SqlCommand(deldatalogtable, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
-                        cmd = New SqlCommand(delleaveapplication, con)
+                        cmd = New SqlCommand(delleaveapplication, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
                         'delemp salary
-                        cmd = New SqlCommand(delempsalassign, con)
+                        cmd = New SqlCommand(delempsalassign, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
 
-                        cmd = New SqlCommand(delempsalresult, con)
+                        cmd = New SqlCommand(delempsalresult, con, tran)
                         cmd.Parameters.AddWithValue("@paycode", empPaycode)
                         cmd.ExecuteNonQuery()
+                        tran.Commit()
+                        Catch
+                            tran.Rollback()
+                            Me.Cursor = Cursors.Default
+                            Throw
+                        Finally
                         If Not con.State = ConnectionState.Closed Then
                             con.Close()
                         End If
+                        End Try
                     End If
 
                     If IO.File.Exists("./EmpImages/" + ds.Tables(0).Rows(i).Item("PAYCODE").ToString.Trim + ".jpg") Then
@@ -617,11 +652,13 @@ Public Class XtraBulkDelete
                     ' LocateByValue matches the stored value exactly, so a trimmed code of one or
                     ' two characters is padded with spaces to three before the lookup. For
                     ' example, "7" becomes "7  " and "12" becomes "12 ". Codes of three or more
-                    ' characters are passed unchanged.
+                    ' characters are only trimmed.
                     If val.Trim.Length = 1 Then
                         val = val.Trim + "  "
                     ElseIf val.Trim.Length = 2 Then
                         val = val.Trim + " "
+                    Else
+                        val = val.Trim
                     End If
                     ' The code is searched in PAYCODE, the field the result value is built from.
                     Dim ind As Integer = Me.GridViewEmp.LocateByValue("PAYCODE", val)
@@ -640,6 +677,8 @@ Public Class XtraBulkDelete
                         val = val.Trim + "  "
                     ElseIf val.Trim.Length = 2 Then
                         val = val.Trim + " "
+                    Else
+                        val = val.Trim
                     End If
                     Dim ind As Integer = Me.GridViewComp.LocateByValue("COMPANYCODE", val)
                     Me.GridViewComp.SelectRow(ind)
@@ -657,6 +696,8 @@ Public Class XtraBulkDelete
                         val = val.Trim + "  "
                     ElseIf val.Trim.Length = 2 Then
                         val = val.Trim + " "
+                    Else
+                        val = val.Trim
                     End If
                     Dim ind As Integer = Me.GridViewLocation.LocateByValue("BRANCHCODE", val)
                     Me.GridViewLocation.SelectRow(ind)
@@ -674,6 +715,8 @@ Public Class XtraBulkDelete
                         val = val.Trim + "  "
                     ElseIf val.Trim.Length = 2 Then
                         val = val.Trim + " "
+                    Else
+                        val = val.Trim
                     End If
                     Dim ind As Integer = Me.GridViewDept.LocateByValue("DEPARTMENTCODE", val)
                     Me.GridViewDept.SelectRow(ind)
