@@ -45,6 +45,7 @@ Public Class XtraBulkSMS
         Dim oda1 As OleDbDataAdapter
         Dim ds As New DataSet
         Dim smsSender As New Common()
+        Dim failCount As Integer = 0
         If CheckEmp.Checked Then
             ' The selection text is joined with ", ", so each piece keeps a leading space until
             ' trimmed, e.g. "E01, E02" splits to "E01" and " E02".
@@ -73,11 +74,12 @@ Public Class XtraBulkSMS
                 ' nothing is sent.
                 If Not GridViewEmp.IsGroupRow(selectedRowHandle) Then
                     values(i) = GridViewEmp.GetRowCellValue(selectedRowHandle, "TELEPHONE1")
-                    ' A failing send is ignored so the remaining recipients are still tried.
+                    ' A failing send is counted so the remaining recipients are still tried.
                     Try
                         smsSender.sendSMS(values(i), message, AllTemplate)
 
                     Catch
+                        failCount += 1
                     End Try
 
                 End If
@@ -107,14 +109,18 @@ Public Class XtraBulkSMS
                             smsSender.sendSMS(ds.Tables(0).Rows(i)("TELEPHONE1").ToString.Trim, message, AllTemplate)
 
                         Catch ex As Exception
+                            failCount += 1
                         End Try
 
                     End If
                 Next
             Next
         End If
-        ' Logging and the success alert run even when some sends failed, because those errors are
-        ' ignored.
+        ' Logging and the success alert run only when every send succeeded.
+        If failCount > 0 Then
+            XtraMessageBox.Show("<size>" & failCount & " message(s) could not be sent</size>")
+            Exit Sub
+        End If
         LogPost("Bulk SMS Sent")
 
         Dim aMessage As New Message("Sent Success", "Messagess has been sent")
