@@ -17,7 +17,7 @@ Public Class XtraCanteenMealMenu
         loadList()
     End Sub
     ''' <summary>
-    ''' Loads today's stored items for every meal type into the list and resets the date to today.
+    ''' Loads today's stored items for the selected meal type into the list and resets the date to today.
     ''' The list is not cleared first, so calling this again appends the same items a second time.
     ''' </summary>
     Sub loadList()
@@ -29,12 +29,14 @@ Public Class XtraCanteenMealMenu
         If servername = "Access" Then
             ' Access compares only the date part as text, so a stored time of day does not stop
             ' the match.
-            mstrsq = "select * from tblmenu where FORMAT(tblmenu_date,'yyyy-MM-dd')='" & Now.ToString("yyyy-MM-dd") & "'"
+            mstrsq = "select * from tblmenu where FORMAT(tblmenu_date,'yyyy-MM-dd')='" & Now.ToString("yyyy-MM-dd") & "' and tblmenu_mealtype=@MealType"
             da1 = New OleDb.OleDbDataAdapter(mstrsq, con1)
+            da1.SelectCommand.Parameters.AddWithValue("@MealType", SelectedMealType())
             da1.Fill(ds1)
         Else
-            mstrsq = "select * from tblmenu where tblmenu_date='" & Now.ToString("yyyy-MM-dd") & "'"
+            mstrsq = "select * from tblmenu where tblmenu_date='" & Now.ToString("yyyy-MM-dd") & "' and tblmenu_mealtype=@MealType"
             sda = New SqlDataAdapter(mstrsq, con)
+            sda.SelectCommand.Parameters.AddWithValue("@MealType", SelectedMealType())
             sda.Fill(ds1)
         End If
 
@@ -43,6 +45,19 @@ Public Class XtraCanteenMealMenu
                 ListBoxControl1.Items.Add(ds1.Tables(0).Rows(i).Item("tblmenu_item").ToString.Trim)
             Next
         End If
+    End Sub
+
+    Private Function SelectedMealType() As String
+        If CheckEditBF.Checked Then Return "B"
+        If CheckEditD.Checked Then Return "D"
+        If CheckEditL.Checked Then Return "L"
+        Return ""
+    End Function
+
+    Private Sub CheckEditMeal_CheckedChanged(sender As Object, e As EventArgs) Handles CheckEditBF.CheckedChanged, CheckEditD.CheckedChanged, CheckEditL.CheckedChanged
+        If Not Me.IsHandleCreated Then Exit Sub
+        ListBoxControl1.Items.Clear()
+        loadList()
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
@@ -84,23 +99,25 @@ Public Class XtraCanteenMealMenu
 
         Dim strsql As String
         If servername = "Access" Then
-            ' The delete matches on date only, so saving one meal replaces every meal stored for
-            ' that day.
-            strsql = "delete from tblmenu where FORMAT(tblmenu_date,'yyyy-MM-dd')='" & DateEdit3.DateTime.ToString("yyyy-MM-dd") & "'"
+            ' The delete matches on date and meal type, so saving one meal replaces only that meal's
+            ' items for that day.
+            strsql = "delete from tblmenu where FORMAT(tblmenu_date,'yyyy-MM-dd')='" & DateEdit3.DateTime.ToString("yyyy-MM-dd") & "' and tblmenu_mealtype=@MealType"
             If con1.State <> ConnectionState.Open Then
                 con1.Open()
             End If
             cmd1 = New OleDb.OleDbCommand(strsql, con1)
+            cmd1.Parameters.AddWithValue("@MealType", If(Mealtype, ""))
             cmd1.ExecuteNonQuery()
             If con1.State <> ConnectionState.Closed Then
                 con1.Close()
             End If
         Else
-            strsql = "delete from tblmenu where tblmenu_date='" & DateEdit3.DateTime.ToString("yyyy-MM-dd") & "'"
+            strsql = "delete from tblmenu where tblmenu_date='" & DateEdit3.DateTime.ToString("yyyy-MM-dd") & "' and tblmenu_mealtype=@MealType"
             If con.State <> ConnectionState.Open Then
                 con.Open()
             End If
             cmd = New SqlCommand(strsql, con)
+            cmd.Parameters.AddWithValue("@MealType", If(Mealtype, ""))
             cmd.ExecuteNonQuery()
             If con.State <> ConnectionState.Closed Then
                 con.Close()
