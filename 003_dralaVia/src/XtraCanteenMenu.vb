@@ -17,14 +17,14 @@ Public Class XtraCanteenMenu
         ' NavigationPage1, 1 is NavigationPage2, 2 is NavigationPage3.
         If NavigationPane1.SelectedPageIndex = 0 Then
             ' Each visit starts with a fresh view.
-            Me.NavigationPage1.Controls.Clear()
+            ClearAndDispose(Me.NavigationPage1)
             Dim childForm As UserControl = New XtraCanteenTimeSlab
             childForm.Dock = DockStyle.Fill
             Me.NavigationPage1.Controls.Add(childForm)
             childForm.Show()
         End If
         If NavigationPane1.SelectedPageIndex = 1 Then
-            Me.NavigationPage2.Controls.Clear()
+            ClearAndDispose(Me.NavigationPage2)
             Dim childForm As UserControl = New XtraCanteenMealMenu
             childForm.Dock = DockStyle.Fill
             Me.NavigationPage2.Controls.Add(childForm)
@@ -32,7 +32,7 @@ Public Class XtraCanteenMenu
         End If
         'Reports
         If NavigationPane1.SelectedPageIndex = 2 Then
-            Me.NavigationPage3.Controls.Clear()
+            ClearAndDispose(Me.NavigationPage3)
             Dim childForm As UserControl = New XtraCanteenReport
             childForm.Dock = DockStyle.Fill
             Me.NavigationPage3.Controls.Add(childForm)
