@@ -47,7 +47,7 @@ Partial Public Class XtraCanteenReport
             M_STRSQL = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat, " &
                         "  tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " &
                         "from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where " &
-                        "tblCatagory.Cat = tblEmployee.Cat And " &
+                        "tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And " &
                         "tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO And " &
                          "tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# And " &
                          "tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -57,7 +57,7 @@ Partial Public Class XtraCanteenReport
             M_STRSQL = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat, " &
                         "  tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " &
                         "from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where " &
-                        "tblCatagory.Cat = tblEmployee.Cat And " &
+                        "tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And " &
                         "tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO And " &
                          "tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' And " &
                          "tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -107,6 +107,7 @@ Partial Public Class XtraCanteenReport
                         ' After the header, mintPageNo already holds the number of the next page.
                         mintPageNo = mintPageNo + 1
                     End If
+                    lastDeptCode = .Rows(j).Item("DepartmentCode").ToString.Trim
                     Mpaycode = .Rows(j).Item("paycode").ToString.Trim
                     mname = .Rows(j).Item("empname").ToString.Trim
                     mcardno = .Rows(j).Item("presentcardno").ToString.Trim
@@ -150,6 +151,7 @@ Partial Public Class XtraCanteenReport
                         stwrite.WriteLine(mdpsrno.ToString("000") & "  " & txtidate & "   " & Mpaycode.Trim.PadRight(12) & Space(1) & mcardno.Trim.PadRight(12) & Space(1) & mname.Trim.PadRight(25) & Space(1) & _
                                           txtmbldfd.ToString("000") & Space(9) & txtmlnch.ToString("000") & Space(4) & txtmdinr.ToString("000") & Space(6) & _
                                            (txtmlnch + txtmdinr + txtmbldfd).ToString("0000") & Space(5))
+                        mintLine = mintLine + 1
                         If j > .Rows.Count - 1 Then
                             Exit While
                         End If
@@ -158,8 +160,6 @@ Partial Public Class XtraCanteenReport
                     ' to one employee, the loops leave j at 3, this makes it 2, and Next resumes
                     ' at 3.
                     j = j - 1
-                    ' Advances once per employee group, not once per day line written.
-                    mintLine = mintLine + 1
                     mblnCheckReport = True
                 Next j
             End With
@@ -228,7 +228,7 @@ Partial Public Class XtraCanteenReport
             M_STRSQL = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat, " &
                         "  tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " &
                         "from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where " &
-                        "tblCatagory.Cat = tblEmployee.Cat And " &
+                        "tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And " &
                         "tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO And " &
                          "tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# And " &
                          "tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -238,7 +238,7 @@ Partial Public Class XtraCanteenReport
             M_STRSQL = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat, " &
                         "  tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " &
                         "from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where " &
-                        "tblCatagory.Cat = tblEmployee.Cat And " &
+                        "tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And " &
                         "tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO And " &
                          "tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' And " &
                          "tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
