@@ -44,7 +44,7 @@ Partial Public Class XtraCanteenReport
                     & " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " _
                     & "from tblCatagory,tblDivision, " _
                     & " tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO" _
-                    & " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# And tblEmployee.CompanyCode = tblCompany.CompanyCode" _
+                    & " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DivisionCode = tblDivision.DivisionCode" _
                     & " And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " _
                     & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype
             ' The grouping loops rely on this order. All rows of one employee must be adjacent,
@@ -59,7 +59,7 @@ Partial Public Class XtraCanteenReport
                     & " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " _
                     & "from tblCatagory,tblDivision, " _
                     & " tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO" _
-                    & " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' And tblEmployee.CompanyCode = tblCompany.CompanyCode" _
+                    & " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DivisionCode = tblDivision.DivisionCode" _
                     & " And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " _
                     & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype
             strsql = strsql & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -210,9 +210,6 @@ Partial Public Class XtraCanteenReport
         mFileNumber = FreeFile()
         mstrFile_Name = My.Application.Info.DirectoryPath & "\Reports\dralaVia_" & Now.ToString("yyyyMMddHHmmss") & ".SRP"
         Dim oWrite As System.IO.StreamWriter
-        ' The True argument opens the file for appending. Because the name carries the time to the
-        ' second, two runs within the same second write into one file.
-        oWrite = New System.IO.StreamWriter(mstrFile_Name, True)
 
         If servername = "Access" Then
             strsql = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, " _
@@ -220,7 +217,7 @@ Partial Public Class XtraCanteenReport
                     & " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " _
                     & "from tblCatagory,tblDivision, " _
                     & " tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO" _
-                    & " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# " _
+                    & " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# And tblEmployee.DivisionCode = tblDivision.DivisionCode " _
                     & " And tblEmployee.CompanyCode = tblCompany.CompanyCode" _
                     & " And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " _
                     & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype
@@ -234,7 +231,7 @@ Partial Public Class XtraCanteenReport
                     & " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " _
                     & "from tblCatagory,tblDivision, " _
                     & " tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO" _
-                    & " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' " _
+                    & " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' And tblEmployee.DivisionCode = tblDivision.DivisionCode " _
                     & " And tblEmployee.CompanyCode = tblCompany.CompanyCode" _
                     & " And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " _
                     & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype
@@ -251,6 +248,9 @@ Partial Public Class XtraCanteenReport
             XtraMessageBox.Show(ulf, "<size=10>No Data Available For this Report.<size>", "<size=9>dralaVia</size>")
             Exit Sub
         End If
+        ' The True argument opens the file for appending. Because the name carries the time to the
+        ' second, two runs within the same second write into one file.
+        oWrite = New System.IO.StreamWriter(mstrFile_Name, True)
         Dim fileNo As Integer
 
         fileNo = FreeFile()
@@ -285,6 +285,7 @@ Partial Public Class XtraCanteenReport
                 ' The number is raised after printing, so the next header shows the following
                 ' page.
                 mintPageNo += 1
+                strPrev_Department = DtFromDateX.Tables(0).Rows(intRecCount)("DepartmentCode").ToString.Trim
             End If
 
 
@@ -394,7 +395,7 @@ Partial Public Class XtraCanteenReport
                     & " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " _
                     & "from tblCatagory,tblDivision, " _
                     & " tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO" _
-                    & " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "#  And tblEmployee.CompanyCode = tblCompany.CompanyCode" _
+                    & " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "#  And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DivisionCode = tblDivision.DivisionCode" _
                     & " And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " _
                     & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype
             strsql = strsql & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -406,7 +407,7 @@ Partial Public Class XtraCanteenReport
                     & " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.*  " _
                     & "from tblCatagory,tblDivision, " _
                     & " tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO" _
-                    & " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "'  And tblEmployee.CompanyCode = tblCompany.CompanyCode" _
+                    & " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "'  And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DivisionCode = tblDivision.DivisionCode" _
                     & " And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " _
                     & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype
             strsql = strsql & " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -489,9 +490,9 @@ Partial Public Class XtraCanteenReport
                                    (dblLunch).ToString("000"), _
                                      (dblDinner).ToString("000"), _
                                    (dblLunch + dblDinner + dblBreakFast).ToString("0000"))
+                    intsrl += 1
                 End If
 
-                intsrl += 1
                 intIndex += 1
                 mblnCheckReport = False
                 ' This check must come before the Do While condition reads Rows(intRecCount)
