@@ -43,12 +43,13 @@ Partial Public Class XtraCanteenReport
         mintLine = 1
         mblnCheckReport = False
 
-        ' After this step, g_RepMealtype holds an SQL fragment instead of a meal code. "A" means
+        ' After this step, mealFilter holds an SQL fragment built from the meal code. "A" means
         ' no PURPOSE filter.
+        Dim mealFilter As String
         If g_RepMealtype = "A" Then
-            g_RepMealtype = ""
+            mealFilter = ""
         Else
-            g_RepMealtype = "AND PURPOSE= '" & g_RepMealtype & "'"
+            mealFilter = " AND PURPOSE= '" & g_RepMealtype & "'"
         End If
 
         sSql = "select * from TblCanteenWorkCode"
@@ -115,6 +116,7 @@ Partial Public Class XtraCanteenReport
                       "And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode and TblEmployee.CAT=tblCatagory.CAT " & _
                       "And tblcanteen.officepunch Between #" & frmdate.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & frmdate.ToString("yyyy-MM-dd 23:59:59") & "#  " & _
                         IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & _
+                        mealFilter & _
                        "  order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
 
                 adapA = New OleDbDataAdapter(sSql, con1)
@@ -131,6 +133,7 @@ Partial Public Class XtraCanteenReport
                         "And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode and TblEmployee.CAT=tblCatagory.CAT " & _
                         "And tblcanteen.officepunch Between '" & frmdate.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & frmdate.ToString("yyyy-MM-dd 23:59:59") & "'  " & _
                           IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & _
+                          mealFilter & _
                          "  order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
 
                 adap = New SqlDataAdapter(sSql, con)
@@ -157,10 +160,11 @@ Partial Public Class XtraCanteenReport
                     ' the same work code turn "0" into "1", then "2".
                     tbl.DefaultView(cntrecord)(ds1.Tables(0).Rows(k)("WorkCodeName").ToString.Trim) = Convert.ToDouble(tbl.DefaultView(cntrecord)(ds1.Tables(0).Rows(k)("WorkCodeName").ToString.Trim)) + 1
                     k = k + 1
-                    If k >= ds1.Tables(0).Rows.Count - 1 Then
-                        Exit For
+                    If k >= ds1.Tables(0).Rows.Count Then
+                        Exit While
                     End If
                     If paycode <> ds1.Tables(0).Rows(k)("paycode").ToString.Trim Then
+                        k = k - 1
                         Exit While
                     End If
                 End While
@@ -211,7 +215,7 @@ Partial Public Class XtraCanteenReport
             If GridViewComp.IsGroupRow(selectedRowHandle) = False Then
                 Code_Row(i) = GridViewComp.GetRowCellValue(selectedRowHandle, "COMPANYCODE")
                 ' OR goes between codes within one group, never before the first one.
-                If i <> 0 Then
+                If comp_str <> "" Then
                     comp_str += " OR "
                 End If
                 comp_str += "tblEmployee" & ".CompanyCode = "
@@ -229,7 +233,7 @@ Partial Public Class XtraCanteenReport
             If GridViewDept.IsGroupRow(selectedRowHandle) = False Then
                 Code_Row(i) = GridViewDept.GetRowCellValue(selectedRowHandle, "DEPARTMENTCODE")
 
-                If i <> 0 Then
+                If dept_str <> "" Then
                     dept_str += " OR "
 
                 End If
@@ -247,7 +251,7 @@ Partial Public Class XtraCanteenReport
             If GridViewCat.IsGroupRow(selectedRowHandle) = False Then
 
                 Code_Row(i) = GridViewCat.GetRowCellValue(selectedRowHandle, "CAT")
-                If i <> 0 Then
+                If cAT_str <> "" Then
                     cAT_str += " OR "
                 End If
                 cAT_str += "tblEmployee" & ".CAT = "
@@ -266,7 +270,7 @@ Partial Public Class XtraCanteenReport
             If GridViewGrade.IsGroupRow(selectedRowHandle) = False Then
 
                 Code_Grade_Row(i) = GridViewGrade.GetRowCellValue(selectedRowHandle, "GradeCode")
-                If i <> 0 Then
+                If GradeString <> "" Then
                     GradeString += " OR "
                 End If
                 GradeString += "tblEmployee" & ".GradeCode = "
@@ -284,7 +288,7 @@ Partial Public Class XtraCanteenReport
                 Code_Row(i) = GridViewEmp.GetRowCellValue(selectedRowHandle, "PAYCODE")
                 Str = Code_Row(i)
 
-                If i <> 0 Then
+                If EmpName_str <> "" Then
                     EmpName_str += " OR "
                 End If
                 EmpName_str += "tblEmployee" & ".Paycode  = "
@@ -303,7 +307,7 @@ Partial Public Class XtraCanteenReport
 
                 Code_Row(i) = GridViewShift.GetRowCellValue(selectedRowHandle, "SHIFT")
 
-                If i <> 0 Then
+                If shift_str <> "" Then
                     shift_str += " OR "
                 End If
                 If WhichReport = 1 Then
@@ -324,7 +328,7 @@ Partial Public Class XtraCanteenReport
             If GridViewBranch.IsGroupRow(selectedRowHandle) = False Then
                 Code_Row(i) = GridViewBranch.GetRowCellValue(selectedRowHandle, "BRANCHCODE")
 
-                If i <> 0 Then
+                If EmpLocation_str <> "" Then
                     EmpLocation_str += " OR "
                 End If
                 If WhichReport = 1 Then
@@ -491,7 +495,13 @@ Partial Public Class XtraCanteenReport
         If servername = "Access" Then
             sSql = "Drop table " & g_MachineRawPunch
             cmd1 = New OleDbCommand(sSql, con1)
-            cmd1.ExecuteNonQuery()
+            con1.Open()
+            Try
+                cmd1.ExecuteNonQuery()
+            Catch ex As OleDbException
+            Finally
+                con1.Close()
+            End Try
         Else
             ' On SQL Server, sysObjects is checked first so the drop runs only when the table
             ' exists.
@@ -501,7 +511,12 @@ Partial Public Class XtraCanteenReport
             If ds.Tables(0).Rows.Count > 0 Then
                 sSql = "Drop table " & g_MachineRawPunch
                 cmd = New SqlCommand(sSql, con)
-                cmd.ExecuteNonQuery()
+                con.Open()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
             End If
         End If
 
@@ -525,14 +540,20 @@ Partial Public Class XtraCanteenReport
         ' opening an already open connection throws.
         If servername = "Access" Then
             con1.Open()
-            cmd1 = New OleDbCommand(sSql, con1)
-            cmd1.ExecuteNonQuery()
-            con1.Close()
+            Try
+                cmd1 = New OleDbCommand(sSql, con1)
+                cmd1.ExecuteNonQuery()
+            Finally
+                con1.Close()
+            End Try
         Else
             con.Open()
-            cmd = New SqlCommand(sSql, con)
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd = New SqlCommand(sSql, con)
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
 
         Dim adapA As OleDbDataAdapter
@@ -546,14 +567,20 @@ Partial Public Class XtraCanteenReport
         sSql = "Drop Table " & g_MachineRawPunch
         If servername = "Access" Then
             con1.Open()
-            cmd1 = New OleDbCommand(sSql, con1)
-            cmd1.ExecuteNonQuery()
-            con1.Close()
+            Try
+                cmd1 = New OleDbCommand(sSql, con1)
+                cmd1.ExecuteNonQuery()
+            Finally
+                con1.Close()
+            End Try
         Else
             con.Open()
-            cmd = New SqlCommand(sSql, con)
-            cmd.ExecuteNonQuery()
-            con.Close()
+            Try
+                cmd = New SqlCommand(sSql, con)
+                cmd.ExecuteNonQuery()
+            Finally
+                con.Close()
+            End Try
         End If
     End Sub
 
