@@ -56,19 +56,20 @@ Partial Public Class XtraCanteenReport
             mdate = mFirstDate
             nextdate = mSecondDate
             While mdate <= nextdate
+                dsIn.Clear()
                 If servername = "Access" Then
                     ' OLE DB binds parameters by position, so the "@paycode" name is not used; the
                     ' single ? must stay the only placeholder. Access needs # around date literals
                     ' where SQL Server takes quotes.
                     strsql = "Select * from MachineRawPunch " & _
-                            "Where  OfficePunch between #" & mdate.ToString("dd-MM-yyyy 00:00:00") & "# and #" & mdate.ToString("dd-MM-yyyy 23:59:59") & "# And paycode = ? " & _
+                            "Where  OfficePunch between #" & mdate.ToString("yyyy-MM-dd 00:00:00", System.Globalization.CultureInfo.InvariantCulture) & "# and #" & mdate.ToString("yyyy-MM-dd 23:59:59", System.Globalization.CultureInfo.InvariantCulture) & "# And paycode = ? " & _
                             "Order By  OfficePunch"
                     adap1 = New OleDb.OleDbDataAdapter(strsql, con1)
                     adap1.SelectCommand.Parameters.AddWithValue("@paycode", ds.Tables(0).Rows(i).Item("paycode").ToString.Trim)
                     adap1.Fill(dsIn)
                 Else
                     strsql = "Select * from MachineRawPunch " & _
-                            "Where  OfficePunch between '" & mdate.ToString("dd-MM-yyyy 00:00:00") & "' and '" & mdate.ToString("dd-MM-yyyy 23:59:59") & "' And paycode = @paycode " & _
+                            "Where  OfficePunch between '" & mdate.ToString("yyyyMMdd 00:00:00", System.Globalization.CultureInfo.InvariantCulture) & "' and '" & mdate.ToString("yyyyMMdd 23:59:59", System.Globalization.CultureInfo.InvariantCulture) & "' And paycode = @paycode " & _
                             "Order By  OfficePunch"
                     Adap = New SqlDataAdapter(strsql, con)
                     Adap.SelectCommand.Parameters.AddWithValue("@paycode", ds.Tables(0).Rows(i).Item("paycode").ToString.Trim)
@@ -81,9 +82,8 @@ Partial Public Class XtraCanteenReport
                 Dim mPresentPunch3M As String = ""
                 Dim mPresentPunch4 As String = ""
                 Dim mPresentPunch4M As String = ""
-                ' Each pass overwrites the same variables, so only the last punch row read leaves
-                ' its values for the insert. With no rows, the values from the previous day or
-                ' employee remain.
+                ' Punches are read in time order: the first fills PUNCH1 and punch1m, the next
+                ' three fill PUNCH2 to PUNCH4. With no rows, no insert is made for the day.
                 For k = 0 To dsIn.Tables(0).Rows.Count - 1
                     mpaycode = ds.Tables(0).Rows(i).Item("paycode").ToString.Trim
                     mcardnumber = ds.Tables(0).Rows(i).Item("presentcardno").ToString.Trim
@@ -91,12 +91,27 @@ Partial Public Class XtraCanteenReport
                     mcompany = ds.Tables(0).Rows(i).Item("companycode").ToString.Trim
                     mdepartment = ds.Tables(0).Rows(i).Item("DepartmentCode").ToString.Trim
                     mCat = ds.Tables(0).Rows(i).Item("Cat").ToString.Trim
-                    mdateoffice = CDate(dsIn.Tables(0).Rows(k).Item("officepunch").ToString.Trim).ToString("dd/MM/yyyy")
-                    mtime = CDate(dsIn.Tables(0).Rows(k).Item("officepunch").ToString.Trim).ToString("HH:mm")
+                    mdateoffice = CDate(dsIn.Tables(0).Rows(k).Item("officepunch").ToString.Trim).ToString("yyyy-MM-dd")
+                    Dim mPunchTime As String = CDate(dsIn.Tables(0).Rows(k).Item("officepunch").ToString.Trim).ToString("HH:mm")
                     ' Builds manual flag, dash, direction: IsManual "Y" with inout "I" gives
                     ' "M-I"; not manual with blank inout gives " - ".
-                    mstatus = IIf(dsIn.Tables(0).Rows(k).Item("IsManual").ToString.Trim = "Y", "M", " ") & "-" & IIf(dsIn.Tables(0).Rows(k).Item("inout").ToString.Trim <> "", dsIn.Tables(0).Rows(k).Item("inout").ToString.Trim, " ")
+                    Dim mPunchStatus As String = IIf(dsIn.Tables(0).Rows(k).Item("IsManual").ToString.Trim = "Y", "M", " ") & "-" & IIf(dsIn.Tables(0).Rows(k).Item("inout").ToString.Trim <> "", dsIn.Tables(0).Rows(k).Item("inout").ToString.Trim, " ")
+                    Select Case k
+                        Case 0
+                            mtime = mPunchTime
+                            mstatus = mPunchStatus
+                        Case 1
+                            mPresentPunch2 = mPunchTime
+                            mPresentPunch2M = mPunchStatus
+                        Case 2
+                            mPresentPunch3 = mPunchTime
+                            mPresentPunch3M = mPunchStatus
+                        Case 3
+                            mPresentPunch4 = mPunchTime
+                            mPresentPunch4M = mPunchStatus
+                    End Select
                 Next
+                If dsIn.Tables(0).Rows.Count > 0 Then
                 strsql = "insert into " & g_MachineRawPunch & " (paycode,CardNo,EmpName,companycode,DepartmentCode,Cat,DATEOFFICE,PUNCH1,punch1m,PUNCH2,punch2m,PUNCH3,punch3m,PUNCH4,punch4m)" & _
                          "values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14)"
                 ' Order must match the column list and @p0 to @p14 above; the OLE DB path binds
@@ -106,6 +121,7 @@ Partial Public Class XtraCanteenReport
                     ' con1 must be closed on entry or Open throws; it is opened and closed around
                     ' each single insert.
                     con1.Open()
+                    Try
                     cmd1 = New OleDb.OleDbCommand(strsql, con1)
                     For p = 0 To mValues.Length - 1
                         ' Nothing becomes an empty string so every one of the 15 placeholders gets
@@ -113,15 +129,22 @@ Partial Public Class XtraCanteenReport
                         cmd1.Parameters.AddWithValue("@p" & p, If(mValues(p), ""))
                     Next
                     cmd1.ExecuteNonQuery()
+                    Finally
                     con1.Close()
+                    End Try
                 Else
                     con.Open()
+                    Try
                     cmd = New SqlCommand(strsql, con)
                     For p = 0 To mValues.Length - 1
                         cmd.Parameters.AddWithValue("@p" & p, If(mValues(p), ""))
                     Next
                     cmd.ExecuteNonQuery()
+                    Finally
                     con.Close()
+                    End Try
+
+                End If
 
                 End If
 
@@ -211,6 +234,7 @@ Partial Public Class XtraCanteenReport
         Else
             PanelControl2.Enabled = True
             CheckExcel.Visible = True
+            CheckText.Visible = True
         End If
     End Sub
     Private Sub options_CustomizeSheetHeader(ByVal e As DevExpress.Export.ContextEventArgs)
