@@ -119,16 +119,27 @@ Public Class XtraCanteenTimeSlab
             adapA.Fill(data)
         End If
 
-        ' Only the first row is read, and only its breakfast times. With no rows, every box is
+        ' Only the first row is read. With no rows, every box is
         ' reset to 00:00.
         If data.Tables(0).Rows.Count > 0 Then
-            ' A null BStart or BEnd gives empty text here, and Convert.ToDateTime throws on it.
-            TextEditBFStrt.Text = Convert.ToDateTime(data.Tables(0).Rows(0)("BStart").ToString.Trim).ToString("HH:mm")
-            TextEditBFEnd.Text = Convert.ToDateTime(data.Tables(0).Rows(0)("BEnd").ToString.Trim).ToString("HH:mm")
+            ' A null time value is shown as 00:00.
+            TextEditBFStrt.Text = SlabTime(data.Tables(0).Rows(0)("BStart"))
+            TextEditBFEnd.Text = SlabTime(data.Tables(0).Rows(0)("BEnd"))
+            TextEditLStrt.Text = SlabTime(data.Tables(0).Rows(0)("LStart"))
+            TextEditLEnd.Text = SlabTime(data.Tables(0).Rows(0)("LEnd"))
+            TextEditDStrt.Text = SlabTime(data.Tables(0).Rows(0)("DStart"))
+            TextEditDEnd.Text = SlabTime(data.Tables(0).Rows(0)("DEnd"))
         Else
             setDefault()
         End If
     End Sub
+
+    Private Function SlabTime(ByVal value As Object) As String
+        If IsDBNull(value) OrElse value.ToString.Trim = "" Then
+            Return "00:00"
+        End If
+        Return Convert.ToDateTime(value.ToString.Trim).ToString("HH:mm")
+    End Function
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
         Dim shiftId As String
