@@ -56,8 +56,8 @@ Public Class XtraCanteenTimeSlabEdit
 
         If ds.Tables(0).Rows.Count > 0 Then
             TextEditShift.Text = ds.Tables(0).Rows(0)("SHIFT").ToString.Trim
-            TextEditBFStrt.Text = Convert.ToDateTime(ds.Tables(0).Rows(0)("BStart").ToString.Trim).ToString("HH:mm")
-            TextEditBFEnd.Text = Convert.ToDateTime(ds.Tables(0).Rows(0)("BEnd").ToString.Trim).ToString("HH:mm")
+            TextEditBFStrt.Text = If(ds.Tables(0).Rows(0)("BStart").ToString.Trim = "", "00:00", Convert.ToDateTime(ds.Tables(0).Rows(0)("BStart").ToString.Trim).ToString("HH:mm"))
+            TextEditBFEnd.Text = If(ds.Tables(0).Rows(0)("BEnd").ToString.Trim = "", "00:00", Convert.ToDateTime(ds.Tables(0).Rows(0)("BEnd").ToString.Trim).ToString("HH:mm"))
             ' MealType codes B, L and D map to combo items 0, 1 and 2. Any other code leaves the
             ' combo at its designer default of BreakFast.
             If ds.Tables(0).Rows(0)("MealType").ToString.Trim = "B" Then
@@ -157,7 +157,7 @@ Public Class XtraCanteenTimeSlabEdit
 
                     ' Both ends are inclusive, so a slab starting at 09:00 is refused when another
                     ' slab ends at 09:00.
-                    If ((dateStartB >= TimeStartCardB And dateStartB <= TimeEndCardB) Or (dateEndB >= TimeStartCardB And dateEndB <= TimeEndCardB)) Then
+                    If ((dateStartB >= TimeStartCardB And dateStartB <= TimeEndCardB) Or (dateEndB >= TimeStartCardB And dateEndB <= TimeEndCardB) Or (dateStartB <= TimeStartCardB And dateEndB >= TimeEndCardB)) Then
                         XtraMessageBox.Show(ulf, "<size=10>Time slab already defined</size>", "<size=9>Error</size>")
                         TextEditBFStrt.Select()
                         Exit Sub
