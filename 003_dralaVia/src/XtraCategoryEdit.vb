@@ -119,8 +119,8 @@ Public Class XtraCategoryEdit
             ToggleSwitch1.IsOn = False
         End If
         ' MaxLateDur is stored in minutes and shown as hours:minutes. For example, 95 becomes 95 \
-        ' 60 = 1 and 95 Mod 60 = 35, giving "1:35".
-        TextEdit3.Text = ((ds1.Tables(0).Rows(0).Item("MaxLateDur").ToString.Trim() \ 60) & ":" & (ds1.Tables(0).Rows(0).Item("MaxLateDur").ToString.Trim() Mod 60))
+        ' 60 = 1 and 95 Mod 60 = 35, giving "01:35".
+        TextEdit3.Text = ((ds1.Tables(0).Rows(0).Item("MaxLateDur").ToString.Trim() \ 60).ToString("00") & ":" & (ds1.Tables(0).Rows(0).Item("MaxLateDur").ToString.Trim() Mod 60).ToString("00"))
         TextEdit4.Text = ds1.Tables(0).Rows(0).Item("LateDays").ToString.Trim()
 
         If ds1.Tables(0).Rows(0).Item("EveryInterval").ToString.Trim() = "Y" Then
@@ -218,6 +218,11 @@ Public Class XtraCategoryEdit
         ' In add mode the code is checked first, then the name. Either duplicate shows an error,
         ' focuses the field and keeps the form open without saving.
         If CtId = "" Then
+            If CatCode = "" Then
+                XtraMessageBox.Show(ulf, "<size=10>Category Code cannot be empty</size>", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                TextEdit1.Select()
+                Exit Sub
+            End If
 
             If servername = "Access" Then
                 adapA = New OleDbDataAdapter("select CAT from tblCatagory where CAT = ? ", con1)
