@@ -116,10 +116,12 @@ Partial Public Class XtraCustomisedReportEdit
         If DateFormat <> "" Then
             Try
                 ' A format is accepted only if today's date, written with it, can be parsed back
-                ' by Convert.ToDateTime under the current culture. Either step failing ends up in
-                ' the Catch. The parsed value is not used after this test.
+                ' to today with that same format, or else by Convert.ToDateTime under the current
+                ' culture. Either step failing ends up in the Catch. The parsed value is not used after this test.
                 mdate = Strings.Format(Date.Now, DateFormat)
-                mdatevari = Convert.ToDateTime(mdate)
+                If Not DateTime.TryParseExact(mdate, DateFormat, System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.NoCurrentDateDefault, mdatevari) OrElse mdatevari.Date <> Date.Today Then
+                    mdatevari = Convert.ToDateTime(mdate)
+                End If
             Catch ex As Exception
                 Me.Cursor = Cursors.Default
                 XtraMessageBox.Show(ulf, "<size=10>Invalid Date Format</size>", "<size=9>Error</size>")
