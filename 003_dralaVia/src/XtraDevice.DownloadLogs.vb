@@ -557,7 +557,7 @@ Partial Public Class XtraDevice
                 XtraMasterTest.LabelControlStatus.Text = "Downloading from " & ID.ToString & "..."
                 Application.DoEvents()
 
-                Dim imageDir As String = System.Environment.CurrentDirectory & "\EF45_LogsImages"
+                Dim imageDir As String = My.Application.Info.DirectoryPath & "\EF45_LogsImages"
                 If Not System.IO.Directory.Exists(imageDir) Then System.IO.Directory.CreateDirectory(imageDir)
 
                 Dim dtprevDate As DateTime
