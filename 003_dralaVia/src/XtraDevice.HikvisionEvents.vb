@@ -53,7 +53,7 @@ Partial Public Class XtraDevice
                     Exit Sub
                 End If
             End If
-            Dim tempCardNo As String
+            Dim tempCardNo As String = cardno
             ' Numeric ids are zero-padded to 12 digits, e.g. "4521" becomes "000000004521" and
             ' "0045" becomes "000000000045". tempCardNo keeps the unpadded form for
             ' parallelInsert. A numeric value that is not a whole number within Int64 range
@@ -113,7 +113,7 @@ Partial Public Class XtraDevice
 
             ' The inner joins need a shift-master row and a matching group. An active employee
             ' missing either is treated like an unknown card and nothing is stored.
-            str = String.Concat("select TblEmployee.EMPNAME,TblEmployee.PAYCODE, tblEmployeeShiftMaster.ISROUNDTHECLOCKWORK, EmployeeGroup.Id from TblEmployee, tblEmployeeShiftMaster, EmployeeGroup",
+            str = String.Concat("select TblEmployee.EMPNAME,TblEmployee.PAYCODE,TblEmployee.TELEPHONE1, tblEmployeeShiftMaster.ISROUNDTHECLOCKWORK, EmployeeGroup.Id from TblEmployee, tblEmployeeShiftMaster, EmployeeGroup",
                                                " where TblEmployee.PAYCODE = tblEmployeeShiftMaster.PAYCODE and TblEmployee.ACTIVE = 'Y' and TblEmployee.PRESENTCARDNO = @p0",
                                                " and TblEmployee.EmployeeGroupId = EmployeeGroup.GroupId")
             Dim DSUser As New DataSet
