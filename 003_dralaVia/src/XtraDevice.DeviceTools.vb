@@ -89,7 +89,7 @@ Partial Public Class XtraDevice
             Next
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Failed")
         End Try
     End Sub
 
@@ -120,10 +120,10 @@ Partial Public Class XtraDevice
                 Next
 
             Catch ex As Exception
-
+                XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Failed")
             End Try
         Catch ex As Exception
-
+            XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Failed")
         End Try
 
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class XtraDevice
             Next
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Failed")
         End Try
     End Sub
 
