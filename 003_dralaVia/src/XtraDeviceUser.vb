@@ -38,6 +38,8 @@ Public Class XtraDeviceUser
 
         Me.DevMode = Mode
         deviceIp = ip
+        DeviceLogin = loginId
+        DevicePwd = pwd
 
     End Sub
 
@@ -74,8 +76,8 @@ Public Class XtraDeviceUser
                     Return
                 End Try
 
-                Dim userName As String = "DEVICE_USER"
-                Dim password As String = "YOUR_DEVICE_PASSWORD"
+                Dim userName As String = DeviceLogin
+                Dim password As String = DevicePwd
                 m_DeviceInfo = New NET_DEVICEINFO_Ex()
 
                 m_LoginID = NETClient.LoginWithHighLevelSecurity(deviceIp, port, userName, password,
@@ -99,12 +101,21 @@ Public Class XtraDeviceUser
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
 
+    Private Sub XtraDeviceUser_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If m_LoginID <> IntPtr.Zero Then
+            NETClient.Logout(m_LoginID)
+            m_LoginID = IntPtr.Zero
+        End If
+    End Sub
+
     Private Sub GetUserList(ByVal DeviceMode As String)
 
+        Dim pInfo As IntPtr = IntPtr.Zero
         Try
 
             ''FindUserInfo
@@ -135,7 +146,7 @@ Public Class XtraDeviceUser
                 outFind.nMaxNum = QueryNum
                 Dim outBuf(outFind.nMaxNum - 1) As NET_ACCESS_USER_INFO
 
-                Dim pInfo As IntPtr = IntPtr.Zero
+                pInfo = IntPtr.Zero
                 ' One contiguous unmanaged block of nMaxNum records. With a record size S, slot i
                 ' starts at pInfo + i*S, e.g. 10 slots take 10*S bytes.
                 pInfo = Marshal.AllocHGlobal(Marshal.SizeOf(GetType(NET_ACCESS_USER_INFO)) * outFind.nMaxNum)
@@ -186,6 +197,7 @@ Public Class XtraDeviceUser
                 End While
                 ' Runs after either loop exit, the empty page or the failed call.
                 NETClient.StopFindUserInfo(m_FindUserID)
+                m_FindUserID = IntPtr.Zero
 
 
                 Dim slnoR As Integer = 0
@@ -211,6 +223,15 @@ Public Class XtraDeviceUser
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            If m_FindUserID <> IntPtr.Zero Then
+                NETClient.StopFindUserInfo(m_FindUserID)
+                m_FindUserID = IntPtr.Zero
+            End If
+            If pInfo <> IntPtr.Zero Then
+                Marshal.FreeHGlobal(pInfo)
+            End If
         End Try
 
     End Sub
