@@ -56,11 +56,14 @@ Public Class XtraEmpGroupEditDemo
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         con.Open()
-        cmd = New SqlCommand("insert into EmployeeGroup (GroupId, GroupName) values(@GroupId, @GroupName)", con)
-        cmd.Parameters.AddWithValue("@GroupId", TextEdit1.Text)
-        cmd.Parameters.AddWithValue("@GroupName", TextEdit2.Text)
-        cmd.ExecuteNonQuery()
-        con.Close()
+        Try
+            cmd = New SqlCommand("insert into EmployeeGroup (GroupId, GroupName) values(@GroupId, @GroupName)", con)
+            cmd.Parameters.AddWithValue("@GroupId", TextEdit1.Text)
+            cmd.Parameters.AddWithValue("@GroupName", TextEdit2.Text)
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
     Private Sub PopupContainerEdit1_QueryPopUp(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles PopupContainerEdit1.QueryPopUp
@@ -77,7 +80,6 @@ Public Class XtraEmpGroupEditDemo
         Dim values() As String = selectedValues.ToString().Split(",")
         For Each value As String In values
             Dim rowHandle As Integer = GridView1.LocateByValue("SHIFT", value.Trim())
-            MsgBox(GridView1.LocateByValue("SHIFT", value.Trim()))
             GridView1.SelectRow(rowHandle)
         Next
     End Sub
