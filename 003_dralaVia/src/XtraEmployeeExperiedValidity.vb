@@ -74,7 +74,6 @@ Public Class XtraEmployeeExperiedValidity
                     e.DisplayText = "PASSWORD"
                 End If
 
-                e.DisplayText = (CLng((view.GetListSourceRowCellValue(e.ListSourceRowIndex, "SHIFTDURATION").ToString().Trim())) \ 60).ToString("00") & ":" & ((view.GetListSourceRowCellValue(e.ListSourceRowIndex, "SHIFTDURATION").ToString().Trim()) Mod 60).ToString("00")
 
 
             End If
