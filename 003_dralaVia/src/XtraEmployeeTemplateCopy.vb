@@ -194,10 +194,10 @@ Public Class XtraEmployeeTemplateCopy
         FPBuffer = New Byte(mfpWidth * mfpHeight - 1) {}
 
         ' A background thread so it does not keep the process alive after the form closes.
+        bIsTimeToDie = False
         captureThread = New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf DoCapture))
         captureThread.IsBackground = True
         captureThread.Start()
-        bIsTimeToDie = False
         textRes.Text = "Open succ"
 
     End Sub
@@ -246,7 +246,9 @@ Public Class XtraEmployeeTemplateCopy
                 Sample.BitmapFormat.GetBitmap(FPBuffer, mfpWidth, mfpHeight, ms)
                 Dim bmp As Bitmap = New Bitmap(ms)
 
+                Dim oldImg As Image = Me.picFPImg.Image
                 Me.picFPImg.Image = bmp
+                If oldImg IsNot Nothing Then oldImg.Dispose()
 
                 If IsRegister Then
 
@@ -287,8 +289,10 @@ Public Class XtraEmployeeTemplateCopy
                     If RegisterCount >= REGISTER_FINGER_COUNT Then
                         RegisterCount = 0
 
-                        If libzkfpcsharp.zkfp.ZKFP_ERR_OK = libzkfpcsharp.zkfp2.DBMerge(mDBHandle, RegTmps(0), RegTmps(1), RegTmps(2), RegTmp, cbRegTmp) Then
-                            If libzkfpcsharp.zkfp.ZKFP_ERR_OK = libzkfpcsharp.zkfp2.DBAdd(mDBHandle, iFid, RegTmp) Then
+                        ret = libzkfpcsharp.zkfp2.DBMerge(mDBHandle, RegTmps(0), RegTmps(1), RegTmps(2), RegTmp, cbRegTmp)
+                        If libzkfpcsharp.zkfp.ZKFP_ERR_OK = ret Then
+                            ret = libzkfpcsharp.zkfp2.DBAdd(mDBHandle, iFid, RegTmp)
+                            If libzkfpcsharp.zkfp.ZKFP_ERR_OK = ret Then
                                 iFid += 1
                                 textRes.Text = "enroll succ"
 
@@ -358,9 +362,25 @@ Public Class XtraEmployeeTemplateCopy
 
     Private Sub SimpleButtonStop_Click(sender As Object, e As EventArgs) Handles SimpleButtonStop.Click
 
-        libzkfpcsharp.zkfp2.Terminate()
+        CloseScanner()
         SimpleButtonInit.Enabled = True
         SimpleButtonStop.Enabled = False
+    End Sub
+    Private Sub CloseScanner()
+        bIsTimeToDie = True
+        If captureThread IsNot Nothing Then
+            captureThread.Join()
+            captureThread = Nothing
+        End If
+        If IntPtr.Zero <> mDBHandle Then
+            libzkfpcsharp.zkfp2.DBFree(mDBHandle)
+            mDBHandle = IntPtr.Zero
+        End If
+        If IntPtr.Zero <> mDevHandle Then
+            libzkfpcsharp.zkfp2.CloseDevice(mDevHandle)
+            mDevHandle = IntPtr.Zero
+        End If
+        libzkfpcsharp.zkfp2.Terminate()
     End Sub
     ''' <summary>
     ''' For each selected terminal, connects on port 4370, writes the user record and then the
@@ -384,6 +404,7 @@ Public Class XtraEmployeeTemplateCopy
             Dim RowHandle1 As Integer = rowHandle(i)
             If Not GridView1.IsGroupRow(RowHandle1) Then
                 Dim sourceId As String = GridView1.GetRowCellValue(RowHandle1, "ID_NO").ToString().Trim
+                descempId(i) = sourceId
                 Dim UserNo As String = ""
                 Dim UserName As String = ""
                 Dim UserPassword As String = ""
@@ -433,16 +454,25 @@ Public Class XtraEmployeeTemplateCopy
                     If axCZKEM1.SSR_SetUserInfo(DestinationId, UserNo, UserName, UserPassword, UserPriv, UserEnabled) Then 'upload user information to the device
 
                         Dim bRet2 As Integer = axCZKEM1.SetUserTmpExStr(DestinationId, UserNo, FingerIndex, TempValid, SourceFingerTemp)
+                        If bRet2 = 0 Then
+                            axCZKEM1.GetLastError(idwErrorCode)
+                            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Operation failed,ErrorCode=" & idwErrorCode.ToString & "</size>", "<size=9>Error<size=9>")
+                            axCZKEM1.EnableDevice(DestinationId, True)
+                            axCZKEM1.Disconnect()
+                            Exit Sub
+                        End If
                     Else
 
                         axCZKEM1.GetLastError(idwErrorCode)
                         DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Operation failed,ErrorCode=" & idwErrorCode.ToString & "</size>", "<size=9>Error<size=9>")
 
                         axCZKEM1.EnableDevice(DestinationId, True)
+                        axCZKEM1.Disconnect()
                         Exit Sub
 
                     End If
                     axCZKEM1.EnableDevice(DestinationId, True)
+                    axCZKEM1.Disconnect()
 
                 Else
 
@@ -473,13 +503,12 @@ Public Class XtraEmployeeTemplateCopy
     End Sub
 
     ''' <summary>
-    ''' Errors here are ignored, including the case where captureThread was never created because
-    ''' the reader was not opened.
+    ''' Errors here are ignored. When the reader was never opened there is no thread or handle to
+    ''' release.
     ''' </summary>
     Private Sub XtraEmployeeTemplateCopy_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            libzkfpcsharp.zkfp2.Terminate()
-            captureThread.Abort()
+            CloseScanner()
         Catch ex As Exception
 
         End Try
