@@ -5,7 +5,7 @@ Imports System.Data.OleDb.OleDbConnection
 Imports Microsoft.Office.Interop
 
 Public Class XtraEmployeeUploadPayroll
-    Dim APP As Excel.Application = New Excel.ApplicationClass
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim numRow, numCol As Integer
@@ -92,9 +92,9 @@ Public Class XtraEmployeeUploadPayroll
         Dim nextFile As Integer
         Try
             Try
-                ' GetObject throws when Excel is not already running. In that case a new instance
-                ' is created below.
-                xlApp = GetObject(, "Excel.Application")
+                ' A separate instance is created, so an Excel session the user already has open
+                ' is left alone. If this fails, creation is tried again below.
+                xlApp = CreateObject("Excel.Application")
             Catch ex As Exception
                 xlApp = Nothing
             End Try
@@ -116,6 +116,7 @@ Public Class XtraEmployeeUploadPayroll
             ' Row 1 holds headers, so data starts at row 2.
             row = 2
         Catch ex As Exception
+            If xlApp IsNot Nothing Then xlApp.Quit()
             Me.Cursor = Cursors.Default
             XtraMessageBox.Show(ulf, "<size=10>" & ex.Message.ToString.Trim & "</size>", "<size=9>Error</size>")
             Exit Sub
@@ -481,11 +482,14 @@ Public Class XtraEmployeeUploadPayroll
                             End If
                         Catch ex As Exception
 
-                            ' A failed insert skips the row without any message and moves on to
-                            ' the next row. The PF and ESI updates below are skipped for that row
-                            ' too.
-                            row = row + 1
-                            Continue Do
+                            ' A failed insert closes the connection and stops the upload, and the
+                            ' outer handler reports the paycode and the error.
+                            If Common.servername = "Access" Then
+                                If Common.con1.State <> ConnectionState.Closed Then Common.con1.Close()
+                            Else
+                                If Common.con.State <> ConnectionState.Closed Then Common.con.Close()
+                            End If
+                            Throw
                         End Try
                         ' PF and ESI numbers are copied to tblemployee only after the pay record
                         ' is inserted. A failure here is ignored and the upload carries on.
