@@ -64,6 +64,7 @@ Partial Public Class XtraFaceDataMgmt
         For Each ctl As Control In Me.Controls
             ctl.Enabled = False
         Next
+        Try
         Dim s_msg = ""
         Dim selectedRowHandles As Integer() = GridView1.GetSelectedRows()
         Dim Adap As SqlDataAdapter
@@ -174,6 +175,7 @@ Partial Public Class XtraFaceDataMgmt
                         ret = SetConfig(cfg)
                         If False = ret Then
                             MessageBox.Show(Me, NETClient.GetLastError)
+                            NETClient.Logout(m_LoginID)
                             Continue For
                         End If
                     End If
@@ -196,18 +198,21 @@ Partial Public Class XtraFaceDataMgmt
                         ' FreeHGlobal does nothing for IntPtr.Zero, so this also holds when
                         ' AllocHGlobal threw before pOpen was set.
                         Marshal.FreeHGlobal(pOpen)
+                        NETClient.Logout(m_LoginID)
                     End Try
                     XtraMessageBox.Show(ulf, "<size=10>Door Close Success</size>", "Success")
 
                 End If
             End If
         Next
+        Finally
         For Each ctl As Control In Me.Controls
             ctl.Enabled = True
         Next
         ' The password is cleared so every run must enter it again.
         TextPassword.Text = ""
         Me.Cursor = Cursors.Default
+        End Try
         XtraMessageBox.Show(ulf, "<size=10>Task Completed</size>", "<size=9>Information</size>")
 
     End Sub
@@ -270,7 +275,7 @@ Partial Public Class XtraFaceDataMgmt
                 Exit While
             End If
         End While
-        If (m_lGetFaceCfgHandle > 0) Then
+        If (m_lGetFaceCfgHandle <> -1) Then
             CHCNetSDK.NET_DVR_StopRemoteConfig(m_lGetFaceCfgHandle)
             m_lGetFaceCfgHandle = -1
         End If
@@ -310,9 +315,9 @@ Partial Public Class XtraFaceDataMgmt
             Dim lpPicDataBuffer(dwPicDataSize - 1) As [Byte]
             Marshal.Copy(struJsonData.lpPicData, lpPicDataBuffer, 0, dwPicDataSize)
             Dim test As String = System.Text.ASCIIEncoding.ASCII.GetString(lpPicDataBuffer)
+            Dim cn1 As OleDbConnection
+            Dim cn As SqlConnection
             Try
-                Dim cn1 As OleDbConnection
-                Dim cn As SqlConnection
                 If Common.servername = "Access" Then
                     cn1 = New OleDbConnection(Common.ConnectionString)
                 Else
@@ -390,6 +395,9 @@ Partial Public Class XtraFaceDataMgmt
                 End If
 
             Catch ex As Exception
+            Finally
+                If cn1 IsNot Nothing Then cn1.Dispose()
+                If cn IsNot Nothing Then cn.Dispose()
             End Try
 
 
@@ -519,6 +527,7 @@ Partial Public Class XtraFaceDataMgmt
 
                         Dim objCmd1 As OleDbCommand
                         Dim objCmd As SqlCommand
+                        Try
                         If Common.servername = "Access" Then
                             If cn1.State <> ConnectionState.Open Then cn1.Open()
                             objCmd1 = New OleDbCommand(Qstring, cn1)
@@ -547,6 +556,10 @@ Partial Public Class XtraFaceDataMgmt
                             objCmd.ExecuteNonQuery()
                             If cn.State <> ConnectionState.Closed Then cn.Close()
                         End If
+                        Finally
+                            If cn1 IsNot Nothing Then cn1.Dispose()
+                            If cn IsNot Nothing Then cn.Dispose()
+                        End Try
 
                     Next
                 End If
