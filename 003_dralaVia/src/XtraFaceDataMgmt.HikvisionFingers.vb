@@ -167,6 +167,13 @@ Partial Public Class XtraFaceDataMgmt
                                     End If
                                 Catch ex As Exception
 
+                                Finally
+                                    If myConnection IsNot Nothing Then
+                                        myConnection.Dispose()
+                                    End If
+                                    If msSqlConn IsNot Nothing Then
+                                        msSqlConn.Dispose()
+                                    End If
                                 End Try
 
                             End If
