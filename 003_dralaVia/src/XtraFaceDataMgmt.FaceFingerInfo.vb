@@ -92,13 +92,16 @@ Partial Public Class XtraFaceDataMgmt
                 If myConnection.State <> ConnectionState.Closed Then myConnection.Close()
             Else
                 If Not sqlConn.State = ConnectionState.Open Then sqlConn.Open()
-                Dim cmd As SqlCommand = New SqlCommand(cmdText, sqlConn)
-                cmd.Parameters.AddWithValue("@Cardnumber", Trim(CardNum))
-                cmd.Parameters.AddWithValue("@UserName", Trim(EnrollName))
-                cmd.Parameters.AddWithValue("@EnrollNumber", uid)
-                cmd.Parameters.AddWithValue("@EMachineNumber", Trim(serialNo))
-                cmd.ExecuteNonQuery()
-                If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
+                Try
+                    Dim cmd As SqlCommand = New SqlCommand(cmdText, sqlConn)
+                    cmd.Parameters.AddWithValue("@Cardnumber", Trim(CardNum))
+                    cmd.Parameters.AddWithValue("@UserName", Trim(EnrollName))
+                    cmd.Parameters.AddWithValue("@EnrollNumber", uid)
+                    cmd.Parameters.AddWithValue("@EMachineNumber", Trim(serialNo))
+                    cmd.ExecuteNonQuery()
+                Finally
+                    If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
+                End Try
             End If
 
 
@@ -167,6 +170,7 @@ Partial Public Class XtraFaceDataMgmt
                             sCardNumber = sCardNumber.Trim() + "," + cardInfo.szCardNo.Trim()
                         Next
                     End If
+                    Marshal.FreeHGlobal(doOutParam.pstuInfo)
 
                     ' A page shorter than 10 is taken as the last one. A full last page costs one
                     ' more request, which returns nothing or fails, and either way the loop ends.
@@ -178,6 +182,7 @@ Partial Public Class XtraFaceDataMgmt
                     ' 10 and 20, returning 10, 10 and 3, and the 3 ends the loop.
                     index += nRetNum
                 Else
+                    Marshal.FreeHGlobal(doOutParam.pstuInfo)
                     Exit While
                 End If
             End While
@@ -191,8 +196,9 @@ Partial Public Class XtraFaceDataMgmt
     ''' <summary>
     ''' Reads one user's face data. Five photo slots of 102,400 bytes (1024 * 100) each are
     ''' prepared, but only the first returned photo is kept, stored raw in Template_Face at
-    ''' FingerNumber 50. Returns False only when the call fails with a code other than NOERROR or
-    ''' UNKNOWN; a failure that reports NOERROR shows the SDK's last error instead.
+    ''' FingerNumber 50. Returns False when the call fails with a code other than NOERROR or
+    ''' UNKNOWN, or when saving the photo fails; a failure that reports NOERROR shows the SDK's
+    ''' last error instead.
     ''' </summary>
     Private Function GetFaceInfo(ByVal EnrollID As String, ByVal DeviceID As String, ByVal EmpName As String) As Boolean
         Dim result As Boolean = True
@@ -228,6 +234,9 @@ Partial Public Class XtraFaceDataMgmt
             Next
             pstuInfo.pFacePhoto(i) = photoPtr
         Next
+        Dim facePhotoPtrs As IntPtr() = pstuInfo.pFacePhoto
+        Dim faceInfoPtr As IntPtr = getFaceOutParam.pFaceInfo
+        Dim failCodePtr As IntPtr = getFaceOutParam.pFailCode
 
         ' pFaceInfo and pFailCode must point at filled native memory before getFaceOutInfo is
         ' built below, since that copy carries these pointers to the SDK.
@@ -273,11 +282,10 @@ Partial Public Class XtraFaceDataMgmt
                     Marshal.Copy(pstuInfo.pFacePhoto(0), Template1, 0, length2)
                     Dim Template2 As String = ASCIIEncoding.ASCII.GetString(Template1)
 
-                    ' Database errors for this photo are swallowed, and result still reports only
-                    ' the device call's outcome.
+                    ' Database errors for this photo are logged and make the result False.
+                    Dim myConnection As OleDbConnection = Nothing
+                    Dim sqlConn As SqlConnection = Nothing
                     Try
-                        Dim myConnection As OleDbConnection
-                        Dim sqlConn As SqlConnection
                         If Common.servername = "Access" Then
                             myConnection = New OleDbConnection(Common.ConnectionString)
                         Else
@@ -340,11 +348,23 @@ Partial Public Class XtraFaceDataMgmt
                             If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
                         End If
                     Catch ex As Exception
-
+                        Common.LogPost("Face template save failed for " & EnrollID & ": " & ex.Message)
+                        result = False
+                    Finally
+                        If myConnection IsNot Nothing AndAlso myConnection.State <> ConnectionState.Closed Then myConnection.Close()
+                        If sqlConn IsNot Nothing AndAlso sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
                     End Try
                 End Using
             End If
         End If
+
+        For Each facePhotoPtr As IntPtr In facePhotoPtrs
+            Marshal.FreeHGlobal(facePhotoPtr)
+        Next
+        Marshal.FreeHGlobal(faceInfoPtr)
+        Marshal.FreeHGlobal(failCodePtr)
+        Marshal.FreeHGlobal(getFaceInInfo)
+        Marshal.FreeHGlobal(getFaceOutInfo)
 
         Return result
     End Function
@@ -379,7 +399,7 @@ Partial Public Class XtraFaceDataMgmt
 
         m_FingerprintInfo = DirectCast(Marshal.PtrToStructure(getFingerOutInfo, GetType(NET_OUT_ACCESS_FINGERPRINT_SERVICE_GET)), NET_OUT_ACCESS_FINGERPRINT_SERVICE_GET)
 
-        ' A count of zero writes nothing. The function returns True in every case.
+        ' A count of zero writes nothing. The function returns False when a template could not be saved.
         For i As Integer = 0 To m_FingerprintInfo.nRetFingerPrintCount - 1
             Dim lv As New ListViewItem()
             lv.Text = (i + 1).ToString()
@@ -399,7 +419,7 @@ Partial Public Class XtraFaceDataMgmt
             End If
 
             Dim ds As New DataSet
-            ' A failed write for one fingerprint is ignored, and the loop moves on to the next.
+            ' A failed write for one fingerprint is logged, and the loop moves on to the next.
             Try
                 Dim iFingerNo As Integer = i
                 Dim Template1 As Byte() = New Byte(m_FingerprintInfo.nSinglePacketLength - 1) {}
@@ -450,10 +470,17 @@ Partial Public Class XtraFaceDataMgmt
                 End If
 
             Catch ex As Exception
-
+                Common.LogPost("Fingerprint template save failed for " & uid & ": " & ex.Message)
+                result = False
+            Finally
+                If myConnection IsNot Nothing AndAlso myConnection.State <> ConnectionState.Closed Then myConnection.Close()
+                If sqlConn IsNot Nothing AndAlso sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
             End Try
 
         Next
+        Marshal.FreeHGlobal(getFingerOutParam.pbyFingerData)
+        Marshal.FreeHGlobal(getFingerInInfo)
+        Marshal.FreeHGlobal(getFingerOutInfo)
         Return result
     End Function
 
@@ -545,18 +572,21 @@ Partial Public Class XtraFaceDataMgmt
                             cmd.Parameters.AddWithValue("@EMachineNumber", Trim(serialNo))
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
-
+                            Common.LogPost("Password save failed for " & uid & ": " & ex.Message)
                         End Try
                         If myConnection.State <> ConnectionState.Closed Then myConnection.Close()
                     Else
                         If Not sqlConn.State = ConnectionState.Open Then sqlConn.Open()
-                        Dim cmd As SqlCommand = New SqlCommand(cmdText, sqlConn)
-                        cmd.Parameters.AddWithValue("@Password", Trim(sCode))
-                        cmd.Parameters.AddWithValue("@UserName", Trim(sName))
-                        cmd.Parameters.AddWithValue("@EnrollNumber", uid)
-                        cmd.Parameters.AddWithValue("@EMachineNumber", Trim(serialNo))
-                        cmd.ExecuteNonQuery()
-                        If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
+                        Try
+                            Dim cmd As SqlCommand = New SqlCommand(cmdText, sqlConn)
+                            cmd.Parameters.AddWithValue("@Password", Trim(sCode))
+                            cmd.Parameters.AddWithValue("@UserName", Trim(sName))
+                            cmd.Parameters.AddWithValue("@EnrollNumber", uid)
+                            cmd.Parameters.AddWithValue("@EMachineNumber", Trim(serialNo))
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            If sqlConn.State <> ConnectionState.Closed Then sqlConn.Close()
+                        End Try
                     End If
 
                 End If
