@@ -42,7 +42,7 @@ Partial Public Class XtraFaceDataMgmt
             Marshal.FreeHGlobal(ptrStruct)
             newListItem = New ListViewItem
             newListItem.Text = "FAIL"
-            csTemp = String.Format("Send Fail,CardNO:{0}", (System.Text.Encoding.UTF8.GetString(m_struNowSendCard.byCardNo).TrimEnd("\"c)))
+            csTemp = String.Format("Send Fail,CardNO:{0}", (System.Text.Encoding.UTF8.GetString(m_struNowSendCard.byCardNo).TrimEnd(ControlChars.NullChar)))
             newListItem.SubItems.Add(csTemp)
             Return False
         End If
@@ -89,7 +89,7 @@ Partial Public Class XtraFaceDataMgmt
         ' 00 00 05.
         lTemplateCount = abytSrc.Length / 4
         lFpDataLen = lTemplateCount * 5
-        ReDim abytFpDataCompatible(0 To lFpDataLen)
+        ReDim abytFpDataCompatible(0 To lFpDataLen - 1)
         For i = 0 To lTemplateCount - 1
             ReDim abytTemp(0 To 3)
             abytTemp(0) = abytSrc(i * 4)
@@ -157,6 +157,7 @@ Partial Public Class XtraFaceDataMgmt
             For Each ctrl As Control In Me.Controls
                 ctrl.Enabled = False
             Next
+            Try
             ' The connection is opened only if it is not already open, and it is closed after the
             ' loop.
             If Common.servername = "Access" Then
@@ -198,6 +199,7 @@ Partial Public Class XtraFaceDataMgmt
             Next
 
 
+            Finally
             If Common.servername = "Access" Then
                 If Common.con1.State <> ConnectionState.Closed Then Common.con1.Close()
             Else
@@ -207,6 +209,7 @@ Partial Public Class XtraFaceDataMgmt
                 ctrl.Enabled = True
             Next
             Me.Cursor = Cursors.Default
+            End Try
             XtraMasterTest.LabelControlStatus.Text = ""
             Application.DoEvents()
             ' The grid is reloaded so that deleted templates disappear from the view.
