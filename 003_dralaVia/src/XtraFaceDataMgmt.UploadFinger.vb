@@ -201,6 +201,11 @@ Partial Public Class XtraFaceDataMgmt
 
                                         End If
                                     End If
+                                    Marshal.FreeHGlobal(FaceInfo.pFacePhoto(0))
+                                    Marshal.FreeHGlobal(FaceInfoRequest.pFaceInfo)
+                                    Marshal.FreeHGlobal(FaceInfoResponse.pFailCode)
+                                    Marshal.FreeHGlobal(pInParam)
+                                    Marshal.FreeHGlobal(pOutParam)
                                 Catch ex As Exception
 
                                 End Try
@@ -258,6 +263,7 @@ Partial Public Class XtraFaceDataMgmt
 
 
                     Next
+                    NETClient.Logout(m_LoginID)
 
                 ElseIf (GridView1.GetRowCellValue(rowHandle, "DeviceType") = "HKSeries") Then
                     Dim obj2 As New Common
@@ -369,10 +375,14 @@ Partial Public Class XtraFaceDataMgmt
                             Dim sValidityEndDate As Date
                             If ds1.Tables(0).Rows.Count > 0 Then
                                 strName = ds1.Tables(0).Rows(0).Item("EMPNAME").ToString.Trim
-                                ' An empty or non-date validity column throws here. No Try
-                                ' surrounds it in this method.
-                                sValidityStartDate = Convert.ToDateTime(ds1.Tables(0).Rows(0).Item("ValidityStartdate").ToString.Trim)
-                                sValidityEndDate = Convert.ToDateTime(ds1.Tables(0).Rows(0).Item("ValidityEnddate").ToString.Trim)
+                                ' An empty or non-date validity column falls back to the default
+                                ' dates used when no employee matches.
+                                If Not Date.TryParse(ds1.Tables(0).Rows(0).Item("ValidityStartdate").ToString.Trim, sValidityStartDate) Then
+                                    sValidityStartDate = Convert.ToDateTime("2018-01-01")
+                                End If
+                                If Not Date.TryParse(ds1.Tables(0).Rows(0).Item("ValidityEnddate").ToString.Trim, sValidityEndDate) Then
+                                    sValidityEndDate = Convert.ToDateTime("2030-12-31")
+                                End If
                             Else
                                 strName = GridView2.GetRowCellValue(rowHandle1, "UserName").ToString.Trim
                                 sValidityStartDate = Convert.ToDateTime("2018-01-01")
@@ -445,11 +455,11 @@ Partial Public Class XtraFaceDataMgmt
                             m_lSetCardCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(iPort, CHCNetSDK.NET_DVR_JSON_CONFIG, ptrSendUrl, struSendUrl.Length, Nothing, IntPtr.Zero)
                             If m_lSetCardCfgHandle < 0 Then
                                 Marshal.FreeHGlobal(ptrSendUrl)
-                                ' Exit Sub ends the whole upload at this point. Remaining
-                                ' employees and devices are skipped, obj2.HikvisionLogOut is not
-                                ' reached, and the closing block that re-enables the form and
-                                ' reports completion does not run.
-                                Exit Sub
+                                ' The whole upload ends at this point. Remaining employees and
+                                ' devices are skipped, the session is logged out, and the closing
+                                ' block re-enables the form and reports completion.
+                                obj2.HikvisionLogOut(iPort)
+                                GoTo UploadFinished
                             End If
                             SendCardData(enrollNumber, CardNumber)
 
@@ -523,10 +533,10 @@ Partial Public Class XtraFaceDataMgmt
 
                                 If m_lSetFingerPrintCfgHandle < 0 Then
                                     Marshal.FreeHGlobal(ptrSendUrl)
-                                    ' Like the card pass, a failed connection here leaves the
-                                    ' whole method. The closing block at the end of the method is
-                                    ' not reached.
-                                    Exit Sub
+                                    ' Like the card pass, a failed connection here ends the
+                                    ' upload after logging out, and the closing block still runs.
+                                    obj2.HikvisionLogOut(iPort)
+                                    GoTo UploadFinished
                                 End If
 
                                 '*****************************send dwn info***********************************
@@ -545,7 +555,7 @@ Partial Public Class XtraFaceDataMgmt
 
                                 ' A NULL template converts to "" here, so employees without stored
                                 ' fingerprint data are skipped.
-                                If ds.Tables(0).Rows(0)(0).ToString.Trim = "" Then
+                                If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0)(0).ToString.Trim = "" Then
                                     Continue For
                                 End If
                                 myDataBLOB = DirectCast(ds.Tables(0).Rows(0)(0), Byte())
@@ -652,18 +662,23 @@ Partial Public Class XtraFaceDataMgmt
                                 m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(iPort, 2551, ptrSendUrl, struSendUrl.Length, Nothing, IntPtr.Zero)
                                 If m_lSetFaceCfgHandle = -1 Then
                                     Marshal.FreeHGlobal(ptrSendUrl)
-                                    ' Only -1 counts as failure here, and it leaves the whole
-                                    ' method the same way the card and fingerprint passes do.
-                                    Exit Sub
+                                    ' Only -1 counts as failure here, and it ends the upload
+                                    ' the same way the card and fingerprint passes do.
+                                    obj2.HikvisionLogOut(iPort)
+                                    GoTo UploadFinished
                                 End If
                                 Marshal.FreeHGlobal(ptrSendUrl)
 
                                 Dim struJsonDataCfg As New CSetFaceDataCond()
                                 struJsonDataCfg.faceLibType = "blackFD"
                                 struJsonDataCfg.FDID = "1"
-                                ' FPID links the face to the employee through the enroll number as
-                                ' it appears in the grid.
-                                struJsonDataCfg.FPID = enrollNumber
+                                ' FPID links the face to the employee through the same employee
+                                ' number that was sent in the user pass.
+                                If IsNumeric(enrollNumber) Then
+                                    struJsonDataCfg.FPID = Convert.ToDouble(enrollNumber)
+                                Else
+                                    struJsonDataCfg.FPID = enrollNumber
+                                End If
 
                                 '*****************************send dwn info***********************************
                                 Dim strLocalFaceDataJson As String = JsonConvert.SerializeObject(struJsonDataCfg, Formatting.Indented, New JsonSerializerSettings With {.DefaultValueHandling = DefaultValueHandling.Ignore})
@@ -751,6 +766,12 @@ Partial Public Class XtraFaceDataMgmt
                                 Catch ex As Exception
 
                                 End Try
+                                If (m_lSetFaceCfgHandle <> -1) Then
+                                    CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetFaceCfgHandle)
+                                    m_lSetFaceCfgHandle = -1
+                                End If
+                                Marshal.FreeHGlobal(struFaceDataCfg.lpPicData)
+                                Marshal.FreeHGlobal(ptrLocalFaceData)
 
                             End If
                         End If
@@ -766,7 +787,8 @@ Partial Public Class XtraFaceDataMgmt
         Next
 
         ' All controls are re-enabled and the cursor is restored whatever the individual results
-        ' were. The Exit Sub paths above never reach this point.
+        ' were. The connection failure paths above jump here after logging out.
+UploadFinished:
         For Each ctlThis As Control In Me.Controls
             ctlThis.Enabled = True
         Next
