@@ -143,11 +143,18 @@ Partial Public Class XtraFaceDataMgmt
                                             ' stuOutput, so the output struct is copied back from
                                             ' there.
                                             Dim struOutput1 As NET_OUT_ACCESS_FACE_SERVICE_REMOVE = DirectCast(Marshal.PtrToStructure(pOutbuf, GetType(NET_OUT_ACCESS_FACE_SERVICE_REMOVE)), NET_OUT_ACCESS_FACE_SERVICE_REMOVE)
+                                            Dim emCode As EM_FAILCODE = EM_FAILCODE.NOERROR
+                                            If Not Result Then
+                                                emCode = (CType(Marshal.PtrToStructure(struOutput1.pFailCode, GetType(NET_EM_FAILCODE)), NET_EM_FAILCODE)).emCode
+                                            End If
+                                            Marshal.FreeHGlobal(stuOutput.pFailCode)
+                                            Marshal.FreeHGlobal(pInbuf)
+                                            Marshal.FreeHGlobal(pOutbuf)
                                             If Not Result Then
                                                 ' A reported fail code skips to the next employee.
                                                 ' That employee's card and user removals below are
                                                 ' skipped as well.
-                                                If (CType(Marshal.PtrToStructure(struOutput1.pFailCode, GetType(NET_EM_FAILCODE)), NET_EM_FAILCODE)).emCode = EM_FAILCODE.NOERROR Then
+                                                If emCode = EM_FAILCODE.NOERROR Then
 
                                                 Else
                                                     Continue For
@@ -157,7 +164,8 @@ Partial Public Class XtraFaceDataMgmt
 
                                             End If
                                         Catch ex As Exception
-
+                                            Common.LogPost("Face removal error for User " + EnrollNo + " In DeviceId " + DevID + ": " + ex.Message)
+                                            Continue For
                                         End Try
 
                                     End If
@@ -194,6 +202,7 @@ Partial Public Class XtraFaceDataMgmt
 
                                 End If
                             Next
+                            NETClient.Logout(m_LoginID)
 
                         End If
 
@@ -310,6 +319,12 @@ Partial Public Class XtraFaceDataMgmt
                                             Marshal.FreeHGlobal(ptrUserCfg)
                                             Marshal.FreeHGlobal(ptrOutput)
                                             Marshal.FreeHGlobal(ptrURL)
+                                            HKObj.HikvisionLogOut(permission)
+                                            For Each ctrl In Me.Controls
+                                                ctrl.Enabled = True
+                                            Next
+                                            XtraMasterTest.LabelControlStatus.Text = ""
+                                            Cursor = Cursors.Default
                                             Exit Sub
                                         Else
                                             Marshal.FreeHGlobal(pOutBuff)
