@@ -93,10 +93,6 @@ Partial Public Class XtraFaceDataMgmt
                     If reply = False Then
                         If strError <> "" Then
 
-                            For Each ctl As Control In Controls
-                                ctl.Enabled = True
-                            Next
-
                             XtraMessageBox.Show(ulf, "<size=10>" & strError & "</size>", "Failed")
                             XtraMasterTest.LabelControlStatus.Text = ""
                             ' Lets the cleared status label repaint before the next device is
@@ -234,10 +230,6 @@ Partial Public Class XtraFaceDataMgmt
                     If reply = False Then
                         If strError <> "" Then
 
-                            For Each ctl As Control In Controls
-                                ctl.Enabled = True
-                            Next
-
                             XtraMessageBox.Show(ulf, "<size=10>" & strError & "</size>", "Failed")
                             XtraMasterTest.LabelControlStatus.Text = ""
                             Application.DoEvents()
@@ -318,8 +310,8 @@ Partial Public Class XtraFaceDataMgmt
                         XtraMessageBox.Show(ulf, "<size=10>Unable To Connect Device</size>", "Failed")
                         Continue For
                     End If
-                    ' The result lands in the cfg field. If the read throws, cfg still holds the
-                    ' previous device's value.
+                    ' The result lands in the cfg field. If the read fails, cfg holds a default
+                    ' value with a zero state.
                     GetConfig()
 
                     ' A non-zero access state is written back as NORMAL before the open command is
@@ -332,6 +324,7 @@ Partial Public Class XtraFaceDataMgmt
 
                         If Not ret Then
                             MessageBox.Show(Me, NETClient.GetLastError())
+                            NETClient.Logout(m_LoginID)
                             Continue For
                         End If
                     End If
@@ -361,6 +354,7 @@ Partial Public Class XtraFaceDataMgmt
 
                     Finally
                         System.Runtime.InteropServices.Marshal.FreeHGlobal(buf)
+                        NETClient.Logout(m_LoginID)
                     End Try
                     XtraMessageBox.Show(ulf, "<size=10>Task Completed</size>", "Success")
                 End If
@@ -399,13 +393,16 @@ Partial Public Class XtraFaceDataMgmt
 
     ''' <summary>
     ''' Reads the access-event config over the current m_LoginID session into the cfg field and
-    ''' returns it. On an exception the message is shown and the earlier cfg is returned.
+    ''' returns it. On an exception the message is shown; on any failure a default cfg is returned.
     ''' </summary>
     Public Function GetConfig() As NET_CFG_ACCESS_EVENT_INFO
         Try
+            cfg = New NET_CFG_ACCESS_EVENT_INFO()
             Dim retObj As [Object] = New [Object]()
             Dim ret As Boolean = NETClient.GetNewDevConfig(m_LoginID, 0, CFG_CMD_ACCESS_EVENT, retObj, GetType(NET_CFG_ACCESS_EVENT_INFO), m_WaitTime)
-            cfg = CType(retObj, NET_CFG_ACCESS_EVENT_INFO)
+            If ret AndAlso TypeOf retObj Is NET_CFG_ACCESS_EVENT_INFO Then
+                cfg = CType(retObj, NET_CFG_ACCESS_EVENT_INFO)
+            End If
         Catch ex1 As NETClientExcetion
             MessageBox.Show(ex1.Message)
         Catch ex2 As Exception
