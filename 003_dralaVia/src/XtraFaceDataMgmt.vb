@@ -139,7 +139,7 @@ Partial Public Class XtraFaceDataMgmt
     ''' is a count of bytes.
     ''' </summary>
     Public Declare Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByVal Destination As Long, ByVal Source As Long, ByVal Length As Long)
-    Public Declare Sub ZeroMemory Lib "kernel32" Alias "RtlZeroMemory" (ByVal Destination As Byte, ByVal Length As Long)
+    Public Declare Sub ZeroMemory Lib "kernel32" Alias "RtlZeroMemory" (ByRef Destination As Byte, ByVal Length As Long)
     ''' <summary>
     ''' Sleep blocks the calling thread. When it is called on the form's UI thread, the window stops
     ''' repainting and responding until the wait ends.
