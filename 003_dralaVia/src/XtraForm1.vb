@@ -29,6 +29,7 @@ Public Class XtraForm1
         Dim con As System.Data.SqlClient.SqlConnection = New System.Data.SqlClient.SqlConnection(connectiontext)
 
         Dim cmd As New SqlClient.SqlCommand
+        Try
 
 
         con.Open()
@@ -54,6 +55,7 @@ Public Class XtraForm1
         ' The whole file is sent as a single batch. ADO.NET does not split on GO, so the script
         ' must not contain GO separators.
         cmd.CommandText = read.ReadToEnd
+        read.Close()
         cmd.ExecuteNonQuery()
         con.Close()
 
@@ -145,6 +147,7 @@ Public Class XtraForm1
                 "		select trans_id from tbl_fkcmd_trans where trans_id = @trans_id and status='RUN' " & vbCrLf &
                 "		if @@ROWCOUNT != 1 " & vbCrLf &
                 "		begin " & vbCrLf &
+                "			rollback transaction " & vbCrLf &
                 "			return -2 " & vbCrLf &
                 "		end " & vbCrLf &
                 "		delete from tbl_fkcmd_trans_cmd_result where trans_id=@trans_id " & vbCrLf &
@@ -287,5 +290,8 @@ Public Class XtraForm1
 
         ' Closes the connection shared by all four procedure creations.
         con.Close()
+        Finally
+            con.Close()
+        End Try
     End Sub
 End Class
