@@ -125,7 +125,7 @@ Public Class XtraFormulaSetup
                 End If
 
 
-                sSQLstring = "select PAYCODE from Pay_Master WHERE VOT_FLAG = '" & formValue & "' and VTDS_F = '" & formValue & "'"
+                sSQLstring = "select PAYCODE from Pay_Master WHERE VOT_FLAG = '" & formValue & "' or VTDS_F = '" & formValue & "'"
                 catds = New DataSet
                 If servername = "Access" Then
                     Dim msc As New OleDb.OleDbDataAdapter(sSQLstring, con1)
