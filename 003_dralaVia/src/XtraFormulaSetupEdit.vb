@@ -328,6 +328,10 @@ Public Class XtraFormulaSetupEdit
 
         ' In both modes the code is read from the combo. When editing, it holds the value loaded
         ' from the row.
+        If ComboBoxEditFrmCode.EditValue Is Nothing Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>No formula code is available.</size>", "<size=9>Error</size>")
+            Exit Sub
+        End If
         Dim code As String = ComboBoxEditFrmCode.EditValue.ToString
         ' The stored formula always ends in one space, so a token appended later stays separated
         ' from the last one.
@@ -353,25 +357,28 @@ Public Class XtraFormulaSetupEdit
                 Common.con1.Open()
             End If
             cmd1 = New OleDbCommand(sql, Common.con1)
-            If frID = "" Then
-                cmd1.Parameters.AddWithValue("@CODE", code)
-                cmd1.Parameters.AddWithValue("@FORM", aa)
-            Else
-                ' OleDb binds parameters by position, not by name, so FORM must be added before
-                ' CODE to match the order of the placeholders in the UPDATE text. Swapping these
-                ' two lines would write the code into FORM and match no row.
-                cmd1.Parameters.AddWithValue("@FORM", aa)
-                cmd1.Parameters.AddWithValue("@CODE", code)
-            End If
-            cmd1.ExecuteNonQuery()
+            Try
+                If frID = "" Then
+                    cmd1.Parameters.AddWithValue("@CODE", code)
+                    cmd1.Parameters.AddWithValue("@FORM", aa)
+                Else
+                    ' OleDb binds parameters by position, not by name, so FORM must be added before
+                    ' CODE to match the order of the placeholders in the UPDATE text. Swapping these
+                    ' two lines would write the code into FORM and match no row.
+                    cmd1.Parameters.AddWithValue("@FORM", aa)
+                    cmd1.Parameters.AddWithValue("@CODE", code)
+                End If
+                cmd1.ExecuteNonQuery()
+            Finally
+                cmd1.Dispose()
+                ' The shared connection is left closed after the save, whatever state it was in when
+                ' Save started.
+                If Common.con1.State = ConnectionState.Closed Then
 
-            ' The shared connection is left closed after the save, whatever state it was in when
-            ' Save started.
-            If Common.con1.State = ConnectionState.Closed Then
-
-            Else
-                Common.con1.Close()
-            End If
+                Else
+                    Common.con1.Close()
+                End If
+            End Try
 
         Else
             If Common.con.State = ConnectionState.Open Then
@@ -381,21 +388,24 @@ Public Class XtraFormulaSetupEdit
             End If
 
             cmd = New SqlCommand(sql, Common.con)
-            ' SqlClient binds by name, so one parameter order serves both the INSERT and the
-            ' UPDATE.
-            cmd.Parameters.AddWithValue("@CODE", code)
-            cmd.Parameters.AddWithValue("@FORM", aa)
-            cmd.ExecuteNonQuery()
+            Try
+                ' SqlClient binds by name, so one parameter order serves both the INSERT and the
+                ' UPDATE.
+                cmd.Parameters.AddWithValue("@CODE", code)
+                cmd.Parameters.AddWithValue("@FORM", aa)
+                cmd.ExecuteNonQuery()
+            Finally
+                cmd.Dispose()
+                If Common.con.State = ConnectionState.Closed Then
 
-            If Common.con.State = ConnectionState.Closed Then
-
-            Else
-                Common.con.Close()
-            End If
+                Else
+                    Common.con.Close()
+                End If
+            End Try
         End If
 
         ' The form closes only after ExecuteNonQuery returns. If the command throws, the dialog
-        ' stays open and nothing further runs.
+        ' stays open and nothing further runs after the connection is closed.
         Me.Close()
     End Sub
 End Class
