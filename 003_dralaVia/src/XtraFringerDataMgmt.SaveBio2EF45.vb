@@ -159,7 +159,7 @@ Partial Public Class XtraFringerDataMgmt
 
     ''' <summary>
     ''' Saves one EF45 user's card, PIN and any eye templates, and returns the subject's LastName
-    ''' through UserName. Any error ends this call without reaching the caller.
+    ''' through UserName. Any error ends this call and is passed on to the caller.
     ''' </summary>
     Private Sub SaveEF45Template(userinfo As Entities.UserInfo, Emachinenumber As Integer, _client As Client, ByRef UserName As String)
         Try
@@ -248,7 +248,7 @@ Partial Public Class XtraFringerDataMgmt
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 End Class
