@@ -85,6 +85,7 @@ Partial Public Class XtraFringerDataMgmt
             End If
             SSQL1 = ""
             Do
+                strPaycode = ""
                 Try
                     If bStringID Then
                         ' Each call returns the next user/finger pair. -7 marks the end of the
@@ -203,9 +204,9 @@ Partial Public Class XtraFringerDataMgmt
                             ReDim vpTmpData(FP_DATA_SIZE - 1)
                             Array.Copy(mbytEnrollData, vpTmpData1, FP_DATA_SIZE)
                             ' Fingerprint templates are stored in converted form, not as the raw
-                            ' device bytes.
+                            ' device bytes, and the whole encoded buffer is kept.
                             ConvFpDataToSaveInDbForCompatibility(vpTmpData1, sTmpData)
-                            Array.Copy(sTmpData, vpTmpData, FP_DATA_SIZE)
+                            vpTmpData = sTmpData
                         ElseIf vnFingerIndex = 12 Then
                             ReDim vpTmpData1(20079)
                             ReDim vpTmpData(20079)
@@ -268,18 +269,27 @@ Partial Public Class XtraFringerDataMgmt
                         sFingerNo = CStr(vnFingerIndex)
                         sPrivilege = CStr(vnPrivilege)
                         sVerifyMode = CStr(vnVerifyStyle)
+                        TemplateFace = ""
                         If vnFingerIndex = 0 Then
                             ReDim mbytPhotoImage(4)
                             ibuflen = 0
-                            ' Only the non-string call is used here, and a failed fetch re-enables
-                            ' the device with 1. On success only the first photo byte is kept as
+                            ' String-ID devices take the string call, and a failed fetch keeps
+                            ' the device disabled with 0. On success only the first photo byte is kept as
                             ' Template_Face.
-                            ntemp = mdlPublic.FK_GetEnrollPhoto(vnMachineIndex, EnrollNumber, mbytPhotoImage, ibuflen)
+                            If bStringID Then
+                                ntemp = mdlPublic.FK_GetEnrollPhoto_StringID(vnMachineIndex, tmpstr.Trim(), mbytPhotoImage, ibuflen)
+                            Else
+                                ntemp = mdlPublic.FK_GetEnrollPhoto(vnMachineIndex, EnrollNumber, mbytPhotoImage, ibuflen)
+                            End If
                             If ntemp <> 1 Then
-                                mdlPublic.FK_EnableDevice(vnMachineIndex, 1)
+                                mdlPublic.FK_EnableDevice(vnMachineIndex, 0)
                             Else
                                 ReDim mbytPhotoImage(ibuflen - 1)
-                                ntemp = mdlPublic.FK_GetEnrollPhoto(vnMachineIndex, EnrollNumber, mbytPhotoImage, ibuflen)
+                                If bStringID Then
+                                    ntemp = mdlPublic.FK_GetEnrollPhoto_StringID(vnMachineIndex, tmpstr.Trim(), mbytPhotoImage, ibuflen)
+                                Else
+                                    ntemp = mdlPublic.FK_GetEnrollPhoto(vnMachineIndex, EnrollNumber, mbytPhotoImage, ibuflen)
+                                End If
                                 ibuflen = UBound(mbytPhotoImage, 1) + 1
                                 If ibuflen > 1 Then
                                     TemplateFace = CStr(mbytPhotoImage(0))
@@ -330,7 +340,9 @@ Partial Public Class XtraFringerDataMgmt
                 If IsNumeric(strPaycode) Then
                     strPaycode = CStr(Convert.ToDouble(strPaycode))
                 End If
-                paycodelist.Add(strPaycode & ";")
+                If strPaycode <> "" Then
+                    paycodelist.Add(strPaycode & ";")
+                End If
                 lngIdx = lngIdx + 1
             Loop
             Me.Cursor = Cursors.Default
