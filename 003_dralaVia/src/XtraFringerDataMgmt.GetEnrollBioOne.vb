@@ -11,8 +11,9 @@ Partial Public Class XtraFringerDataMgmt
 #Region "cmd GetAllEnrollData_BIO-ONE"
     ''' <summary>
     ''' Reads backup slots 0 to BACKUP_FACE for one enrolment number from the device opened as
-    ''' vResult. Each slot the device returns replaces that person's row in fptable. The enrolment
-    ''' number is added to paycodelist once per slot, whether or not the slot was stored.
+    ''' vResult. Each slot the device returns replaces that person's row in fptable. Once a slot has
+    ''' been read, the enrolment number is added to paycodelist once per slot, whether or not the
+    ''' slot was stored.
     ''' </summary>
     Private Sub cmdGetAllEnrollData_BIO_ONE(ByVal mMachine_ID As Long, ByVal mEnrollNumber As String, ByRef paycodelist As List(Of String), ByVal vResult As Long)
         Dim nRetCode As Long
@@ -94,7 +95,7 @@ Partial Public Class XtraFringerDataMgmt
             ' its meaning.
             For i = 0 To BACKUP_FACE
 
-                If i = 12 Then
+                If i = 12 AndAlso System.Diagnostics.Debugger.IsAttached Then
                     System.Diagnostics.Debugger.Break()
                 End If
                 
@@ -106,8 +107,8 @@ Partial Public Class XtraFringerDataMgmt
                         nRetCode = FK_GetEnrollData(vResult, CLng(enrollnumber), i, mdwVerifyMode, mbytEnrollData, mlngPasswordData)
                     End If
 
-                    ' A failed read skips storage, but the enrolment number is still appended to
-                    ' paycodelist after the Try.
+                    ' A failed read skips storage, but once an earlier slot was read the enrolment
+                    ' number is still appended to paycodelist after the Try.
                     If nRetCode <> RUN_SUCCESS Then
                         GoTo Skip
                     Else
@@ -225,7 +226,7 @@ Partial Public Class XtraFringerDataMgmt
                             System.Array.Copy(mbytEnrollData, mbytTemp, FP_DATA_SIZE)
                             'Conversion is done only to backup data,while enrolling it is not getting converted
                             ConvFpDataToSaveInDbForCompatibility(mbytTemp, mbytTemp2)
-                            System.Array.Copy(mbytTemp2, iup, FP_DATA_SIZE)
+                            iup = mbytTemp2
                         ElseIf i = FingerMenuEnum.FACE Then
                             ' A face template is a fixed 20080 bytes.
                             mbytTemp = New Byte(20080 - 1) {}
@@ -286,12 +287,18 @@ Partial Public Class XtraFringerDataMgmt
                             ReDim mbytPhotoImage(4)
                             mdbEnrollPhotoLen = 0
 
-                            mdwEnrollPhotoRetCode = FK_GetEnrollPhoto(vResult, CLng(enrollnumber), mbytPhotoImage, mdbEnrollPhotoLen)
-                            If mdwEnrollPhotoRetCode <> RUN_SUCCESS Then
-                                FK_EnableDevice(vResult, 1)
+                            If usesnum Then
+                                mdwEnrollPhotoRetCode = FK_GetEnrollPhoto_StringID(vResult, mEnrollNumber.Trim, mbytPhotoImage, mdbEnrollPhotoLen)
                             Else
-                                ReDim mbytPhotoImage(mdbEnrollPhotoLen - 1)
                                 mdwEnrollPhotoRetCode = FK_GetEnrollPhoto(vResult, CLng(enrollnumber), mbytPhotoImage, mdbEnrollPhotoLen)
+                            End If
+                            If mdwEnrollPhotoRetCode = RUN_SUCCESS Then
+                                ReDim mbytPhotoImage(mdbEnrollPhotoLen - 1)
+                                If usesnum Then
+                                    mdwEnrollPhotoRetCode = FK_GetEnrollPhoto_StringID(vResult, mEnrollNumber.Trim, mbytPhotoImage, mdbEnrollPhotoLen)
+                                Else
+                                    mdwEnrollPhotoRetCode = FK_GetEnrollPhoto(vResult, CLng(enrollnumber), mbytPhotoImage, mdbEnrollPhotoLen)
+                                End If
                                 mdbEnrollPhotoLen = UBound(mbytPhotoImage) + 1
                                 If mdbEnrollPhotoLen > 1 Then
                                     enrollnumbers = CStr(mbytPhotoImage(0))
@@ -344,8 +351,11 @@ Skip:
                 If IsNumeric(enrollnumberstr) Then
                     enrollnumberstr = CStr(Convert.ToDouble(enrollnumberstr))
                 End If
-                ' Each entry ends with ";", and the same number appears once per slot.
-                paycodelist.Add(enrollnumberstr + ";")
+                ' Each entry ends with ";", and the same number appears once per slot from the
+                ' first slot read on; slots before it add nothing.
+                If enrollnumberstr <> "" Then
+                    paycodelist.Add(enrollnumberstr + ";")
+                End If
                 tmpCount = tmpCount + 1
             Next i
             Me.Cursor = Cursors.Default
