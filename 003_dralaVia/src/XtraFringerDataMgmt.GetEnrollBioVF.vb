@@ -102,9 +102,9 @@ Partial Public Class XtraFringerDataMgmt
                 Dim mdtId As String
                 mResult = mdlFunctionVF30.FK_GetEnrollData(mComPort, vnEnrollNumber, vnFingerIndex, vnMachinePrivilege, mbytEnrollData, mlngPasswordData)
                 If mResult <> 1 Then
-                    ' Exit Try still runs the code after End Try, so a record whose data could not
-                    ' be read still adds an entry to paycodelist and advances counter.
-                    Exit Try
+                    ' A record whose data could not be read is skipped and adds no entry to
+                    ' paycodelist.
+                    Continue Do
                 End If
                 mdtId = ""
                 ' Here the card number for index 11 comes from mlngPasswordData. The one-user
@@ -147,11 +147,11 @@ Partial Public Class XtraFringerDataMgmt
                     adap.Fill(dstFP)
                 End If
                 If dstFP.Tables(0).Rows.Count > 0 Then
-                    ' This delete matches every VF row for this enroll number and index, whatever
-                    ' the machine.
-                    cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & vnEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & vnFingerIndex & " and DeviceType ='VF' "
+                    ' This delete matches the VF rows for this enroll number and index on this
+                    ' machine.
+                    cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & vnEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & vnFingerIndex & " and DeviceType ='VF' and EMachineNumber='" & mMachine_ID & "'"
                     If servername = "Access" Then
-                        cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & vnEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & vnFingerIndex & " and DeviceType ='VF' "
+                        cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & vnEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & vnFingerIndex & " and DeviceType ='VF' and EMachineNumber=" & mMachine_ID & ""
                         ' Each statement opens the connection if needed and closes it afterwards,
                         ' so no connection stays open between records.
                         If con1.State <> ConnectionState.Open Then con1.Open()
@@ -204,7 +204,7 @@ Partial Public Class XtraFringerDataMgmt
                     ReDim tbuf1(FP_DATA_SIZE - 1)
                     System.Array.Copy(mbytEnrollData, tbuf, FP_DATA_SIZE)
                     ConvFpDataToSaveInDbForCompatibility(tbuf, tbuf2)
-                    System.Array.Copy(tbuf2, tbuf1, FP_DATA_SIZE)
+                    tbuf1 = tbuf2
                 ElseIf vnFingerIndex = 30 Then
                     ReDim tbuf(20080 - 1)
                     ReDim tbuf1(20080 - 1)
@@ -220,6 +220,7 @@ Partial Public Class XtraFringerDataMgmt
                 tfingerindex = vnFingerIndex
                 tprivilege = vnMachinePrivilege
                 tenablflag = vnEnableFlag
+                tmbytBackupNumber = ""
                 If vnFingerIndex = 0 Then
                     ReDim mbytPhotoImage(5 - 1)
                     tnPhotoSize = 0
@@ -227,7 +228,6 @@ Partial Public Class XtraFringerDataMgmt
                     ' size. The buffer is then resized to exactly that size and read again.
                     mResultCode = mdlFunctionVF30.FK_GetEnrollPhoto(mComPort, vnEnrollNumber, mbytPhotoImage, tnPhotoSize)
                     If mResultCode <> 1 Then
-                        mdlFunctionVF30.FK_EnableDevice(mComPort, 1)
                     Else
                         ' If tnPhotoSize comes back as 0, ReDim gives an empty array, and no
                         ' Template_Face value is set from this photo.
@@ -380,9 +380,9 @@ Partial Public Class XtraFringerDataMgmt
                 End If
                 mdtId = ""
                 If FingerNumber = 11 Then
-                    ' The whole buffer is decoded, so any trailing null characters stay in the
+                    ' The whole buffer is decoded, and null characters are removed from the
                     ' card text passed to @CardNumber.
-                    mdtId = System.Text.Encoding.UTF8.GetString(mbytEnrollData)
+                    mdtId = System.Text.Encoding.UTF8.GetString(mbytEnrollData).Replace(vbNullChar, "").Trim()
                 End If
 
                 XtraMasterTest.LabelControlStatus.Text = "Downloading Template " & lngEnrollNumber & " From Device No. " & mMachine_ID
@@ -416,9 +416,9 @@ Partial Public Class XtraFringerDataMgmt
                     adap.Fill(dstFP)
                 End If
                 If dstFP.Tables(0).Rows.Count > 0 Then
-                    ' On SQL Server this delete matches every VF row for this enroll number and
-                    ' index, whatever the machine. The Access text also limits it to this machine.
-                    cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & lngEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & FingerNumber & " and DeviceType ='VF' "
+                    ' This delete matches the VF rows for this enroll number and index on this
+                    ' machine.
+                    cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & lngEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & FingerNumber & " and DeviceType ='VF' and EMachineNumber='" & mMachine_ID & "'"
                     If servername = "Access" Then
                         cn_String = "DELETE FROM FPTABLE WHERE Enrollnumber='" & lngEnrollNumber.ToString("000000000000") & "' and FingerNumber=" & FingerNumber & " and DeviceType ='VF' and EMachineNumber=" & mMachine_ID & ""
                         If con1.State <> ConnectionState.Open Then con1.Open()
@@ -484,7 +484,7 @@ Partial Public Class XtraFringerDataMgmt
                     ReDim tbuf1(FP_DATA_SIZE - 1)
                     System.Array.Copy(mbytEnrollData, tbuf, FP_DATA_SIZE)
                     ConvFpDataToSaveInDbForCompatibility(tbuf, tbuf2)
-                    System.Array.Copy(tbuf2, tbuf1, FP_DATA_SIZE)
+                    tbuf1 = tbuf2
                 ElseIf FingerNumber = 30 Then
                     ReDim tbuf(20080 - 1)
                     ReDim tbuf1(20080 - 1)
@@ -495,16 +495,19 @@ Partial Public Class XtraFringerDataMgmt
                     ReDim tbuf1(VEIN_DATA_SIZE - 1)
                     System.Array.Copy(mbytEnrollData, tbuf, VEIN_DATA_SIZE)
                     System.Array.Copy(tbuf, tbuf1, VEIN_DATA_SIZE)
+                ElseIf FingerNumber = BACKUP_FACE Then
+                    ReDim tbuf1(mbytEnrollData.Length - 1)
+                    System.Array.Copy(mbytEnrollData, tbuf1, mbytEnrollData.Length)
                 End If
                 tfingerindex = FingerNumber
                 tprivilege = vnMachinePrivilege
                 tenablflag = vnEnableFlag
+                tmbytBackupNumber = ""
                 If FingerNumber = 0 Then
                     ReDim mbytPhotoImage(5 - 1)
                     tnPhotoSize = 0
                     mResultCode = mdlFunctionVF30.FK_GetEnrollPhoto(mComPort, lngEnrollNumber, mbytPhotoImage, tnPhotoSize)
                     If mResultCode <> 1 Then
-                        mdlFunctionVF30.FK_EnableDevice(mComPort, 1)
                     Else
                         ReDim mbytPhotoImage(tnPhotoSize - 1)
                         mResultCode = mdlFunctionVF30.FK_GetEnrollPhoto(mComPort, lngEnrollNumber, mbytPhotoImage, tnPhotoSize)
