@@ -226,9 +226,9 @@ Partial Public Class XtraFringerDataMgmt
             While True
                 If IsNumeric(Enroll) Then
                     ' Numeric IDs are padded to 12 digits, so "123" becomes "000000000123", for
-                    ' both the name lookup and the stored EnrollNumber. CInt limits this to
-                    ' 2,147,483,647; a longer numeric ID raises an exception.
-                    Enroll = Format(CInt(Enroll), "000000000000")
+                    ' both the name lookup and the stored EnrollNumber. CDec keeps longer
+                    ' numeric IDs whole.
+                    Enroll = Format(CDec(Enroll), "000000000000")
                 End If
 
                 XtraMasterTest.LabelControlStatus.Text = "Downloading Template " & Enroll & " From Device No. " & mMachine_ID
@@ -346,6 +346,7 @@ Partial Public Class XtraFringerDataMgmt
                 Catch ex As Exception
                     Dim str1 As String
                     str1 = ex.Message
+                    XtraMessageBox.Show(ulf, "<size=10>" & "Unable to save template " & Enroll & ": " & str1 & "</size>", "<size=9>Information</size>")
                 End Try
 
 
@@ -365,6 +366,7 @@ Partial Public Class XtraFringerDataMgmt
                             Template4_2 = New Byte(paramSize - 1) {}
                             Marshal.Copy(ptr, Template4_2, 0, paramSize)
                         Else
+                            Template4_2 = Nothing
                         End If
                         Marshal.FreeHGlobal(ptr)
                         ' When Template4_2 is Nothing the length test throws. The empty Catch then
@@ -454,8 +456,8 @@ NextStep:
                 Const size As Integer = 400800
                 Dim buf(size - 1) As Integer
                 Dim ptr As IntPtr = Marshal.AllocHGlobal(buf.Length)
-                ' On failure the buffer is freed and the record skipped. vRet is then False, so
-                ' reaching NextStep also ends the Do loop and the remaining users are not read.
+                ' On failure the buffer is freed and the record skipped. vRet is set back to True,
+                ' so the Do loop goes on to the remaining users.
                 vRet = AxFP_CLOCK1.GetEnrollPhotoCS(mMachine_ID, CInt(Enroll), paramSize, ptr)
                 If vRet = True Then
                     Template4_2 = New Byte(paramSize - 1) {}
@@ -463,6 +465,7 @@ NextStep:
                     Marshal.FreeHGlobal(ptr)
                 Else
                     Marshal.FreeHGlobal(ptr)
+                    vRet = True
                     GoTo NextStep
                 End If
 
@@ -470,9 +473,8 @@ NextStep:
 
 
                 vRet = AxFP_CLOCK1.GetEnrollData(mMachine_ID, Enroll, tMachineNumber, FingerID, Privilege, vntBlob, Cardnumber)
-                ' vRet is False here too, so this jump ends the whole download, not just this
-                ' record.
-                If vRet = False Then GoTo NextStep
+                ' vRet is set back to True here too, so this jump skips just this record.
+                If vRet = False Then vRet = True : GoTo NextStep
                 Buffer = vntBlob
                 Dim vntFileData(1419) As Byte
                 Dim ptrFinger As IntPtr = Marshal.AllocHGlobal(vntFileData.Length)
@@ -558,7 +560,7 @@ NextStep:
                     cmd1.Parameters.AddWithValue("@UserName", Name)
                     Using ms As New IO.MemoryStream
                         ' Template4_2 is never Nothing here: face failures and fingerprint
-                        ' failures leave the loop before this point.
+                        ' failures jump to NextStep before this point.
                         cmd1.Parameters.Add("@Template_Face", OleDbType.VarBinary).Value = Template4_2
                         cmd1.ExecuteNonQuery()
                     End Using
@@ -580,6 +582,7 @@ NextStep:
                 End If
 
             Catch ex As Exception
+                XtraMessageBox.Show(ulf, "<size=10>" & "Unable to save template " & Enroll & ": " & ex.Message & "</size>", "<size=9>Information</size>")
             End Try
             Cardnumber = 0
             mTempIndex = mTempIndex + 1
