@@ -106,6 +106,7 @@ Partial Public Class XtraFringerDataMgmt
             End If
 
 
+            Try
             Do
                 If bIsSupportedStringID = True Then
                     lngFalse = F9.FK_GetAllUserID_StringID(vResult, strEnrollNo, nBackupNumber, bytPrivilege, bytEnabled)
@@ -242,9 +243,8 @@ Partial Public Class XtraFringerDataMgmt
 
                         Array.Copy(mbytEnrollData, vEnrollData, FP_DATA_SIZE)
                         ConvFpDataToSaveInDbForCompatibility(vEnrollData, vfpUserFinger)
-                        ' Only the first FP_DATA_SIZE bytes of the encoded buffer are kept for
-                        ' Template_Tw.
-                        Array.Copy(vfpUserFinger, vPhotoData, FP_DATA_SIZE)
+                        ' The whole encoded buffer is kept for Template_Tw.
+                        vPhotoData = vfpUserFinger
 
                     ElseIf nBackupNumber = 12 Then
                         vEnrollData = New Byte(20080 - 1) {}
@@ -282,8 +282,6 @@ Partial Public Class XtraFringerDataMgmt
                             If vPhotoState > 1 Then
                                 strFaceImage = mbytPhotoImage(0)
                             End If
-                        Else
-                            Call F9.FK_EnableDevice(vResult, 1)
                         End If
                     End If
                     ds = Nothing
@@ -324,6 +322,7 @@ Partial Public Class XtraFringerDataMgmt
                     End If
                 End If
 
+                strEmpUserId = lngEnrollNo.ToString("000000000000")
                 If IsNumeric(strEmpUserId) Then
                     strEmpUserId = Convert.ToDouble(strEmpUserId)
                 End If
@@ -333,12 +332,14 @@ Partial Public Class XtraFringerDataMgmt
                 paycodelist.Add(strEmpUserId & ";")
                 CNT = CNT + 1
             Loop
+            Finally
 
-            ' Re-enables the device and releases the connection once the enumeration ends.
+            ' Re-enables the device and releases the connection once the enumeration ends or fails.
             lngFalse = F9.FK_EnableDevice(vResult, 1)
             Call F9.FK_DisConnect(vResult)
 
             Me.Cursor = Cursors.Default
+            End Try
         End If
 
     End Sub
@@ -387,9 +388,9 @@ Partial Public Class XtraFringerDataMgmt
 
         lngEnrollNo = mEnrollNumber
         strEnrollNo = mEnrollNumber
-        ' Here only a return of 0 is treated as a connection failure.
+        ' Here a return of 0 or any negative value is treated as a connection failure.
         lngFalse = F9.FK_EnableDevice(mnCommHandleIndex, 0)
-        If lngFalse = 0 Then
+        If lngFalse <= 0 Then
             Call XtraMessageBox.Show(ulf, "<size=10>Unable to connect Device Id " & mMachine_ID & "</size>", "<size=9>Information</size>")
             Exit Sub
         Else
@@ -494,8 +495,8 @@ Partial Public Class XtraFringerDataMgmt
                         strUserName = ""
                     End If
 
-                    ' Unlike the all-users download, the raw device bytes are stored. For
-                    ' fingerprints, the 5-byte encoded copy is not the one written to Template_Tw.
+                    ' As in the all-users download, fingerprints are written to Template_Tw in the
+                    ' 5-byte encoded form. Other slots keep the raw device bytes.
                     If lngBackupNo = 10 Or lngBackupNo = 11 Then
                         vEnrollData = New Byte(PWD_DATA_SIZE - 1) {}
                         Array.Copy(mbytEnrollData, vEnrollData, PWD_DATA_SIZE)
@@ -510,6 +511,7 @@ Partial Public Class XtraFringerDataMgmt
                         Array.Copy(mbytEnrollData, vEnrollData, FP_DATA_SIZE)
                         ConvFpDataToSaveInDbForCompatibility(vEnrollData, vfpUserFinger)
                         strPassword = System.Text.Encoding.UTF8.GetString(vEnrollData, 0, vEnrollData.Length)
+                        vEnrollData = vfpUserFinger
 
                     ElseIf lngBackupNo = 12 Then
                         vEnrollData = New Byte(20080 - 1) {}
@@ -595,7 +597,7 @@ Partial Public Class XtraFringerDataMgmt
         lngFpReq = abytSrc.Length / 4
 
         lngDestBufSize = lngFpReq * 5
-        ReDim abytTmp(lngDestBufSize)
+        ReDim abytTmp(lngDestBufSize - 1)
 
         For i = 0 To lngFpReq - 1
             ReDim bytTmp(3)
@@ -635,8 +637,8 @@ Partial Public Class XtraFringerDataMgmt
     End Sub
 
     ''' <summary>
-    ''' Same 5-bytes-per-integer encoding as ConvFpDataToSaveInDbForCompatibility. Here the output
-    ''' buffer is exactly lngFpReq × 5 bytes, and the caller's source array is passed ByVal.
+    ''' Same 5-bytes-per-integer encoding as ConvFpDataToSaveInDbForCompatibility, with the output
+    ''' buffer likewise exactly lngFpReq × 5 bytes. Here the caller's source array is passed ByVal.
     ''' </summary>
     Private Sub convFpDataToSaveInDbForCompatibility_ATF686n(ByVal abytSrc() As Byte, ByRef abytDest() As Byte)
 
