@@ -143,7 +143,7 @@ Partial Public Class XtraFringerDataMgmt
         ' is sent.
         If ds.Tables(0).Rows.Count > 0 Then
             vnMachineNumber = ds.Tables(0).Rows(0)("EMachineNumber").ToString.Trim()
-            mvntEnrollNumber = ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()
+            If Not isStringId Or IsNumeric(ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()) Then mvntEnrollNumber = ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()
             If IsNumeric(ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()) Then
                 ' A numeric enroll number is passed through CDbl before being stored as text, so
                 ' "00123" is sent to the device as "123".
@@ -187,9 +187,11 @@ Partial Public Class XtraFringerDataMgmt
                     ' such file exists, the face template bytes themselves are sent as the photo.
                     Dim fn As String = My.Application.Info.DirectoryPath & "\UserFace\" & mEnrollNumber & ".jpg"
                     If My.Computer.FileSystem.FileExists(fn) = True Then
-                        Dim img As Image = Drawing.Image.FromFile(fn)
-                        Dim xx As New ImageConverter
-                        Dim temppic1 As Byte() = xx.ConvertTo(img, GetType(Byte()))
+                        Dim temppic1 As Byte()
+                        Using img As Image = Drawing.Image.FromFile(fn)
+                            Dim xx As New ImageConverter
+                            temppic1 = xx.ConvertTo(img, GetType(Byte()))
+                        End Using
                         If isStringId Then
                             idwErrorCode = FK_SetEnrollPhoto_StringID(mnCommHandleIndex, mEnrollNumber, temppic1, temppic1.Length)
                         Else
@@ -236,6 +238,7 @@ Partial Public Class XtraFringerDataMgmt
                 If idwErrorCode <> 1 Then
                     Dim sError As String
                     sError = ReturnResultPrint(idwErrorCode)
+                    DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & sError & "</size>", "<size=9>Error</size>")
                 End If
                 ' The user name is set only after the template put succeeds. The result of
                 ' SaveEnrollData is not checked before the name is sent.
@@ -245,7 +248,7 @@ Partial Public Class XtraFringerDataMgmt
                     Dim tmpName As String = ds.Tables(0).Rows(0)("Username")
                     ' The number is reset to its Long form, which matches the CDbl form for
                     ' numeric IDs.
-                    mEnrollNumber = mvntEnrollNumber
+                    If IsNumeric(mEnrollNumber) Then mEnrollNumber = mvntEnrollNumber
                     ' The name call picks the string-ID variant from what the device reports, not
                     ' from isStringId.
                     If FK_GetIsSupportStringID(mnCommHandleIndex) = 1 Then
@@ -355,6 +358,8 @@ Partial Public Class XtraFringerDataMgmt
             ElseIf vnFingerNumber = 20 Then
                 bytTmp = ds.Tables(0).Rows(0)("Template_Tw")
                 Array.Copy(bytTmp, mbytEnrollData, VEIN_DATA_SIZE)
+            Else
+                Exit Sub
             End If
 
             idwErrorCode = fmVF.FK_EnableDevice(mnCommHandleIndex, 0)
@@ -366,7 +371,7 @@ Partial Public Class XtraFringerDataMgmt
                     ' CInt fails for card numbers beyond the Int32 range, such as 3000000000, and
                     ' fails for non-numeric text. The Catch below then skips setting the card.
                     Dim cardNo As String = CInt(ds.Tables(0).Rows(0)("Cardnumber").ToString.Trim())
-                    Dim ret = fmVF.FK_SetPasswordAndCardToEnrollDataBuf(bytTmp, BACKUP_CARD, CLng(cardNo))
+                    Dim ret = fmVF.FK_SetPasswordAndCardToEnrollDataBuf(mbytEnrollData, BACKUP_CARD, CLng(cardNo))
                 End If
             Catch ex As Exception
 
@@ -429,7 +434,7 @@ Partial Public Class XtraFringerDataMgmt
 
         If ds.Tables(0).Rows.Count > 0 Then
             vnMachineNumber = ds.Tables(0).Rows(0)("EMachineNumber").ToString.Trim()
-            mvntEnrollNumber = ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()
+            If IsNumeric(ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()) Then mvntEnrollNumber = ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()
             If IsNumeric(ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim()) Then
                 mEnrollNumber = CDbl(ds.Tables(0).Rows(0)("EnrollNumber").ToString.Trim())
             Else
@@ -475,6 +480,7 @@ Partial Public Class XtraFringerDataMgmt
                     Runtime.InteropServices.Marshal.Copy(bytTmpPhoto, 0, iPhoto11, bytTmpPhoto.Length)
                     mSend = AxFP_CLOCK1.SetEnrollPhotoCS(LstMachineIdDest, mEnrollNumber, bytTmpPhoto.Length, iPhoto11)
                 End If
+                Runtime.InteropServices.Marshal.FreeHGlobal(iPhoto11)
             Else
                 ' mMachinePrivilege is never assigned in this method, so it is 0 here. Admin
                 ' rights come only from the ModifyPrivilege call below.
@@ -485,8 +491,8 @@ Partial Public Class XtraFringerDataMgmt
 
             nData = New Runtime.InteropServices.VariantWrapper(sFPName)
             idwErrorCode = 0
-            ' The number is reset to the Long form before the name and privilege calls.
-            mEnrollNumber = mvntEnrollNumber
+            ' For numeric IDs, the number is reset to the Long form before the name and privilege calls.
+            If IsNumeric(mEnrollNumber) Then mEnrollNumber = mvntEnrollNumber
             mSend = AxFP_CLOCK1.SetUserName(0, LstMachineIdDest, mEnrollNumber, LstMachineIdDest, nData)
             If ToggleMakeAdmin.IsOn = True Then
                 mSend = AxFP_CLOCK1.ModifyPrivilege(LstMachineIdDest, mEnrollNumber, LstMachineIdDest, FpNo, 1)
