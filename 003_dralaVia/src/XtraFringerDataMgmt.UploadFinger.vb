@@ -641,7 +641,6 @@ Partial Public Class XtraFringerDataMgmt
                             Common.con.Close()
                         End If
                     End If
-                    SyFunctions.CloseCom()
                     SyFunctions.CmdUnLockDevice()
                     SyFunctions.CloseCom()
                 Else
@@ -1060,10 +1059,10 @@ Partial Public Class XtraFringerDataMgmt
                 Dim tfCommKey As Integer = CInt(mach_num)
                 Dim tfCom As New Common
                 Dim tfZk As New zkemkeeper.CZKEM()
-                ' Connection success is taken from SetIPAddress alone, using port 5005.
-                ' OpenCommPort then uses the device number from ID_NO.
+                ' Connection success is taken from SetIPAddress, using port 5005, and from
+                ' OpenCommPort with the device number from ID_NO.
                 isConnected = AxFP_CLOCK1.SetIPAddress(ip_s, 5005, 0)
-                AxFP_CLOCK1.OpenCommPort(CInt(mach_num))
+                isConnected = AxFP_CLOCK1.OpenCommPort(CInt(mach_num)) AndAlso isConnected
                 If isConnected Then
                     Dim machineNumber As String = mach_num
                     Dim selectedrowW As Integer() = GridView2.GetSelectedRows()
@@ -1714,6 +1713,7 @@ Partial Public Class XtraFringerDataMgmt
                             End Try
                         End If
                     Next
+                    NETClient.Logout(m_LoginID)
                     m_LoginID = IntPtr.Zero
                 End If
             ElseIf Me.GridView1.GetRowCellValue(selectedIndex, "DeviceType") = "HKSeries" Then
@@ -1846,7 +1846,7 @@ Partial Public Class XtraFringerDataMgmt
                                     m_lSetCardCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2550, cardUrlPtr, cardUrl.Length, Nothing, IntPtr.Zero)
                                     If m_lSetCardCfgHandle < 0 Then
                                         Marshal.FreeHGlobal(cardUrlPtr)
-                                        Exit Sub
+                                        Continue For
                                     End If
                                     SendCardData(ECID, cardHik)
                                     Marshal.FreeHGlobal(cardUrlPtr)
@@ -1895,7 +1895,7 @@ Partial Public Class XtraFringerDataMgmt
                                     m_lSetFingerPrintCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2550, fpUrlPtr, fpUrl.Length, Nothing, IntPtr.Zero)
                                     If m_lSetFingerPrintCfgHandle < 0 Then
                                         Marshal.FreeHGlobal(fpUrlPtr)
-                                        Exit Sub
+                                        Continue For
                                     End If
                                     Dim fpCfg As New CFingerPrintCfgCfg()
                                     fpCfg.FingerPrintCfg = New CFingerPrintCfg()
@@ -1975,7 +1975,7 @@ Partial Public Class XtraFringerDataMgmt
                                     m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2551, faceUrlPtr, faceUrl.Length, Nothing, IntPtr.Zero)
                                     If m_lSetFaceCfgHandle = -1 Then
                                         Marshal.FreeHGlobal(faceUrlPtr)
-                                        Exit Sub
+                                        Continue For
                                     End If
                                     Dim faceId As String = ""
                                     If IsNumeric(ECID) Then
@@ -2049,7 +2049,7 @@ Partial Public Class XtraFringerDataMgmt
                                                 Exit While
                                             End If
                                         End While
-                                        If m_lSetFaceCfgHandle > 0 Then
+                                        If m_lSetFaceCfgHandle <> -1 Then
                                             CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetFaceCfgHandle)
                                             m_lSetFaceCfgHandle = -1
                                         End If
