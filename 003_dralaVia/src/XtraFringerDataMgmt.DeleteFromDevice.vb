@@ -309,7 +309,6 @@ Partial Public Class XtraFringerDataMgmt
                                     p = p + 1
                                     If p > 3 Then Exit For
                                 Next
-                            End If
                             ' The unmanaged copy of infoEth only needs to live for the duration of
                             ' CmdOpenDevice. Finally frees it even if the open throws.
                             Dim buff_info As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(infoEth))
@@ -319,6 +318,7 @@ Partial Public Class XtraFringerDataMgmt
                             Finally
                                 Marshal.FreeHGlobal(buff_info)
                             End Try
+                            End If
                         ElseIf Me.GridView1.GetRowCellValue(selectedRowHandle, "A_R").ToString.Trim = "S" Then
                             Dim Comname As String = "Finger Module USB Device"
                             ' The USB path always uses the FFFFFFFF key and does not read the
@@ -357,7 +357,6 @@ Partial Public Class XtraFringerDataMgmt
                                     End If
                                 End If
                             Next
-                            HSeriesSampleCSharp.SyFunctions.CloseCom()
                             HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                             HSeriesSampleCSharp.SyFunctions.CloseCom()
                         Else
@@ -576,10 +575,9 @@ Partial Public Class XtraFringerDataMgmt
                         MLicense = "5000"
                         ConnectionModeNet = 0
                         Dim FP_CLOCK_SetIPAddressComm As Boolean = AxFP_CLOCK1.SetIPAddress(MachineIPAddress, CInt(MKeyNumber), CInt(MKeyNumber))
-                        AxFP_CLOCK1.OpenCommPort(CInt(lnvResult))
+                        FP_CLOCK_SetIPAddressComm = AxFP_CLOCK1.OpenCommPort(CInt(lnvResult)) AndAlso FP_CLOCK_SetIPAddressComm
 
-                        ' The connection state rests only on the SetIPAddress result;
-                        ' OpenCommPort's result is not checked.
+                        ' The connection state rests on the SetIPAddress and OpenCommPort results.
                         If FP_CLOCK_SetIPAddressComm Then
                             inobj = True
                         Else
@@ -597,14 +595,14 @@ Partial Public Class XtraFringerDataMgmt
                                 Else
                                     sfpenrrollnumber = Me.GridView2.GetRowCellValue(i, "EnrollNumber").ToString.Trim
                                     If IsNumeric(sfpenrrollnumber) Then
-                                        EnrollNumber = Convert.ToInt32(sfpenrrollnumber)
+                                        Integer.TryParse(sfpenrrollnumber, EnrollNumber)
                                     End If
                                     XtraMasterTest.LabelControlStatus.Text = "Deleting Template " & sfpenrrollnumber
                                     Application.DoEvents()
                                     Dim idwFingerNumber As Long = Me.GridView2.GetRowCellValue(i, "FingerNumber").ToString.Trim
                                     FP_CLOCK_SetIPAddressComm = AxFP_CLOCK1.DeleteEnrollData(CInt(lnvResult), EnrollNumber, CInt(lnvResult), BACKUP_FACE)
                                     If IsNumeric(sfpenrrollnumber) Then
-                                        sfpenrrollnumber = Convert.ToInt32(sfpenrrollnumber).ToString
+                                        sfpenrrollnumber = Convert.ToDecimal(sfpenrrollnumber).ToString
                                     End If
                                     ' VariantWrapper makes the COM call receive the ID as a
                                     ' VARIANT passed by reference, which DeleteUserInfoLongID
@@ -912,11 +910,15 @@ Partial Public Class XtraFringerDataMgmt
                                     ' the SDK fills it there. The pFailCode pointer inside it is
                                     ' what carries the per-user failure code.
                                     Dim accessFaceServiceRemoveOut As NET_OUT_ACCESS_FACE_SERVICE_REMOVE = DirectCast(Marshal.PtrToStructure(ptrOutInfo, GetType(NET_OUT_ACCESS_FACE_SERVICE_REMOVE)), NET_OUT_ACCESS_FACE_SERVICE_REMOVE)
+                                    Dim removeFailCode As NET_EM_FAILCODE = DirectCast(Marshal.PtrToStructure(accessFaceServiceRemoveOut.pFailCode, GetType(NET_EM_FAILCODE)), NET_EM_FAILCODE)
+                                    Marshal.FreeHGlobal(iAccessFaceServiceRemoveOut.pFailCode)
+                                    Marshal.FreeHGlobal(ptrInfo)
+                                    Marshal.FreeHGlobal(ptrOutInfo)
                                     If Not bRet Then
                                         ' A failed face removal with a real fail code skips the
                                         ' card and user removal for this row. A failure that still
                                         ' reports NOERROR falls through, and those removals run.
-                                        If DirectCast(Marshal.PtrToStructure(accessFaceServiceRemoveOut.pFailCode, GetType(NET_EM_FAILCODE)), NET_EM_FAILCODE).emCode = EM_FAILCODE.NOERROR Then
+                                        If removeFailCode.emCode = EM_FAILCODE.NOERROR Then
                                         Else
                                             Continue For
                                         End If
@@ -947,6 +949,7 @@ Partial Public Class XtraFringerDataMgmt
                                 End If
                             End If
                         Next
+                        NETClient.Logout(m_LoginID)
                         m_LoginID = IntPtr.Zero
                     ElseIf GridView1.GetRowCellValue(selectedRowHandle, "DeviceType") = "HKSeries" Then
                         Dim com As Common = New Common
@@ -1051,7 +1054,7 @@ Partial Public Class XtraFringerDataMgmt
                                             Marshal.FreeHGlobal(ptrinfo)
                                             Marshal.FreeHGlobal(ptrOutInfo)
                                             Marshal.FreeHGlobal(struserinfodelete)
-                                            Exit Sub
+                                            Continue For
                                         End If
 
                                         ' The SDK reads these buffers only during
