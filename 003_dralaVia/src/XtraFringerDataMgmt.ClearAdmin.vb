@@ -47,6 +47,7 @@ Partial Public Class XtraFringerDataMgmt
             Dim SelectedRows() As Integer = GridView1.GetSelectedRows()
             Dim Params(SelectedRows.Length - 1) As Object
             Dim liFailedip As New List(Of String)
+            Try
             For i As Integer = 0 To SelectedRows.Length - 1
                 rowindex = SelectedRows(i)
                 ' Group rows can appear among the selected handles and carry no device cells.
@@ -111,15 +112,15 @@ Partial Public Class XtraFringerDataMgmt
                         ' The terminal is disabled during the change. A BenumbAllManager result of
                         ' 1 means success. Any other result shows a message and the loop moves on
                         ' to the next row.
-                        devSr = FK_EnableDevice(devSr, 0)
-                        devSr = FK_BenumbAllManager(1)
-                        If devSr <> 1 Then
+                        FK_EnableDevice(devSr, 0)
+                        vnResult = FK_BenumbAllManager(devSr)
+                        If vnResult <> 1 Then
                             XtraMessageBox.Show(ulf, "<size=10>Unable to clear Admin</size>", "<size=9>Information</size>")
                         End If
                     Else
                         liFailedip.Add(ip)
                     End If
-                    devSr = FK_EnableDevice(devSr, 1)
+                    FK_EnableDevice(devSr, 1)
                     FK_DisConnect(devSr)
                 ElseIf (GridView1.GetRowCellValue(rowindex, "DeviceType") = "ZK(TFT)" Or GridView1.GetRowCellValue(rowindex, "DeviceType") = "Bio-1Pro/ATF305Pro/ATF686Pro") Then
                     Dim IsConnected As Boolean = False
@@ -153,6 +154,8 @@ Partial Public Class XtraFringerDataMgmt
                         axCZKEM3.EnableDevice(iMachineNumber, True)
                         axCZKEM3.Disconnect()
                         Continue For
+                    Else
+                        liFailedip.Add(ip)
                     End If
                 ElseIf GridView1.GetRowCellValue(rowindex, "DeviceType") = "Bio1Eco" Then
                     ip = GridView1.GetRowCellValue(rowindex, "LOCATION").ToString.Trim
@@ -243,13 +246,15 @@ Partial Public Class XtraFringerDataMgmt
                         ' The struct is copied into unmanaged memory for the native call. Finally
                         ' frees it even if CmdOpenDevice throws. fDeleteOld is False because the
                         ' block is freshly allocated.
-                        Dim pnt As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(Of HSeriesSampleCSharp.SyNetCfg)(netcfg))
-                        Try
-                            Marshal.StructureToPtr(netcfg, pnt, False)
-                            IRet = HSeriesSampleCSharp.SyFunctions.CmdOpenDevice(2, pnt, devID, commKeyValue, Convert.ToByte(&H1))
-                        Finally
-                            Marshal.FreeHGlobal(pnt)
-                        End Try
+                        If Not IRet = 19 Then
+                            Dim pnt As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(Of HSeriesSampleCSharp.SyNetCfg)(netcfg))
+                            Try
+                                Marshal.StructureToPtr(netcfg, pnt, False)
+                                IRet = HSeriesSampleCSharp.SyFunctions.CmdOpenDevice(2, pnt, devID, commKeyValue, Convert.ToByte(&H1))
+                            Finally
+                                Marshal.FreeHGlobal(pnt)
+                            End Try
+                        End If
                     ElseIf GridView1.GetRowCellValue(rowindex, "A_R").ToString.Trim = "S" Then
                         Dim usbPara As String = "Finger Module USB Device"
                         Dim usbKey As UInt32
@@ -262,10 +267,10 @@ Partial Public Class XtraFringerDataMgmt
                     If IRet = 0 Then
                         IRet = HSeriesSampleCSharp.SyFunctions.CmdTestConn2Device()
                         IRet = HSeriesSampleCSharp.SyFunctions.CmdClearAdmin()
-                        HSeriesSampleCSharp.SyFunctions.CloseCom()
                         HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                         HSeriesSampleCSharp.SyFunctions.CloseCom()
                     Else
+                        liFailedip.Add(ip)
                         Continue For
                     End If
                 ElseIf GridView1.GetRowCellValue(rowindex, "DeviceType") = "F9" Then
@@ -292,15 +297,15 @@ Partial Public Class XtraFringerDataMgmt
                     End If
 
                     If (devSr > 0) Then
-                        devSr = mdlPublic_f9.FK_EnableDevice(devSr, 0)
-                        devSr = mdlPublic_f9.FK_BenumbAllManager(1)
-                        If devSr <> 1 Then
+                        mdlPublic_f9.FK_EnableDevice(devSr, 0)
+                        vnResult = mdlPublic_f9.FK_BenumbAllManager(devSr)
+                        If vnResult <> 1 Then
                             XtraMessageBox.Show(ulf, "<size=10>Unable to clear Admin</size>", "<size=9>Information</size>")
                         End If
                     Else
                         liFailedip.Add(ip)
                     End If
-                    devSr = mdlPublic_f9.FK_EnableDevice(devSr, 1)
+                    mdlPublic_f9.FK_EnableDevice(devSr, 1)
                     mdlPublic_f9.FK_DisConnect(devSr)
                 ElseIf GridView1.GetRowCellValue(rowindex, "DeviceType") = "ATF686n" Then
                     Dim ipadd, subn As Long
@@ -339,10 +344,10 @@ Partial Public Class XtraFringerDataMgmt
                     vnProtocolType = 0
                     pnCommPort = 7881
                     Dim isSuccess As Boolean
-                    ' The outcome of SetIPAddress alone decides whether this terminal counts as
-                    ' connected.
+                    ' The outcomes of SetIPAddress and OpenCommPort decide whether this terminal
+                    ' counts as connected.
                     isSuccess = AxFP_CLOCK1.SetIPAddress(ip, ipadd, subn)
-                    AxFP_CLOCK1.OpenCommPort(devSr)
+                    isSuccess = AxFP_CLOCK1.OpenCommPort(devSr) AndAlso isSuccess
                     If isSuccess Then
                         ret = True
                     Else
@@ -392,15 +397,15 @@ Partial Public Class XtraFringerDataMgmt
                             End If
                         End If
 
-                        devSr = mdlFunction_VF.FK_EnableDevice(devSr, 0)
-                        devSr = mdlFunction_VF.FK_BenumbAllManager(1)
-                        If devSr <> 1 Then
+                        mdlFunction_VF.FK_EnableDevice(devSr, 0)
+                        vnResult = mdlFunction_VF.FK_BenumbAllManager(devSr)
+                        If vnResult <> 1 Then
                             XtraMessageBox.Show(ulf, "<size=10>Unable to clear Admin</size>", "<size=9>Information</size>")
                         End If
                     Else
                         liFailedip.Add(ip)
                     End If
-                    devSr = mdlFunction_VF.FK_EnableDevice(devSr, 1)
+                    mdlFunction_VF.FK_EnableDevice(devSr, 1)
                     mdlFunction_VF.FK_DisConnect(devSr)
                 ElseIf GridView1.GetRowCellValue(rowindex, "DeviceType") = "AI Series" Then
                     Dim commkey As String = CStr(GridView1.GetRowCellValue(rowindex, GridView1.Columns("commkey")))
@@ -455,18 +460,24 @@ Partial Public Class XtraFringerDataMgmt
 
                             End While
                         Else
+                            sbxpc.SBXPCDLL.EnableDevice(devSr, 255)
+                            sbxpc.SBXPCDLL.Disconnect(devSr)
                             Continue For
                         End If
                         ret = sbxpc.SBXPCDLL.EnableDevice(devSr, 255)
                         sbxpc.SBXPCDLL.Disconnect(devSr)
                     Else
+                        liFailedip.Add(ip)
                         Continue For
                     End If
                 End If
             Next
+            Finally
             For Each ctrl As System.Windows.Forms.Control In Me.Controls
                 ctrl.Enabled = True
             Next
+            Me.Cursor = Cursors.Default
+            End Try
 
             ' A failed connect on the Bio, F9, VF and TF-01 paths adds the same IP twice, once
             ' after the connect and again in the later Else. Distinct keeps one entry per address,
