@@ -63,6 +63,7 @@ Partial Public Class XtraFringerDataMgmt
             ' Holds one slot per selected row, indexed like myrow.
             Dim mycheck(myrow.Length - 1)
             Dim failedContacts = New List(Of String)
+            Try
             For inc = 0 To myrow.Length - 1
                 Dim i As Integer = myrow(inc)
 
@@ -133,12 +134,12 @@ Partial Public Class XtraFringerDataMgmt
                                 End If
                             End If
 
-                            nPort = mdlPublic.FK_EnableDevice(nPort, 0)
+                            mdlPublic.FK_EnableDevice(nPort, 0)
 
-                            nPort = mdlPublic.FK_ClearKeeperData(nPort)
+                            Dim nResult As Long = mdlPublic.FK_ClearKeeperData(nPort)
                             ' Only a result of 1 counts as cleared. Any other value shows a
                             ' message but does not add the location to failedContacts.
-                            If nPort <> 1 Then
+                            If nResult <> 1 Then
                                 XtraMessageBox.Show(ulf, "<size=10>Unable to Clear Device Data</size>", "<size=9>Information</size>")
                             End If
                         Else
@@ -146,7 +147,7 @@ Partial Public Class XtraFringerDataMgmt
 
                         End If
                         ' Runs whether or not the connection succeeded.
-                        nPort = mdlPublic.FK_EnableDevice(nPort, 1)
+                        mdlPublic.FK_EnableDevice(nPort, 1)
                         mdlPublic.FK_DisConnect(nPort)
                     ElseIf GridView1.GetRowCellValue(i, "DeviceType") = "ZK(TFT)" Or GridView1.GetRowCellValue(i, "DeviceType") = "Bio-1Pro/ATF305Pro/ATF686Pro" Then
 
@@ -182,6 +183,8 @@ Partial Public Class XtraFringerDataMgmt
                             axCZKEM1.EnableDevice(dwMachineNumber, True)
 
                             axCZKEM1.Disconnect()
+                        Else
+                            failedContacts.Add(TxtLoc)
                         End If
 
                     ElseIf GridView1.GetRowCellValue(i, "DeviceType") = "Bio1Eco" Then
@@ -281,13 +284,15 @@ Partial Public Class XtraFringerDataMgmt
 
                             ' The unmanaged copy of Devinfo lives only for the CmdOpenDevice call
                             ' and is freed in Finally, even if that call throws.
-                            Dim nptr As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(Devinfo))
-                            Try
-                                Marshal.StructureToPtr(Devinfo, nptr, False)
-                                ret = HSeriesSampleCSharp.SyFunctions.CmdOpenDevice(2, nptr, MachineSerialNum, CommKey, Convert.ToByte(1))
-                            Finally
-                                Marshal.FreeHGlobal(nptr)
-                            End Try
+                            If ret <> 19 Then
+                                Dim nptr As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(Devinfo))
+                                Try
+                                    Marshal.StructureToPtr(Devinfo, nptr, False)
+                                    ret = HSeriesSampleCSharp.SyFunctions.CmdOpenDevice(2, nptr, MachineSerialNum, CommKey, Convert.ToByte(1))
+                                Finally
+                                    Marshal.FreeHGlobal(nptr)
+                                End Try
+                            End If
 
                         ElseIf (GridView1.GetRowCellValue(i, "A_R").ToString().Trim() = "S") Then
 
@@ -305,14 +310,13 @@ Partial Public Class XtraFringerDataMgmt
                             ret = HSeriesSampleCSharp.SyFunctions.CmdTestConn2Device()
 
                             ret = HSeriesSampleCSharp.SyFunctions.CmdClearAllUser()
-                            HSeriesSampleCSharp.SyFunctions.CloseCom()
                             HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                             HSeriesSampleCSharp.SyFunctions.CloseCom()
 
                         Else
 
-                            ' A failed open here skips the row without adding TxtLoc to
-                            ' failedContacts, so the summary does not list this device.
+                            ' A failed open adds TxtLoc to failedContacts and skips the row.
+                            failedContacts.Add(TxtLoc)
                             Continue For
 
                         End If
@@ -376,15 +380,15 @@ Partial Public Class XtraFringerDataMgmt
                         End If
 
                         If nPort > 0 Then
-                            nPort = mdlPublic_f9.FK_EnableDevice(nPort, 0)
-                            nPort = mdlPublic_f9.FK_ClearKeeperData(nPort)
-                            If nPort <> 1 Then
+                            mdlPublic_f9.FK_EnableDevice(nPort, 0)
+                            Dim nResult As Long = mdlPublic_f9.FK_ClearKeeperData(nPort)
+                            If nResult <> 1 Then
                                 XtraMessageBox.Show(ulf, "<size=10>Unable to Clear Device Data</size>", "<size=9>Information</size>")
                             End If
                         Else
                             failedContacts.Add(TxtLoc)
                         End If
-                        nPort = mdlPublic_f9.FK_EnableDevice(nPort, 1)
+                        mdlPublic_f9.FK_EnableDevice(nPort, 1)
                         mdlPublic_f9.FK_DisConnect(nPort)
                     ElseIf GridView1.GetRowCellValue(i, "DeviceType") = "ATF686n" Then
 
@@ -418,9 +422,9 @@ Partial Public Class XtraFringerDataMgmt
                         Me.vnProtocolType = 0
                         nErrorCode = 7881
 
-                        ' Success for this type is decided by SetIPAddress, not by OpenCommPort.
-                        AxFP_CLOCK1.OpenCommPort(nMachineNo)
+                        ' Success for this type is decided by SetIPAddress and OpenCommPort.
                         Dim vnResult As Boolean = AxFP_CLOCK1.SetIPAddress(TxtLoc, TxtportVal, TxtpasswordVal)
+                        vnResult = AxFP_CLOCK1.OpenCommPort(nMachineNo) AndAlso vnResult
 
                         If vnResult Then
                             isCleared = True
@@ -514,16 +518,16 @@ Partial Public Class XtraFringerDataMgmt
                                 End If
                             End If
 
-                            nPort = mdlFunction_VF.FK_EnableDevice(nPort, 0)
+                            mdlFunction_VF.FK_EnableDevice(nPort, 0)
 
-                            nPort = mdlFunction_VF.FK_ClearKeeperData(nPort)
-                            If nPort <> 1 Then
+                            Dim nResult As Long = mdlFunction_VF.FK_ClearKeeperData(nPort)
+                            If nResult <> 1 Then
                                 XtraMessageBox.Show(ulf, "<size=10>Unable to Clear Device Data</size>", "<size=9>Information</size>")
                             End If
                         Else
                             failedContacts.Add(TxtLoc)
                         End If
-                        nPort = mdlFunction_VF.FK_EnableDevice(nPort, 1)
+                        mdlFunction_VF.FK_EnableDevice(nPort, 1)
                         mdlFunction_VF.FK_DisConnect(nPort)
                     ElseIf GridView1.GetRowCellValue(i, "DeviceType") = "AI Series" Then
                         Dim TxtCommKey As String = CStr(GridView1.GetRowCellValue(i, GridView1.Columns("commkey")))
@@ -576,7 +580,8 @@ Partial Public Class XtraFringerDataMgmt
 
                             If IntPtr.Zero = m_FindUserID Then
                                 MessageBox.Show(NETClient.GetLastError())
-                                Return
+                                NETClient.Logout(m_LoginID)
+                                Continue For
                             End If
 
                             userInfoList.Clear()
@@ -611,9 +616,9 @@ Partial Public Class XtraFringerDataMgmt
 
                             Dim nIndex As Integer = 0
 
-                            ' The loop ends only when DoFindUserInfo returns False. nIndex moves
-                            ' by the returned count, so with QueryNum 10 the pages start at 0, 10,
-                            ' 20.
+                            ' The loop ends when DoFindUserInfo returns False or no records. nIndex
+                            ' moves by the returned count, so with QueryNum 10 the pages start at 0,
+                            ' 10, 20.
                             While True
                                 stuDoFind_In.nStartNo = nIndex
 
@@ -639,21 +644,28 @@ Partial Public Class XtraFringerDataMgmt
                                         Catch ex As Exception
                                         End Try
                                     Next
+                                Else
+                                    Exit While
                                 End If
                             End While
 
                             ' Stop find
                             NETClient.StopFindUserInfo(m_FindUserID)
+                            Marshal.FreeHGlobal(pUserInfo)
+                            NETClient.Logout(m_LoginID)
                         End If
 
                     End If
                 End If
 
             Next
+            Finally
             '***Enable all Control***
             For Each cont As Control In Me.Controls
                 cont.Enabled = True
             Next
+            Me.Cursor = Cursors.Default
+            End Try
             ' The password box is cleared, so each run needs the password entered again.
             TextPassword.Text = ""
             Me.Cursor = Cursors.Default
