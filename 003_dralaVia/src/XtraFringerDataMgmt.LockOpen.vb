@@ -72,8 +72,8 @@ Partial Public Class XtraFringerDataMgmt
             Dim Address As Long
 
             ' The form stays disabled for the whole run. Each early Exit Sub below re-enables
-            ' the controls and resets the cursor first, and any new exit path must do the same
-            ' or the form stays locked.
+            ' the controls and resets the cursor first, and Finally does the same for an
+            ' exception.
             For Each ctl As Control In Me.Controls
                 ctl.Enabled = False
             Next
@@ -82,6 +82,7 @@ Partial Public Class XtraFringerDataMgmt
             Dim rIndex = GridView1.GetSelectedRows
             Dim myListDoorTimer(rIndex.Length - 1) As Object
             Dim loopTo As Integer = rIndex.Length - 1
+            Try
             For indice = 0 To loopTo
                 Dim i As Integer = rIndex(indice)
                 ' The selected row handles can include group rows, which carry no device data.
@@ -90,7 +91,7 @@ Partial Public Class XtraFringerDataMgmt
                     Common.LogPost("Device Door Open; Device ID: " & id_no)
                     comm_error = False
                     ' ID_NO must be numeric. CLng throws otherwise, and nothing in this
-                    ' handler catches it.
+                    ' handler catches it; Finally only re-enables the form.
                     device_id = CLng(id_no)
                     device_type = 1261
 
@@ -224,13 +225,15 @@ Partial Public Class XtraFringerDataMgmt
                             ' The unmanaged copy lives only for the CmdOpenDevice call and is
                             ' freed in Finally even if the call throws. fDeleteOld is False
                             ' because the block is newly allocated.
-                            Dim ptrClinet As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(Of HSeriesSampleCSharp.SyNetCfg)(nClient))
-                            Try
-                                Marshal.StructureToPtr(Of HSeriesSampleCSharp.SyNetCfg)(nClient, ptrClinet, False)
-                                iRetFun = HSeriesSampleCSharp.SyFunctions.CmdOpenDevice(2, ptrClinet, uDeviceId, aPwd, Convert.ToByte(1))
-                            Finally
-                                Marshal.FreeHGlobal(ptrClinet)
-                            End Try
+                            If iRetFun <> 19 Then
+                                Dim ptrClinet As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(Of HSeriesSampleCSharp.SyNetCfg)(nClient))
+                                Try
+                                    Marshal.StructureToPtr(Of HSeriesSampleCSharp.SyNetCfg)(nClient, ptrClinet, False)
+                                    iRetFun = HSeriesSampleCSharp.SyFunctions.CmdOpenDevice(2, ptrClinet, uDeviceId, aPwd, Convert.ToByte(1))
+                                Finally
+                                    Marshal.FreeHGlobal(ptrClinet)
+                                End Try
+                            End If
                             ' SERIAL
                         ElseIf GridView1.GetRowCellValue(i, "A_R").ToString.Trim = "S" Then
                             Dim str = "Finger Module USB Device"
@@ -243,7 +246,9 @@ Partial Public Class XtraFringerDataMgmt
                         If iRetFun = 0 Then
                             iRetFun = HSeriesSampleCSharp.SyFunctions.CmdTestConn2Device()
                             iRetFun = HSeriesSampleCSharp.SyFunctions.CmdOpenDoor()
-                            HSeriesSampleCSharp.SyFunctions.CloseCom()
+                            If iRetFun <> 0 Then
+                                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Failed To Open Door Lock</size>", "Failed")
+                            End If
 
                             HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                             HSeriesSampleCSharp.SyFunctions.CloseCom()
@@ -278,10 +283,10 @@ Partial Public Class XtraFringerDataMgmt
 
                         device_id = CLng(GridView1.GetRowCellValue(i, "ID_NO").ToString.Trim)
                         Connected = AxFP_CLOCK1.SetIPAddress(tStr, CInt(IPAddress), CInt(Port))
-                        AxFP_CLOCK1.OpenCommPort(device_id)
+                        Connected = AxFP_CLOCK1.OpenCommPort(device_id) AndAlso Connected
 
-                        ' A failed address setup ends the whole run, so the remaining selected
-                        ' rows are not processed.
+                        ' A failed address setup or port open ends the whole run, so the remaining
+                        ' selected rows are not processed.
                         If Not Connected Then
                             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Connection Failed</size>", "Failed")
                             For Each ctl As Control In Me.Controls
@@ -403,6 +408,7 @@ Partial Public Class XtraFringerDataMgmt
                                 cfg.emState = EM_CFG_ACCESS_STATE.NORMAL
                                 Dim b As Boolean = SetConfig(cfg)
                                 If Not b Then
+                                    NETClient.Logout(m_LoginID)
                                     For Each ctl As Control In Me.Controls
                                         ctl.Enabled = True
                                     Next
@@ -433,6 +439,7 @@ Partial Public Class XtraFringerDataMgmt
                                 ' FreeHGlobal does nothing for IntPtr.Zero, which covers an
                                 ' AllocHGlobal that threw.
                                 Marshal.FreeHGlobal(ptrParam)
+                                NETClient.Logout(m_LoginID)
                             End Try
 
                         End If
@@ -442,9 +449,12 @@ Partial Public Class XtraFringerDataMgmt
 
                 End If
             Next
+            Finally
             For Each ctl As Control In Me.Controls
                 ctl.Enabled = True
             Next
+            Cursor = Cursors.Default
+            End Try
             ' The password is cleared after every run, so each batch needs it entered again.
             TextPassword.Text = ""
             Cursor = Cursors.Default
