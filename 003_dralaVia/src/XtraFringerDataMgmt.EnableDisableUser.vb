@@ -54,6 +54,7 @@ Partial Public Class XtraFringerDataMgmt
         Dim selectedRowHandles As Int32() = GridView1.GetSelectedRows()
         Dim selectedDataRowsObjects As Object() = New Object(selectedRowHandles.Length - 1) {}
         Dim items As New List(Of String)()
+        Try
         For i As Integer = 0 To selectedRowHandles.Length - 1
             Dim selectedRowHandle As Int32 = selectedRowHandles(i)
             If GridView1.IsGroupRow(selectedRowHandle) Then
@@ -241,7 +242,6 @@ Partial Public Class XtraFringerDataMgmt
                         If RetVal = False Then
                             Dim idwErrorCode As Integer
                             objCZKEM1.GetLastError(idwErrorCode)
-                            objCZKEM1.EnableDevice(itest, True)
                         End If
                     Next
                     objCZKEM1.RefreshData(itest)
@@ -250,6 +250,7 @@ Partial Public Class XtraFringerDataMgmt
                 Else
                     Dim idwErrorCode As Integer
                     objCZKEM1.GetLastError(idwErrorCode)
+                    items.Add(strTmp)
                     Continue For
                 End If
 
@@ -442,6 +443,7 @@ Partial Public Class XtraFringerDataMgmt
                     Dim selectedRowHandles2 As Int32() = GridView2.GetSelectedRows()
                     Dim selectedDataRowsObjects2 As Object() = New Object(selectedRowHandles2.Length - 1) {}
 
+                    Try
                     For j As Integer = 0 To selectedRowHandles2.Length - 1
                         Dim selectedRowHandle2 As Int32 = selectedRowHandles2(j)
                         If GridView2.IsGroupRow(selectedRowHandle2) Then
@@ -464,6 +466,10 @@ Partial Public Class XtraFringerDataMgmt
                             Dim nRet As Integer = mdlFunction_VF.FK_EnableUser(iFPIndex, CInt(sEnrollNumber), iFingerNumber, CInt(enbleValue))
                         End If
                     Next
+                    Catch
+                        mdlFunction_VF.FK_DisConnect(iFPIndex)
+                        Throw
+                    End Try
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Device No: " & DeviceConnId & " Not connected..</size>", "Information")
                 End If
@@ -560,23 +566,27 @@ Partial Public Class XtraFringerDataMgmt
                         Dim failCodes As NET_EM_FAILCODE() = New NET_EM_FAILCODE(userInfos.Length - 1) {}
                         ret1 = NETClient.InsertOperateAccessUserService(m_LoginID, userInfos, failCodes, m_WaitTime)
 
-                        ' A failed insert only moves on to the next employee. It is not added to
-                        ' the failure list.
+                        ' A failed insert adds the terminal to the failure list and moves on to
+                        ' the next employee.
                         If Not ret1 Then
+                            items.Add(m_szDeviceIP)
                             Continue For
                         End If
                     Next
+                    NETClient.Logout(m_LoginID)
 
                 End If
             End If
         Next
+        Finally
         For Each ctl As Control In Controls
             ctl.Enabled = True
         Next
         Me.Cursor = Cursors.Default
+        End Try
         XtraMasterTest.LabelControlStatus.Text = ""
         Application.DoEvents()
-        ' Only the ATF686n and TrueFace branches add to items. Other families report a failed
+        ' Only the ATF686n, ZK and TrueFace branches add to items. Other families report a failed
         ' terminal in their own message box. Distinct lists an address added twice only once, e.g.
         ' "A","A","B" is shown as "A,B".
         Dim array1 = items.Distinct().ToArray()
