@@ -101,9 +101,11 @@ Partial Public Class XtraFringerDataMgmt
                 End If
             End While
 
-            ' Any exception is swallowed by the empty catch, so callers get no signal of failure.
+            ' Any exception is reported in a message box.
             NETClient.StopFindUserInfo(m_FindUserID)
+            Marshal.FreeHGlobal(pNetUserInfo)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
@@ -254,13 +256,12 @@ Partial Public Class XtraFringerDataMgmt
                         Exit Sub
                     End If
 
-                    ' The implicit conversion throws for a non-numeric id. The catch below then
-                    ' ends the handler without showing a photo.
-                    Dim UID As Integer = UserId.ToString.Trim
-
                     ' Only face records (FingerNumber 50) from these two device types have a
                     ' stored photo to show.
                     If (type.Trim = "TrueFace" Or type.Trim = "HTSeries") And FingerNumber.Trim = "50" Then
+                        ' The implicit conversion throws for a non-numeric id. The catch below
+                        ' then shows the error instead of a photo.
+                        Dim UID As Integer = UserId.ToString.Trim
                         Dim sSql As String = ""
                         Dim ds2 As New DataSet
                         sSql = "SELECT Template_Face from fptable Where EMachineNumber=@EMachineNumber and EnrollNumber=@EnrollNumber "
@@ -280,7 +281,7 @@ Partial Public Class XtraFringerDataMgmt
 
                         If ds2.Tables(0).Rows.Count > 0 Then
                             ' Only the first matching row is used. A null Template_Face fails this
-                            ' cast, and the exception is swallowed.
+                            ' cast, and the error is shown.
                             Dim StoreBuff As Byte() = DirectCast(ds2.Tables(0).Rows(0)(0), Byte())
                             Dim frm As New XtraUserPhoto(StoreBuff)
                             frm.ShowDialog()
@@ -289,6 +290,9 @@ Partial Public Class XtraFringerDataMgmt
 
                 Catch ex As Exception
                     UserId = ""
+                    If dr1 IsNot Nothing Then
+                        XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Failed</size>")
+                    End If
                 End Try
 
             Catch ex As Exception
@@ -323,7 +327,7 @@ Partial Public Class XtraFringerDataMgmt
 
             Dim ds1 As New DataSet
             If servername = "Access" Then
-                sSql = "select EMachineNumber,EnrollNumber,FingerNumber,UserName,tblmachine.branch from fptable,tblmachine "
+                sSql = "select EMachineNumber,EnrollNumber,FingerNumber,UserName,tblmachine.branch from fptable,tblmachine where val(tblmachine.ID_NO)=fptable.EMachineNumber "
                 Dim da1 As OleDbDataAdapter = New OleDbDataAdapter(sSql, Common.con1)
                 da1.Fill(ds1)
             Else
@@ -393,6 +397,8 @@ Partial Public Class XtraFringerDataMgmt
             Me.Cursor = Cursors.Default
             XtraReportGrid.ShowDialog()
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Failed</size>")
         End Try
     End Sub
 
