@@ -119,7 +119,6 @@ Partial Public Class XtraFringerDataMgmt
                     e.DisplayText = "PASSWORD"
                 End If
 
-                e.DisplayText = (CLng(View.GetListSourceRowCellValue(e.ListSourceRowIndex, "SHIFTDURATION").ToString.Trim) \ 60).ToString("00") & ":" & (View.GetListSourceRowCellValue(e.ListSourceRowIndex, "SHIFTDURATION").ToString.Trim Mod 60).ToString("00")
 
 
             End If
@@ -181,7 +180,6 @@ Partial Public Class XtraFringerDataMgmt
                 ElseIf View.GetListSourceRowCellValue(e.ListSourceRowIndex, "DeviceType").ToString.Trim = "F9" Then
                     e.DisplayText = "F9"
                 End If
-                e.DisplayText = (CLng(View.GetListSourceRowCellValue(e.ListSourceRowIndex, "SHIFTDURATION").ToString.Trim) \ 60).ToString("00") & ":" & (View.GetListSourceRowCellValue(e.ListSourceRowIndex, "SHIFTDURATION").ToString.Trim Mod 60).ToString("00")
 
 
             End If
