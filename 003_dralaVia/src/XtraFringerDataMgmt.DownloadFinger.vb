@@ -413,13 +413,10 @@ Partial Public Class XtraFringerDataMgmt
 
                                 End If
 
-                            Else
-                                conn.Close()
                             End If
 
 
                         Catch ex As Exception
-                            conn.Close()
                         Finally
                             Out = 0
 
@@ -462,6 +459,7 @@ Partial Public Class XtraFringerDataMgmt
                         End If
                     End If
                     Dim result0 As Integer = 5
+                    Dim stopAfterEco As Boolean = False
                     ' The machine number from ID_NO is passed to the device as its machine number.
                     Dim EnrollNumber As UInt32 = Convert.ToUInt32(nMachineNumber)
                     Dim dwMch_No As UInt32 = EnrollNumber
@@ -575,7 +573,7 @@ Partial Public Class XtraFringerDataMgmt
                                         End If
                                     End If
 
-                                    If ToggleCreateEmp.IsOn = True Then
+                                    If ToggleCreateEmp.IsOn = True AndAlso val > 0 AndAlso val < UInt16.MaxValue AndAlso result0 = 0 Then
                                         lst.Add(val & ";" + ecoUserInfo.sUserInfo.name)
                                     End If
                                     If val = 0 Then
@@ -610,10 +608,10 @@ Partial Public Class XtraFringerDataMgmt
                                     End If
                                 End If
 
-                                ' A user number of 0 leaves the device loop here, so later
-                                ' selected devices are not read.
+                                ' A user number of 0 leaves the device loop once this device is
+                                ' closed, so later selected devices are not read.
                                 If validPin = 0 Then
-                                    Exit For
+                                    stopAfterEco = True
                                 End If
                             End If
 
@@ -632,9 +630,11 @@ CloseBio1Eco:
                         End If
                         ' The port is closed and the device unlocked whether or not any users were
                         ' read.
-                        HSeriesSampleCSharp.SyFunctions.CloseCom()
                         HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                         HSeriesSampleCSharp.SyFunctions.CloseCom()
+                        If stopAfterEco Then
+                            Exit For
+                        End If
                     Else
 
                         lstnotconnected.Add(vpszIPAddress.ToString)
@@ -758,14 +758,14 @@ CloseBio1Eco:
                     Dim ab As Boolean
                     anMachineNumber = Convert.ToInt32((GridView1.GetRowCellValue(rowHandle, "ID_NO")).ToString.Trim)
                     ab = AxFP_CLOCK1.SetIPAddress(vpszIPAddress, vpszNetPort, vpszNetPassword)
-                    AxFP_CLOCK1.OpenCommPort(anMachineNumber)
-                    ' The result of SetIPAddress is checked only after OpenCommPort has already
-                    ' been called.
+                    ab = AxFP_CLOCK1.OpenCommPort(anMachineNumber) AndAlso ab
+                    ' The results of SetIPAddress and OpenCommPort are checked together after
+                    ' both calls.
                     If ab = False Then
                         lstnotconnected.Add(vpszIPAddress.ToString)
                         XtraMessageBox.Show(ulf, "<size=10>Connection Failed</size>", "Failed")
-                        Me.Cursor = Cursors.Default
-                        Exit Sub
+                        AxFP_CLOCK1.CloseCommPort()
+                        Continue For
                     End If
                     ab = AxFP_CLOCK1.EnableDevice(anMachineNumber, False)
                     If ab = True Then
@@ -796,7 +796,7 @@ CloseBio1Eco:
                                         For a As Integer = 0 To dset.Tables(0).Rows.Count - 1
                                             Dim user_id As String = dset.Tables(0).Rows(a).Item("Presentcardno").ToString.Trim
                                             If IsNumeric(user_id) = True Then
-                                                user_id = Convert.ToInt32(user_id).ToString
+                                                user_id = Convert.ToDecimal(user_id).ToString
                                             End If
 
                                             XtraMasterTest.LabelControlStatus.Text = "Downloading Users from Device. EnrollNumber. " & user_id
@@ -1002,12 +1002,13 @@ CloseBio1Eco:
                                 ' The log file path is relative, so it lands in the process's
                                 ' current directory. Seeking to the end appends to it, and any
                                 ' failure to write the log is ignored.
-                                Dim strm As New FileStream("JsonResponse.txt", FileMode.OpenOrCreate, FileAccess.Write)
+                                Using strm As New FileStream("JsonResponse.txt", FileMode.OpenOrCreate, FileAccess.Write)
                                 Dim sw As New StreamWriter(strm)
                                 sw.BaseStream.Seek(0, SeekOrigin.End)
                                 sw.WriteLine(vbNewLine & url & ", " & myperson.data(0).personId & "::" & DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss"))
                                 sw.Flush()
                                 sw.Close()
+                                End Using
                             Catch ex As Exception
 
                             End Try
@@ -1129,7 +1130,10 @@ CloseBio1Eco:
                                     ' download here.
                                     If resultPersonsinfo.result_data.users Is Nothing Then
                                         XtraMessageBox.Show(ulf, "<size=10>No Data Found To Download</size>", "Failed")
-
+                                        For Each ctl As Control In Me.Controls
+                                            ctl.Enabled = True
+                                        Next
+                                        Me.Cursor = Cursors.Default
                                         Exit Sub
                                     Else
 
@@ -1141,6 +1145,9 @@ CloseBio1Eco:
                                             Exit While
                                         End If
                                     End If
+                                Else
+                                    lstnotconnected.Add(vpszIPAddress.ToString)
+                                    Continue For
                                 End If
                             End While
                             If PersonInfoList.Count > 0 Then
@@ -1205,8 +1212,9 @@ CloseBio1Eco:
                     m_FindUserID = NETClient.StartFindUserInfo(m_LoginID, inParam, outParam, m_WaitTime)
 
                     If IntPtr.Zero = m_FindUserID Then
-
-                        Exit Sub
+                        NETClient.Logout(m_LoginID)
+                        m_LoginID = IntPtr.Zero
+                        Continue For
                     End If
                     userInfoList.Clear()
                     If ToggleDownloadAll.IsOn = False Then
@@ -1292,6 +1300,8 @@ CloseBio1Eco:
 
 1:
                     NETClient.StopFindUserInfo(m_FindUserID)
+                    Marshal.FreeHGlobal(pBuf)
+                    NETClient.Logout(m_LoginID)
                     m_LoginID = IntPtr.Zero
 
                 ElseIf GridView1.GetRowCellValue(rowHandle, "DeviceType") = "HKSeries" Then
@@ -1348,6 +1358,7 @@ CloseBio1Eco:
                                 Continue For
                             End If
 
+                            lst1.Clear()
                             Dim bCountinue As Boolean = True
                             Dim numt As Integer = 0
                             While bCountinue
@@ -1467,6 +1478,9 @@ CloseBio1Eco:
                                 Marshal.FreeHGlobal(outbuff)
                                 Marshal.FreeHGlobal(input)
                             End While
+                            AscDemo.CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetUserCfgHandle)
+                            m_lSetUserCfgHandle = -1
+                            Marshal.FreeHGlobal(pBuf)
                             ' saveHikvision receives every page collected in lst1, one search
                             ' result object per page.
                             Dim userinfo1() As AscDemo.CUserInfoSearchCfg = lst1.ToArray()
