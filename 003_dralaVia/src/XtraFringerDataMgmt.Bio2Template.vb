@@ -78,7 +78,7 @@ Partial Public Class XtraFringerDataMgmt
                 If lngResult = False Then
                     flag1 = False
                     ErrorMsg = "GetEnrollData"
-                    Exit Sub
+                    Exit While
                 End If
                 Try
 
@@ -266,7 +266,7 @@ Partial Public Class XtraFringerDataMgmt
                                 & sdwEnrollNumber.ToString("000000000000") & "'," & sdwMachineNumber & ",'" _
                                  & TempID & "', '" & "Bio-2" & "','','', 0, 50,@Template_Face)"
                     Else
-                        query = "Update fptable set    Template_Face=@Template_Face where EnrollNumber='" & sdwEnrollNumber.ToString("000000000000") & "'  and [DeviceType]='" & "Bio-2" & "' "
+                        query = "Update fptable set    Template_Face=@Template_Face where EnrollNumber='" & sdwEnrollNumber.ToString("000000000000") & "'  and [DeviceType]='" & "Bio-2" & "' and FingerNumber=50 "
                     End If
 
                     If servername = "Access" Then
@@ -403,6 +403,9 @@ Partial Public Class XtraFringerDataMgmt
         Catch ex As System.Exception
             Application.DoEvents()
             SBXPCDLL.EnableDevice(lngTMachineNumber, 1)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
+        Finally
+            pinnedArray.Free()
         End Try
 
     End Sub
@@ -460,15 +463,17 @@ Partial Public Class XtraFringerDataMgmt
         Dim InfoCard As String() = mCardNumber.Split(","c)
         Try
             If Pass.Trim(vbNullChar) <> "" Then
-                Dim Data As String = "select * from fptable where  EnrollNumber ='" & Replace(CurrEnrollNumber.ToString, "'", "''") & "' and DeviceType='TrueFace' and [FingerNumber]='15' "
+                Dim Data As String = "select * from fptable where  EnrollNumber ='" & Replace(CurrEnrollNumber.ToString, "'", "''") & "' and DeviceType='TrueFace' and [FingerNumber]='15' and [Emachinenumber] = @Emachinenumber "
                 Dim Da As SqlDataAdapter
                 Dim Da1 As OleDb.OleDbDataAdapter
                 Dim Ds As DataSet = New DataSet
                 If servername = "Access" Then
                     Da1 = New OleDb.OleDbDataAdapter(Data, OleDbcn)
+                    Da1.SelectCommand.Parameters.AddWithValue("@Emachinenumber", serialNo.Trim(vbNullChar))
                     Da1.Fill(Ds)
                 Else
                     Da = New SqlDataAdapter(Data, sqlcn)
+                    Da.SelectCommand.Parameters.AddWithValue("@Emachinenumber", serialNo.Trim(vbNullChar))
                     Da.Fill(Ds)
                 End If
 
@@ -520,20 +525,24 @@ Partial Public Class XtraFringerDataMgmt
             End If
 
         Catch ex As Exception
-
+            If sqlcn IsNot Nothing AndAlso sqlcn.State <> ConnectionState.Closed Then
+                sqlcn.Close()
+            End If
         End Try
 
         Try
             If mCardNumber.Trim(vbNullChar) <> "" Then
-                Dim Data As String = "select * from fptable where  EnrollNumber ='" & Replace(CurrEnrollNumber.ToString, "'", "''") & "' and DeviceType='TrueFace' and FingerNumber=11"
+                Dim Data As String = "select * from fptable where  EnrollNumber ='" & Replace(CurrEnrollNumber.ToString, "'", "''") & "' and DeviceType='TrueFace' and FingerNumber=11 and [Emachinenumber] = @Emachinenumber"
                 Dim Da As SqlDataAdapter
                 Dim Da1 As OleDb.OleDbDataAdapter
                 Dim Ds As DataSet = New DataSet
                 If servername = "Access" Then
                     Da1 = New OleDb.OleDbDataAdapter(Data, OleDbcn)
+                    Da1.SelectCommand.Parameters.AddWithValue("@Emachinenumber", serialNo.Trim(vbNullChar))
                     Da1.Fill(Ds)
                 Else
                     Da = New SqlDataAdapter(Data, sqlcn)
+                    Da.SelectCommand.Parameters.AddWithValue("@Emachinenumber", serialNo.Trim(vbNullChar))
                     Da.Fill(Ds)
                 End If
 
@@ -546,7 +555,7 @@ Partial Public Class XtraFringerDataMgmt
 
                     sqlstr = "insert into fptable (Emachinenumber, EnrollNumber, UserName, Cardnumber, FingerNumber, Privilege, DeviceType) values ('" & Replace(serialNo.Trim(vbNullChar), "'", "''") & "','" & Replace(CurrEnrollNumber, "'", "''") & "', '" & Replace(EnrollName.Trim(vbNullChar), "'", "''") & "','" & Replace(mCardNumber.Trim(vbNullChar), "'", "''") & "', 11, " & CurrAuth & ",'" & "TrueFace" & "')"
                 Else
-                    sqlstr = "update fptable set [Cardnumber]='" & Replace(mCardNumber.Trim(vbNullChar), "'", "''") & "' , [UserName]='" & Replace(EnrollName.Trim(vbNullChar), "'", "''") & "', [Privilege]=0 where [EnrollNumber]='" & Replace(CurrEnrollNumber, "'", "''") & "' and [Emachinenumber] = @Emachinenumber and DeviceType='TrueFace' and [FingerNumber]=11 "
+                    sqlstr = "update fptable set [Cardnumber]='" & Replace(mCardNumber.Trim(vbNullChar), "'", "''") & "' , [UserName]='" & Replace(EnrollName.Trim(vbNullChar), "'", "''") & "', [Privilege]=" & CurrAuth & " where [EnrollNumber]='" & Replace(CurrEnrollNumber, "'", "''") & "' and [Emachinenumber] = @Emachinenumber and DeviceType='TrueFace' and [FingerNumber]=11 "
                     useMachineParam = True
                 End If
 
@@ -587,7 +596,9 @@ Partial Public Class XtraFringerDataMgmt
             End If
 
         Catch ex As Exception
-
+            If sqlcn IsNot Nothing AndAlso sqlcn.State <> ConnectionState.Closed Then
+                sqlcn.Close()
+            End If
         End Try
 
         Dim disitnctEmployee As Object = EmployeeList.Distinct.ToArray
@@ -654,12 +665,14 @@ Partial Public Class XtraFringerDataMgmt
 
                         End If
 
+                        Marshal.FreeHGlobal(struJsonData.pstuInfo)
                         If retCardNum < 10 Then
                             Exit While
                         End If
 
                         lNum += retCardNum
                     Else
+                        Marshal.FreeHGlobal(struJsonData.pstuInfo)
                         Exit While
 
                     End If
