@@ -10,8 +10,8 @@ Partial Public Class XtraFringerDataMgmt
     Private Function GetFaceInfo(ByVal EnrollID As String, ByVal DeviceID As String, ByVal EmpName As String) As Boolean
         ' Downloads the first face photo of one user and upserts it into fptable with FingerNumber
         ' 50, DeviceType 'TrueFace' and Privilege 0. The result is False only when the device call
-        ' fails with a code other than NOERROR or UNKNOWN. Any exception, including a database
-        ' error, still returns True.
+        ' fails with a code other than NOERROR or UNKNOWN, or when the database write fails. Any
+        ' other exception still returns True.
         Dim bRet As Boolean = True
         Dim Privilege As Integer = 0
         Try
@@ -55,6 +55,7 @@ Partial Public Class XtraFringerDataMgmt
                 Next
                 struFaceInfo.pFacePhoto(i) = pFacePhoto
             Next
+            Dim pFacePhotos As IntPtr() = struFaceInfo.pFacePhoto
             ' The photo buffers must be in place before this copy, because only the unmanaged copy
             ' is passed to the device.
             Marshal.StructureToPtr(struFaceInfo, struFingerInfo.pFaceInfo, True)
@@ -101,9 +102,9 @@ Partial Public Class XtraFringerDataMgmt
                     Dim outtest As Integer = struFaceInfo.nOutFacePhotoLen(0)
                     Dim Photo1 As Byte() = New Byte(outtest - 1) {}
                     Dim insertCmd, updateCmd As String
+                    Dim myconn As OleDbConnection = Nothing
+                    Dim myconn1 As SqlConnection = Nothing
                     Try
-                        Dim myconn As OleDbConnection
-                        Dim myconn1 As SqlConnection
 
                         If Common.servername = "Access" Then
                             myconn = New OleDbConnection(Common.ConnectionString)
@@ -122,7 +123,7 @@ Partial Public Class XtraFringerDataMgmt
                         Dim delSQL As String
                         Dim Template2 As String = template
                         Dim DeviceIDS = DeviceID.Trim()
-                        sSql = "select * from fptable Where  [EMachineNumber] = @EMachineNumber and EnrollNumber =@EnrollNumber and DeviceType='TrueFace'"
+                        sSql = "select * from fptable Where  [EMachineNumber] = @EMachineNumber and EnrollNumber =@EnrollNumber and DeviceType='TrueFace' and FingerNumber=" & template
 
                         If Common.servername = "Access" Then
                             dt = New OleDb.OleDbDataAdapter(sSql, myconn)
@@ -142,7 +143,7 @@ Partial Public Class XtraFringerDataMgmt
                         If ds.Tables(0).Rows.Count > 0 Then
                             Dim eno As String
 
-                            sSql = "update fptable set UserName=@UserName, Template_Face=@Template_Face, Privilege=" & Privilege & "  where EMachineNumber = @EMachineNumber and EnrollNumber =@EnrollNumber and DeviceType='TrueFace'"
+                            sSql = "update fptable set UserName=@UserName, Template_Face=@Template_Face, Privilege=" & Privilege & "  where EMachineNumber = @EMachineNumber and EnrollNumber =@EnrollNumber and DeviceType='TrueFace' and FingerNumber=" & template
                         Else
                             sSql = "insert into fptable (UserName, Template_Face, Emachinenumber, EnrollNumber, CardNumber, FingerNumber, Privilege, Password, DeviceType) values (@UserName, @Template_Face, @EMachineNumber, @EnrollNumber, '', " & template & ", " & Privilege & ",'','TrueFace')"
                         End If
@@ -155,7 +156,7 @@ Partial Public Class XtraFringerDataMgmt
                                 ' The Access path rebuilds the statement without the Password
                                 ' column. SQL Server uses the statement built above, which stores
                                 ' Password as ''.
-                                sSql = "update fptable set UserName=@UserName, Template_Face=@Template_Face, Privilege=" & Privilege & " where EMachineNumber = @EMachineNumber and EnrollNumber =@EnrollNumber  and DeviceType='TrueFace'"
+                                sSql = "update fptable set UserName=@UserName, Template_Face=@Template_Face, Privilege=" & Privilege & " where EMachineNumber = @EMachineNumber and EnrollNumber =@EnrollNumber  and DeviceType='TrueFace' and FingerNumber=" & template
                             Else
                                 sSql = "insert into fptable (UserName, Template_Face, Emachinenumber, EnrollNumber, CardNumber, FingerNumber, Privilege, DeviceType) values (@UserName, @Template_Face, @EMachineNumber, @EnrollNumber, '', " & template & ", " & Privilege & ",'TrueFace')"
                             End If
@@ -187,10 +188,25 @@ Partial Public Class XtraFringerDataMgmt
                         End If
                         'End Code to insert to Database
                     Catch ex As Exception
+                        bRet = False
+                    Finally
+                        If myconn IsNot Nothing Then
+                            myconn.Dispose()
+                        End If
+                        If myconn1 IsNot Nothing Then
+                            myconn1.Dispose()
+                        End If
                     End Try
 
                 End If
             End If
+            For Each pPhoto As IntPtr In pFacePhotos
+                Marshal.FreeHGlobal(pPhoto)
+            Next
+            Marshal.FreeHGlobal(struFingerInfo.pFaceInfo)
+            Marshal.FreeHGlobal(struFingerInfo.pFailCode)
+            Marshal.FreeHGlobal(pUserInfo)
+            Marshal.FreeHGlobal(pFingerInfo)
         Catch ex As Exception
 
         End Try
@@ -200,7 +216,7 @@ Partial Public Class XtraFringerDataMgmt
     Private Function GetFingerInfo(ByVal EnrollID As String, ByVal DeviceID As String, ByVal EmpName As String) As Boolean
         ' Reads all fingerprint templates of one user in a single call. Each is upserted into
         ' fptable with its 0-based index as FingerNumber, DeviceType 'TrueFace' and Privilege 0.
-        ' Always returns True; a failure only means fewer or no rows.
+        ' Returns False when saving a template fails; any other failure only means fewer or no rows.
         Dim bRet As Boolean = True
         Try
             Dim EnrollNumber = EnrollID
@@ -252,10 +268,9 @@ Partial Public Class XtraFringerDataMgmt
                         Dim EmpID = DeviceID
 
                         If bFingerData IsNot Nothing Then
+                            Dim myconn As OleDbConnection = Nothing
+                            Dim myconn1 As SqlConnection = Nothing
                             Try
-
-                                Dim myconn As OleDbConnection
-                                Dim myconn1 As SqlConnection
 
                                 If Common.servername = "Access" Then
                                     myconn = New OleDbConnection(Common.ConnectionString)
@@ -332,7 +347,14 @@ Partial Public Class XtraFringerDataMgmt
 
                                 End If
                             Catch ex As Exception
-
+                                bRet = False
+                            Finally
+                                If myconn IsNot Nothing Then
+                                    myconn.Dispose()
+                                End If
+                                If myconn1 IsNot Nothing Then
+                                    myconn1.Dispose()
+                                End If
                             End Try
 
 
@@ -344,6 +366,9 @@ Partial Public Class XtraFringerDataMgmt
                 End While
 
             End If
+            Marshal.FreeHGlobal(m_OutFingerPrintInfo.pbyFingerData)
+            Marshal.FreeHGlobal(ptrGateID)
+            Marshal.FreeHGlobal(ptrFingerInfo)
         Catch ex As Exception
         End Try
         Return bRet
@@ -596,7 +621,7 @@ get_again:
                                 ' and that finger is skipped without notice.
                                 Dim arrImage As Byte() = Convert.FromBase64String(struFingerPrintUploadCfg.FingerPrintInfo.FingerPrintList(0).fingerData)
                                 Dim deviceIdS = serialNo.Trim()
-                                sSql = "select * from fptable Where  [EMachineNumber] = @EMachineNumber and EnrollNumber =@EnrollNumber and FingerNumber=" & fingerPrintID & "" & ""
+                                sSql = "select * from fptable Where  [EMachineNumber] = @EMachineNumber and EnrollNumber =@EnrollNumber and FingerNumber=" & fingerPrintID & "" & " and DeviceType='HKSeries'"
 
                                 ds = New DataSet
                                 Dim da As SqlDataAdapter
@@ -659,6 +684,13 @@ get_again:
                                 End If
 
                             Catch ex As Exception
+                            Finally
+                                If myconn IsNot Nothing Then
+                                    myconn.Dispose()
+                                End If
+                                If myconn1 IsNot Nothing Then
+                                    myconn1.Dispose()
+                                End If
                             End Try
 
                         End If
