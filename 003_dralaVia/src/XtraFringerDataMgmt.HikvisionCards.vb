@@ -71,7 +71,7 @@ Partial Public Class XtraFringerDataMgmt
                 Exit While
             End If
         End While
-        If m_lGetFaceCfgHandle > 0 Then
+        If m_lGetFaceCfgHandle <> -1 Then
             CHCNetSDK.NET_DVR_StopRemoteConfig(m_lGetFaceCfgHandle)
             m_lGetFaceCfgHandle = -1
         End If
@@ -124,6 +124,7 @@ Partial Public Class XtraFringerDataMgmt
 
         Dim dwState As Integer = 0
         Dim dwReturned As UInteger = 0
+        Try
         While True
             dwState = CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lGetCardCfgHandle, ptrInBuffer,
             CType(strInBuffer.Length, UInteger), ptrOutBuffer, 1024, dwReturned)
@@ -173,7 +174,7 @@ Partial Public Class XtraFringerDataMgmt
                         Dim daOLD As OleDbDataAdapter
                         ' Cards and faces share fptable and are told apart by FingerNumber: 11
                         ' holds the card row, and ProcessFaceData uses 50 for the face row.
-                        Sqlstring = "select * from fptable where [EMachineNumber]=@EMachineNumber and EnrollNumber =@EnrollNumber and FingerNumber=11"
+                        Sqlstring = "select * from fptable where [EMachineNumber]=@EMachineNumber and EnrollNumber =@EnrollNumber and FingerNumber=11" & " and DeviceType='HKSeries'"
                         Dim Adap As OleDbDataAdapter
                         Dim Adapsql As SqlDataAdapter
                         Dim datasetFP As New DataSet
@@ -197,14 +198,14 @@ Partial Public Class XtraFringerDataMgmt
                             Sqlstring = "insert into fptable (Emachinenumber, EnrollNumber, UserName, " _
                                 & "CardNumber, FingerNumber, Privilege,DeviceType) values (@EMachineNumber,@EnrollNumber, @UserName,@CardNumber, '11', " & Privilege & ",'HKSeries')"
                         Else
-                            ' The update also filters on DeviceType='HKSeries' but the select
-                            ' above does not, so an existing row with another DeviceType is found
-                            ' here and then matched by no update.
+                            ' The update filters on DeviceType='HKSeries', as the select above
+                            ' does.
                             Sqlstring = "update fptable set CardNumber=@CardNumber , UserName=@UserName, Privilege=" & Privilege & " where EnrollNumber=@EnrollNumber and Emachinenumber =@EMachineNumber and FingerNumber=11" & " and DeviceType='HKSeries'"
                         End If
 
                         If Common.servername = "Access" Then
                             If cnadminFP.State <> ConnectionState.Open Then cnadminFP.Open()
+                            Try
                             Dim cmdFP As OleDbCommand
                             cmdFP = New OleDbCommand(Sqlstring, cnadminFP)
                             ' OleDb binds parameters by position, not by name, so they are added
@@ -223,13 +224,16 @@ Partial Public Class XtraFringerDataMgmt
                                 cmdFP.Parameters.AddWithValue("@EMachineNumber", SerialNo_Renamed)
                             End If
                             cmdFP.ExecuteNonQuery()
+                            Finally
                             ' State converts to Boolean: Open is non-zero, so an open connection
                             ' is closed, and Closed is 0.
                             If cnadminFP.State Then cnadminFP.Close()
+                            End Try
 
 
                         Else
                             If cnadminMSSQLFP.State <> ConnectionState.Open Then cnadminMSSQLFP.Open()
+                            Try
                             Dim cmdFP As SqlCommand
                             cmdFP = New SqlCommand(Sqlstring, cnadminMSSQLFP)
                             ' SqlClient binds by name, so one order serves both the insert and the
@@ -239,7 +243,9 @@ Partial Public Class XtraFringerDataMgmt
                             cmdFP.Parameters.AddWithValue("@UserName", If(name, ""))
                             cmdFP.Parameters.AddWithValue("@CardNumber", cardNumber.Trim(New Char() {ControlChars.NullChar}))
                             cmdFP.ExecuteNonQuery()
+                            Finally
                             If cnadminMSSQLFP.State Then cnadminMSSQLFP.Close()
+                            End Try
 
                         End If
                     Next
@@ -253,7 +259,7 @@ Partial Public Class XtraFringerDataMgmt
                 Exit While
             End If
         End While
-
+        Finally
         'Free Resources
         If m_lGetCardCfgHandle <> -1 Then
             CHCNetSDK.NET_DVR_StopRemoteConfig(m_lGetCardCfgHandle)
@@ -263,6 +269,7 @@ Partial Public Class XtraFringerDataMgmt
         Marshal.FreeHGlobal(ptrInBuffer)
         Marshal.FreeHGlobal(ptrOutBuffer)
         Marshal.FreeHGlobal(ptrURL)
+        End Try
     End Sub
 
     Private Sub ProcessFaceData(lpBuffer As IntPtr, CardNo As String, name As String, Privilege As Integer, Password As String, serialNo As String)
@@ -316,7 +323,7 @@ Partial Public Class XtraFringerDataMgmt
                 ' NUL padding from the device string is trimmed so the value matches
                 ' EMachineNumber in the database.
                 Dim MachineSerialNo As String = serialNo.Trim(New Char() {ControlChars.NullChar})
-                Sqlstring = "select * from fptable Where  [EMachineNumber] = @EMachineNumber and EnrollNumber =@EnrollNumber and FingerNumber=" & Templateindex & ""
+                Sqlstring = "select * from fptable Where  [EMachineNumber] = @EMachineNumber and EnrollNumber =@EnrollNumber and FingerNumber=" & Templateindex & "" & " and DeviceType='HKSeries'"
 
                 If Common.servername = "Access" Then
                     daOLD = New OleDbDataAdapter(Sqlstring, cnadmin)
@@ -338,6 +345,7 @@ Partial Public Class XtraFringerDataMgmt
 
                 If Common.servername = "Access" Then
                     If cnadmin.State <> ConnectionState.Open Then cnadmin.Open()
+                    Try
                     If ds.Tables(0).Rows.Count > 0 Then
                         ' On Access these statements replace the ones built above and leave out
                         ' the Password column, so no @Password parameter is added on this path.
@@ -362,9 +370,12 @@ Partial Public Class XtraFringerDataMgmt
                         cmd.Parameters.AddWithValue("@Template_Face", aryRetPic)
                     End If
                     cmd.ExecuteNonQuery()
+                    Finally
                     If cnadmin.State Then cnadmin.Close()
+                    End Try
                 Else
                     If cnadminMSSQL.State <> ConnectionState.Open Then cnadminMSSQL.Open()
+                    Try
                     Dim cmd As SqlCommand
                     cmd = New SqlCommand(Sqlstring, cnadminMSSQL)
                     ' All five parameters are added because the SQL Server statements built above
@@ -375,9 +386,12 @@ Partial Public Class XtraFringerDataMgmt
                     cmd.Parameters.AddWithValue("@EMachineNumber", MachineSerialNo)
                     cmd.Parameters.AddWithValue("@EnrollNumber", SerialNo_Renamed)
                     cmd.ExecuteNonQuery()
+                    Finally
                     If cnadminMSSQL.State Then cnadminMSSQL.Close()
+                    End Try
                 End If
             Catch ex As Exception
+                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Template not saved " & SerialNo_Renamed & ": " & ex.Message & "</size>", "Failed")
             End Try
         Catch ex As Exception
             CHCNetSDK.NET_DVR_StopRemoteConfig(m_lGetFaceCfgHandle)
@@ -418,7 +432,7 @@ Partial Public Class XtraFringerDataMgmt
             lvi.Text = "FAIL"
             Dim strInfo As String = Nothing
             ' The card-number bytes are decoded as UTF-8 only to build the failure message.
-            strInfo = String.Format("Send Fail,CardNO:{0}", System.Text.Encoding.UTF8.GetString(m_struNowSendCard.byCardNo).TrimEnd(New Char() {"\"c}))
+            strInfo = String.Format("Send Fail,CardNO:{0}", System.Text.Encoding.UTF8.GetString(m_struNowSendCard.byCardNo).TrimEnd(New Char() {ControlChars.NullChar}))
             lvi.SubItems.Add(strInfo)
             Return False
         End If
