@@ -29,6 +29,7 @@ Partial Public Class XtraFringerDataMgmt
             Else
                 If con.State <> ConnectionState.Open Then con.Open()
             End If
+            Try
 
 
             Dim binaryImageData() As Byte = New Byte() {}
@@ -363,13 +364,14 @@ Partial Public Class XtraFringerDataMgmt
                 Next
             Next
 
-
+            Finally
             If servername = "Access" Then
 
                 If con1.State <> ConnectionState.Closed Then con1.Close()
             Else
                 If con.State <> ConnectionState.Closed Then con.Close()
             End If
+            End Try
         End If
     End Sub
 
@@ -450,24 +452,25 @@ Partial Public Class XtraFringerDataMgmt
 
             Application.DoEvents()
             ' The device is disabled (0) before each user is read and enabled (1) after the loop.
-            ' A failure to disable it ends the method before that call and before the employee
-            ' creation.
+            ' A failure to disable it ends the loop, and the remaining users are skipped.
             ret = mdlFunction_Atf686n.ST_EnableDevice(MachineIndex, 0)
             If ret <> ENROLL_DATA_RESULT.RUN_SUCCESS Then
-                Exit Sub
+                Exit For
             End If
             al_userid_e = mEnrollNumber
-            ' Enroll data is fetched only through the string-ID call. Otherwise ret keeps the
-            ' result of ST_EnableDevice above.
+            ' Enroll data is fetched only through the string-ID call. Otherwise the user is
+            ' skipped.
             If mdlFunction_Atf686n.ST_GetIsSupportStringID(MachineIndex) = 1 Then
                 ret = mdlFunction_Atf686n.ST_GetEnrollMainData_SID(MachineIndex, al_userid_e, as_enroll_data_buffer)
+            Else
+                Continue For
             End If
 
             If ret = mdlFunction_Atf686n.ENROLL_DATA_RESULT.RUN_SUCCESS Then
                 Dim enroll_data_object = mdlPublic.ConvertByteArrayToStructure(as_enroll_data_buffer, GetType(ENROLL_DATA_STRING_ID))
-                ' If the buffer cannot be converted, the method ends.
+                ' If the buffer cannot be converted, the user is skipped.
                 If enroll_data_object Is Nothing Then
-                    Exit Sub
+                    Continue For
                 End If
                 Dim mdevno As String = mMachine_ID
                 Dim muserid As String = ""
