@@ -394,7 +394,7 @@ Partial Public Class XtraFringerDataMgmt
 
             If dsCheck.Tables(0).Rows.Count > 0 Then
                 strSql = "update fptable set Cardnumber =@p0, UserName=@p1 " & _
-                 " where EMachineNumber = @p2 and EnrollNumber =@p3 and DeviceType='Bio1Eco'"
+                 " where EMachineNumber = @p2 and EnrollNumber =@p3 and FingerNumber = 11 and DeviceType='Bio1Eco'"
                 sqlArgs = New Object() {uie.dwCardID.ToString, uie.sUserInfo.name, Emachinenumber, Bio1EcoUserId}
             Else
                 strSql = "insert into fptable (Emachinenumber, EnrollNumber, UserName, CardNumber, FingerNumber, Privilege, " & _
@@ -432,7 +432,7 @@ Partial Public Class XtraFringerDataMgmt
 
             If dsCheck.Tables(0).Rows.Count > 0 Then
                 strSql = "update fptable set  UserName=@p0,[Password]=@p1 " & _
-                 " where EMachineNumber = @p2 and EnrollNumber =@p3 and DeviceType='Bio1Eco'"
+                 " where EMachineNumber = @p2 and EnrollNumber =@p3 and FingerNumber = 10 and DeviceType='Bio1Eco'"
                 sqlArgs = New Object() {uie.sUserInfo.name, uie.dwPws.ToString, Emachinenumber, Bio1EcoUserId}
             Else
                 strSql = "insert into fptable (Emachinenumber, EnrollNumber, UserName, FingerNumber, Privilege, [Password]," & _
@@ -470,7 +470,7 @@ Partial Public Class XtraFringerDataMgmt
                 retStr = New StringBuilder
                 If iFpCount = 768 Then
                     code = HSeriesSampleCSharp.SyFunctions.CmdGetUserFingerPrintEx(b1ecoTemplateex, uie.sUserInfo.wUserID, i + 1)
-                    For j As Integer = 0 To b1ecoTemplate.data.Length - 1
+                    For j As Integer = 0 To b1ecoTemplateex.data.Length - 1
                         retStr.Append(Convert.ToString(b1ecoTemplateex.data(j), 16).PadLeft(2, "0"))
                     Next
                 Else
