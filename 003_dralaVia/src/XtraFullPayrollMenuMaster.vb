@@ -54,7 +54,7 @@ Public Class XtraFullPayrollMenuMaster
         ' screen is built.
         PayEmpMster = "E"
         LabelTitle.Text = " Employee Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraEmployeePayroll
         UserControlOnTop.Dock = DockStyle.Fill
@@ -66,7 +66,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemPaySetup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPaySetup.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Payroll Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPayrollSetup
         UserControlOnTop.Dock = DockStyle.Fill
@@ -78,7 +78,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemFormulaSetup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemFormulaSetup.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Formula Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraFormulaSetup
         UserControlOnTop.Dock = DockStyle.Fill
@@ -90,7 +90,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemPayProcess_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPayProcess.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Payroll Processing"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPayrollProcess
         UserControlOnTop.Dock = DockStyle.Fill
@@ -102,7 +102,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemMaint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemMaint.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Performance Maintain"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPayMaintenance
         UserControlOnTop.Dock = DockStyle.Fill
@@ -114,7 +114,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemLoan_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLoan.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Loan/Advance Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraLoanAdvance
         UserControlOnTop.Dock = DockStyle.Fill
@@ -126,7 +126,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarSubItemReports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarSubItemReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraReportsPay
         UserControlOnTop.Dock = DockStyle.Fill
@@ -138,7 +138,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemArrer_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemArrer.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Arrear Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPayArrear
         UserControlOnTop.Dock = DockStyle.Fill
@@ -153,7 +153,7 @@ Public Class XtraFullPayrollMenuMaster
         ' title differ. It must be set before the control is created.
         PayEmpMster = "I"
         LabelTitle.Text = " Increment Master"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraEmployeePayroll
         UserControlOnTop.Dock = DockStyle.Fill
@@ -165,7 +165,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemIncTax_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemIncTax.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Income Tax Slab"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraIncomTaxSlab
         UserControlOnTop.Dock = DockStyle.Fill
@@ -177,7 +177,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemProTax_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemProTax.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Professional Tax Slab"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraProfessionalTaxSlab
         UserControlOnTop.Dock = DockStyle.Fill
@@ -189,7 +189,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemLeaveEncash_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeaveEncash.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Encashment"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraLeaveEncashment
         UserControlOnTop.Dock = DockStyle.Fill
@@ -207,7 +207,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemReImb_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemReImb.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Reimbursement"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraReimburse
         UserControlOnTop.Dock = DockStyle.Fill
@@ -223,7 +223,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarSubItemReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarSubItemReport.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Pay Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraReportsPay
         UserControlOnTop.Dock = DockStyle.Fill
@@ -235,7 +235,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemPieceM_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPieceM.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Piece Master"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPieceMaster
         UserControlOnTop.Dock = DockStyle.Fill
@@ -247,7 +247,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemPieceEntry_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPieceEntry.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Piece Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPieceEntry
         UserControlOnTop.Dock = DockStyle.Fill
@@ -259,7 +259,7 @@ Public Class XtraFullPayrollMenuMaster
     Private Sub BarButtonItemFFE_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemFFE.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Full and Final"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
 
         Dim UserControlOnTop As New XtraPayFullNFinal
         UserControlOnTop.Dock = DockStyle.Fill
