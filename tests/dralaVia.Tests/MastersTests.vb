@@ -206,6 +206,13 @@ Public Class MastersTests
         Assert.Equal(3, Messages.Where(Function(m) m IsNot Nothing AndAlso (m.StartsWith("Dup") OrElse m.Contains("cannot be empty"))).Count)
     End Sub
 
+    ' A new category with a blank code is refused: a row keyed '' could never be opened for editing.
+    <Fact> Sub CategoryDialogRefusesABlankCode()
+        XtraCategory.CatId = ""
+        Dialog(New XtraCategoryEdit, "SimpleButton1", "TextEdit1", "", "TextEdit2", "NoCode")
+        Assert.Equal(0, Count("from tblCatagory where CATAGORYNAME = 'NoCode'"))
+    End Sub
+
     <Fact> Sub ShiftGridWorksOutTheDurationOfANightShift()
         Dim s = Open(New XtraShift), v = Ctl(s, "GridControl1").MainView
         v.AddNewRow()
