@@ -213,6 +213,15 @@ Public Class MastersTests
         Assert.Equal(0, Count("from tblCatagory where CATAGORYNAME = 'NoCode'"))
     End Sub
 
+    ' Editing a location whose row is gone adds it, and leaves the devices that have no location as they are.
+    <Fact> Sub LocationDialogOnAMissingRowAddsItAndLeavesTheDevices()
+        Seed("insert into tblMachine (ID_NO, branch) values ('1', '')")
+        XtraBranch.BrId = "ZZ"
+        Dialog(New XtraBranchEdit, "SimpleButton1", "TextLocCode", "L9", "TextName", "Nine")
+        Assert.Equal("", Value("select branch from tblMachine where ID_NO = '1'"))
+        Assert.Equal("Nine", Value("select BRANCHNAME from tblbranch where BRANCHCODE = 'L9'"))
+    End Sub
+
     <Fact> Sub ShiftGridWorksOutTheDurationOfANightShift()
         Dim s = Open(New XtraShift), v = Ctl(s, "GridControl1").MainView
         v.AddNewRow()
