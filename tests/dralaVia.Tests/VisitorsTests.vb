@@ -32,6 +32,12 @@ Public Class VisitorsTests
         Assert.Equal("Y", Value("select Allowed from tblMealSettings"))
     End Sub
 
+    <Fact> Sub MealSlabEnclosingAnotherIsRefused()
+        Slab("01", "08:00", "09:30")
+        Assert.Equal({"01 B"}, Slab("02", "07:00", "10:00"))
+        Assert.Equal("Time slab already defined", Messages.Last)
+    End Sub
+
     <Fact> Sub MealMenuOfTheDayIsSaved()
         Dim uc = Open(New XtraCanteenMealMenu)
         Click(uc, "SimpleButton1")
