@@ -46,6 +46,13 @@ Public Class VisitorsTests
         Assert.Equal({"Idli B"}, Rows("select tblmenu_item, tblmenu_mealtype from tblmenu"))
     End Sub
 
+    <Fact> Sub MealMenuSaveKeepsTheOtherMealsOfTheDay()
+        Seed($"insert into tblmenu (tblmenu_date, tblmenu_item, tblmenu_mealtype) values ('{Now:yyyy-MM-dd}', 'Dosa', 'L')")
+        Dim uc = Open(New XtraCanteenMealMenu)
+        Ctl(uc, "TextEdit1").Text = "Idli" : Click(uc, "SimpleButton2") : Click(uc, "SimpleButton1")
+        Assert.Equal({"Idli B", "Dosa L"}, Rows("select tblmenu_item, tblmenu_mealtype from tblmenu order by tblmenu_mealtype"))
+    End Sub
+
     <Fact> Sub CanteenReportCountsMealsOfTheMonth()
         Common.ExecSql("insert into tblcanteen (CARDNO, OFFICEPUNCH, PURPOSE) values ('00000001', @p0, 'B'), ('00000001', @p1, 'L')", Now.Date.AddHours(8), Now.Date.AddHours(13))
         Dim uc = Open(New XtraCanteenReport)
