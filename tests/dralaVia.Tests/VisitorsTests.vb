@@ -70,6 +70,15 @@ Public Class VisitorsTests
         Assert.Equal("Date difference cannot be more than one month", Messages.Last)
     End Sub
 
+    <Fact> Sub CanteenDateWiseReportCountsEachMealOnceWithTwoDivisions()
+        Seed("insert into tblDivision (DivisionCode, DivisionName) values ('002', 'Works')")
+        Common.ExecSql("insert into tblcanteen (CARDNO, OFFICEPUNCH, PURPOSE) values ('00000001', @p0, 'B'), ('00000001', @p1, 'L')", Now.Date.AddHours(8), Now.Date.AddHours(13))
+        Dim uc = Open(New XtraCanteenReport)
+        Ctl(uc, "CheckText").Checked = False : Ctl(uc, "CheckEditA").Checked = True : Ctl(uc, "CheckEdit4").Checked = True
+        Click(uc, "SimpleButton1")
+        Assert.Equal({"001 E1 00000001 Asha  001 001 000 0002"}, Common.tbl.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Where(Function(x, i) i <> 1))))
+    End Sub
+
     Function Visitor(phone As String) As XtraVisitorEntry
         Dim uc = Open(New XtraVisitorEntry)
         Ctl(uc, "TextEditPhone").Text = phone : Ctl(uc, "TextEditName").Text = "Ravi" : Ctl(uc, "TextEditVComp").Text = "Globex" : Ctl(uc, "MemoEditAddress").Text = "5 Park St"
