@@ -79,6 +79,16 @@ Public Class VisitorsTests
         Assert.Equal({"001 E1 00000001 Asha  001 001 000 0002"}, Common.tbl.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Where(Function(x, i) i <> 1))))
     End Sub
 
+    <Fact> Sub CanteenWorkCodeReportCountsEveryPunchOfTheDay()
+        Seed("insert into TblCanteenWorkCode (WorkCode, WorkCodeName) values ('1', 'Tea')")
+        Common.ExecSql("insert into tblcanteen (CARDNO, OFFICEPUNCH, PURPOSE, WorkCode) values ('00000001', @p0, 'B', '1'), ('00000001', @p1, 'B', '1')", Now.Date.AddHours(8), Now.Date.AddHours(11))
+        Dim uc = Open(New XtraCanteenReport)
+        Ctl(uc, "CheckEditA").Checked = True : Ctl(uc, "CheckEditWorkCode").Checked = True
+        Ctl(uc, "DateEdit1").DateTime = Now.Date : Ctl(uc, "DateEdit2").DateTime = Now.Date
+        Click(uc, "SimpleButton1")
+        Assert.Equal({Now.ToString("dd/MM/yyyy") & "  ", "E1 Asha 2", "  "}, Common.tbl.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
+
     Function Visitor(phone As String) As XtraVisitorEntry
         Dim uc = Open(New XtraVisitorEntry)
         Ctl(uc, "TextEditPhone").Text = phone : Ctl(uc, "TextEditName").Text = "Ravi" : Ctl(uc, "TextEditVComp").Text = "Globex" : Ctl(uc, "MemoEditAddress").Text = "5 Park St"
