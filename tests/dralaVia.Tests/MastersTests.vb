@@ -187,6 +187,19 @@ Public Class MastersTests
         Assert.Equal("1", Value("select count(*) from tblEmployeeShiftMaster"))
     End Sub
 
+    ' Reopening the paycode popup selects every code already chosen again, so closing it keeps them all.
+    <Fact> Sub BulkDeleteReopenedPopupKeepsEveryChosenPaycode()
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', '000000000002', 'Bob', '2'), ('Y', '000000000003', 'Cy', '3')")
+        Common.USERTYPE = "A" : Common.loadEmp()
+        Dim b As New XtraBulkDelete : b.Show()
+        Ctl(b, "CheckEdit6").Checked = True
+        Dim p = Ctl(b, "PopupContainerEdit1") : p.EditValue = "000000000002, 000000000003"
+        p.Controls(1).PerformClick()
+        GetType(DevExpress.XtraEditors.PopupHostEdit).GetField("drop", R.NonPublic Or R.Instance).GetValue(p).Close()
+        Ctl(b, "SimpleDelete").PerformClick()
+        Assert.Equal({"E1"}, Rows("select PAYCODE from TblEmployee"))
+    End Sub
+
     ' Each dialog shown, filled and saved; an empty BrId/CatId adds, a code edits.
     Sub Dialog(f As Form, save As String, ParamArray nameText() As String)
         f.Show() : Fill(f, nameText) : Click(f, save) : f.Dispose()
