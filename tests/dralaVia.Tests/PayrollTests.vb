@@ -105,4 +105,15 @@ Public Class PayrollTests
         Assert.StartsWith("Formula X (BASIC * * 2) of E2 is not valid", ex.Message)
         Assert.Equal(0, Common.FillTable("select PAYCODE from PAY_RESULT").Rows.Count)
     End Sub
+
+    ' XtraFormulaSetup: a formula that an employee uses only as the TDS formula is not deleted.
+    <Fact> Sub FormulaUsedOnlyAsAnEmployeesTdsFormulaIsNotDeleted()
+        Common.ExecSql("insert into PAY_FORMULA (CODE, FORM) values ('T', 'BASIC * 10 / 100 ')")
+        Common.ExecSql("update Pay_Master set VTDS_F = 'T' where PAYCODE = 'E1'")
+        Dim g = Ctl(Open(New XtraFormulaSetup), "GridControl1")
+        g.MainView.FocusedRowHandle = g.MainView.LocateByValue("CODE", "T")
+        CType(g.EmbeddedNavigator.Controls(5), Button).PerformClick()
+        Assert.Equal("Cannot delete because it has already Employee Setup", Messages.Last)
+        Assert.Equal({"D", "H", "T"}, Rows("select CODE from PAY_FORMULA order by CODE"))
+    End Sub
 End Class
