@@ -184,6 +184,21 @@ Public Class DevicesTests
         Assert.Equal({"000000000001 08:30 6 E1", "000000000001 17:45 6 E1"}, Punches())
     End Sub
 
+    ' An EF45 log's matched face is kept in EF45_LogsImages beside the program, though the program runs in another folder.
+    <Fact> Sub EF45LogImageIsStoredBesideTheProgram()
+        Dim png As New MemoryStream, images = Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "EF45_LogsImages")
+        Call New Drawing.Bitmap(2, 2).Save(png, Drawing.Imaging.ImageFormat.Png)
+        If Directory.Exists(images) Then Directory.Delete(images, True)
+        File.WriteAllText("umx.json", "{""logs"":[{""id"":1,""event_type"":""Recognition"",""timestamp"":""2025-03-03T08:30:00"",""user_uuid"":""1"",""matched_faceimage_data"":""" & Convert.ToBase64String(png.ToArray) & """}]}")
+        Device("6", "127.0.0.1:" & Serve("mono", $"""{StandIn("UMXDevice", "UMXDevice.exe")}"" {{0}} umx.json"), "EF45")
+        Press(DeviceList("6"), "BarButtonOldLogs")
+        Try
+            Assert.True(File.Exists(Path.Combine(images, "1_20250303083000.jpg")))
+        Finally
+            If Directory.Exists(images) Then Directory.Delete(images, True)
+        End Try
+    End Sub
+
     ' A terminal's push to the real-time HTTP listener is saved and shown, though a punch saved before it bears the same or a
     ' later DownloadedTime (kept to the second: two pushes in one second).
     <Fact> Sub PushedPunchShowsInTheGridAndTheDatabase()
