@@ -199,6 +199,19 @@ Public Class DevicesTests
         End Try
     End Sub
 
+    ' EF45 template download with Create Employee: a user whose subject can't be read is not saved, so no employee is made of it.
+    <Fact> Sub EF45UserWithoutASubjectBecomesNoEmployee()
+        File.WriteAllText("umx.json", "{""users"":[{""user_uuid"":""7""},{""user_uuid"":""8""}],""subjects"":[{""user_uuid"":""7"",""last_name"":""Ravi""}]}")
+        Device("6", "127.0.0.1:" & Serve("mono", $"""{StandIn("UMXDevice", "UMXDevice.exe")}"" {{0}} umx.json"), "EF45")
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : f.GetType().GetProperty("ToggleCreateEmp", R.NonPublic Or R.Instance).GetValue(f).IsOn = True
+            Click(f, "btnDownloadFinger")
+        End Using
+        Assert.Equal({"000000000007 Ravi"}, Rows("select PRESENTCARDNO, EMPNAME from TblEmployee where PAYCODE <> 'E1'"))
+    End Sub
+
     ' A terminal's push to the real-time HTTP listener is saved and shown, though a punch saved before it bears the same or a
     ' later DownloadedTime (kept to the second: two pushes in one second).
     <Fact> Sub PushedPunchShowsInTheGridAndTheDatabase()
