@@ -134,6 +134,19 @@ Public Class DevicesTests
         Assert.Equal({"3 000000000001 Asha 6 TPL-6"}, Common.FillTable("select EMachineNumber, EnrollNumber, UserName, FingerNumber, Template from fptable").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(x) x.ToString.Trim))))
     End Sub
 
+    ' Template Management: a TF-01 fingerprint of a user without a photo comes down once, not again as a face (50).
+    <Fact> Sub TF01FingerprintWithoutPhotoComesDownOnce()
+        Device("5", "10.0.0.5", "TF-01")
+        Store.With("10.0.0.5", Sub(dev) dev.User("1", True).Templates(0) = Convert.ToBase64String(Enumerable.Repeat(CByte(7), 1888).ToArray))
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0)
+            Click(f, "btnDownloadFinger")
+        End Using
+        Assert.Equal({"5 000000000001 0"}, Rows("select EMachineNumber, EnrollNumber, FingerNumber from fptable"))
+    End Sub
+
     ' Export to Device: a ticked employee goes up to the ticked clocks as a user under its card number.
     <Fact> Sub EmployeeGoesUpToTheClocks()
         Device("3", "10.0.0.3", "ZK(TFT)") : Device("5", "10.0.0.5", "TF-01")
