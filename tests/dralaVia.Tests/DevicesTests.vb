@@ -147,6 +147,19 @@ Public Class DevicesTests
         Assert.Equal({"5 000000000001 0"}, Rows("select EMachineNumber, EnrollNumber, FingerNumber from fptable"))
     End Sub
 
+    ' Template Management: a TF-01 template of a text enroll number goes up to a TF-01 clock.
+    <Fact> Sub TF01TemplateOfATextIdGoesUp()
+        Device("5", "10.0.0.5", "TF-01")
+        Common.ExecSql("insert into fptable (EMachineNumber, EnrollNumber, UserName, FingerNumber, Privilege, Template_Face, DeviceType) values (5, 'A7', 'Ravi', 0, 0, @p0, 'TF-01')", New Byte(1887) {})
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : View(f, "GridControl2").SelectRow(0)
+            Click(f, "btnUploadFinger")
+        End Using
+        Assert.Equal(("Ravi", True), Store.With("10.0.0.5", Function(dev) (dev.User("A7")?.Name, dev.User("A7")?.Templates.ContainsKey(0))))
+    End Sub
+
     ' Export to Device: a ticked employee goes up to the ticked clocks as a user under its card number.
     <Fact> Sub EmployeeGoesUpToTheClocks()
         Device("3", "10.0.0.3", "ZK(TFT)") : Device("5", "10.0.0.5", "TF-01")
