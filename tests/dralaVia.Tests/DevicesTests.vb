@@ -160,6 +160,18 @@ Public Class DevicesTests
         Assert.Equal(("Ravi", True), Store.With("10.0.0.5", Function(dev) (dev.User("A7")?.Name, dev.User("A7")?.Templates.ContainsKey(0))))
     End Sub
 
+    ' Template Management > Clear Device Data: a TF-01 clock is left without users and logs.
+    <Fact> Sub ClearDeviceDataEmptiesATF01Clock()
+        Device("5", "10.0.0.5", "TF-01") : Common.loadDevice() : Common.AdminPASSWORD = "pw"
+        Store.With("10.0.0.5", Sub(dev) dev.User("7", True)) : Store.AddLog("10.0.0.5", "7", #3/3/2025 9:00:00 AM#)
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : f.GetType().GetProperty("TextPassword", R.NonPublic Or R.Instance).GetValue(f).Text = "pw"
+            Click(f, "btnClearDeviceData")
+        End Using
+        Assert.Equal((0, 0), Store.With("10.0.0.5", Function(dev) (dev.Users.Count, dev.Logs.Count)))
+    End Sub
+
     ' Export to Device: a ticked employee goes up to the ticked clocks as a user under its card number.
     <Fact> Sub EmployeeGoesUpToTheClocks()
         Device("3", "10.0.0.3", "ZK(TFT)") : Device("5", "10.0.0.5", "TF-01")
