@@ -172,6 +172,23 @@ Public Class DevicesTests
         Assert.Equal((0, 0), Store.With("10.0.0.5", Function(dev) (dev.Users.Count, dev.Logs.Count)))
     End Sub
 
+    ' Template Management, a TrueFace downloaded twice with Finger ticked: the face keeps its own row (50), the fingerprint row
+    ' gets no face, and the card row keeps the administrator's authority (Administrators, 2).
+    <Fact> Sub TrueFaceDownloadedTwiceKeepsFaceFingerAndCardRowsApart()
+        Device("2", "10.0.0.2", "TrueFace", 37777)
+        Store.With("10.0.0.2", Sub(dev)
+                                   Dim u = dev.User("1", True)
+                                   u.Name = "Asha" : u.Privilege = 1 : u.Card = "555" : u.Face = "RkFDRQ==" : u.Templates(0) = "RlA="
+                               End Sub)
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : f.GetType().GetProperty("CheckFP", R.NonPublic Or R.Instance).GetValue(f).Checked = True
+            Click(f, "btnDownloadFinger") : Click(f, "btnDownloadFinger")
+        End Using
+        Assert.Equal({"0 0 N", "11 2 N", "50 0 Y"}, Rows("select FingerNumber, Privilege, case when Template_Face is null then 'N' else 'Y' end from fptable order by FingerNumber"))
+    End Sub
+
     ' Export to Device: a ticked employee goes up to the ticked clocks as a user under its card number.
     <Fact> Sub EmployeeGoesUpToTheClocks()
         Device("3", "10.0.0.3", "ZK(TFT)") : Device("5", "10.0.0.5", "TF-01")
