@@ -496,7 +496,7 @@ Public Class XtraHomeDashBoard
     Private Sub TileItemTotal_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.TileItemEventArgs)
         XtraMasterTest.SidePanelTitle.Visible = True
         XtraMasterTest.LabelTitle.Text = " Employee"
-        XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
         Dim _XtraEmployee As New XtraEmployee()
         _XtraEmployee.Dock = DockStyle.Fill
         XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraEmployee)
@@ -507,7 +507,7 @@ Public Class XtraHomeDashBoard
         XtraMasterTest.LabelTitle.Text = " Shift"
         ' The host panel is cleared before the new screen is added, so only one screen is docked
         ' there at a time.
-        XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
         Dim _XtraShift As New XtraShift()
         _XtraShift.Dock = DockStyle.Fill
         XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraShift)
@@ -516,7 +516,7 @@ Public Class XtraHomeDashBoard
     Private Sub SidePanelImg21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SidePanelImg21.Click
         XtraMasterTest.SidePanelTitle.Visible = True
         XtraMasterTest.LabelTitle.Text = " Employee Group"
-        XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
         Dim _XtraEmployeeGroup As New XtraEmployeeGroup()
         _XtraEmployeeGroup.Dock = DockStyle.Fill
         XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraEmployeeGroup)
@@ -525,7 +525,7 @@ Public Class XtraHomeDashBoard
     Private Sub SidePanelImg22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SidePanelImg22.Click
         XtraMasterTest.SidePanelTitle.Visible = True
         XtraMasterTest.LabelTitle.Text = " Employee"
-        XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
         Dim _XtraEmployee As New XtraEmployee()
         _XtraEmployee.Dock = DockStyle.Fill
         XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraEmployee)
@@ -537,7 +537,7 @@ Public Class XtraHomeDashBoard
         If Common.ApplicationType = "S" Then
             XtraMasterTest.SidePanelTitle.Visible = True
             XtraMasterTest.LabelTitle.Text = " Device Management dralaVia"
-            XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+            ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
             Dim _XtraDevice As New XtraDevice()
             _XtraDevice.Dock = DockStyle.Fill
             XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraDevice)
@@ -547,7 +547,7 @@ Public Class XtraHomeDashBoard
     Private Sub SidePanelImg33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SidePanelImg33.Click
         XtraMasterTest.SidePanelTitle.Visible = True
         XtraMasterTest.LabelTitle.Text = " Monthly Reports"
-        XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
         Dim _XtraMonthlyReport As New XtraReportsMonthly()
         _XtraMonthlyReport.Dock = DockStyle.Fill
         XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraMonthlyReport)
@@ -563,7 +563,7 @@ Public Class XtraHomeDashBoard
         If hit.InSeriesPoint Then
             XtraMasterTest.SidePanelTitle.Visible = True
             XtraMasterTest.LabelTitle.Text = " Employee"
-            XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+            ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
             Dim _XtraEmployee As New XtraEmployee()
             _XtraEmployee.Dock = DockStyle.Fill
             XtraMasterTest.SidePanelMainFormShow.Controls.Add(_XtraEmployee)

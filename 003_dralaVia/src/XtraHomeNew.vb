@@ -447,7 +447,7 @@ Public Class XtraHomeNew
     Private Sub TileItemTotal_ItemClick(sender As Object, e As TileItemEventArgs) Handles TileItemTotal.ItemClick
         XtraMasterTest.SidePanelTitle.Visible = True
         XtraMasterTest.LabelTitle.Text = " Employee"
-        XtraMasterTest.SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(XtraMasterTest.SidePanelMainFormShow)
         Dim g As New XtraEmployee
         g.Dock = DockStyle.Fill
         XtraMasterTest.SidePanelMainFormShow.Controls.Add(g)

@@ -46,19 +46,19 @@ Public Class XtraLeaveMgmt
     ''' </summary>
     Private Sub NavigationPane1_SelectedPageIndexChanged(sender As Object, e As EventArgs) Handles NavigationPane1.SelectedPageIndexChanged
         If NavigationPane1.SelectedPageIndex = 0 Then
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim ObjUser As New XtraLeaveMaster
             ObjUser.Dock = DockStyle.Fill
             NavigationPage1.Controls.Add(ObjUser)
             ObjUser.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 1 Then
-            NavigationPage2.Controls.Clear()
+            ClearAndDispose(NavigationPage2)
             Dim ObjUser As New XtraLeaveAccrual
             ObjUser.Dock = DockStyle.Fill
             NavigationPage2.Controls.Add(ObjUser)
             ObjUser.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 2 Then
-            NavigationPage3.Controls.Clear()
+            ClearAndDispose(NavigationPage3)
             Dim ObjUser As New XtraLeaveApplication
             ObjUser.Dock = DockStyle.Fill
             NavigationPage3.Controls.Add(ObjUser)

@@ -155,7 +155,7 @@ Public Class XtraMaster
         ' fixed English captions. A caption must equal its string exactly or its module never
         ' opens.
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("home_title", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraHomeNew()
             View.Dock = DockStyle.Fill
@@ -163,7 +163,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("device_tl", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraDevice()
             View.Dock = DockStyle.Fill
@@ -171,7 +171,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("master_tl", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraMasterMenu()
             View.Dock = DockStyle.Fill
@@ -179,7 +179,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("employee_tl", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraEmployee()
             View.Dock = DockStyle.Fill
@@ -187,7 +187,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("dataprocess_tl", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraDataProcess()
             View.Dock = DockStyle.Fill
@@ -195,7 +195,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("reports_tl", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraReportMenu()
             View.Dock = DockStyle.Fill
@@ -203,7 +203,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = '" + Common.res_man.GetString("leavemgmt_tl", Common.cul) + "'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraLeaveMgmt()
             View.Dock = DockStyle.Fill
@@ -211,7 +211,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = 'Admin'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraAdminMenu()
             View.Dock = DockStyle.Fill
@@ -219,7 +219,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = 'Transaction'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraTransactionMenu()
             View.Dock = DockStyle.Fill
@@ -227,7 +227,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = 'Payroll'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraPayrollMgmtMenu()
             View.Dock = DockStyle.Fill
@@ -235,7 +235,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = 'Canteen'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraCanteenMenu()
             View.Dock = DockStyle.Fill
@@ -243,7 +243,7 @@ Public Class XtraMaster
             View.Show()
         End If
         If e.Item.ToString = "Text = 'Visitor'" Then
-            PanelControl2.Controls.Clear()
+            ClearAndDispose(PanelControl2)
             Dim View As UserControl
             View = New XtraVisitorMenu()
             View.Dock = DockStyle.Fill

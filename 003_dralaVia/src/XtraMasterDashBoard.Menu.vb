@@ -30,7 +30,7 @@ Partial Public Class XtraMasterDashBoard
         ' Opening the same item again gives a fresh screen rather than the one shown before.
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Shift"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraShift
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -40,7 +40,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemGrade_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemGrade.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Grade"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraGrade
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -51,7 +51,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemEmpGrp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemEmpGrp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Employee Group"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraEmployeeGroup
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -61,7 +61,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemBank_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemBank.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Bank"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraBankMaster
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -71,7 +71,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDisp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDisp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Dispensary"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraDespansary
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -81,7 +81,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemCat_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCat.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Catrgory"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraCategory
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -91,7 +91,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemEmp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemEmp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Employee"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraEmployee
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -102,7 +102,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemManual_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemManual.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Manual Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraManualEntry
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -112,7 +112,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDataMaint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDataMaint.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Data Maintenance"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraDataMaintenance
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -124,7 +124,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemHoliday_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemHoliday.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Holiday Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraHolidayEntry
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -135,7 +135,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemLMaster_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLMaster.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Master"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraLeaveMaster
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -145,7 +145,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemlAcc_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemlAcc.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Accrual"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraLeaveAccrual
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -155,7 +155,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemLApp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLApp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Application"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraLeaveApplication
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -168,7 +168,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemCSettings_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCSettings.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Common Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraTimeOfficePolicyNew
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -178,7 +178,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDPro_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDPro.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Data Process"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraDataProcess
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -188,7 +188,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDB.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Database Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraDBSetting
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -198,7 +198,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemSMS_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemSMS.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " SMS Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraSMSSetting
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -208,7 +208,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemBSMS_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemBSMS.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Bulk SMS"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraBulkSMS
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -218,7 +218,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemEmail_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemEmail.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Email Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraReportEmailSetting
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -228,7 +228,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemUManage_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemUManage.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " User Manage"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraUserMgmt
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -237,7 +237,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemBackUp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemBackUp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " BackUp Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraDBBackUpSetting
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -247,7 +247,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemPDB_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPDB.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Parallel Database"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraParallelSetting
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -258,7 +258,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDMgmt_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDMgmt.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Device Management"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraDevice
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -268,7 +268,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDReports_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Daily Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraReportsDaily
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -277,7 +277,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemMReports_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemMReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Monthly Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraReportsMonthly
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -286,7 +286,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemLReports_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraLeaveReport
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -295,7 +295,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemCreports_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCreports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Customised Report"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraCustomisedReportEdit
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -305,7 +305,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemPEmp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPEmp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Employee Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraEmployeePayroll
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -316,7 +316,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemPSetup_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPSetup.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Payroll Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraPayrollSetup
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -327,7 +327,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemFormula_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemFormula.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Formula Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraFormulaSetup
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -338,7 +338,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemPayPro_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPayPro.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Payroll Processing"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraPayrollProcess
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -350,7 +350,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemPerMain_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPerMain.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Performance Maintain"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraPayMaintenance
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -361,7 +361,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemLoan_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLoan.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Loan/Advance Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraLoanAdvance
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -371,7 +371,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemPayReports_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPayReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraReportsPay
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -392,7 +392,7 @@ Partial Public Class XtraMasterDashBoard
         If IsFullPayroll = True Then
             SidePanelTitle.Visible = False
             LabelTitle.Text = " "
-            SidePanelMainFormShow.Controls.Clear()
+            ClearAndDispose(SidePanelMainFormShow)
             Dim uc As New XtraFullPayrollMenuMaster
             uc.Dock = DockStyle.Fill
             SidePanelMainFormShow.Controls.Add(uc)
@@ -405,7 +405,7 @@ Partial Public Class XtraMasterDashBoard
         ' Home hides the title bar without clearing LabelTitle. The next menu item that shows the
         ' bar sets its own text.
         SidePanelTitle.Visible = False
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraHomeNew
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -427,7 +427,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemSlab_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemSlab.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Meal Time Slab"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraCanteenTimeSlab
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -437,7 +437,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemMealMenu_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemMealMenu.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Meal Menu"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraCanteenMealMenu
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -447,7 +447,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemCanReports_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCanReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Canteen Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraCanteenReport
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -457,7 +457,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemVEntry_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemVEntry.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Visitor Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraVisitorEntry
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)
@@ -467,7 +467,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemVHistory_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemVHistory.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Visitor History"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim uc As New XtraVisitorGrid
         uc.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(uc)

@@ -504,7 +504,7 @@ Partial Public Class XtraMasterDashBoard
         LabelTitle.Text = " Company"
 
         ' Only one setup screen is hosted in the panel at a time.
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim xcomp As New XtraCompany
         ' Docking before adding makes the screen fill the panel from its first layout.
         xcomp.Dock = DockStyle.Fill
@@ -515,7 +515,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemLocation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLocation.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Location"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim xbra As New XtraBranch
         xbra.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(xbra)
@@ -525,7 +525,7 @@ Partial Public Class XtraMasterDashBoard
     Private Sub BarButtonItemDept_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDept.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Department"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim xdept As New XtraDeparment
         xdept.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(xdept)

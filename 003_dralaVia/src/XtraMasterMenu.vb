@@ -103,61 +103,61 @@ Public Class XtraMasterMenu
         If NavigationPane1.SelectedPageIndex = 0 Then
             ' Clearing first keeps one editor per page. Every selection builds a new editor
             ' instance rather than reusing the one shown last time.
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim Comp As New XtraCompany()
             Comp.Dock = DockStyle.Fill
             NavigationPage1.Controls.Add(Comp)
             Comp.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 1 Then
-            NavigationPage2.Controls.Clear()
+            ClearAndDispose(NavigationPage2)
             Dim Branch As New XtraBranch()
             Branch.Dock = DockStyle.Fill
             NavigationPage2.Controls.Add(Branch)
             Branch.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 2 Then
-            NavigationPage3.Controls.Clear()
+            ClearAndDispose(NavigationPage3)
             Dim Dept As New XtraDeparment()
             Dept.Dock = DockStyle.Fill
             NavigationPage3.Controls.Add(Dept)
             Dept.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 3 Then
-            NavigationPage4.Controls.Clear()
+            ClearAndDispose(NavigationPage4)
             Dim Shift As New XtraShift()
             Shift.Dock = DockStyle.Fill
             NavigationPage4.Controls.Add(Shift)
             Shift.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 4 Then
-            NavigationPage5.Controls.Clear()
+            ClearAndDispose(NavigationPage5)
             Dim Grade As New XtraGrade()
             Grade.Dock = DockStyle.Fill
             NavigationPage5.Controls.Add(Grade)
             Grade.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 5 Then
-            NavigationPage6.Controls.Clear()
+            ClearAndDispose(NavigationPage6)
             Dim EmpGroup As New XtraEmployeeGroup()
             EmpGroup.Dock = DockStyle.Fill
             NavigationPage6.Controls.Add(EmpGroup)
             EmpGroup.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 6 Then
-            NavigationPage7.Controls.Clear()
+            ClearAndDispose(NavigationPage7)
             Dim BankMaster As New XtraBankMaster()
             BankMaster.Dock = DockStyle.Fill
             NavigationPage7.Controls.Add(BankMaster)
             BankMaster.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 7 Then
-            NavigationPage8.Controls.Clear()
+            ClearAndDispose(NavigationPage8)
             Dim Dispansary As New XtraDespansary()
             Dispansary.Dock = DockStyle.Fill
             NavigationPage8.Controls.Add(Dispansary)
             Dispansary.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 8 Then
-            NavigationPage9.Controls.Clear()
+            ClearAndDispose(NavigationPage9)
             Dim CAtegory As New XtraCategory()
             CAtegory.Dock = DockStyle.Fill
             NavigationPage9.Controls.Add(CAtegory)
             CAtegory.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 9 Then
-            NavigationPage10.Controls.Clear()
+            ClearAndDispose(NavigationPage10)
             Dim Emp As New XtraEmployee()
             Emp.Dock = DockStyle.Fill
             NavigationPage10.Controls.Add(Emp)

@@ -10,7 +10,7 @@ Partial Public Class XtraMasterTest
         Me.SidePanelTitle.Visible = True
         Me.LabelTitle.Text = " OT Maintenance"
         ' Cleared first so the new view is the only control docked to fill the panel.
-        Me.SidePanelMainFormShow.Controls.Clear() 'clear any existing user controls
+        ClearAndDispose(Me.SidePanelMainFormShow) 'clear any existing user controls
         Dim uc As UserControl = New XtraOTMaintenance()
         uc.Dock = DockStyle.Fill
         Me.SidePanelMainFormShow.Controls.Add(uc) 'add the control
@@ -41,7 +41,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarMenuDevice_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarMenuDevice.ItemClick
         Me.SidePanelTitle.Visible = True
         Me.LabelTitle.Text = " Device Management"
-        Me.SidePanelMainFormShow.Controls.Clear() 'clear any existing user controls
+        ClearAndDispose(Me.SidePanelMainFormShow) 'clear any existing user controls
         Dim uc As UserControl = New XtraDevice()
         uc.Dock = DockStyle.Fill
         Me.SidePanelMainFormShow.Controls.Add(uc) 'add the control

@@ -372,7 +372,7 @@ Partial Public Class XtraMasterTest
                     Next
                     Dim objProductd As New XtraHomeDashBoard
                     objProductd.Dock = DockStyle.Fill
-                    SidePanelMainFormShow.Controls.Clear()
+                    ClearAndDispose(SidePanelMainFormShow)
                     SidePanelMainFormShow.Controls.Add(objProductd)
                     SidePanelTitle.Visible = False
                     SplashScreenManager.CloseForm(False)

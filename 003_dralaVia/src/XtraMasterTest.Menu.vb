@@ -9,7 +9,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemShift_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemShift.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Shift"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraShift
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -19,7 +19,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemGrade_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemGrade.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Grade"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraGrade
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -29,7 +29,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemEmpGrp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemEmpGrp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Employee Group"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraEmployeeGroup
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -39,7 +39,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemBank_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemBank.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Bank"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraBankMaster
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -49,7 +49,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemDisp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDisp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Dispensary"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDespansary
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -59,7 +59,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemCat_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCat.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Category"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraCategory
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -69,7 +69,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemEmp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemEmp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Employee"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraEmployee
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -79,7 +79,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemManual_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemManual.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Manual Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraManualEntry
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -89,7 +89,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemDataMaint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDataMaint.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Data Maintenance"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDataMaintenance
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -99,7 +99,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemHoliday_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemHoliday.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Holiday Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraHolidayEntry
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -110,7 +110,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemLMaster_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLMaster.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Master"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraLeaveMaster
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -120,7 +120,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemlAcc_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemlAcc.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Accrual"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraLeaveAccrual
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -130,7 +130,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemLApp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLApp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Application"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraLeaveApplication
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -140,7 +140,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemCSettings_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCSettings.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Common Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraTimeOfficePolicyNew
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -150,7 +150,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemDPro_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDPro.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Data Process"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDataProcess
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -160,7 +160,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemDB_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDB.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Database Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDBSetting
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -170,7 +170,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemSMS_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemSMS.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " SMS Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraSMSSetting
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -180,7 +180,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemBSMS_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemBSMS.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Bulk SMS"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraBulkSMS
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -190,7 +190,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemEmail_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemEmail.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Email Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraReportEmailSetting
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -200,7 +200,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemUManage_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemUManage.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " User Manage"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraUserMgmt
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -210,7 +210,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemBackUp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemBackUp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " BackUp Setting"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDBBackUpSetting
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -220,7 +220,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemPDB_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPDB.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Parallel Database"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraParallelSetting
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -230,7 +230,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtoniAS_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtoniAS.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Device Management dralaVia"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDevice
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -241,7 +241,7 @@ Partial Public Class XtraMasterTest
         ' Unlike the other module buttons, this one does not set the title bar's visibility. The
         ' bar stays hidden if the previous screen hid it.
         LabelTitle.Text = " Device Management Ultra"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraDeviceUltra
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -251,7 +251,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemDReports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Daily Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraReportsDaily
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -261,7 +261,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemMReports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemMReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Monthly Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraReportsMonthly
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -271,7 +271,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemLReports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Leave Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraLeaveReport
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -281,7 +281,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemCreports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCreports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Customised Report"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraCustomisedReportEdit
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -291,7 +291,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemPEmp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPEmp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Employee Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraEmployeePayroll
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -301,7 +301,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemPSetup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPSetup.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Payroll Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraPayrollSetup
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -311,7 +311,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemFormula_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemFormula.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Formula Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraFormulaSetup
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -321,7 +321,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemPayPro_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPayPro.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Payroll Processing"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraPayrollProcess
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -332,7 +332,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemPerMain_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPerMain.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Performance Maintain"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraPayMaintenance
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -342,7 +342,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemLoan_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLoan.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Loan/Advance Setup"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraLoanAdvance
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -352,7 +352,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemPayReports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemPayReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraReportsPay
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -373,7 +373,7 @@ Partial Public Class XtraMasterTest
             ' The title bar is hidden and its text blanked while the payroll menu fills the panel.
             SidePanelTitle.Visible = False
             LabelTitle.Text = " "
-            SidePanelMainFormShow.Controls.Clear()
+            ClearAndDispose(SidePanelMainFormShow)
             Dim ObjMain As UserControl = New XtraFullPayrollMenuMaster
             ObjMain.Dock = DockStyle.Fill
             SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -387,7 +387,7 @@ Partial Public Class XtraMasterTest
     ''' </summary>
     Private Sub BarButtonItemHome_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemHome.ItemClick
         SidePanelTitle.Visible = False
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraHomeDashBoard
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -411,7 +411,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemSlab_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemSlab.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Meal Time Slab"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraCanteenTimeSlab
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -421,7 +421,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemMealMenu_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemMealMenu.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Meal Menu"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraCanteenMealMenu
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -431,7 +431,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemCanReports_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemCanReports.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Canteen Reports"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraCanteenReport
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -441,7 +441,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemVEntry_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemVEntry.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Visitor Entry"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraVisitorEntry
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)
@@ -451,7 +451,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemVHistory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemVHistory.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Visitor History"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim ObjMain As UserControl = New XtraVisitorGrid
         ObjMain.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(ObjMain)

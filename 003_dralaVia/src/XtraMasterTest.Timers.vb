@@ -569,9 +569,9 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemComp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemComp.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Company"
-        ' Controls.Clear removes the previous page without disposing it. The new user control then
+        ' ClearAndDispose removes the previous page and disposes it. The new user control then
         ' fills the whole panel.
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim userControl As UserControl = New XtraCompany
         userControl.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(userControl)
@@ -581,7 +581,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemLocation_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLocation.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Location"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim userControl As UserControl = New XtraBranch
         userControl.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(userControl)
@@ -591,7 +591,7 @@ Partial Public Class XtraMasterTest
     Private Sub BarButtonItemDept_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemDept.ItemClick
         SidePanelTitle.Visible = True
         LabelTitle.Text = " Department"
-        SidePanelMainFormShow.Controls.Clear()
+        ClearAndDispose(SidePanelMainFormShow)
         Dim userControl As UserControl = New XtraDeparment
         userControl.Dock = DockStyle.Fill
         SidePanelMainFormShow.Controls.Add(userControl)

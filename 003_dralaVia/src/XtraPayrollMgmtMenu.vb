@@ -23,43 +23,43 @@ Public Class XtraPayrollMgmtMenu
         If NavigationPane1.SelectedPageIndex = 0 Then
             ' Every selection clears the page and builds a new screen, so anything entered before
             ' leaving the page is not kept.
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim _dc As New XtraEmployeePayroll
             _dc.Dock = DockStyle.Fill
             NavigationPage1.Controls.Add(_dc)
             _dc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 1 Then
-            NavigationPage2.Controls.Clear()
+            ClearAndDispose(NavigationPage2)
             Dim _dc As New XtraPayrollSetup
             _dc.Dock = DockStyle.Fill
             NavigationPage2.Controls.Add(_dc)
             _dc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 2 Then
-            NavigationPage3.Controls.Clear()
+            ClearAndDispose(NavigationPage3)
             Dim _dc As New XtraFormulaSetup
             _dc.Dock = DockStyle.Fill
             NavigationPage3.Controls.Add(_dc)
             _dc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 3 Then
-            NavigationPage4.Controls.Clear()
+            ClearAndDispose(NavigationPage4)
             Dim _dc As New XtraPayrollProcess
             _dc.Dock = DockStyle.Fill
             NavigationPage4.Controls.Add(_dc)
             _dc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 5 Then
-            NavigationPage5.Controls.Clear()
+            ClearAndDispose(NavigationPage5)
             Dim _dc As New XtraLoanAdvance
             _dc.Dock = DockStyle.Fill
             NavigationPage5.Controls.Add(_dc)
             _dc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 7 Then
-            NavigationPage7.Controls.Clear()
+            ClearAndDispose(NavigationPage7)
             Dim _dc As New XtraReportsPay
             _dc.Dock = DockStyle.Fill
             NavigationPage7.Controls.Add(_dc)
             _dc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 4 Then
-            NavigationPage8.Controls.Clear()
+            ClearAndDispose(NavigationPage8)
             Dim _dc As New XtraPayMaintenance
             _dc.Dock = DockStyle.Fill
             NavigationPage8.Controls.Add(_dc)

@@ -18,23 +18,23 @@ Public Class XtraReportMenu
         If NavigationPane1.SelectedPageIndex = 0 Then
             ' Clearing first makes each visit build a fresh report screen rather than stack
             ' another on top.
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim objDaily As New XtraReportsDaily() With {.Dock = DockStyle.Fill}
             NavigationPage1.Controls.Add(objDaily)
             objDaily.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 1 Then
-            NavigationPage2.Controls.Clear()
+            ClearAndDispose(NavigationPage2)
             Dim objMonthly As New XtraReportsMonthly() With {.Dock = DockStyle.Fill}
             NavigationPage2.Controls.Add(objMonthly)
             objMonthly.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 3 Then
-            NavigationPage4.Controls.Clear()
+            ClearAndDispose(NavigationPage4)
             Dim objLeave As New XtraLeaveReport() With {.Dock = DockStyle.Fill}
             NavigationPage4.Controls.Add(objLeave)
             objLeave.Show()
 
         ElseIf NavigationPane1.SelectedPageIndex = 4 Then
-            NavigationPage5.Controls.Clear()
+            ClearAndDispose(NavigationPage5)
             Dim objCustomisedate As New XtraCustomisedReportEdit() With {.Dock = DockStyle.Fill}
             NavigationPage5.Controls.Add(objCustomisedate)
             objCustomisedate.Show()

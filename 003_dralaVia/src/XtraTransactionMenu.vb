@@ -27,19 +27,19 @@ Public Class XtraTransactionMenu
         ' Maintenance, 3 Holiday Entry. Each selection replaces the page's editor with a new one,
         ' so returning to a page starts fresh.
         If NavigationPane1.SelectedPageIndex = 0 Then
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim uc As UserControl = New XtraManualEntry
             uc.Dock = DockStyle.Fill
             NavigationPage1.Controls.Add(uc)
             uc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 2 Then
-            NavigationPage3.Controls.Clear()
+            ClearAndDispose(NavigationPage3)
             Dim uc As UserControl = New XtraDataMaintenance
             uc.Dock = DockStyle.Fill
             NavigationPage3.Controls.Add(uc)
             uc.Show()
         ElseIf NavigationPane1.SelectedPageIndex = 3 Then
-            NavigationPage4.Controls.Clear()
+            ClearAndDispose(NavigationPage4)
             Dim uc As UserControl = New XtraHolidayEntry
             uc.Dock = DockStyle.Fill
             NavigationPage4.Controls.Add(uc)

@@ -14,7 +14,7 @@ Public Class XtraVisitorMenu
         ' Index 0 is NavigationPage1 because it comes first in Pages, even though it is the last
         ' control added.
         If NavigationPane1.SelectedPageIndex = 0 Then
-            NavigationPage1.Controls.Clear()
+            ClearAndDispose(NavigationPage1)
             Dim controlToLoad1 As UserControl = New XtraVisitorEntry
             controlToLoad1.Dock = DockStyle.Fill
             NavigationPage1.Controls.Add(controlToLoad1)
@@ -23,7 +23,7 @@ Public Class XtraVisitorMenu
         ' This is also keyed to index 0, so the history view is rebuilt only on returning to
         ' entry, not when its own page is selected.
         If NavigationPane1.SelectedPageIndex = 0 Then
-            NavigationPage2.Controls.Clear()
+            ClearAndDispose(NavigationPage2)
             Dim controlToLoad2 As UserControl = New XtraVisitorGrid
             controlToLoad2.Dock = DockStyle.Fill
             NavigationPage2.Controls.Add(controlToLoad2)
