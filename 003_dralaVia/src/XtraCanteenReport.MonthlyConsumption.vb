@@ -63,7 +63,7 @@ Partial Public Class XtraCanteenReport
             ' 00:00:00 on the first day to 23:59:59 on the last, so both end days are included.
             SQLstring = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat,  " & _
             " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.* " & _
-            " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
+            " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
                 " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# " & _
                  " And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " " & _
                      " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -73,7 +73,7 @@ Partial Public Class XtraCanteenReport
         Else
             SQLstring = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat,  " & _
             " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.* " & _
-            " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
+            " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
                 " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' " & _
              " And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " " & _
                      " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -228,7 +228,7 @@ loop1:
 
             SQLstring = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat,  " & _
                       " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.* " & _
-                      " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
+                      " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
                           " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# " & _
                            " And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " " & _
                                " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -239,7 +239,7 @@ loop1:
             ' below work.
             SQLstring = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat,  " & _
                      " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.* " & _
-                     " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
+                     " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
                          " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' " & _
                       " And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " " & _
                               " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -364,7 +364,7 @@ LoopCat:
 
             SQLstring = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat,  " & _
                      " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.* " & _
-                     " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
+                     " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
                          " And tblcanteen.officepunch Between #" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "# AND #" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "# " & _
                       " And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " " & _
                               " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
@@ -373,7 +373,7 @@ LoopCat:
         Else
             SQLstring = "select tblCatagory.CatagoryName, tblDivision.DivisionName, tblEmployee.Divisioncode, tblEmployee.Gradecode, tblEmployee.Companycode, tblEmployee.Cat,  " & _
                  " tblemployee.PayCode,tblEmployee.EmpName,tblDepartment.DepartmentName,tblEmployee.DepartmentCode,tblEmployee.PresentCardNo,tblcanteen.* " & _
-                 " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
+                 " from tblCatagory,tblDivision,  tblcanteen,tblEmployee,tblCompany,tblDepartment Where tblCatagory.Cat = tblEmployee.Cat And tblDivision.DivisionCode = tblEmployee.DivisionCode And tblcanteen.CARDNO = tblEmployee.PRESENTCARDNO " & _
                      " And tblcanteen.officepunch Between '" & DateEdit1.DateTime.ToString("yyyy-MM-dd 00:00:00") & "' AND '" & DateEdit2.DateTime.ToString("yyyy-MM-dd 23:59:59") & "' " & _
                       " And tblEmployee.CompanyCode = tblCompany.CompanyCode And tblEmployee.DepartmentCode = tblDepartment.DepartmentCode   " & IIf(Len(Trim(g_WhereClause)) = 0, "", " AND " & g_WhereClause) & " " & g_RepMealtype & " " & _
                               " order by tblEmployee.PayCode, tblcanteen.OFFICEPUNCH "
