@@ -832,7 +832,7 @@ CREATE TABLE [tblDivision] (
   [LastModifiedBy] varchar(50),
   [LastModifiedDate] datetime
 );
--- No screen adds a division; the canteen reports join tblDivision without a condition, so one row must be there.
+-- No screen adds a division; the canteen reports join tblDivision on the employee's DivisionCode, so the division new employees take must be there.
 INSERT INTO [tblDivision] ([DivisionCode], [DivisionName]) VALUES ('001', 'Main');
 CREATE TABLE [InstallSystemInfo] (
   [MAC] varchar(500),
