@@ -108,7 +108,7 @@ Public Class XtraReportNew
             If Not GridViewComp.IsGroupRow(rowHandle) Then
                 values_Comp(i) = GridViewComp.GetRowCellValue(rowHandle, "COMPANYCODE")
 
-                If i <> 0 Then tmp &= " OR "
+                If tmp <> "" Then tmp &= " OR "
                 tmp &= "tblEmployee.CompanyCode = "
                 ' Single quotes are doubled so a code containing an apostrophe stays inside its
                 ' SQL literal.
@@ -123,7 +123,7 @@ Public Class XtraReportNew
             Dim rowHandle As Integer = selectedRowHandles_Dept(i)
             If Not GridViewDept.IsGroupRow(rowHandle) Then
                 values_Dep(i) = GridViewDept.GetRowCellValue(rowHandle, "DEPARTMENTCODE")
-                If i <> 0 Then tmpDept &= " OR "
+                If tmpDept <> "" Then tmpDept &= " OR "
                 tmpDept &= "tblEmployee.DepartmentCode = "
                 tmpDept = tmpDept & "'" & Replace(Convert.ToString(values_Dep(i)), "'", "''") & "'"
             End If
@@ -135,7 +135,7 @@ Public Class XtraReportNew
             Dim rowHandle As Integer = selectedRowHandles_Cat(i)
             If Not GridViewCat.IsGroupRow(rowHandle) Then
                 values_Cat(i) = GridViewCat.GetRowCellValue(rowHandle, "CAT")
-                If i <> 0 Then tmpCat &= " OR "
+                If tmpCat <> "" Then tmpCat &= " OR "
                 tmpCat &= "tblEmployee.CAT = "
                 tmpCat = tmpCat & "'" & Replace(Convert.ToString(values_Cat(i)), "'", "''") & "'"
             End If
@@ -147,7 +147,7 @@ Public Class XtraReportNew
             Dim rowHandle As Integer = selectedRowHandles_Gr(i)
             If Not GridViewGrade.IsGroupRow(rowHandle) Then
                 values_Gr(i) = GridViewGrade.GetRowCellValue(rowHandle, "GradeCode")
-                If i <> 0 Then tmpGrade &= " OR "
+                If tmpGrade <> "" Then tmpGrade &= " OR "
                 tmpGrade &= "tblEmployee.GradeCode = "
                 tmpGrade = tmpGrade & "'" & Replace(Convert.ToString(values_Gr(i)), "'", "''") & "'"
             End If
@@ -163,7 +163,7 @@ Public Class XtraReportNew
                 values_Emp(i) = GridViewEmp.GetRowCellValue(rowHandle, "PAYCODE")
                 tmpPCode = values_Emp(i)
 
-                If i <> 0 Then tmpEmp &= " OR "
+                If tmpEmp <> "" Then tmpEmp &= " OR "
                 tmpEmp &= "tblEmployee.Paycode  = "
                 tmpEmp &= "'" & Replace(tmpPCode, "'", "''") & "'"
 
@@ -177,7 +177,7 @@ Public Class XtraReportNew
             Dim rowHandle As Integer = selectedRowHandles_Shift(i)
             If Not GridViewShift.IsGroupRow(rowHandle) Then
                 values_Shift(i) = GridViewShift.GetRowCellValue(rowHandle, "SHIFT")
-                If i <> 0 Then tmpShift &= " OR "
+                If tmpShift <> "" Then tmpShift &= " OR "
                 If WhichReport = 1 Then
                     ' The shift filter tests tblTimeRegister, not tblEmployee, so the query that
                     ' receives the clause must have both tables in scope.
