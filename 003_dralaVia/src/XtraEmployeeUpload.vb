@@ -13,7 +13,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop
 
 Public Class XtraEmployeeUpload
-    Dim APP As New Excel.ApplicationClass()
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim numRow As Integer

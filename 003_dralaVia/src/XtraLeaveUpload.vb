@@ -12,7 +12,7 @@ Imports System.Runtime.InteropServices
 Imports DevExpress.Utils
 
 Public Class XtraLeaveUpload
-    Dim APP As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass
+    Dim APP As Microsoft.Office.Interop.Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim numRow, numCol As Integer

@@ -9,7 +9,7 @@ Imports DevExpress.XtraEditors
 ''' column B the date and column C the time as hours and minutes. Reading starts on row 2.
 ''' </summary>
 Public Class XtraManualPunchUpload
-    Dim APP As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass()
+    Dim APP As Microsoft.Office.Interop.Excel.Application
     Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet
     Dim workbook As Microsoft.Office.Interop.Excel.Workbook
     Dim numRow As Integer

@@ -13,7 +13,7 @@ Imports DevExpress.XtraEditors
 ''' in tbltimeregister and then reprocesses attendance up to today.
 ''' </summary>
 Public Class XtraRosterUpload
-    Dim APP As New Excel.ApplicationClass
+    Dim APP As Excel.Application
     Dim worksheet As Excel.Worksheet
     Dim workbook As Excel.Workbook
     Dim numRow As Integer
