@@ -88,7 +88,7 @@ Public Class XtraEmployeeUpload
         Cursor = Cursors.WaitCursor
         filePath = TextEdit1.Text.Trim
         Try
-            Try : xlApp = CType(GetObject(, "Excel.Application"), Microsoft.Office.Interop.Excel.Application) : Catch : End Try
+            Try : xlApp = CType(CreateObject("Excel.Application"), Microsoft.Office.Interop.Excel.Application) : Catch : End Try
             If Err.Number <> 0 OrElse xlApp Is Nothing Then
                 xlApp = CType(CreateObject("Excel.Application"), Microsoft.Office.Interop.Excel.Application)
             End If

@@ -93,9 +93,9 @@ Public Class XtraLeaveUpload
 
         Try
             Try
-                ' Attaches to a running Excel instance if there is one, otherwise starts a new
-                ' one.
-                c = GetObject(, "Excel.Application")
+                ' A separate instance is created, so an Excel session the user already has open
+                ' is left alone. If this fails, creation is tried again below.
+                c = CreateObject("Excel.Application")
             Catch
                 c = CreateObject("Excel.Application", "")
             End Try

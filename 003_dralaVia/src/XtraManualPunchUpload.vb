@@ -66,7 +66,7 @@ Public Class XtraManualPunchUpload
         Dim wb As Object = fn
         Dim Sheetcnt As Integer = 0
         Try
-            Try : appRun = CType(GetObject(, "Excel.Application"), Excel.Application) : Catch : End Try
+            Try : appRun = CType(CreateObject("Excel.Application"), Excel.Application) : Catch : End Try
             If Err.Number <> 0 OrElse appRun Is Nothing Then
                 appRun = CType(CreateObject("Excel.Application"), Excel.Application)
             End If

@@ -115,9 +115,9 @@ Public Class XtraRosterUpload
         Dim objSheet As Excel.Worksheet
         Dim MinRows As Integer = 0
         Try
-            ' Attaches to a running Excel instance. A failure to open the file is shown and the
+            ' A separate Excel instance is started. A failure to open the file is shown and the
             ' upload stops before any row is read.
-            Try : objExcel = GetObject(, "Excel.Application") : Catch : End Try
+            Try : objExcel = CreateObject("Excel.Application") : Catch : End Try
             If Err.Number OrElse objExcel Is Nothing Then
                 objExcel = CreateObject("Excel.Application")
             End If
