@@ -96,6 +96,7 @@ Public Class XtraEmployeeUpload
             xlWorkBook = xlApp.Workbooks.Open(filePath)
             j = 2
         Catch ex As Exception
+            If xlApp IsNot Nothing Then xlApp.Quit()
             XtraMessageBox.Show(ulf, "<size=10>" + ex.Message.ToString.Trim + "</size>", "<size=9>Error</size>")
             Exit Sub
         End Try

@@ -111,6 +111,7 @@ Public Class XtraLeaveUpload
             ' date, leave code, leave name.
             i = 2
         Catch ex As Exception
+            If c IsNot Nothing Then c.Quit()
             Me.Cursor = Cursors.Default
             XtraMessageBox.Show(ulf, "<size=10>" & ex.Message.ToString.Trim & "</size>", "<size=9>Error</size>")
             Exit Sub

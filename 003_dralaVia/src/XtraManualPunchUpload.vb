@@ -88,6 +88,7 @@ Public Class XtraManualPunchUpload
             ' Row 1 is skipped, and reading begins on row 2.
             Sheetcnt = 2
         Catch ex As Exception
+            If appRun IsNot Nothing Then appRun.Quit()
             XtraMessageBox.Show(ulf, "<size=10>" + ex.Message.ToString.Trim & "</size>", "<size=9>Error</size>")
             Exit Sub
         End Try

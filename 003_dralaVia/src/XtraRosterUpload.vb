@@ -129,6 +129,7 @@ Public Class XtraRosterUpload
             objBook = objExcel.Workbooks.Open(fname)
             Rowno = 2
         Catch ex As Exception
+            If objExcel IsNot Nothing Then objExcel.Quit()
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" + ex.Message.ToString.Trim + "</size>", "<size=9>Error</size>")
             Exit Sub
         End Try
