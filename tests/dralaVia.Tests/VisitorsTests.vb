@@ -79,6 +79,15 @@ Public Class VisitorsTests
         Assert.Equal({"001 E1 00000001 Asha  001 001 000 0002"}, Common.tbl.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Where(Function(x, i) i <> 1))))
     End Sub
 
+    <Fact> Sub CanteenMonthlyReportCountsEachMealOnceWithTwoDivisions()
+        Seed("insert into tblDivision (DivisionCode, DivisionName) values ('002', 'Works')")
+        Common.ExecSql("insert into tblcanteen (CARDNO, OFFICEPUNCH, PURPOSE) values ('00000001', @p0, 'B'), ('00000001', @p1, 'L')", Now.Date.AddHours(8), Now.Date.AddHours(13))
+        Dim uc = Open(New XtraCanteenReport)
+        Ctl(uc, "CheckText").Checked = False : Ctl(uc, "CheckEditA").Checked = True
+        Click(uc, "SimpleButton1")
+        Assert.Equal({"001 E1 00000001 Asha  001 001 000 0002"}, Common.tbl.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
+
     <Fact> Sub CanteenWorkCodeReportCountsEveryPunchOfTheDay()
         Seed("insert into TblCanteenWorkCode (WorkCode, WorkCodeName) values ('1', 'Tea')")
         Common.ExecSql("insert into tblcanteen (CARDNO, OFFICEPUNCH, PURPOSE, WorkCode) values ('00000001', @p0, 'B', '1'), ('00000001', @p1, 'B', '1')", Now.Date.AddHours(8), Now.Date.AddHours(11))
