@@ -471,7 +471,6 @@ Public Class XtraEmployeeCopyFromDevice
                             End If
                         End If
                     End If
-                    HSeriesSampleCSharp.SyFunctions.CloseCom()
                     HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                     HSeriesSampleCSharp.SyFunctions.CloseCom()
                 Else

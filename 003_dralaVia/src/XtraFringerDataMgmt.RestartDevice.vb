@@ -282,7 +282,6 @@ Partial Public Class XtraFringerDataMgmt
                         If iRetValue = 0 Then
                             iRetValue = dralaVia.HSeriesSampleCSharp.SyFunctions.CmdTestConn2Device()
                             iRetValue = dralaVia.HSeriesSampleCSharp.SyFunctions.CmdRebootDevice()
-                            dralaVia.HSeriesSampleCSharp.SyFunctions.CloseCom()
                             dralaVia.HSeriesSampleCSharp.SyFunctions.CmdUnLockDevice()
                             dralaVia.HSeriesSampleCSharp.SyFunctions.CloseCom()
                         Else
