@@ -116,16 +116,16 @@ Partial Public Class XtraFringerDataMgmt
                                     Continue For
                                 End If
                             End If
-                            vnResult = FK_EnableDevice(vnResult, 0)
-                            vnResult = FK_BenumbAllManager(1)
-                            If vnResult <> 1 Then
+                            FK_EnableDevice(vnResult, 0)
+                            Dim nResult As Long = FK_BenumbAllManager(vnResult)
+                            If nResult <> 1 Then
                                 XtraMessageBox.Show(ulf, "<size=10>Unable to clear Admin</size>", "<size=9>Information</size>")
                             End If
 
                         Else
                             XtraMessageBox.Show(ulf, "<size=10>Unable to connect Device No - " & MachineNo & "</size>", "<size=9>Information</size>")
                         End If
-                        vnResult = FK_EnableDevice(vnResult, 1)
+                        FK_EnableDevice(vnResult, 1)
                         FK_DisConnect(vnResult)
 
                     ElseIf GridView1.GetRowCellValue(rowHandle, "DeviceType") = "ZK(TFT)" Or GridView1.GetRowCellValue(rowHandle, "DeviceType") = "Bio-1Pro/ATF305Pro/ATF686Pro" Then
