@@ -662,7 +662,7 @@ Public Class XtraEmployeeCopyFromDevice
                 Dim mdlv4 As New mdlPublic_f9
                 Dim ret As Boolean = False
                 ret = AxFP_CLOCK1.SetIPAddress(IP1, Port1, framedelay1)
-                AxFP_CLOCK1.OpenCommPort(IDnum)
+                ret = AxFP_CLOCK1.OpenCommPort(IDnum) AndAlso ret
                 If Not ret Then
                     GoTo contMe
                 End If
