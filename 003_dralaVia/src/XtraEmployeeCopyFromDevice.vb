@@ -990,7 +990,8 @@ Public Class XtraEmployeeCopyFromDevice
                 m_FindUserID = NETClient.StartFindUserInfo(m_LoginID, stuStartFindParamIn, stuStartFindParamOut, 5000)
                 If IntPtr.Zero = m_FindUserID Then
                     MessageBox.Show(NETClient.GetLastError())
-                    Exit Sub
+                    NETClient.Logout(m_LoginID)
+                    GoTo contMe
                 End If
                 userInfoList.Clear()
                 Dim stuDoFindParamIn As New NET_IN_USERINFO_DO_FIND
@@ -1036,6 +1037,8 @@ Public Class XtraEmployeeCopyFromDevice
                     End If
                 End While
                 NETClient.StopFindUserInfo(m_FindUserID)
+                Marshal.FreeHGlobal(ptr)
+                NETClient.Logout(m_LoginID)
             ElseIf dvc.ToString.Trim = "Bio-2" Then
                 Dim IDnum As Integer = IDn.ToString
                 Dim IP1 As String = lct.ToString

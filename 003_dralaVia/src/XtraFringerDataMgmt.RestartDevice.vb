@@ -400,8 +400,8 @@ Partial Public Class XtraFringerDataMgmt
 
                             Try
                                 ' The reboot request waits up to 10000 ms. The Finally block still
-                                ' runs when Continue For leaves early, and freeing IntPtr.Zero
-                                ' does nothing.
+                                ' runs when Continue For leaves early, freeing IntPtr.Zero does
+                                ' nothing, and the session is logged out either way.
                                 result = NETClient.ControlDevice(m_LoginID, EM_CtrlType.REBOOT, strIP1, 10000)
                                 If result = False Then
                                     XtraMessageBox.Show(ulf, "<size=10>Failed To Reboot</size>", "Failed")
@@ -409,6 +409,7 @@ Partial Public Class XtraFringerDataMgmt
                                 End If
                             Finally
                                 System.Runtime.InteropServices.Marshal.FreeHGlobal(strIP1)
+                                NETClient.Logout(m_LoginID)
                             End Try
                             ' TrueFace reports success per device, in addition to the summary
                             ' after the loop.
