@@ -257,7 +257,7 @@ Partial Public Class XtraFringerDataMgmt
     ''' Ansi only affects string marshalling, and none of these parameters is a string.
     ''' </summary>
     Public Declare Ansi Sub CopyMemory Lib "kernel32" Alias "RtlMoveMemory" (ByVal Destination As Long, ByVal Source As Long, ByVal Length As Long)
-    Public Declare Ansi Sub ZeroMemory Lib "kernel32" Alias "RtlZeroMemory" (ByVal Destination As Byte, ByVal Length As Long)
+    Public Declare Ansi Sub ZeroMemory Lib "kernel32" Alias "RtlZeroMemory" (ByRef Destination As Byte, ByVal Length As Long)
     ''' <summary>
     ''' Because this member is declared in the class, an unqualified Sleep inside it calls this
     ''' kernel32 entry rather than Thread.Sleep from the imported System.Threading.Thread.
