@@ -1226,7 +1226,7 @@ contMe:
             Dim m_listLog As New ListViewItem()
             Dim str As String = Nothing
             m_listLog.Text = "FAIL"
-            str = [String].Format("Send Fail,CardNO:{0}", System.Text.Encoding.UTF8.GetString(m_struNowSendCard.byCardNo).TrimEnd(New Char() {"\"c}))
+            str = [String].Format("Send Fail,CardNO:{0}", System.Text.Encoding.UTF8.GetString(m_struNowSendCard.byCardNo).TrimEnd(New Char() {ControlChars.NullChar}))
             m_listLog.SubItems.Add(str)
             Return False
         End If
