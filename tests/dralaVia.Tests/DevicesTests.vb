@@ -147,6 +147,23 @@ Public Class DevicesTests
         Assert.Equal({"5 000000000001 0"}, Rows("select EMachineNumber, EnrollNumber, FingerNumber from fptable"))
     End Sub
 
+    ' Template Management, TF-01 with user 0 (each employee's card in turn): a twelve-digit card number does not end the run,
+    ' so the employee after it still comes down.
+    <Fact> Sub TF01DownloadByCardGoesOnPastATwelveDigitCard()
+        Device("5", "10.0.0.5", "TF-01")
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E2', 'Long', '123456789012')",
+             "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E3', 'Ravi', '000000000003')")
+        Store.With("10.0.0.5", Sub(dev) dev.User("3", True).Templates(0) = Convert.ToBase64String(New Byte(1887) {}))
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : f.GetType().GetProperty("ToggleDownloadAll", R.NonPublic Or R.Instance).GetValue(f).IsOn = False
+            f.GetType().GetProperty("TextSelectUser", R.NonPublic Or R.Instance).GetValue(f).Text = "0"
+            Click(f, "btnDownloadFinger")
+        End Using
+        Assert.Equal({"000000000003"}, Rows("select EnrollNumber from fptable"))
+    End Sub
+
     ' Template Management: a TF-01 template of a text enroll number goes up to a TF-01 clock.
     <Fact> Sub TF01TemplateOfATextIdGoesUp()
         Device("5", "10.0.0.5", "TF-01")
