@@ -189,6 +189,21 @@ Public Class DevicesTests
         Assert.Equal((0, 0), Store.With("10.0.0.5", Function(dev) (dev.Users.Count, dev.Logs.Count)))
     End Sub
 
+    ' Template Management > Delete from Device: a TF-01 user of a twelve-digit enroll number is deleted from the clock.
+    <Fact> Sub TF01UserOfATwelveDigitIdIsDeletedFromTheClock()
+        Device("5", "10.0.0.5", "TF-01") : Common.AdminPASSWORD = "pw"
+        Common.ExecSql("insert into fptable (EMachineNumber, EnrollNumber, UserName, FingerNumber, Privilege, DeviceType) values (5, '123456789012', 'Long', 0, 0, 'TF-01')")
+        Store.With("10.0.0.5", Sub(dev) dev.User("123456789012", True))
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : View(f, "GridControl2").SelectRow(0)
+            f.GetType().GetProperty("TextPassword", R.NonPublic Or R.Instance).GetValue(f).Text = "pw"
+            Click(f, "btnDeleteFrmDevice")
+        End Using
+        Assert.Equal(0, Store.With("10.0.0.5", Function(dev) dev.Users.Count))
+    End Sub
+
     ' Template Management, a TrueFace downloaded twice with Finger ticked: the face keeps its own row (50), the fingerprint row
     ' gets no face, and the card row keeps the administrator's authority (Administrators, 2).
     <Fact> Sub TrueFaceDownloadedTwiceKeepsFaceFingerAndCardRowsApart()
