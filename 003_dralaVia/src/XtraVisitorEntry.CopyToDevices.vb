@@ -456,7 +456,7 @@ Partial Public Class XtraVisitorEntry
             End Select
         End While
 
-        If m_lSetFaceCfgHandle > 0 Then
+        If m_lSetFaceCfgHandle <> -1 Then
             CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetFaceCfgHandle)
             m_lSetFaceCfgHandle = -1
         End If
