@@ -223,7 +223,9 @@ Partial Public Class XtraFaceDataMgmt
                     m_FindUserID = NETClient.StartFindUserInfo(m_LoginID, findCond, m_findRet, m_WaitTime)
                     If IntPtr.Zero = m_FindUserID Then
                         MessageBox.Show(NETClient.GetLastError())
-                        Return
+                        NETClient.Logout(m_LoginID)
+                        m_LoginID = IntPtr.Zero
+                        Continue For
                     End If
 
                     userInfoList.Clear()
@@ -285,6 +287,9 @@ Partial Public Class XtraFaceDataMgmt
                     End While
 
                     NETClient.StopFindUserInfo(m_FindUserID)
+                    Marshal.FreeHGlobal(ptrUserInfo)
+                    NETClient.Logout(m_LoginID)
+                    m_LoginID = IntPtr.Zero
 
                 ElseIf GridView1.GetRowCellValue(intI, "DeviceType") = "HKSeries" Then
                     ' Status goes to the main form's label, and DoEvents repaints it before the
