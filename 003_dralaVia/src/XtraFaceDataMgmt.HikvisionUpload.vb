@@ -453,7 +453,7 @@ Partial Public Class XtraFaceDataMgmt
             Dim dwStatus As UInteger = CType(Marshal.ReadInt32(lpBuffer), UInteger)
             If (dwStatus = AscDemo.CHCNetSDK.NET_SDK_CALLBACK_STATUS_PROCESSING) Then
                 Dim strTemp As String
-                strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1}", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1}", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
 
                 Dim Item As New System.Windows.Forms.ListViewItem
                 Item.Text = "SUCC"
@@ -537,17 +537,17 @@ Partial Public Class XtraFaceDataMgmt
                 Item.Text = "FAIL"
                 Dim strTemp As String = Nothing
                 If (1 = struFingerPrintStatus.byRecvStatus) Then
-                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Error Finger ID", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Error Finger ID", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
                 ElseIf (2 = struFingerPrintStatus.byRecvStatus) Then
-                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Error Finger Print Type", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Error Finger Print Type", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
                 ElseIf (3 = struFingerPrintStatus.byRecvStatus) Then
-                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Illegal Card No", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Illegal Card No", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
                 ElseIf (4 = struFingerPrintStatus.byRecvStatus) Then
-                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Finger Print Not Link Employee No Or Card No", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Finger Print Not Link Employee No Or Card No", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
                 ElseIf (5 = struFingerPrintStatus.byRecvStatus) Then
-                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Employee No Not Exist", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Employee No Not Exist", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
                 Else
-                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Error Code:{2}", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}), struFingerPrintStatus.byRecvStatus)
+                    strTemp = String.Format("SetFingerPrint PROCESSING,CardNo:{0},EmployeeNo:{1},Error Code:{2}", System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}), System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}), struFingerPrintStatus.byRecvStatus)
                 End If
 
                 Item.SubItems.Add(strTemp)
@@ -591,8 +591,8 @@ Partial Public Class XtraFaceDataMgmt
             Item.Text = "FAIL"
 
             Dim strMsg As String = String.Format("Send Fail,CardNo:{0},EmployeeNo:{1}",
-                        System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {"\"c}),
-                        System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {"\"c}))
+                        System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byCardNo).TrimEnd(New Char() {ControlChars.NullChar}),
+                        System.Text.Encoding.UTF8.GetString(Me.m_struRecordCardCfg(m_iSendIndex).byEmployeeNo).TrimEnd(New Char() {ControlChars.NullChar}))
 
             Item.SubItems.Add(strMsg)
 
