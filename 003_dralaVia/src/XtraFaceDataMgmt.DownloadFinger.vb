@@ -460,6 +460,9 @@ Partial Public Class XtraFaceDataMgmt
                             Marshal.FreeHGlobal(ptSearchCfg)
                             Marshal.FreeHGlobal(ptUserInfoSearch)
                         End While
+                        AscDemo.CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetUserCfgHandle)
+                        m_lSetUserCfgHandle = -1
+                        Marshal.FreeHGlobal(ptrUserInfoSearch)
 
                         Dim userArr() As AscDemo.CUserInfoSearchCfg = userList.ToArray()
                         ' All pages collected from the search session are saved together, and the
