@@ -147,7 +147,7 @@ Partial Public Class XtraVisitorEntry
                     ' here if ID_NO is not numeric, and the exception leaves FPCopy, so later rows
                     ' are skipped.
                     iRetValID = AxFP_CLOCK11.SetIPAddress(vpszIPAddress, 5005, 0)
-                    AxFP_CLOCK11.OpenCommPort(CInt(Pin))
+                    iRetValID = AxFP_CLOCK11.OpenCommPort(CInt(Pin)) AndAlso iRetValID
                     ' The device is disabled during the upload. The Try below always falls through
                     ' to the re-enable at the end, even if an upload step throws.
                     AxFP_CLOCK11.EnableDevice(CInt(Pin), 0)
