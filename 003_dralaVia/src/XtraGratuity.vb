@@ -59,15 +59,15 @@ Public Class XtraGratuity
             paycode = dtemp1.Tables(0).Rows(i).Item("PAYCODE").ToString.Trim
             ' Blank rate fields count as 0, while VBASIC is read as is.
             basic = dtemp1.Tables(0).Rows(i).Item("VBASIC") : da = IIf(dtemp1.Tables(0).Rows(i).Item("VDA_RATE").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VDA_RATE")) : hra = IIf(dtemp1.Tables(0).Rows(i).Item("VHRA_RATE").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VHRA_RATE")) : MEDI1 = IIf(dtemp1.Tables(0).Rows(i).Item("Vmed_rate").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("Vmed_rate")) : CONV1 = IIf(dtemp1.Tables(0).Rows(i).Item("Vconv_rate").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("Vconv_rate")) : VD_1 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_1").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_1")) : VD_2 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_2").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_2")) : VD_3 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_3").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_3")) : VD_4 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_4").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_4")) : VD_5 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_5").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_5")) : VD_6 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_6").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_6")) : VD_7 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_7").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_7")) : VD_8 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_8").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_8")) : VD_9 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_9").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_9")) : VD_10 = IIf(dtemp1.Tables(0).Rows(i).Item("VD_10").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VD_10")) : VI_1 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_1").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_1")) : VI_2 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_2").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_2")) : VI_3 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_3").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_3")) : VI_4 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_4").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_4")) : VI_5 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_5").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_5")) : VI_6 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_6").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_6")) : VI_7 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_7").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_7")) : VI_8 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_8").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_8")) : VI_9 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_9").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_9")) : VI_10 = IIf(dtemp1.Tables(0).Rows(i).Item("VI_10").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VI_10"))
-            VOT_RATE = dtemp1.Tables(0).Rows(i).Item("VOT_RATE")
+            VOT_RATE = IIf(dtemp1.Tables(0).Rows(i).Item("VOT_RATE").ToString.Trim = "", 0, dtemp1.Tables(0).Rows(i).Item("VOT_RATE"))
 
             ' Only employees whose GRADUTY_ALLOWED is exactly "Y" are processed, and everyone else
             ' is skipped silently.
-            If dtemp1.Tables(0).Rows(i).Item("GRADUTY_ALLOWED") = "Y" Then
+            If dtemp1.Tables(0).Rows(i).Item("GRADUTY_ALLOWED").ToString = "Y" Then
                 ' An employee without a joining date gets a message and is skipped, and the loop
                 ' carries on with the rest.
                 If dtemp1.Tables(0).Rows(i).Item("dateofjoin").ToString.Trim = "" Then
-                    MsgBox("Date of Joining not feeded in Employee Maser, Cannot Process Gratuity of :" & dtemp1.Tables(0).Rows(i).Item("empname"), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly + MsgBoxStyle.Information + MsgBoxStyle.Question, "TimeWatch Message")
+                    MsgBox("Date of Joining not feeded in Employee Maser, Cannot Process Gratuity of :" & dtemp1.Tables(0).Rows(i).Item("empname"), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "TimeWatch Message")
                 Else
                     Dim netamt As Integer : netamt = 0
                     Dim formula As String
@@ -95,7 +95,7 @@ Public Class XtraGratuity
                         ' Only the token " YEAR " with a space on each side is substituted. The
                         ' years go in as two-decimal text, so 5 becomes 05.00.
                         If InStr(1, UCase(formula), " YEAR ") <> 0 Then
-                            formula = Replace(formula, " YEAR ", Format(years, "00.00"))
+                            formula = Replace(formula, " YEAR ", years.ToString("00.00", System.Globalization.CultureInfo.InvariantCulture), 1, -1, CompareMethod.Text)
                         End If
                         ' FormulaCal takes its values by position, so the argument order must not
                         ' change. Nothing passes 0 for unused values. The result is rounded to a
@@ -152,7 +152,7 @@ Public Class XtraGratuity
                         ' ASONDATE is always the picked date, even when years came from the
                         ' leaving date. The amount is padded, so 12345 is written as 00012345.00.
                         ' PERIOD holds the rounded years.
-                        strsql = "Update PAY_GRATUITY Set ASONDATE='" & dtpProcessDate.DateTime.ToString("yyyy-MM-dd") & "',GRATUITY_AMT=" & Format(netamt, "00000000.00") & ",PERIOD=" & years & " Where Paycode=@paycode"
+                        strsql = "Update PAY_GRATUITY Set ASONDATE='" & dtpProcessDate.DateTime.ToString("yyyy-MM-dd") & "',GRATUITY_AMT=" & netamt.ToString("00000000.00", System.Globalization.CultureInfo.InvariantCulture) & ",PERIOD=" & years & " Where Paycode=@paycode"
                         If servername = "Access" Then
                             If con1.State = ConnectionState.Open Then
                             Else
