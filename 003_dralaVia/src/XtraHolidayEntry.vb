@@ -85,12 +85,14 @@ Public Class XtraHolidayEntry
     Private Sub GridControl1_EmbeddedNavigator_ButtonClick(sender As Object, e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick
         If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Remove Then
             Dim result As DialogResult = XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("askdelete", Common.cul) & "</size>", Common.res_man.GetString("confirmdeleteion", Common.cul), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            e.Handled = True
             If result = DialogResult.Yes Then
                 Me.Validate()
                 ' The navigator's own removal is cancelled. The row disappears only when the grid
                 ' is reloaded from the database.
                 e.Handled = True
                 Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+                If row Is Nothing Then Exit Sub
                 ' Convert.ToDateTime uses the current culture, which must read the text that the
                 ' grid reload produced for this column.
                 Dim ddate As DateTime = Convert.ToDateTime(row("Holiday Day").ToString.Trim())
@@ -106,10 +108,13 @@ Public Class XtraHolidayEntry
                     cmd1 = New OleDbCommand("Delete from Holiday WHERE format(HDate,'yyyy-MM-dd 00:00:00')=@HDate AND COMPANYCODE=@COMPANYCODE", Common.con1)
                     cmd1.Parameters.AddWithValue("@HDate", ddate.ToString("yyyy-MM-dd 00:00:00"))
                     cmd1.Parameters.AddWithValue("@COMPANYCODE", company)
-                    cmd1.ExecuteNonQuery()
-                    If Common.con1.State <> ConnectionState.Closed Then
-                        Common.con1.Close()
-                    End If
+                    Try
+                        cmd1.ExecuteNonQuery()
+                    Finally
+                        If Common.con1.State <> ConnectionState.Closed Then
+                            Common.con1.Close()
+                        End If
+                    End Try
                 Else
                     If Common.con.State <> ConnectionState.Open Then
                         Common.con.Open()
@@ -119,10 +124,13 @@ Public Class XtraHolidayEntry
                     cmd = New SqlClient.SqlCommand("Delete from Holiday WHERE HDate=@HDate AND COMPANYCODE=@COMPANYCODE", Common.con)
                     cmd.Parameters.AddWithValue("@HDate", ddate.ToString("yyyy-MM-dd 00:00:00"))
                     cmd.Parameters.AddWithValue("@COMPANYCODE", company)
-                    cmd.ExecuteNonQuery()
-                    If Common.con.State <> ConnectionState.Closed Then
-                        Common.con.Close()
-                    End If
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        If Common.con.State <> ConnectionState.Closed Then
+                            Common.con.Close()
+                        End If
+                    End Try
                 End If
                 Common.LogPost("Holiday Delete; HDate=" & ddate.ToString("yyyy-MM-dd 00:00:00"))
 
@@ -160,10 +168,10 @@ Public Class XtraHolidayEntry
                         adapS.Fill(ds)
                     End If
 
-                    ' Rows(0) is read without checking for rows, so every PAYCODE from the group
-                    ' query needs a row in tblEmployeeShiftMaster. Round-the-clock employees are
-                    ' reprocessed from the day before the holiday through the holiday. Everyone
-                    ' else is reprocessed for the holiday only.
+                    ' Employees with no row in tblEmployeeShiftMaster are skipped. Round-the-clock
+                    ' employees are reprocessed from the day before the holiday through the holiday.
+                    ' Everyone else is reprocessed for the holiday only.
+                    If ds.Tables(0).Rows.Count = 0 Then Continue For
                     If ds.Tables(0).Rows(0).Item("ISROUNDTHECLOCKWORK").ToString() = "Y" Then
 
                         ' In mode "M", both kinds of employee go through Process_AllnonRTCINOUT,
@@ -216,7 +224,7 @@ Public Class XtraHolidayEntry
             If e.Column.FieldName = "Holiday Day" Then
                 ' Any conversion failure is swallowed, so the cell keeps its Gregorian text.
                 Try
-                    If row("Holiday Day").ToString.Trim() <> "" Then
+                    If View.GetListSourceRowCellValue(e.ListSourceRowIndex, "Holiday Day").ToString.Trim() <> "" Then
                         Dim dc As New DateConverter
                         Dim dat As DateTime = Convert.ToDateTime(View.GetListSourceRowCellValue(e.ListSourceRowIndex, "Holiday Day").ToString.Trim())
                         Dim NepDate = dc.ToBS(New DateTime(dat.Year, dat.Month, dat.Day))
