@@ -120,7 +120,11 @@ Public Class XtraHomeDashBoard
         For cam As Integer = 0 To ds1.Tables(0).Rows.Count - 1
             Dim Attn As New DashBoardEmp
             Attn.IN1 = ds1.Tables(0).Rows(cam).Item("IN1").ToString.Trim
-            Attn.WO_Value = ds1.Tables(0).Rows(cam).Item("WO_Value").ToString.Trim
+            If ds1.Tables(0).Rows(cam).Item("WO_Value").ToString.Trim = "" Then
+                Attn.WO_Value = 0
+            Else
+                Attn.WO_Value = ds1.Tables(0).Rows(cam).Item("WO_Value").ToString.Trim
+            End If
             ' NULL columns come back as an empty string from ToString, so an empty Leavevalue is
             ' stored as 0 instead of being converted to Double.
             If ds1.Tables(0).Rows(cam).Item("Leavevalue").ToString.Trim = "" Then
