@@ -62,11 +62,13 @@ Public Class XtraIncomTaxSlab
         If cc = "" Then
             e.Valid = False
             e.ErrorText = "<size=10>" & res_man.GetString("companycode", cul) & " " & res_man.GetString("cannot_be_empty", cul) & ","
+            Exit Sub
         End If
         Dim cn As String = row(1).ToString().Trim()
         If cn = "" Then
             e.Valid = False
             e.ErrorText = "<size=10>" & res_man.GetString("companyname", cul) & " " & res_man.GetString("cannot_be_empty", cul) & "</size>,"
+            Exit Sub
         End If
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             Dim ds As New DataSet
@@ -104,10 +106,13 @@ Public Class XtraIncomTaxSlab
             For p As Integer = 0 To values.Length - 1
                 cmd1.Parameters.AddWithValue("@p" & p, values(p))
             Next
-            cmd1.ExecuteNonQuery()
-            If con1.State <> ConnectionState.Closed Then
-                con1.Close()
-            End If
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                If con1.State <> ConnectionState.Closed Then
+                    con1.Close()
+                End If
+            End Try
         Else
             If con.State <> ConnectionState.Open Then
                 con.Open()
@@ -116,14 +121,17 @@ Public Class XtraIncomTaxSlab
             For p As Integer = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & p, values(p))
             Next
-            cmd.ExecuteNonQuery()
-            If con.State <> ConnectionState.Closed Then
-                con.Close()
-            End If
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                If con.State <> ConnectionState.Closed Then
+                    con.Close()
+                End If
+            End Try
         End If
         Dim rowView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
         rowView.SetRowCellValue(e.RowHandle, "LastModifiedDate", DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss"))
-        rowView.SetRowCellValue(e.RowHandle, "LastModifiedBy", "admin")
+        rowView.SetRowCellValue(e.RowHandle, "LastModifiedBy", USER_R)
 
     End Sub
     Private Sub GridControl1_EmbeddedNavigator_ButtonClick(sender As Object, e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick
@@ -168,6 +176,15 @@ Public Class XtraIncomTaxSlab
                         End If
                     End If
                 Catch ex As Exception
+                    e.Handled = True
+                    XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                Finally
+                    If servername = "Access" Then
+                        If con1.State <> ConnectionState.Closed Then con1.Close()
+                    Else
+                        If con.State <> ConnectionState.Closed Then con.Close()
+                    End If
                 End Try
                 XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("deletesuccess", cul) & "</size>", res_man.GetString("msgsuccess", cul))
             End If
