@@ -38,8 +38,8 @@ Public Class XtraIncomTaxSlabEdit
 
         ' Access goes through con1 and OleDb. Anything else goes through con and SqlClient.
         If servername = "Access" Then
-            ' On an Access error the connection is closed and the exception is not rethrown, so
-            ' the steps after End If still run.
+            ' On an Access error the connection is closed, the error is shown and the save
+            ' stops without reporting success.
             Try
                 If con1.State = ConnectionState.Open Then
                 Else
@@ -61,21 +61,28 @@ Public Class XtraIncomTaxSlabEdit
                 If con1.State <> ConnectionState.Closed Then
                     con1.Close()
                 End If
+                Me.Cursor = Cursors.Default
+                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, ex.Message)
+                Exit Sub
             End Try
         Else
-            If con.State = ConnectionState.Open Then
-            Else
-                con.Open()
-            End If
+            Try
+                If con.State = ConnectionState.Open Then
+                Else
+                    con.Open()
+                End If
 
-            cmd = New SqlCommand(QString, con)
-            For i As Integer = 0 To ParamNames.Length - 1
-                cmd.Parameters.AddWithValue(ParamNames(i), ParamValues(i))
-            Next
-            cmd.ExecuteNonQuery()
-            If con.State <> ConnectionState.Closed Then
-                con.Close()
-            End If
+                cmd = New SqlCommand(QString, con)
+                For i As Integer = 0 To ParamNames.Length - 1
+                    cmd.Parameters.AddWithValue(ParamNames(i), ParamValues(i))
+                Next
+                cmd.ExecuteNonQuery()
+            Finally
+                If con.State <> ConnectionState.Closed Then
+                    con.Close()
+                End If
+                Me.Cursor = Cursors.Default
+            End Try
         End If
         Me.Cursor = Cursors.Default
         DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Saved Successfully</size>", "<size=10>dralaVia</size>")
@@ -128,6 +135,7 @@ Public Class XtraIncomTaxSlabEdit
                 cmd.Fill(ds)
             End If
             If ds.Tables(0).Rows.Count > 0 Then
+                ID_NO = ds.Tables(0).Rows(0).Item("ID_NO")
                 TextEditLowerLimit.Text = ds.Tables(0).Rows(0).Item("LOWERLIMIT").ToString.Trim
                 TextEditUpperLimit.Text = ds.Tables(0).Rows(0).Item("UPPERLIMIT").ToString.Trim
                 TextEditPercent.Text = ds.Tables(0).Rows(0).Item("PERCENT16").ToString.Trim
