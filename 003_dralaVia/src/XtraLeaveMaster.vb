@@ -130,11 +130,11 @@ Public Class XtraLeaveMaster
         ' The combo's words are stored as single letters L, A or P. CustomColumnDisplayText maps
         ' them back for display.
         Dim leavetype As String = row1("LEAVETYPE").ToString().Trim()
-        If leavetype = "Leave" Then
+        If leavetype = "Leave" OrElse leavetype = "L" Then
             row1("LEAVETYPE") = "L"
-        ElseIf leavetype = "Absent" Then
+        ElseIf leavetype = "Absent" OrElse leavetype = "A" Then
             row1("LEAVETYPE") = "A"
-        ElseIf leavetype = "Present" Then
+        ElseIf leavetype = "Present" OrElse leavetype = "P" Then
             row1("LEAVETYPE") = "P"
         ElseIf leavetype = "" Then
             e.Valid = False
@@ -225,6 +225,7 @@ Public Class XtraLeaveMaster
             Else
                 Dim row As DataRow
                 row = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+                If row Is Nothing Then Exit Sub
                 Dim LeaveCode01 As String = row("LEAVECODE").ToString().Trim()
 
                 Dim ds01 As New DataSet
