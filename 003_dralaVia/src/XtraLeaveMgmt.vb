@@ -21,9 +21,13 @@ Public Class XtraLeaveMgmt
             NavigationPage1.PageVisible = True
         Else
             NavigationPage1.PageVisible = False
-            ' Selecting index 1 raises SelectedPageIndexChanged, which loads the accrual screen in
+            ' Selecting the first allowed page raises SelectedPageIndexChanged, which loads its screen in
             ' place of the hidden master page.
-            NavigationPane1.SelectedPageIndex = 1
+            If LeaveAccural = "Y" Then
+                NavigationPane1.SelectedPageIndex = 1
+            ElseIf LeaveApplication = "Y" Then
+                NavigationPane1.SelectedPageIndex = 2
+            End If
         End If
 
         If LeaveAccural = "Y" Then
