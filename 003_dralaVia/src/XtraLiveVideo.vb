@@ -15,10 +15,10 @@ Public Class XtraLiveVideo
         InitializeComponent()
         Text = ip + "Live View"
         DevMode = Mode
-        rtspSrim = "rtsp://" & loginId & ":" & pwd & "@" & ip & "/streaming/channels/101/preview"
+        rtspSrim = "rtsp://" & Uri.EscapeDataString(loginId) & ":" & Uri.EscapeDataString(pwd) & "@" & ip & "/streaming/channels/101/preview"
         ' Any case or padding of TrueFace selects port 554 and the other stream path.
         If (DevMode.Trim.ToUpper = "TRUEFACE") Then
-            rtspSrim = "rtsp://" & loginId & ":" & pwd & "@" & ip & ":554/cam/realmonitor?channel=1&subtype=0"
+            rtspSrim = "rtsp://" & Uri.EscapeDataString(loginId) & ":" & Uri.EscapeDataString(pwd) & "@" & ip & ":554/cam/realmonitor?channel=1&subtype=0"
         End If
     End Sub
 
