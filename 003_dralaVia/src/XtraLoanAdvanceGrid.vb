@@ -102,6 +102,7 @@ Public Class XtraLoanAdvanceGrid
         ' The focused row is the installment being adjusted; its MON_YEAR and amounts must hold
         ' values that convert to a date and to numbers.
         Dim gr As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+        If gr Is Nothing Then Exit Sub
         Dim d As DateTime = Convert.ToDateTime(gr.Item("MON_YEAR").ToString.Trim)
         Dim instAmt As Double = gr.Item("INST_AMT").ToString.Trim
         Dim cashAmt As Double = gr.Item("CASH_AMT").ToString.Trim
@@ -144,7 +145,10 @@ Public Class XtraLoanAdvanceGrid
                 ' An empty amount counts as zero.
                 oamt = "0"
             Else
-                oamt = TextEdit1.Text.Trim
+                If Not Double.TryParse(TextEdit1.Text.Trim, oamt) Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Invalid Amount</size>", "<size=9>Error</size>")
+                    Exit Sub
+                End If
             End If
 
             If CheckEditSalary.Checked = True Then
@@ -153,12 +157,12 @@ Public Class XtraLoanAdvanceGrid
                     ' New balance after this month's salary deduction. Example: 2000 - (0 + 300) =
                     ' 1700.
                     amt -= cashAmt + Val(oamt)
-                    selcmd = "update TBLADVANCEDATA set inst_amt=" & oamt & ",Balance_amt=" & amt &
-                        " where Paycode=@Paycode AND A_L=@A_L and IDNO = @IDNO and mon_year='" & d.ToString("yyyy-MM-dd") & "'"
+                    selcmd = "update TBLADVANCEDATA set inst_amt=" & oamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",Balance_amt=" & amt.ToString(System.Globalization.CultureInfo.InvariantCulture) &
+                        " where Paycode=@Paycode AND A_L=@A_L and IDNO = @IDNO and " & If(servername = "Access", "FORMAT(mon_year,'yyyy-MM-dd')", "mon_year") & "='" & d.ToString("yyyy-MM-dd") & "'"
                     ' Later months are deleted so the loop below can rebuild them from the new
                     ' balance.
                     selcmd1 = "delete from TBLADVANCEDATA where Paycode=@Paycode AND A_L=@A_L and IDNO = @IDNO" &
-                        " and mon_year>'" & d.ToString("yyyy-MM-dd") & "'"
+                        " and " & If(servername = "Access", "FORMAT(mon_year,'yyyy-MM-dd')", "mon_year") & ">'" & d.ToString("yyyy-MM-dd") & "'"
                 Else
                     amt = amt - cashAmt + Val(oamt)
                     selcmd = "update TBLADVANCEDATA set inst_amt=" & oamt & ",Balance_amt=" & amt &
@@ -206,10 +210,10 @@ Public Class XtraLoanAdvanceGrid
                 If servername = "Access" Then
                     ' Access compares the date as formatted text, while SQL Server compares
                     ' against a date literal.
-                    selcmd = "update TBLADVANCEDATA set cash_amt=" & oamt & ",Balance_amt=" & amt &
+                    selcmd = "update TBLADVANCEDATA set cash_amt=" & oamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",Balance_amt=" & amt.ToString(System.Globalization.CultureInfo.InvariantCulture) &
                         " where Paycode=@Paycode AND A_L=@A_L and IDNO = @IDNO and FORMAT(mon_year,'yyyy-MM-dd')='" & d.ToString("yyyy-MM-dd") & "'"
                 Else
-                    selcmd = "update TBLADVANCEDATA set cash_amt=" & oamt & ",Balance_amt=" & amt &
+                    selcmd = "update TBLADVANCEDATA set cash_amt=" & oamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",Balance_amt=" & amt.ToString(System.Globalization.CultureInfo.InvariantCulture) &
                         " where Paycode=@Paycode AND A_L=@A_L and IDNO = @IDNO and mon_year='" & d.ToString("yyyy-MM-dd") & "'"
 
                 End If
@@ -304,9 +308,9 @@ Public Class XtraLoanAdvanceGrid
                 If XtraLoanAdvance.loanType = "A" Then
                     ' Values are positional and must follow the table's column order: Paycode,
                     ' A_L, IDNO, MON_YEAR, INST_AMT, CASH_AMT, BALANCE_AMT, PAMT, IAMT, INSTNO.
-                    selcmd = "Insert into TBLADVANCEDATA Values(@Paycode,@A_L,@IDNO,'" & NDate.ToString("yyyy-MM-01") & "'," & oamt & ",0," & balanceamt & ",0,0," & no & ")"
+                    selcmd = "Insert into TBLADVANCEDATA Values(@Paycode,@A_L,@IDNO,'" & NDate.ToString("yyyy-MM-01") & "'," & oamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",0," & balanceamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",0,0," & no & ")"
                 Else
-                    selcmd = "Insert into TBLADVANCEDATA Values(@Paycode,@A_L,@IDNO,'" & NDate.ToString("yyyy-MM-01") & "'," & oamt & ",0," & balanceamt & "," & oamt - Math.Round(IPmt(ds2.Tables(0).Rows(0)("intrest_rate") / 1200, i, inst, -ds2.Tables(0).Rows(0)("adv_amt")), 2) & "," & Math.Round(IPmt(ds2.Tables(0).Rows(0)("intrest_rate") / 1200, i, inst, -ds2.Tables(0).Rows(0)("adv_amt")), 2) & "," & no & ")"
+                    selcmd = "Insert into TBLADVANCEDATA Values(@Paycode,@A_L,@IDNO,'" & NDate.ToString("yyyy-MM-01") & "'," & oamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",0," & balanceamt.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & (oamt - Math.Round(IPmt(ds2.Tables(0).Rows(0)("intrest_rate") / 1200, i, inst, -ds2.Tables(0).Rows(0)("adv_amt")), 2)).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Math.Round(IPmt(ds2.Tables(0).Rows(0)("intrest_rate") / 1200, i, inst, -ds2.Tables(0).Rows(0)("adv_amt")), 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & no & ")"
                 End If
                 If servername = "Access" Then
                     If con1.State <> ConnectionState.Open Then con1.Open()
