@@ -145,8 +145,9 @@ Public Class XtraManualPunchUpload
                     If ds.Tables(0).Rows.Count = 0 Then
                     Else
 
-                        ' Any failure while inserting or processing this row is ignored, and the
-                        ' next row is read.
+                        ' A punch already stored (same card and time) is skipped. Any other failure
+                        ' while inserting or processing this row stops the upload and is reported
+                        ' with its paycode.
                         Try
 
                             Dim cardnumbernew As String
@@ -237,7 +238,9 @@ Public Class XtraManualPunchUpload
                                 End If
                             End If
                         Catch ex As Exception
-
+                            If Common.servername = "Access" AndAlso Common.con1.State = ConnectionState.Open Then Common.con1.Close()
+                            If Common.servername <> "Access" AndAlso Common.con.State = ConnectionState.Open Then Common.con.Close()
+                            If Not (ex.Message.Contains("Violation of PRIMARY KEY constraint") OrElse ex.Message.Contains("duplicate values")) Then Throw
                         End Try
 
 
@@ -252,8 +255,8 @@ Public Class XtraManualPunchUpload
             Common.LogPost("Manual Punch Excel Upload")
 
         Catch ex As Exception
-            ' A failure outside the per-row handler, such as a date that will not convert, stops
-            ' the upload. Punches already inserted stay in place, and the message shows the
+            ' A failure, such as a date that will not convert or a row that cannot be inserted,
+            ' stops the upload. Punches already inserted stay in place, and the message shows the
             ' paycode of the failing row.
             appRun.Quit()
             Me.Cursor = Cursors.Default
