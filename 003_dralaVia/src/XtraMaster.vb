@@ -8,6 +8,7 @@ Imports System.Data.SqlClient
 Imports System.Runtime.InteropServices
 Public Class XtraMaster
     Private ulf As UserLookAndFeel
+    Private lastMailCheck As String = ""
     ''' <summary>
     ''' When "Y", the data process tick opens XtraRealTimePunches after processing.
     ''' </summary>
@@ -296,13 +297,25 @@ Public Class XtraMaster
             TimerReportEmail.Enabled = True
             Exit Sub
         End Try
+        Try
         If ds.Tables(0).Rows.Count > 0 Then
             ' SentTime must be stored exactly as 24-hour "HH:mm", for example "09:30" and not
-            ' "9:30". The timer restarts its 60 s count when re-enabled, so the same minute cannot
-            ' trigger a second send.
-            If Now.ToString("HH:mm") = ds.Tables(0).Rows(0)("SentTime").ToString.Trim Then
+            ' "9:30"; any other value never sends. A send minute that falls between two ticks is
+            ' still caught, and a minute already checked cannot trigger a second send.
+            Dim tNow As DateTime = Now
+            Dim nowKey As String = tNow.ToString("yyyy-MM-dd HH:mm")
+            Dim sentKey As String = tNow.ToString("yyyy-MM-dd ") & ds.Tables(0).Rows(0)("SentTime").ToString.Trim
+            Dim isDue As Boolean
+            If lastMailCheck = "" Then
+                isDue = (sentKey = nowKey)
+            Else
+                isDue = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastMailCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
+            End If
+            lastMailCheck = nowKey
+            If isDue Then
                 Dim Server As String, SenderMail As String, type As String, username As String, password As String, Enable As Boolean, Port As String, SenderName As String
                 Dim CCMail As String = ""
+                Dim mailFailed As Boolean = False
                 sSql = "select * from tblMailSetup"
                 If Common.servername = "Access" Then
                     sda = New OleDb.OleDbDataAdapter(sSql, Common.con1)
@@ -363,7 +376,7 @@ Public Class XtraMaster
                             Dim client As New SmtpClient()
                             Dim mailMessage As New MailMessage()
                             client.UseDefaultCredentials = False
-                            client.Credentials = New System.Net.NetworkCredential(SenderMail, password)
+                            client.Credentials = New System.Net.NetworkCredential(If(username <> "", username, SenderMail), password)
                             ' Port must be a whole number no larger than 32767 to pass
                             ' Convert.ToInt16.
                             client.Port = Convert.ToInt16(Port)
@@ -371,9 +384,9 @@ Public Class XtraMaster
                             client.Host = Server
                             mailMessage = New MailMessage()
                             mailMessage.From = New MailAddress(SenderMail)
-                            ' A failure on one report is swallowed and the loop moves on to the
-                            ' next report and branch. Failures include a branch with no Email row,
-                            ' a bad address, a missing file or an SMTP error.
+                            ' A failure on one report stops the 'Mail Sent' alert and the loop
+                            ' moves on to the next report and branch. Failures include a branch
+                            ' with no Email row, a bad address, a missing file or an SMTP error.
                             Try
                                 mailMessage.To.Add(dt_Branch.Tables(0).Rows(0)("Email").ToString.Trim)
                                 If CCMail.Trim <> "" Then
@@ -390,6 +403,10 @@ Public Class XtraMaster
                                 mailMessage.Attachments.Add(attachment)
                                 client.Send(mailMessage)
                             Catch ex As Exception
+                                mailFailed = True
+                            Finally
+                                mailMessage.Dispose()
+                                client.Dispose()
                             End Try
                         End If
                         If ReportTypeArr(j).Trim = "Daily Late Arrival" Then
@@ -398,7 +415,7 @@ Public Class XtraMaster
                             Dim client As New SmtpClient()
                             Dim mailMessage As New MailMessage()
                             client.UseDefaultCredentials = False
-                            client.Credentials = New System.Net.NetworkCredential(SenderMail, password)
+                            client.Credentials = New System.Net.NetworkCredential(If(username <> "", username, SenderMail), password)
                             client.Port = Convert.ToInt16(Port)
                             client.EnableSsl = Enable
                             client.Host = Server
@@ -418,6 +435,10 @@ Public Class XtraMaster
                                 mailMessage.Attachments.Add(attachment)
                                 client.Send(mailMessage)
                             Catch ex As Exception
+                                mailFailed = True
+                            Finally
+                                mailMessage.Dispose()
+                                client.Dispose()
                             End Try
                         End If
                         If ReportTypeArr(j).Trim = "Daily Absenteeism" Then
@@ -426,7 +447,7 @@ Public Class XtraMaster
                             Dim client As New SmtpClient()
                             Dim mailMessage As New MailMessage()
                             client.UseDefaultCredentials = False
-                            client.Credentials = New System.Net.NetworkCredential(SenderMail, password)
+                            client.Credentials = New System.Net.NetworkCredential(If(username <> "", username, SenderMail), password)
                             client.Port = Convert.ToInt16(Port)
                             client.EnableSsl = Enable
                             client.Host = Server
@@ -446,6 +467,10 @@ Public Class XtraMaster
                                 mailMessage.Attachments.Add(attachment)
                                 client.Send(mailMessage)
                             Catch ex As Exception
+                                mailFailed = True
+                            Finally
+                                mailMessage.Dispose()
+                                client.Dispose()
                             End Try
                         End If
                         If ReportTypeArr(j).Trim = "Daily Present" Then
@@ -454,7 +479,7 @@ Public Class XtraMaster
                             Dim client As New SmtpClient()
                             Dim mailMessage As New MailMessage()
                             client.UseDefaultCredentials = False
-                            client.Credentials = New System.Net.NetworkCredential(SenderMail, password)
+                            client.Credentials = New System.Net.NetworkCredential(If(username <> "", username, SenderMail), password)
                             client.Port = Convert.ToInt16(Port)
                             client.EnableSsl = Enable
                             client.Host = Server
@@ -474,6 +499,10 @@ Public Class XtraMaster
                                 mailMessage.Attachments.Add(attachment)
                                 client.Send(mailMessage)
                             Catch ex As Exception
+                                mailFailed = True
+                            Finally
+                                mailMessage.Dispose()
+                                client.Dispose()
                             End Try
                         End If
                         If ReportTypeArr(j).Trim = "Daily Performance" Then
@@ -482,7 +511,7 @@ Public Class XtraMaster
                             Dim client As New SmtpClient()
                             Dim mailMessage As New MailMessage()
                             client.UseDefaultCredentials = False
-                            client.Credentials = New System.Net.NetworkCredential(SenderMail, password)
+                            client.Credentials = New System.Net.NetworkCredential(If(username <> "", username, SenderMail), password)
                             client.Port = Convert.ToInt16(Port)
                             client.EnableSsl = Enable
                             client.Host = Server
@@ -504,6 +533,10 @@ Public Class XtraMaster
                                 mailMessage.Attachments.Add(attachment)
                                 client.Send(mailMessage)
                             Catch ex As Exception
+                                mailFailed = True
+                            Finally
+                                mailMessage.Dispose()
+                                client.Dispose()
                             End Try
                         End If
                     Next
@@ -511,12 +544,17 @@ Public Class XtraMaster
                     ' later reports.
                     Common.whereClauseEmail = ""
                 Next
-                Dim m As New Message("Mail Sent", "Daily report has been sent to Location mail ID")
-                AlertControl1.Show(Me, m.Caption, m.Text, "", m.Image, m)
+                If Not mailFailed Then
+                    Dim m As New Message("Mail Sent", "Daily report has been sent to Location mail ID")
+                    AlertControl1.Show(Me, m.Caption, m.Text, "", m.Image, m)
+                End If
             End If
         End If
-        Common.ReportMail = False
-        TimerReportEmail.Enabled = True
+        Catch ex As Exception
+        Finally
+            Common.ReportMail = False
+            TimerReportEmail.Enabled = True
+        End Try
     End Sub
 
     ''' <summary>
@@ -682,6 +720,12 @@ Public Class XtraMaster
                     End If
                 Catch ex As Exception
                     Me.Cursor = Cursors.Default
+                Finally
+                    If Common.servername = "Access" Then
+                        If Common.con1.State <> ConnectionState.Closed Then Common.con1.Close()
+                    Else
+                        If Common.con.State <> ConnectionState.Closed Then Common.con.Close()
+                    End If
                 End Try
                 If Common.AccessAutoBackUpPath <> "" Then
                     Dim SourceFile As String = My.Application.Info.DirectoryPath + "\DalveLor.mdb"
