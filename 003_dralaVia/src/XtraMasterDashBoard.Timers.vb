@@ -5,6 +5,7 @@ Imports dralaVia.Common
 
 Partial Public Class XtraMasterDashBoard
     Inherits DevExpress.XtraEditors.XtraForm
+    Private lastMailCheck As String = ""
 
     Private Sub XtraMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
@@ -45,11 +46,23 @@ Partial Public Class XtraMasterDashBoard
             Exit Sub
         End Try
         ' Only the first ReportEmailSetting row is used. An empty table sends nothing.
+        Try
         If ds.Tables(0).Rows.Count > 0 Then
-            ' Sending happens only when the current HH:mm string equals SentTime exactly. For
-            ' example, SentTime "09:30" matches only ticks from 09:30:00 to 09:30:59, so a tick
-            ' must land inside that minute.
-            If Now.ToString("HH:mm") = ds.Tables(0).Rows(0)("SentTime").ToString.Trim Then
+            ' Sending happens only when SentTime, an "HH:mm" string such as "09:30", names a minute
+            ' after the previous tick and not after now; any other value never sends. A send minute
+            ' that falls between two ticks is still caught, and a minute already checked cannot
+            ' trigger a second send.
+            Dim tNow As DateTime = Now
+            Dim nowKey As String = tNow.ToString("yyyy-MM-dd HH:mm")
+            Dim sentKey As String = tNow.ToString("yyyy-MM-dd ") & ds.Tables(0).Rows(0)("SentTime").ToString.Trim
+            Dim isDue As Boolean
+            If lastMailCheck = "" Then
+                isDue = (sentKey = nowKey)
+            Else
+                isDue = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastMailCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
+            End If
+            lastMailCheck = nowKey
+            If isDue Then
                 Dim CCMail As String = ""
                 sql = "select * from tblMailSetup"
                 If servername = "Access" Then
@@ -98,6 +111,7 @@ Partial Public Class XtraMasterDashBoard
                 Dim branch() As String = ds.Tables(0).Rows(0)("BranchCode").ToString.Trim.Split(",")
                 Dim reportTyp() As String = ds.Tables(0).Rows(0)("ReportType").ToString.Trim.Split(",")
                 Dim c As Message
+                Dim sendFailed As Boolean = False
                 For i As Integer = 0 To branch.Length - 1
                     ' whereClauseEmail holds the filter for the current branch while its reports
                     ' are generated. It is reset after that branch's report types are done.
@@ -126,18 +140,19 @@ Partial Public Class XtraMasterDashBoard
                             Dim SmtpServer As New SmtpClient()
                             Dim mail As New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            ' The sender address, not the username column, is used as the login
-                            ' name.
-                            SmtpServer.Credentials = New Net.NetworkCredential(senderAddress, password)
+                            ' The username column is used as the login name. An empty username
+                            ' falls back to the sender address.
+                            SmtpServer.Credentials = New Net.NetworkCredential(If(userName = "", senderAddress, userName), password)
                             ' The port text must parse as an Int16. An empty or non-numeric value,
-                            ' or a port above 32767, throws here, outside the Try.
+                            ' or a port above 32767, throws here, outside the inner Try, and ends
+                            ' the run.
                             SmtpServer.Port = Convert.ToInt16(port)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = host
                             mail = New MailMessage()
                             mail.From = New MailAddress(senderAddress)
-                            ' Any failure in this block is swallowed, so the remaining report
-                            ' types and branches still run. A branch with no tblbranch row fails
+                            ' Any failure in this block is caught and noted for the final alert,
+                            ' so the remaining report types and branches still run. A branch with no tblbranch row fails
                             ' at Rows(0) and gets no mail.
                             Try
                                 mail.To.Add(dsMail.Tables(0).Rows(0)("Email").ToString.Trim)
@@ -155,6 +170,10 @@ Partial Public Class XtraMasterDashBoard
                                 mail.Attachments.Add(attachment)
                                 SmtpServer.Send(mail)
                             Catch ex As Exception
+                                sendFailed = True
+                            Finally
+                                mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
                         End If
                         If reportTyp(c1).Trim = "Daily Late Arrival" Then
@@ -164,7 +183,7 @@ Partial Public Class XtraMasterDashBoard
                             Dim SmtpServer As New SmtpClient()
                             Dim mail As New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New Net.NetworkCredential(senderAddress, password)
+                            SmtpServer.Credentials = New Net.NetworkCredential(If(userName = "", senderAddress, userName), password)
                             SmtpServer.Port = Convert.ToInt16(port)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = host
@@ -184,6 +203,10 @@ Partial Public Class XtraMasterDashBoard
                                 mail.Attachments.Add(attachment)
                                 SmtpServer.Send(mail)
                             Catch ex As Exception
+                                sendFailed = True
+                            Finally
+                                mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
                         End If
                         If reportTyp(c1).Trim = "Daily Absenteeism" Then
@@ -193,7 +216,7 @@ Partial Public Class XtraMasterDashBoard
                             Dim SmtpServer As New SmtpClient()
                             Dim mail As New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New Net.NetworkCredential(senderAddress, password)
+                            SmtpServer.Credentials = New Net.NetworkCredential(If(userName = "", senderAddress, userName), password)
                             SmtpServer.Port = Convert.ToInt16(port)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = host
@@ -213,6 +236,10 @@ Partial Public Class XtraMasterDashBoard
                                 mail.Attachments.Add(attachment)
                                 SmtpServer.Send(mail)
                             Catch ex As Exception
+                                sendFailed = True
+                            Finally
+                                mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
                         End If
                         If reportTyp(c1).Trim = "Daily Present" Then
@@ -222,7 +249,7 @@ Partial Public Class XtraMasterDashBoard
                             Dim SmtpServer As New SmtpClient()
                             Dim mail As New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New Net.NetworkCredential(senderAddress, password)
+                            SmtpServer.Credentials = New Net.NetworkCredential(If(userName = "", senderAddress, userName), password)
                             SmtpServer.Port = Convert.ToInt16(port)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = host
@@ -242,6 +269,10 @@ Partial Public Class XtraMasterDashBoard
                                 mail.Attachments.Add(attachment)
                                 SmtpServer.Send(mail)
                             Catch ex As Exception
+                                sendFailed = True
+                            Finally
+                                mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
                         End If
                         If reportTyp(c1).Trim = "Daily Performance" Then
@@ -251,7 +282,7 @@ Partial Public Class XtraMasterDashBoard
                             Dim SmtpServer As New SmtpClient()
                             Dim mail As New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New Net.NetworkCredential(senderAddress, password)
+                            SmtpServer.Credentials = New Net.NetworkCredential(If(userName = "", senderAddress, userName), password)
                             SmtpServer.Port = Convert.ToInt16(port)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = host
@@ -273,20 +304,31 @@ Partial Public Class XtraMasterDashBoard
                                 mail.Attachments.Add(attachment)
                                 SmtpServer.Send(mail)
                             Catch ex As Exception
+                                sendFailed = True
+                            Finally
+                                mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
                         End If
                     Next
                     whereClauseEmail = ""
                 Next
-                ' This alert is shown after the loops whatever happened to the individual sends.
-                c = New Message("Mail Sent", "Daily report has been sent to Location mail ID")
+                ' This alert is shown after the loops and reports whether any individual send failed.
+                If sendFailed Then
+                    c = New Message("Mail Not Sent", "One or more daily reports could not be sent to Location mail ID")
+                Else
+                    c = New Message("Mail Sent", "Daily report has been sent to Location mail ID")
+                End If
                 AlertControl1.Show(Me, c.Caption, c.Text, "", c.Image, c)
             End If
         End If
-        ' ReportMail stays True throughout report generation and is cleared here on the normal
+        Catch ex As Exception
+        Finally
+        ' ReportMail stays True throughout report generation and is cleared here on every
         ' path.
         ReportMail = False
         TimerReportEmail.Enabled = True
+        End Try
     End Sub
 
     Private Sub TimerDataProcess_Tick(sender As Object, e As EventArgs) Handles TimerDataProcess.Tick
@@ -473,6 +515,12 @@ Partial Public Class XtraMasterDashBoard
                     ' A failure to record the backup time is ignored, and the success alert below
                     ' still shows.
                     Me.Cursor = Cursors.Default
+                Finally
+                    If servername = "Access" Then
+                        If con1.State <> ConnectionState.Closed Then con1.Close()
+                    Else
+                        If con.State <> ConnectionState.Closed Then con.Close()
+                    End If
                 End Try
                 If AccessAutoBackUpPath <> "" Then
                     Dim sSourceFile As String = My.Application.Info.DirectoryPath & "\DalveLor.mdb"
