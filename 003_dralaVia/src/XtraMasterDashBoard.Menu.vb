@@ -481,6 +481,7 @@ Partial Public Class XtraMasterDashBoard
     ''' </summary>
     Private Sub TimerFENRIVO_Tick(sender As Object, e As EventArgs) Handles TimerFENRIVO.Tick
         TimerFENRIVO.Enabled = False
+        Try
         ' The upload runs only when IsFENRIVO is "Y" and FENRIVOInterval is above zero.
         ' Otherwise the tick does nothing but re-arm the timer.
         If IsFENRIVO = "Y" And FENRIVOInterval > 0 Then
@@ -519,6 +520,7 @@ Partial Public Class XtraMasterDashBoard
             If Rs1.Tables(0).Rows.Count > 0 Then
                 Dim fenrivoItem As New IOCLDATA
                 Dim lstFenriVo As New List(Of IOCLDATA)
+                Dim lstPunch As New List(Of DateTime)
                 ' A new IOCLDATA is built for each row, so no field carries over from the previous
                 ' punch.
                 For i As Integer = 0 To Rs1.Tables(0).Rows.Count - 1
@@ -540,6 +542,7 @@ Partial Public Class XtraMasterDashBoard
                     ' Convert.ToDateTime, so that parse uses the current culture.
                     fenrivoItem.Date = Convert.ToDateTime(Rs1.Tables(0).Rows(i).Item("OFFICEPUNCH").ToString().Trim()).ToString("yyyy-MM-dd HH:mm:ss")
                     lstFenriVo.Add(fenrivoItem)
+                    lstPunch.Add(Convert.ToDateTime(Rs1.Tables(0).Rows(i).Item("OFFICEPUNCH")))
                 Next
                 Dim objFENRIVO() As IOCLDATA = lstFenriVo.ToArray()
                 ' Rows are updated only when the call returns True. On False nothing is written,
@@ -556,26 +559,28 @@ Partial Public Class XtraMasterDashBoard
                             oRs1.Open()
                         End If
                     End If
+                    Try
                     ' One update runs per item sent. Each row is matched on paycode plus the punch
-                    ' time parsed back from the sent text. Every row with that paycode and time is
+                    ' time exactly as it was read from the row. Every row with that paycode and time is
                     ' updated, so duplicate punches are all covered by one item.
                     For i As Integer = 0 To objFENRIVO.Length - 1
-                        SSQL = "update MachineRawPunch SET isioclcheck = 'Y' where Paycode = @Paycode and OFFICEPUNCH = @OfficePunch"
+                        SSQL = "update MachineRawPunch SET IsFENRIVOCheck = 'Y' where Paycode = @Paycode and OFFICEPUNCH = @OfficePunch"
                         If servername = "Access" Then
                             ' OLE DB binds parameters by position, not by name. Paycode must
                             ' therefore be added before OfficePunch, in the same order as the
                             ' placeholders in the statement.
                             cmd1 = New OleDbCommand(SSQL, oRs1A)
                             cmd1.Parameters.AddWithValue("@Paycode", objFENRIVO(i).EMP)
-                            cmd1.Parameters.AddWithValue("@OfficePunch", Convert.ToDateTime(objFENRIVO(i).Date))
+                            cmd1.Parameters.AddWithValue("@OfficePunch", lstPunch(i))
                             cmd1.ExecuteNonQuery()
                         Else
                             cmd = New SqlCommand(SSQL, oRs1)
                             cmd.Parameters.AddWithValue("@Paycode", objFENRIVO(i).EMP)
-                            cmd.Parameters.AddWithValue("@OfficePunch", Convert.ToDateTime(objFENRIVO(i).Date))
+                            cmd.Parameters.AddWithValue("@OfficePunch", lstPunch(i))
                             cmd.ExecuteNonQuery()
                         End If
                     Next
+                    Finally
                     ' Closed after the loop so the connection is not held open between ticks.
                     If servername = "Access" Then
                         If oRs1A.State <> ConnectionState.Closed Then
@@ -586,10 +591,14 @@ Partial Public Class XtraMasterDashBoard
                             oRs1.Close()
                         End If
                     End If
+                    End Try
                 End If
             End If
         End If
+        Catch ex As Exception
+        Finally
         ' Re-armed only here, after every branch above has finished.
         TimerFENRIVO.Enabled = True
+        End Try
     End Sub
 End Class
