@@ -344,8 +344,8 @@ Partial Public Class XtraMasterTest
                         cmdRoster = New SqlClient.SqlDataAdapter(sSql, con)
                         cmdRoster.Fill(EmployeeTable)
                     End If
-                    ' FromDate is declared once, outside the loop. Each employee's comparison uses
-                    ' the value left by the previous row.
+                    ' FromDate is declared once, outside the loop. Each row sets it before
+                    ' DutyRoster is called.
                     Dim FromDate As String = Now.ToString("dd/MMM/yyyy")
                     Dim obj As New Common
                     For i As Integer = 0 To EmployeeTable.Tables(0).Rows.Count - 1
@@ -356,10 +356,10 @@ Partial Public Class XtraMasterTest
                         ' must be a valid index, or the loop throws and the Catch ends roster
                         ' creation.
                         Dim WOINCLUDE As String = Common.EmpGrpArr(EmployeeTable.Tables(0).Rows(i)("Id")).g_Wo_Include
-                        ' An employee who joined after the current FromDate gets a roster from the
-                        ' join date. Otherwise the roster starts on the first of the current
-                        ' month.
-                        If Convert.ToDateTime(EmployeeTable.Tables(0).Rows(i)("dateofjoin")) > Convert.ToDateTime(FromDate) Then
+                        ' An employee who joined after the first of the current month gets a roster
+                        ' from the join date. Otherwise the roster starts on the first of the
+                        ' current month.
+                        If Convert.ToDateTime(EmployeeTable.Tables(0).Rows(i)("dateofjoin")) > Convert.ToDateTime(Now.ToString("01/MMM/yyyy")) Then
                             FromDate = Convert.ToDateTime(EmployeeTable.Tables(0).Rows(i)("dateofjoin")).ToString("dd/MMM/yyyy")
                         Else
                             ' In a custom date format the leading "01" is copied literally. On the
@@ -383,6 +383,7 @@ Partial Public Class XtraMasterTest
                 Catch ex As Exception
                     SplashScreenManager.CloseForm(False)
                     Me.Cursor = Cursors.Default
+                    XtraMessageBox.Show(ulf, "<size=10>Roster creation is incomplete." & vbCrLf & ex.Message & "</size>", "<size=9>dralaVia</size>")
                 End Try
             End If
         End If
