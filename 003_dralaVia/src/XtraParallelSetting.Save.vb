@@ -98,7 +98,7 @@ Partial Public Class XtraParallelSetting
                 Else
                     Try
                         ConDateT = Format(DateTime.Now, PunchDateFormat)
-                        Dim y As Date = Convert.ToDateTime(ConDateT)
+                        Dim y As Date = DateTime.ParseExact(ConDateT, PunchDateFormat, Globalization.CultureInfo.CurrentCulture)
                     Catch ex As Exception
                         Cursor = Cursors.Default
                         XtraMessageBox.Show(ulf, "<size=10>Invalid Date Format</size>", "<size=9>Error</size>")
@@ -111,7 +111,7 @@ Partial Public Class XtraParallelSetting
                 Else
                     Try
                         ConDateT = Format(DateTime.Now, PunchTimeFormat.Replace(".", ":"))
-                        Dim y As Date = Convert.ToDateTime(ConDateT)
+                        Dim y As Date = DateTime.ParseExact(ConDateT, PunchTimeFormat.Replace(".", ":"), Globalization.CultureInfo.CurrentCulture)
                     Catch ex As Exception
                         Cursor = Cursors.Default
                         XtraMessageBox.Show(ulf, "<size=10>Invalid Time Format</size>", "<size=9>Error</size>")
@@ -125,7 +125,7 @@ Partial Public Class XtraParallelSetting
                 Else
                     Try
                         ConDateT = Format(DateTime.Now, PunchDateTimeFormat.Replace(".", ":"))
-                        Dim y As Date = Convert.ToDateTime(ConDateT)
+                        Dim y As Date = DateTime.ParseExact(ConDateT, PunchDateTimeFormat.Replace(".", ":"), Globalization.CultureInfo.CurrentCulture)
                     Catch ex As Exception
                         Cursor = Cursors.Default
                         XtraMessageBox.Show(ulf, "<size=10>Invalid Date Time Format</size>", "<size=9>Error</size>")
@@ -211,6 +211,7 @@ Partial Public Class XtraParallelSetting
     End Sub
     Private Sub btnTest_Click(sender As System.Object, e As System.EventArgs) Handles btnTest.Click
         DBType = ComboDBType.EditValue
+        AuthMode = ComboAuthMode.EditValue
         Dim IsDB As Boolean
         Dim IsTable As Boolean
         Dim ConnStr As String = ""
@@ -263,6 +264,9 @@ Partial Public Class XtraParallelSetting
                     Catch ex As Exception
                         If ex.Message.ToString = "Invalid object name '" & TextTblName.Text.Trim & "'." Then
                             IsTable = False
+                            Return False
+                        Else
+                            IsTable = True
                             Return False
                         End If
                     End Try
@@ -378,19 +382,26 @@ Partial Public Class XtraParallelSetting
             Dim Conn As New SqlClient.SqlConnection(Connstring)
             Dim cmd As New SqlClient.SqlCommand
             Dim CreaDB As String = "CREATE DATABASE " & DBName
-            If IsDB = False Then
-                Conn.Open()
-                cmd = New SqlClient.SqlCommand(CreaDB, Conn)
-                cmd.ExecuteNonQuery()
-                Conn.Close()
-            End If
-            Conn = New SqlClient.SqlConnection(ConnectionString)
-            If Query <> "CREATE table " & TblName & " ()" Then
-                Conn.Open()
-                cmd = New SqlClient.SqlCommand(Query, Conn)
-                cmd.ExecuteNonQuery()
-                Conn.Close()
-            End If
+            Try
+                If IsDB = False Then
+                    Conn.Open()
+                    cmd = New SqlClient.SqlCommand(CreaDB, Conn)
+                    cmd.ExecuteNonQuery()
+                    Conn.Close()
+                End If
+                Conn = New SqlClient.SqlConnection(ConnectionString)
+                If Query <> "CREATE table " & TblName & " ()" Then
+                    Conn.Open()
+                    cmd = New SqlClient.SqlCommand(Query, Conn)
+                    cmd.ExecuteNonQuery()
+                    Conn.Close()
+                End If
+            Catch ex As Exception
+                If Conn.State <> ConnectionState.Closed Then
+                    Conn.Close()
+                End If
+                Return False
+            End Try
         ElseIf DBType = "Oracle" Then
         End If
         Return False
