@@ -847,7 +847,8 @@ Partial Public Class Common
         End Try
     End Sub
 
-    ' Copies one punch into the parallel database's table, with the column names, prefixes and formats set in XtraParallelSetting.
+    ' Copies one punch into the parallel database's table, with the column names, prefixes and formats set in XtraParallelSetting;
+    ' True when the row was written.
     ' The parallel database's connection for ParallelDB.DBType: MY SQL and Oracle use the connection string XtraParallelSetting stored, SQL Server the one given.
     Public Shared Function ParallelConnection(ByVal r As DataRow, ByVal sqlServerCs As String) As Data.Common.DbConnection
         Select Case Col(r, "DBType")
@@ -857,8 +858,8 @@ Partial Public Class Common
         End Select
     End Function
 
-    Public Shared Sub parallelInsert(ByVal cardNo As String, ByVal paycode As String, ByVal punch As DateTime, ByVal inOut As String, ByVal isManual As String, ByVal name As String, ByVal machineNo As String, ByVal temperature As String)
-        If IsParallel <> "Y" OrElse ParallelDBRow Is Nothing Then Exit Sub
+    Public Shared Function parallelInsert(ByVal cardNo As String, ByVal paycode As String, ByVal punch As DateTime, ByVal inOut As String, ByVal isManual As String, ByVal name As String, ByVal machineNo As String, ByVal temperature As String) As Boolean
+        If IsParallel <> "Y" OrElse ParallelDBRow Is Nothing Then Return False
         Try
             Dim r As DataRow = ParallelDBRow
             Dim cols As New List(Of String), vals As New List(Of Object)
@@ -878,7 +879,7 @@ Partial Public Class Common
             add("IsManual", If(isManual = "Y", Col(r, "YesValue"), Col(r, "NoValue")))
             add("EmpName", name) : add("DeviceId", machineNo) : add("Tempereture", temperature)
             For k As Integer = 1 To 3 : add("Rfield" & k, Col(r, "Rfield" & k & "Value")) : Next
-            If cols.Count = 0 Then Exit Sub
+            If cols.Count = 0 Then Return False
             Dim names As New List(Of String)
             For i As Integer = 0 To cols.Count - 1 : names.Add("@p" & i) : Next
             Dim cs As String = "Data Source=" & Col(r, "ServerName") & ";Initial Catalog=" & Col(r, "DBName") & ";" &
@@ -891,10 +892,12 @@ Partial Public Class Common
                 Next
                 cn.Open() : cmd.ExecuteNonQuery()
             End Using
+            Return True
         Catch ex As Exception
             TraceServiceText("Parallel insert: " & ex.Message)
+            Return False
         End Try
-    End Sub
+    End Function
 
     ' Adds the columns that later versions read, where an older database lacks them.
     Public Shared Sub CheckNewColumnsInDb()

@@ -36,6 +36,7 @@ Partial Public Class XtraParallelSetting
             sw.Close()
 
             If dtm.Tables(0).Rows.Count > 0 Then
+                Dim failCount As Integer = 0
                 For i As Integer = 0 To dtm.Tables(0).Rows.Count - 1
                     ' A failure on one row is logged, and the loop goes on to the next row.
                     Try
@@ -62,9 +63,12 @@ Partial Public Class XtraParallelSetting
                         XtraMasterTest.LabelControlStatus.Text = "Inserting " + pc + " " + Convert.ToDateTime(officepunch).ToString("yyyy-MM-dd HH:mm:ss")
                         ' Lets the status label repaint during the long loop.
                         Application.DoEvents()
-                        Common.parallelInsert(cno, pc, Convert.ToDateTime(officepunch), inout, ismanual, dtm.Tables(0).Rows(i)("EMPNAME").ToString.Trim, mc, dtm.Tables(0).Rows(i)("Temperature").ToString.Trim)
+                        If Not Common.parallelInsert(cno, pc, Convert.ToDateTime(officepunch), inout, ismanual, dtm.Tables(0).Rows(i)("EMPNAME").ToString.Trim, mc, dtm.Tables(0).Rows(i)("Temperature").ToString.Trim) Then
+                            failCount += 1
+                        End If
 
                     Catch ex As Exception
+                        failCount += 1
                         Dim fsErr As New FileStream("parallel.txt", FileMode.OpenOrCreate, FileAccess.Write)
                         Dim swErr As New StreamWriter(fsErr)
                         swErr.BaseStream.Seek(0, SeekOrigin.End)
@@ -75,7 +79,11 @@ Partial Public Class XtraParallelSetting
                 Next
                 XtraMasterTest.LabelControlStatus.Text = ""
                 Application.DoEvents()
-                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Manual Insert Success</size>", "<size=9>dralaVia</size>")
+                If failCount = 0 Then
+                    DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Manual Insert Success</size>", "<size=9>dralaVia</size>")
+                Else
+                    DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Manual Insert failed for " & failCount & " of " & dtm.Tables(0).Rows.Count & " records.</size>", "<size=9>dralaVia</size>")
+                End If
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>No Records Available</size>", "<size=9>dralaVia</size>")
             End If
