@@ -128,11 +128,11 @@ Partial Public Class XtraPayrollSetup
         ''Gridview selection 
         Dim lvselect As Object = ds.Tables(0).Rows(0).Item("LVFIELD").ToString.Trim()
 
-        If lvselect Is Nothing Then
+        If lvselect Is Nothing OrElse lvselect.ToString.Length = 0 Then
             GridViewLeave.ClearSelection()
         Else
             ' LVFIELD holds leave codes separated by dots, so "CL.EL" gives the pieces "CL" and
-            ' "EL". Each piece is looked up on its own, and an empty field still yields one empty
+            ' "EL". Each piece is looked up on its own, and a trailing dot still yields one empty
             ' piece.
             Dim field = lvselect.ToString.Split(New Char() {"."c})
             For Each s As String In field
