@@ -196,7 +196,7 @@ Partial Public Class XtraPayrollSetup
 
         For i As Integer = 0 To selectedrows.Length - 1
             Dim rowHandle As Integer = selectedrows(i)
-            If Not Me.GridView1.IsGroupRow(rowHandle) Then
+            If Not Me.GridViewLeave.IsGroupRow(rowHandle) Then
                 leavefield = leavefield & "." & Trim(GridViewLeave.GetRowCellValue(rowHandle, "LEAVEFIELD").ToString.Trim)
             End If
         Next
@@ -261,34 +261,52 @@ Partial Public Class XtraPayrollSetup
             rgross_e6, rgross_e7, rgross_e8, rgross_e9, rgross_e10, esi_reimb_rels}
 
         ' "Access" selects the OleDb connection, anything else the SqlClient one. The two updates
-        ' run without a transaction: if the second throws, the first one's columns stay written.
-        ' The Close and the success message are then skipped, leaving the connection open.
+        ' run in one transaction: if either throws, neither is kept, the error is shown and the
+        ' connection is closed.
         If servername = "Access" Then
             If con1.State <> ConnectionState.Open Then
                 con1.Open()
             End If
-            cmd1 = New OleDbCommand(sSql, con1)
-            AddSetupParameters(cmd1, sSqlValues)
-            cmd1.ExecuteNonQuery()
-            cmd1 = New OleDbCommand(sSql1, con1)
-            AddSetupParameters(cmd1, sSql1Values)
-            cmd1.ExecuteNonQuery()
-            If con1.State <> ConnectionState.Closed Then
-                con1.Close()
-            End If
+            Dim tran1 As OleDbTransaction = con1.BeginTransaction()
+            Try
+                cmd1 = New OleDbCommand(sSql, con1, tran1)
+                AddSetupParameters(cmd1, sSqlValues)
+                cmd1.ExecuteNonQuery()
+                cmd1 = New OleDbCommand(sSql1, con1, tran1)
+                AddSetupParameters(cmd1, sSql1Values)
+                cmd1.ExecuteNonQuery()
+                tran1.Commit()
+            Catch ex As Exception
+                tran1.Rollback()
+                XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Error</size>")
+                Exit Sub
+            Finally
+                If con1.State <> ConnectionState.Closed Then
+                    con1.Close()
+                End If
+            End Try
         Else
             If con.State <> ConnectionState.Open Then
                 con.Open()
             End If
-            cmd = New SqlCommand(sSql, con)
-            AddSetupParameters(cmd, sSqlValues)
-            cmd.ExecuteNonQuery()
-            cmd = New SqlCommand(sSql1, con)
-            AddSetupParameters(cmd, sSql1Values)
-            cmd.ExecuteNonQuery()
-            If con.State <> ConnectionState.Closed Then
-                con.Close()
-            End If
+            Dim tran As SqlTransaction = con.BeginTransaction()
+            Try
+                cmd = New SqlCommand(sSql, con, tran)
+                AddSetupParameters(cmd, sSqlValues)
+                cmd.ExecuteNonQuery()
+                cmd = New SqlCommand(sSql1, con, tran)
+                AddSetupParameters(cmd, sSql1Values)
+                cmd.ExecuteNonQuery()
+                tran.Commit()
+            Catch ex As Exception
+                tran.Rollback()
+                XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Error</size>")
+                Exit Sub
+            Finally
+                If con.State <> ConnectionState.Closed Then
+                    con.Close()
+                End If
+            End Try
         End If
 
         ' Shown only after both updates ran without an exception.
