@@ -128,13 +128,16 @@ Public Class XtraPieceEdit
                 cmd.Parameters.AddWithValue("@Pname", TextPDes.Text.Trim)
                 cmd.Parameters.AddWithValue("@Pcode", pId)
             End If
-            cmd.ExecuteNonQuery()
-            ' State is read as a Boolean: Closed is 0 and so False, while Open is 1 and so True.
-            ' The connection is closed only when it is not already Closed.
-            If con1.State Then
-                con1.Close()
-            Else
-            End If
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                ' State is read as a Boolean: Closed is 0 and so False, while Open is 1 and so True.
+                ' The connection is closed only when it is not already Closed.
+                If con1.State Then
+                    con1.Close()
+                Else
+                End If
+            End Try
         Else
             If con.State = ConnectionState.Open Then
             Else
@@ -150,12 +153,15 @@ Public Class XtraPieceEdit
                 cmd.Parameters.AddWithValue("@Pname", TextPDes.Text.Trim)
                 cmd.Parameters.AddWithValue("@Pcode", pId)
             End If
-            cmd.ExecuteNonQuery()
-            ' Same Boolean check as the Access branch: closes unless State is Closed (0).
-            If con.State Then
-                con.Close()
-            Else
-            End If
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                ' Same Boolean check as the Access branch: closes unless State is Closed (0).
+                If con.State Then
+                    con.Close()
+                Else
+                End If
+            End Try
         End If
 
         ' Runs only after a successful write, so the refreshed device data includes this piece.
