@@ -68,11 +68,13 @@ Public Class XtraProfessionalTaxSlab
         If rptname = "" Then
             e.Valid = False
             e.ErrorText = "<size=10>" & Common.res_man.GetString("companycode", Common.cul) & " " & Common.res_man.GetString("cannot_be_empty", Common.cul) & ","
+            Exit Sub
         End If
         Dim cnlsh As String = row1.Item(1).ToString.Trim
         If cnlsh = "" Then
             e.Valid = False
             e.ErrorText = "<size=10>" & Common.res_man.GetString("companyname", Common.cul) & " " & Common.res_man.GetString("cannot_be_empty", Common.cul) & "</size>,"
+            Exit Sub
         End If
         Dim s1 As String
         If (GridView1.IsNewItemRow(GridView1.FocusedRowHandle)) Then
@@ -112,11 +114,14 @@ Public Class XtraProfessionalTaxSlab
             For i As Integer = 0 To paramNames.Length - 1
                 cmd1.Parameters.AddWithValue(paramNames(i), paramValues(i))
             Next
-            cmd1.ExecuteNonQuery()
-            If Common.con1.State = ConnectionState.Closed Then
-            Else
-                Common.con1.Close()
-            End If
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                If Common.con1.State = ConnectionState.Closed Then
+                Else
+                    Common.con1.Close()
+                End If
+            End Try
         Else
             If Common.con.State = ConnectionState.Open Then
             Else
@@ -126,15 +131,18 @@ Public Class XtraProfessionalTaxSlab
             For i As Integer = 0 To paramNames.Length - 1
                 cmd.Parameters.AddWithValue(paramNames(i), paramValues(i))
             Next
-            cmd.ExecuteNonQuery()
-            If Common.con.State = ConnectionState.Closed Then
-            Else
-                Common.con.Close()
-            End If
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                If Common.con.State = ConnectionState.Closed Then
+                Else
+                    Common.con.Close()
+                End If
+            End Try
         End If
         Dim view1 As GridView = CType(sender, GridView)
         view1.SetRowCellValue(e.RowHandle, "LastModifiedDate", Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))
-        view1.SetRowCellValue(e.RowHandle, "LastModifiedBy", "admin")
+        view1.SetRowCellValue(e.RowHandle, "LastModifiedBy", Common.USER_R)
 
     End Sub
 
@@ -189,6 +197,15 @@ Public Class XtraProfessionalTaxSlab
                         End If
                     End If
                 Catch ex As Exception
+                    XtraMessageBox.Show(ulf, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    e.Handled = True
+                    Exit Sub
+                Finally
+                    If Common.servername = "Access" Then
+                        If Common.con1.State <> ConnectionState.Closed Then Common.con1.Close()
+                    Else
+                        If Common.con.State <> ConnectionState.Closed Then Common.con.Close()
+                    End If
                 End Try
                 XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("deletesuccess", Common.cul) & "</size>", Common.res_man.GetString("msgsuccess", Common.cul))
             End If
