@@ -51,22 +51,32 @@ Public Class XtraProfessionalTaxSlabEdit
             Catch ex As Exception
                 ' The connection is closed whether or not the statement succeeds.
                 If Not con1.State = 0 Then con1.Close()
+                Me.Cursor = Cursors.Default
+                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=10>dralaVia</size>")
+                Exit Sub
             End Try
         Else
-            If con.State = ConnectionState.Open Then
-            Else
-                con.Open()
-            End If
-            cmd = New SqlCommand(sSql, con)
-            ' SqlClient binds parameters by name, so one order serves both the INSERT and the
-            ' UPDATE.
-            cmd.Parameters.AddWithValue("@ID_NO", idValue)
-            cmd.Parameters.AddWithValue("@LOWERLIMIT", lowerlimit)
-            cmd.Parameters.AddWithValue("@UPPERLIMIT", upperlimit)
-            cmd.Parameters.AddWithValue("@TAXAMOUNT", taxamount)
-            cmd.Parameters.AddWithValue("@BRANCHCODE", If(comcode, ""))
-            cmd.ExecuteNonQuery()
-            If Not con.State = 0 Then con.Close()
+            Try
+                If con.State = ConnectionState.Open Then
+                Else
+                    con.Open()
+                End If
+                cmd = New SqlCommand(sSql, con)
+                ' SqlClient binds parameters by name, so one order serves both the INSERT and the
+                ' UPDATE.
+                cmd.Parameters.AddWithValue("@ID_NO", idValue)
+                cmd.Parameters.AddWithValue("@LOWERLIMIT", lowerlimit)
+                cmd.Parameters.AddWithValue("@UPPERLIMIT", upperlimit)
+                cmd.Parameters.AddWithValue("@TAXAMOUNT", taxamount)
+                cmd.Parameters.AddWithValue("@BRANCHCODE", If(comcode, ""))
+                cmd.ExecuteNonQuery()
+                If Not con.State = 0 Then con.Close()
+            Catch ex As Exception
+                If Not con.State = 0 Then con.Close()
+                Me.Cursor = Cursors.Default
+                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=10>dralaVia</size>")
+                Exit Sub
+            End Try
         End If
         Me.Cursor = Cursors.Default
         DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Saved Successfully</size>", "<size=10>dralaVia</size>")
