@@ -98,6 +98,8 @@ Partial Public Class XtraRealTimePunches
             sysIp = GetIP()
             StartRealTime()
         Catch ex As Exception
+            Common.LogPost("Device Real Time Log Download Start Error: " & ex.Message)
+            XtraMessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub XtraRealTimePunches_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
@@ -149,6 +151,11 @@ Partial Public Class XtraRealTimePunches
                     m_StopEvent.WaitOne()
                     m_userIdList = Nothing
                 End If
+            Catch ex As Exception
+            End Try
+            Try
+                [stop] = True
+                httpListener.Close()
             Catch ex As Exception
             End Try
             Common.LogPost("Device Real Time Log Download End")
@@ -228,7 +235,7 @@ Partial Public Class XtraRealTimePunches
     Public Shared Function GetLong(ByVal asVal As String) As Long
         Dim ret As Long
         Try
-            ret = Convert.ToInt32(asVal)
+            ret = Convert.ToInt64(asVal)
         Catch
             ret = 0
         End Try
