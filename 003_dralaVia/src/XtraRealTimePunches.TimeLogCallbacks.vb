@@ -221,8 +221,9 @@ Partial Public Class XtraRealTimePunches
                             If mConnection.State <> ConnectionState.Open Then
                                 mConnection.Open()
                             End If
-                            ' Each insert has its own Try, so a failure of the MachineRawPunch
-                            ' insert is swallowed and the MachineRawPunchAll insert still runs.
+                            ' Each insert has its own Try. A failure of the MachineRawPunch
+                            ' insert, other than a punch already stored for that minute, closes
+                            ' the connection and returns False.
                             Try
                                 cmd1 = New OleDbCommand(str, mConnection)
                                 For i As Integer = 0 To punchValues.Length - 1
@@ -230,6 +231,10 @@ Partial Public Class XtraRealTimePunches
                                 Next
                                 cmd1.ExecuteNonQuery()
                             Catch ex As Exception
+                                If Not ex.ToString.Contains("duplicate values") Then
+                                    mConnection.Close()
+                                    Return False
+                                End If
                             End Try
                             Try
                                 cmd1 = New OleDbCommand(query, mConnection)
@@ -255,6 +260,10 @@ Partial Public Class XtraRealTimePunches
                                 Next
                                 cmd.ExecuteNonQuery()
                             Catch ex As Exception
+                                If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then
+                                    mconSQL.Close()
+                                    Return False
+                                End If
                             End Try
                             Try
                                 cmd = New SqlCommand(query, mconSQL)
@@ -332,8 +341,8 @@ Partial Public Class XtraRealTimePunches
 
 
             ' The log line is queued with BeginInvoke whether or not the punch was stored, since
-            ' errors in the inner block are swallowed. False is returned only when building the
-            ' log text itself fails.
+            ' other errors in the inner block are swallowed. False is returned when the
+            ' MachineRawPunch insert fails or when building the log text itself fails.
             BeginInvoke(New delegateAddEvent(AddressOf OnAddEvent), strAllArg)
             Return True
         Catch
