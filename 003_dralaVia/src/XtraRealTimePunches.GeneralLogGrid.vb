@@ -221,6 +221,7 @@ Partial Public Class XtraRealTimePunches
                 strSql1 = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE],[DownloadedTime],[Temperature]) values(@p0,@p1,'N', 'N','',@p2,@p3,@p4,@p5,@p6  ) "
                 punchAllValues = {aEnrollNumber, adtLog.ToString("yyyy-MM-dd HH:mm:00"), anDeviceID, InOut, value, Now.ToString("yyyy-MM-dd HH:mm:ss"), Temperature}
             End If
+            Dim saveFailed As Boolean = True
             Try
 
                 If Common.servername = "Access" Then
@@ -229,6 +230,7 @@ Partial Public Class XtraRealTimePunches
                     If Common.con1.State <> ConnectionState.Open Then
                         Common.con1.Open()
                     End If
+                    saveFailed = False
                     ' Each insert has its own Try, so a failing first insert does not stop the
                     ' second one.
                     Try
@@ -236,6 +238,7 @@ Partial Public Class XtraRealTimePunches
                         AddTextParameters(cmd1, punchValues)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
+                        saveFailed = Not ex.ToString.Contains("duplicate values")
                     End Try
 
                     Try
@@ -252,11 +255,13 @@ Partial Public Class XtraRealTimePunches
                     If Common.con.State <> ConnectionState.Open Then
                         Common.con.Open()
                     End If
+                    saveFailed = False
                     Try
                         cmd = New SqlCommand(strSql, Common.con)
                         AddTextParameters(cmd, punchValues)
                         cmd.ExecuteNonQuery()
                     Catch ex As Exception
+                        saveFailed = Not ex.ToString.Contains("Violation of PRIMARY KEY constraint")
                     End Try
                     Try
                         cmd = New SqlCommand(strSql1, Common.con)
@@ -308,6 +313,9 @@ Partial Public Class XtraRealTimePunches
 
             Catch ex As Exception
             End Try
+            If saveFailed Then
+                Return False
+            End If
             ' Duplicate removal runs after both inserts and before attendance is recalculated, so
             ' processing sees the cleaned punches.
             Cn.Remove_Duplicate_Punches(adtLog, value, EmpId)
