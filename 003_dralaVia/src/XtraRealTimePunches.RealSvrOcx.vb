@@ -117,10 +117,15 @@ Partial Public Class XtraRealTimePunches
                         cmd1.Parameters.AddWithValue("@PayCode", PayCode)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        If Not ex.ToString.Contains("duplicate values") Then
+                            XtraMessageBox.Show(ex.Message)
+                            Con1.Close()
+                            Exit Sub
+                        End If
                     End Try
-                    ' Each insert has its own Try, so a failure in the first does not stop the
-                    ' second.
+                    ' Each insert has its own Try. A failure of the first, other than a punch
+                    ' already stored for that minute, is shown and ends the call; a failure of
+                    ' the second is shown and does not stop the rest.
                     Try
                         cmd1 = New OleDb.OleDbCommand(sSql, Con1)
                         cmd1.Parameters.AddWithValue("@MachineNumber", MachineNumber)
@@ -128,7 +133,7 @@ Partial Public Class XtraRealTimePunches
                         cmd1.Parameters.AddWithValue("@PayCode", PayCode)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        XtraMessageBox.Show(ex.Message)
                     End Try
 
                     If Con1.State <> ConnectionState.Closed Then Con1.Close()
@@ -141,7 +146,11 @@ Partial Public Class XtraRealTimePunches
                         cmd.Parameters.AddWithValue("@PayCode", PayCode)
                         cmd.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then
+                            XtraMessageBox.Show(ex.Message)
+                            Con.Close()
+                            Exit Sub
+                        End If
                     End Try
                     Try
                         cmd = New SqlCommand(sSql, Con)
@@ -150,7 +159,7 @@ Partial Public Class XtraRealTimePunches
                         cmd.Parameters.AddWithValue("@PayCode", PayCode)
                         cmd.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        XtraMessageBox.Show(ex.Message)
                     End Try
 
                     If Con.State <> ConnectionState.Closed Then Con.Close()
@@ -438,19 +447,25 @@ Partial Public Class XtraRealTimePunches
         End If
 
         If servername = "Access" Then
-            If Con1.State <> ConnectionState.Open Then Con1.Open()
-            cmd1 = New OleDb.OleDbCommand(sSql, Con1)
-            cmd1.Parameters.AddWithValue("@Stamp", If(sStr, ""))
-            cmd1.Parameters.AddWithValue("@SN", If(machine, ""))
-            cmd1.ExecuteNonQuery()
-            If Con1.State <> ConnectionState.Closed Then Con1.Close()
+            Try
+                If Con1.State <> ConnectionState.Open Then Con1.Open()
+                cmd1 = New OleDb.OleDbCommand(sSql, Con1)
+                cmd1.Parameters.AddWithValue("@Stamp", If(sStr, ""))
+                cmd1.Parameters.AddWithValue("@SN", If(machine, ""))
+                cmd1.ExecuteNonQuery()
+            Finally
+                If Con1.State <> ConnectionState.Closed Then Con1.Close()
+            End Try
         Else
-            If Con.State <> ConnectionState.Open Then Con.Open()
-            cmd = New SqlCommand(sSql, Con)
-            cmd.Parameters.AddWithValue("@Stamp", If(sStr, ""))
-            cmd.Parameters.AddWithValue("@SN", If(machine, ""))
-            cmd.ExecuteNonQuery()
-            If Con.State <> ConnectionState.Closed Then Con.Close()
+            Try
+                If Con.State <> ConnectionState.Open Then Con.Open()
+                cmd = New SqlCommand(sSql, Con)
+                cmd.Parameters.AddWithValue("@Stamp", If(sStr, ""))
+                cmd.Parameters.AddWithValue("@SN", If(machine, ""))
+                cmd.ExecuteNonQuery()
+            Finally
+                If Con.State <> ConnectionState.Closed Then Con.Close()
+            End Try
         End If
 
         Dim nl As Integer
