@@ -104,8 +104,11 @@ Partial Public Class XtraRealTimePunches
 
             If (cr > 0) Then
                 crt = sBuffer.Substring(0, cr)
+            Else
+                crt = sBuffer
             End If
             saveenfplog(crt)
+            If cr < 0 Then Exit Sub
 
             Dim substr As String = sBuffer.Substring(cr + 1)
             If substr <> "" Then
@@ -205,6 +208,7 @@ Partial Public Class XtraRealTimePunches
                 connection.Socket.Close()
 
             Catch ex As Exception
+                connection.Socket.Close()
             End Try
 
         ElseIf strReceive.Substring(0, 4) = "POST" Then
@@ -449,7 +453,7 @@ Partial Public Class XtraRealTimePunches
         If tzSec.Length = 1 Then
             tzSec = "0" & tzSec
         End If
-        sBuffer = sBuffer & "Date: " & tzDay & ", " & DateTime.Now.Day & " " & tzMonth & " " & DateTime.Now.Year & " " + tzHour + ":" + tzMin + ":" + tzSec + " GMT" + vbCrLf
+        sBuffer = sBuffer & "Date: " & tzDay & ", " & tzTime.Day & " " & tzMonth & " " & tzTime.Year & " " + tzHour + ":" + tzMin + ":" + tzSec + " GMT" + vbCrLf
 
         sBuffer = sBuffer & "Content-Length: " & iTotBytes & vbCrLf & vbCrLf
         Dim bSendData As Byte() = System.Text.Encoding.GetEncoding("gb2312").GetBytes(sBuffer)
