@@ -210,7 +210,7 @@ Partial Public Class XtraRealTimePunches
             sql = "insert into MachineRawPunch ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE],[DownloadedTime],[VerifyMode]) values(@CardNo,'" & Convert.ToDateTime(CurrentDate.ToString).ToString("yyyy-MM-dd HH:mm:ss") & "','" & "N" & "', '" & "N" & "','" & DeviceLogId & "','" & MachineNumber & "','" & inout & "','" & paycode & "','" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "','" & VerifyMode & "' ) "
             Dim sqlquery As String = ""
             If AllowSeconds = "Y" Then
-                sqlquery = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE],[DownloadedTime],[VerifyMode]) values(@CardNo,'" & Convert.ToDateTime(CurrentDate.ToString).ToString("yyyy-MM-dd HH:mm:ss") & "','" & "N" & "', '" & "N" & "','" & DeviceLogId & "','" & MachineNumber & "','" & inout & "','" & paycode & "','" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "','" & VerifyMode & "' ) "
+                sqlquery = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE],[DownloadedTime],[VerifyMode]) values(@CardNo,'" & timeInMilliseconds.AddMinutes(330).ToString("yyyy-MM-dd HH:mm:ss") & "','" & "N" & "', '" & "N" & "','" & DeviceLogId & "','" & MachineNumber & "','" & inout & "','" & paycode & "','" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "','" & VerifyMode & "' ) "
             Else
                 sqlquery = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE],[DownloadedTime],[VerifyMode]) values(@CardNo,'" & Convert.ToDateTime(CurrentDate.ToString).ToString("yyyy-MM-dd HH:mm:00") & "','" & "N" & "', '" & "N" & "','" & DeviceLogId & "','" & MachineNumber & "','" & inout & "','" & paycode & "','" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "','" & VerifyMode & "' ) "
             End If
@@ -218,15 +218,16 @@ Partial Public Class XtraRealTimePunches
                 If servername = "Access" Then
                     If connA.State <> ConnectionState.Open Then connA.Open()
 
-                    ' Each insert has its own handler, so if the first fails the second still
-                    ' runs. Errors are discarded.
+                    ' Each insert has its own handler. An error of the first, other than a
+                    ' punch already stored for that minute, is passed on; errors of the second
+                    ' are discarded.
                     Try
 
                         cmd1 = New OleDbCommand(sql, connA)
                         cmd1.Parameters.AddWithValue("@CardNo", CardNo)
                         cmd1.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        If Not ex.ToString.Contains("duplicate values") Then Throw
                     End Try
                     Try
                         cmd1 = New OleDbCommand(sqlquery, connA)
@@ -245,7 +246,7 @@ Partial Public Class XtraRealTimePunches
                         cmd.Parameters.AddWithValue("@CardNo", CardNo)
                         cmd.ExecuteNonQuery()
                     Catch ex As Exception
-
+                        If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then Throw
                     End Try
 
                     Try
@@ -306,7 +307,12 @@ Partial Public Class XtraRealTimePunches
                     End If
                 End If
             Catch ex As Exception
-
+                If servername = "Access" Then
+                    If connA.State <> ConnectionState.Closed Then connA.Close()
+                Else
+                    If conn.State <> ConnectionState.Closed Then conn.Close()
+                End If
+                Throw
             End Try
             Dim setTextDelegate As New invokeDelegate(
                 Sub()
