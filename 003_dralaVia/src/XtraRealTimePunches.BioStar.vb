@@ -79,6 +79,7 @@ Partial Public Class XtraRealTimePunches
             tmpvar3 = tmpvar2.Substring(tmpvar2.IndexOf(vbTab, 1) + 1)
             InOutMode = tmpvar3.Substring(0, tmpvar3.IndexOf(vbTab, 1)).Trim
         Catch ex As Exception
+            If tmpvar3 <> tmpvar2 Then InOutMode = tmpvar3.Trim
         End Try
 
         ' A missing or non-numeric in/out mode is stored as "0" in ReasonCode.
@@ -277,6 +278,7 @@ Partial Public Class XtraRealTimePunches
                     End If
                 End If
             Catch ex As Exception
+                LogPost("Device Real Time Log Save Error: " & ex.Message)
             End Try
 
             ' Invoke runs ProcessDB on the form's thread and waits for it. It runs even if the
@@ -387,7 +389,7 @@ Partial Public Class XtraRealTimePunches
             End If
             saveoplog(tmpvar)
             Dim tmpremaining As String = sBuffer.Substring(lastcomma + 1)
-            If tmpremaining <> "" Then
+            If tmpremaining <> "" AndAlso lastcomma > 0 Then
                 oplogprocess(tmpremaining)
             End If
         Catch
