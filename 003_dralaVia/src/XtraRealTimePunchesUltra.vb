@@ -28,6 +28,8 @@ Public Class XtraRealTimePunchesUltra
     Private Shared m_lLogNum As Integer = 0
     Private Shared m_AnalyzerDataCallBack As fAnalyzerDataCallBack
     Dim m_UserIDLS As New List(Of Integer)
+    Dim m_LoginIDLS As New List(Of IntPtr)
+    Dim m_RealLoadIDLS As New List(Of IntPtr)
 
     Dim totalCount As Double = 0
 
@@ -92,13 +94,15 @@ Public Class XtraRealTimePunchesUltra
                 If IntPtr.Zero = m_LoginID Then
                     Continue For
                 End If
+                m_LoginIDLS.Add(m_LoginID)
                 If m_LoginID <> m_RealLoadID Then
                     m_ID = 1
 
                     m_RealLoadID = NETClient.RealLoadPicture(m_LoginID, 0, 1, True, m_AnalyzerDataCallBack, m_LoginID, IntPtr.Zero)
                     If IntPtr.Zero = m_RealLoadID Then
-                        Return
+                        Continue For
                     End If
+                    m_RealLoadIDLS.Add(m_RealLoadID)
                 End If
 
             Else
@@ -230,10 +234,12 @@ Public Class XtraRealTimePunchesUltra
             Next
 
             Try
-                If Not (IntPtr.Zero = m_RealLoadID) Then
-
-                    NETClient.StopLoadPic(m_RealLoadID)
-                End If
+                For Each RealLoadID As IntPtr In m_RealLoadIDLS
+                    NETClient.StopLoadPic(RealLoadID)
+                Next
+                For Each LoginID As IntPtr In m_LoginIDLS
+                    NETClient.Logout(LoginID)
+                Next
             Catch ex As System.Exception
             End Try
 
@@ -408,7 +414,7 @@ Public Class XtraRealTimePunchesUltra
         End If
 
         Dim MinuteDiff As Double = Common.GetMinute(BranchName)
-        punchtime = Convert.ToDateTime(punchtime).AddSeconds(MinuteDiff)
+        punchtime = Convert.ToDateTime(punchtime).AddMinutes(MinuteDiff)
 
         If EnrollNo <> "Visitor" Then
             If InOut.Trim = "B" Then
@@ -471,26 +477,30 @@ Public Class XtraRealTimePunchesUltra
                 End If
                 Try
                     If Common.servername = "Access" Then
-                        If Not Common.con1.State = ConnectionState.Open Then
-                            Common.con1.Open()
+                        If Not con1.State = ConnectionState.Open Then
+                            con1.Open()
                         End If
 
                         Try
-                            cmd1 = New OleDbCommand(selectCmnd1, Common.con1)
+                            cmd1 = New OleDbCommand(selectCmnd1, con1)
                             cmd1.ExecuteNonQuery()
 
                         Catch ex As Exception
+                            If Not ex.ToString.Contains("duplicate values") Then
+                                TraceServiceText(ex.ToString + ";" + selectCmnd1)
+                                HasNotificationSent = True
+                            End If
                         End Try
 
                         Try
-                            cmd1 = New OleDbCommand(selectRaw, Common.con1)
+                            cmd1 = New OleDbCommand(selectRaw, con1)
                             cmd1.ExecuteNonQuery()
                         Catch ex2 As Exception
                             TraceServiceText(ex2.ToString + ";" + selectRaw)
                         End Try
 
-                        If Not Common.con1.State = ConnectionState.Closed Then
-                            Common.con1.Close()
+                        If Not con1.State = ConnectionState.Closed Then
+                            con1.Close()
                         End If
                     Else
                         If Not con.State = ConnectionState.Open Then
@@ -501,6 +511,10 @@ Public Class XtraRealTimePunchesUltra
                             cmd = New SqlCommand(selectCmnd1, con)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
+                            If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then
+                                TraceServiceText(ex.ToString + ";" + selectCmnd1)
+                                HasNotificationSent = True
+                            End If
                         End Try
 
                         Try
@@ -565,21 +579,21 @@ Public Class XtraRealTimePunchesUltra
                 "values('" & "Visitor" & "','" & punchtime.ToString("yyyy-MM-dd HH:mm:ss") & "','" & SqlStr(DeviceId) & "','" & SqlStr(fCurrTemperature) & "','" & SqlStr(MaskWear) & "','" & SqlStr(TeperatureStatus) & "','" & SqlStr(CardNo) & "' )"
                 Try
                     If Common.servername = "Access" Then
-                        If Not Common.con1.State = ConnectionState.Open Then
-                            Common.con1.Open()
+                        If Not con1.State = ConnectionState.Open Then
+                            con1.Open()
                         End If
-                        cmd1 = New OleDbCommand(selectCmnd1, Common.con1)
+                        cmd1 = New OleDbCommand(selectCmnd1, con1)
                         cmd1.ExecuteNonQuery()
 
                         Try
-                            cmd1 = New OleDbCommand(selectRaw, Common.con1)
+                            cmd1 = New OleDbCommand(selectRaw, con1)
                             cmd1.ExecuteNonQuery()
                         Catch ex2 As Exception
                             TraceServiceText(ex2.ToString + ";" + selectRaw)
                         End Try
 
-                        If Not Common.con1.State = ConnectionState.Closed Then
-                            Common.con1.Close()
+                        If Not con1.State = ConnectionState.Closed Then
+                            con1.Close()
                         End If
                     Else
                         If Not con.State = ConnectionState.Open Then
@@ -729,24 +743,28 @@ Public Class XtraRealTimePunchesUltra
                 End If
                 Try
                     If Common.servername = "Access" Then
-                        If Not Common.con1.State = ConnectionState.Open Then
-                            Common.con1.Open()
+                        If Not con1.State = ConnectionState.Open Then
+                            con1.Open()
                         End If
 
                         Try
-                            cmd1 = New OleDbCommand(selectCmnd1, Common.con1)
+                            cmd1 = New OleDbCommand(selectCmnd1, con1)
                             cmd1.ExecuteNonQuery()
                         Catch ex As Exception
+                            If Not ex.ToString.Contains("duplicate values") Then
+                                TraceServiceText(ex.ToString + ";" + selectCmnd1)
+                                HasNotificationSent = True
+                            End If
                         End Try
 
                         Try
-                            cmd1 = New OleDbCommand(selectRaw, Common.con1)
+                            cmd1 = New OleDbCommand(selectRaw, con1)
                             cmd1.ExecuteNonQuery()
                         Catch ex2 As Exception
                             TraceServiceText(ex2.ToString + ";" + selectRaw)
                         End Try
-                        If Not Common.con1.State = ConnectionState.Closed Then
-                            Common.con1.Close()
+                        If Not con1.State = ConnectionState.Closed Then
+                            con1.Close()
                         End If
                     Else
                         If Not con.State = ConnectionState.Open Then
@@ -757,6 +775,10 @@ Public Class XtraRealTimePunchesUltra
                             cmd = New SqlCommand(selectCmnd1, con)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
+                            If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then
+                                TraceServiceText(ex.ToString + ";" + selectCmnd1)
+                                HasNotificationSent = True
+                            End If
                         End Try
 
                         Try
@@ -812,21 +834,21 @@ Public Class XtraRealTimePunchesUltra
                 "values('" & "Visitor" & "','" & punchtime.ToString("yyyy-MM-dd HH:mm:ss") & "','" & SqlStr(DeviceId) & "','" & SqlStr(fCurrTemperature) & "','" & SqlStr(MaskWear) & "','" & SqlStr(TeperatureStatus) & "','" & SqlStr(CardNo) & "' )"
                 Try
                     If Common.servername = "Access" Then
-                        If Not Common.con1.State = ConnectionState.Open Then
-                            Common.con1.Open()
+                        If Not con1.State = ConnectionState.Open Then
+                            con1.Open()
                         End If
-                        cmd1 = New OleDbCommand(selectCmnd1, Common.con1)
+                        cmd1 = New OleDbCommand(selectCmnd1, con1)
                         cmd1.ExecuteNonQuery()
 
                         Try
-                            cmd1 = New OleDbCommand(selectRaw, Common.con1)
+                            cmd1 = New OleDbCommand(selectRaw, con1)
                             cmd1.ExecuteNonQuery()
                         Catch ex2 As Exception
                             TraceServiceText(ex2.ToString + ";" + selectRaw)
                         End Try
 
-                        If Not Common.con1.State = ConnectionState.Closed Then
-                            Common.con1.Close()
+                        If Not con1.State = ConnectionState.Closed Then
+                            con1.Close()
                         End If
                     Else
                         If Not con.State = ConnectionState.Open Then
@@ -1049,7 +1071,7 @@ Public Class XtraRealTimePunchesUltra
         End If
 
         Dim AdminDr As DataRow = Common.MachineNonAdminUltra.Rows.Find(DeviceIp)
-        Dim AdminSaveImage As String = AdminDr("SaveImage").ToString.Trim
+        Dim AdminSaveImage As String = If(AdminDr Is Nothing, "", AdminDr("SaveImage").ToString.Trim)
 
 
         If Not FaceDetectJsonInfo_Temp.byPicturesNumber = 0 Then
@@ -1076,7 +1098,7 @@ Public Class XtraRealTimePunchesUltra
 
                     FirstPicPath_Temp = String.Format("./RealTimeImages/Light{0}.bmp", file_name)
                     Try
-                        Using FS = New FileStream(FirstPicPath_Temp, FileMode.OpenOrCreate)
+                        Using FS = New FileStream(FirstPicPath_Temp, FileMode.Create)
                             Dim iLen_Temp As Integer = CType(pPicPackData.dwPicLen, Integer)
                             Dim by_Temp As Byte() = New Byte((iLen_Temp) - 1) {}
 
