@@ -168,8 +168,8 @@ Public Class XtraReimburse
                 query = "update PAY_REIMURSH set paid='Y' " & _
                         " where paycode=@paycode and mon_year = '" & sDate.ToString("yyyy-MM-dd") & "'"
                 ' Each row opens, runs and closes its own command, so rows already updated stay
-                ' updated if a later one fails. On Access, an exception is swallowed after the
-                ' connection is closed.
+                ' updated if a later one fails. On Access, an exception is shown after the
+                ' connection is closed and the remaining rows are skipped.
                 If Common.servername = "Access" Then
                     Try
                         If Common.con1.State <> ConnectionState.Open Then
@@ -185,6 +185,8 @@ Public Class XtraReimburse
                         If Common.con1.State <> ConnectionState.Closed Then
                             Common.con1.Close()
                         End If
+                        XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>dralaVia</size>")
+                        Exit Sub
                     End Try
                 Else
                     If Common.con.State <> ConnectionState.Open Then
@@ -243,6 +245,8 @@ Public Class XtraReimburse
                         If Common.con1.State <> ConnectionState.Closed Then
                             Common.con1.Close()
                         End If
+                        XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>dralaVia</size>")
+                        Exit Sub
                     End Try
                 Else
                     If Common.con.State <> ConnectionState.Open Then
