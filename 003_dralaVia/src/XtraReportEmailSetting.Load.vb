@@ -223,12 +223,13 @@ Partial Public Class XtraReportEmailSetting
         e.Value = result.ToString()
     End Sub
     ''' <summary>
-    ''' Restores the grid selection from the edit value when the popup opens. A Nothing value clears
-    ''' the selection. Otherwise, each comma-separated code is looked up in the PAYCODE column and
-    ''' its row is selected.
+    ''' Restores the grid selection from the edit value when the popup opens. The old selection is
+    ''' cleared first. Unless the value is Nothing, each comma-separated code is then looked up in
+    ''' the PAYCODE column and its row is selected.
     ''' </summary>
     Private Sub PopupContainerEditEmp_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PopupContainerEditEmp.QueryPopUp
         Dim val As Object = PopupContainerEditEmp.EditValue
+        Me.GridViewEmp.ClearSelection()
         If val Is Nothing Then
             Me.GridViewEmp.ClearSelection()
         Else
@@ -251,6 +252,7 @@ Partial Public Class XtraReportEmailSetting
     ''' </summary>
     Private Sub PopupContainerEditComp_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PopupContainerEditComp.QueryPopUp
         Dim val As Object = PopupContainerEditComp.EditValue
+        Me.GridViewComp.ClearSelection()
         If val Is Nothing Then
             Me.GridViewComp.ClearSelection()
         Else
@@ -273,6 +275,7 @@ Partial Public Class XtraReportEmailSetting
     ''' </summary>
     Private Sub PopupContainerEditDept_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PopupContainerEditDept.QueryPopUp
         Dim val As Object = PopupContainerEditDept.EditValue
+        Me.GridViewDept.ClearSelection()
         If val Is Nothing Then
             Me.GridViewDept.ClearSelection()
         Else
