@@ -11,6 +11,7 @@ Partial Public Class XtraReportEmailSetting
     Private Sub PopupContainerEditLocation_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PopupContainerEditLocation.QueryPopUp
 
         Dim val As Object = PopupContainerEditLocation.EditValue
+        GridViewBranch.ClearSelection()
         If val Is Nothing Then
             GridViewBranch.ClearSelection()
         Else
@@ -36,6 +37,7 @@ Partial Public Class XtraReportEmailSetting
     Private Sub PopupContainerEditReports_QueryPopUp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PopupContainerEditReports.QueryPopUp
 
         Dim val As Object = PopupContainerEditReports.EditValue
+        GridViewReports.ClearSelection()
         If val Is Nothing Then
             GridViewReports.ClearSelection()
         Else
@@ -178,27 +180,33 @@ Partial Public Class XtraReportEmailSetting
         If ds.Tables(0).Rows.Count > 0 Then
             ' There is no WHERE clause, so every row is overwritten. The table is treated as a
             ' single settings row, which is the only row setformdata reads back.
-            sSql = "Update ReportEmailSetting set BranchCode  = @branch, ReportType = @report, SentTime = @sentime, LastModifiedBy = '" & LastModifiedBy & "', LastModifiedDate = '" & LastModifieDate & "'"
+            sSql = "Update ReportEmailSetting set BranchCode  = @branch, ReportType = @report, SentTime = @sentime, CompanyCode = @comp, DepartmentCode = @dept, Paycode = @emp, LastModifiedBy = '" & LastModifiedBy & "', LastModifiedDate = '" & LastModifieDate & "'"
         Else
-            sSql = "insert into ReportEmailSetting (BranchCode,ReportType,SentTime,LastModifiedBy,LastModifiedDate) VALUES(@branch,@report,@sentime,'" & LastModifiedBy & "','" & LastModifieDate & "')"
+            sSql = "insert into ReportEmailSetting (BranchCode,ReportType,SentTime,CompanyCode,DepartmentCode,Paycode,LastModifiedBy,LastModifiedDate) VALUES(@branch,@report,@sentime,@comp,@dept,@emp,'" & LastModifiedBy & "','" & LastModifieDate & "')"
         End If
 
         If Common.servername = "Access" Then
             ' The connection is opened only when closed, because Open on an already open
-            ' connection throws. It is closed again after the command runs.
+            ' connection throws. It is closed again after the command runs, even when it throws.
             If Common.con1.State = ConnectionState.Closed Then
                 Common.con1.Open()
             End If
             cmd1 = New OleDb.OleDbCommand(sSql, Common.con1)
-            ' OleDb binds parameters by position, not by name, so these three AddWithValue calls
-            ' must stay in the same order as @branch, @report and @sentime appear in sSql.
+            ' OleDb binds parameters by position, not by name, so these AddWithValue calls
+            ' must stay in the same order as their placeholders appear in sSql.
             cmd1.Parameters.AddWithValue("@branch", branch)
             cmd1.Parameters.AddWithValue("@report", report)
             cmd1.Parameters.AddWithValue("@sentime", sentime)
-            cmd1.ExecuteNonQuery()
-            If Common.con1.State = ConnectionState.Open Then
-                Common.con1.Close()
-            End If
+            cmd1.Parameters.AddWithValue("@comp", Comp)
+            cmd1.Parameters.AddWithValue("@dept", Dept)
+            cmd1.Parameters.AddWithValue("@emp", Emp)
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                If Common.con1.State = ConnectionState.Open Then
+                    Common.con1.Close()
+                End If
+            End Try
         Else
 
             If Common.con.State = ConnectionState.Closed Then
@@ -208,10 +216,16 @@ Partial Public Class XtraReportEmailSetting
             cmd.Parameters.AddWithValue("@branch", branch)
             cmd.Parameters.AddWithValue("@report", report)
             cmd.Parameters.AddWithValue("@sentime", sentime)
-            cmd.ExecuteNonQuery()
-            If Common.con.State = ConnectionState.Open Then
-                Common.con.Close()
-            End If
+            cmd.Parameters.AddWithValue("@comp", Comp)
+            cmd.Parameters.AddWithValue("@dept", Dept)
+            cmd.Parameters.AddWithValue("@emp", Emp)
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                If Common.con.State = ConnectionState.Open Then
+                    Common.con.Close()
+                End If
+            End Try
         End If
         Common.LogPost("Auto Report Email Setting Save")
         XtraMessageBox.Show(ulf, "<size=10>Saved Successfully</size>", "<size=9>Success</size>")
@@ -339,10 +353,13 @@ Partial Public Class XtraReportEmailSetting
             For i As Integer = 0 To prmValues.Length - 1
                 cmd1.Parameters.AddWithValue("@p" & i, prmValues(i))
             Next
-            cmd1.ExecuteNonQuery()
-            If Common.con1.State = ConnectionState.Open Then
-                Common.con1.Close()
-            End If
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                If Common.con1.State = ConnectionState.Open Then
+                    Common.con1.Close()
+                End If
+            End Try
         Else
 
             If Common.con.State = ConnectionState.Closed Then
@@ -352,10 +369,13 @@ Partial Public Class XtraReportEmailSetting
             For i As Integer = 0 To prmValues.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, prmValues(i))
             Next
-            cmd.ExecuteNonQuery()
-            If Common.con.State = ConnectionState.Open Then
-                Common.con.Close()
-            End If
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                If Common.con.State = ConnectionState.Open Then
+                    Common.con.Close()
+                End If
+            End Try
         End If
         Common.LogPost("Email Setting Save")
         XtraMessageBox.Show(ulf, "<size=10>Saved Successfully</size>", "<size=9>Success</size>")
@@ -376,6 +396,7 @@ Partial Public Class XtraReportEmailSetting
         Cursor = Cursors.WaitCursor
         Dim S_Server = TextServer.Text.Trim()
         Dim S_sender = TextSender.Text.Trim()
+        Dim S_username = TextUser.Text.Trim()
         Dim S_password = TextPwd.Text.Trim()
         Dim S_enable As Boolean
         If ToggleSwitch1.IsOn Then
@@ -389,11 +410,11 @@ Partial Public Class XtraReportEmailSetting
         Dim SmtpServer As New SmtpClient()
         Dim mail As New MailMessage()
         SmtpServer.UseDefaultCredentials = False
-        ' The sender address is used as the login name. The username field is saved in
-        ' tblMailSetup but plays no part in this test send.
-        SmtpServer.Credentials = New Net.NetworkCredential(S_sender, S_password)
+        ' The username field is used as the login name, or the sender address when it is empty.
+        SmtpServer.Credentials = New Net.NetworkCredential(If(S_username <> "", S_username, S_sender), S_password)
+        Try
         ' The port text must parse as an Int16 (-32768 to 32767). Empty or non-numeric text throws
-        ' here, before the Try below.
+        ' here and is reported by the Catch below.
         SmtpServer.Port = Convert.ToInt16(S_Port)
         ' The toggle that is saved as IsEnable Y/N sets SSL on or off for this send.
         SmtpServer.EnableSsl = S_enable
@@ -402,7 +423,6 @@ Partial Public Class XtraReportEmailSetting
         mail = New MailMessage()
         mail.From = New MailAddress(S_sender)
 
-        Try
             mail.To.Add(TextEditTest.Text.Trim)
 
             If TextCC.Text.Trim <> "" Then
@@ -421,6 +441,9 @@ Partial Public Class XtraReportEmailSetting
             Cursor = Cursors.Default
             XtraMessageBox.Show(ulf, "<size=10>" & ex.Message.ToString.Trim & "</size>", "<size=9>dralaVia</size>")
             Exit Sub
+        Finally
+            mail.Dispose()
+            SmtpServer.Dispose()
         End Try
         Common.LogPost("Test Mail Sent")
         Cursor = Cursors.Default
