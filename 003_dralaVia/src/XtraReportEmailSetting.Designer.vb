@@ -375,7 +375,7 @@ Partial Class XtraReportEmailSetting
         Me.TextPort.Properties.Appearance.Options.UseFont = True
         Me.TextPort.Properties.Mask.EditMask = "[0-9]*"
         Me.TextPort.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
-        Me.TextPort.Properties.MaxLength = 3
+        Me.TextPort.Properties.MaxLength = 5
         Me.TextPort.Size = New System.Drawing.Size(175, 24)
         Me.TextPort.TabIndex = 6
         '
