@@ -82,6 +82,7 @@ Public Class XtraReports
         ' The wait form locks the parent until CloseForm at the end of this method.
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm1), True, True, DevExpress.XtraSplashScreen.ParentFormState.Locked)
         Me.Cursor = Cursors.WaitCursor
+        Try
         Dim empcodes() As String = {}
         Dim lstPayCode As New List(Of String)
         Dim payquery As String = "select DISTINCT (TblEmployee.PAYCODE) from tblTimeRegister, TblEmployee where TblEmployee.PAYCODE = tblTimeRegister.PAYCODE"
@@ -263,8 +264,10 @@ Public Class XtraReports
         ' column except Pay Code, Card Number and Date, so only those collapse into blocks.
         GridView1.OptionsView.AllowCellMerge = True
         VGridControl1.DataSource = dtTable
+        Finally
         Me.Cursor = Cursors.Default
         DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+        End Try
     End Sub
     ''' <summary>
     ''' Each listed column sets Handled so the grid uses Merge = False instead of its own
