@@ -36,6 +36,7 @@ Public Class XtraTimeOfficePolicy
         ' changes to send.
         TblSetupTableAdapter.Update(Me.CYNOTRADataSet.tblSetup)
         TblSetup1TableAdapter1.Update(Me.CYNOTRADataSet.tblSetup1)
+        Common.Load_Corporate_PolicySql()
         XtraMessageBox.Show(ulf, "<size=10>" & CStr(Common.res_man.GetString("deletesuccess", Common.cul)) & "</size>", CStr(Common.res_man.GetString("msgsuccess", Common.cul)))
     End Sub
 
@@ -94,8 +95,12 @@ Public Class XtraTimeOfficePolicy
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
         If e.KeyData = Keys.Delete Then
             If XtraMessageBox.Show(ulf, "<size=10>" & CStr(Common.res_man.GetString("askdelete", Common.cul)) & "</size>", CStr(Common.res_man.GetString("confirmdeleteion", Common.cul)), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                view.DeleteSelectedRows()
-                ' Marks the key as handled once the rows are deleted.
+                If view.SelectedRowsCount >= view.DataRowCount Then
+                    XtraMessageBox.Show(ulf, "<size=10>Minimum one record is necessary.</size>", "<size=9>Error</size>")
+                Else
+                    view.DeleteSelectedRows()
+                End If
+                ' Marks the key as handled, whether the rows were deleted or the last one kept.
                 e.Handled = True
             End If
         End If
