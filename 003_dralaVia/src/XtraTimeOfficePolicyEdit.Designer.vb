@@ -964,7 +964,7 @@ Partial Class XtraTimeOfficePolicyEdit
         Me.TextEditZKPort.Properties.Mask.EditMask = "[0-9]*"
         Me.TextEditZKPort.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TextEditZKPort.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEditZKPort.Properties.MaxLength = 4
+        Me.TextEditZKPort.Properties.MaxLength = 5
         Me.TextEditZKPort.Size = New System.Drawing.Size(72, 20)
         Me.TextEditZKPort.TabIndex = 12
         '
@@ -989,7 +989,7 @@ Partial Class XtraTimeOfficePolicyEdit
         Me.TextEditBioPort.Properties.Mask.EditMask = "[0-9]*"
         Me.TextEditBioPort.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TextEditBioPort.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEditBioPort.Properties.MaxLength = 4
+        Me.TextEditBioPort.Properties.MaxLength = 5
         Me.TextEditBioPort.Size = New System.Drawing.Size(72, 20)
         Me.TextEditBioPort.TabIndex = 11
         '
