@@ -94,17 +94,19 @@ Partial Public Class XtraTimeOfficePolicyNew
             End If
 
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Error</size>")
+            Exit Sub
         End Try
 
 
-        ' Runs whether or not the MIN_MAX_DATE reset above succeeded.
+        ' Runs only after the MIN_MAX_DATE reset above succeeded.
         If CheckEditIDMS.Checked = True Then
+            Dim conn As SqlClient.SqlConnection = Nothing
             Try
                 ' Every occurrence of DB in the connection string is replaced by the typed iDMS
                 ' database name.
                 Dim str As String = ConnectionString.Replace(DB, TextEditiDMSDB.Text.Trim)
-                Dim conn As New SqlClient.SqlConnection(str)
+                conn = New SqlClient.SqlConnection(str)
                 ' 'N' marks attendance from that midnight onward as not yet taken, so it is
                 ' imported again.
                 Dim sqlexec As String = "update UserAttendance set dralaViaCheck ='N' where AttDateTime >= '" & DateEditOnline.DateTime.ToString("yyyy-MM-dd 00:00:00") & "'"
@@ -118,6 +120,10 @@ Partial Public Class XtraTimeOfficePolicyNew
                     conn.Close()
                 End If
             Catch ex As Exception
+                If conn IsNot Nothing Then
+                    conn.Dispose()
+                End If
+                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Error</size>")
                 ' A failure here skips both the log entry and the success message.
                 Exit Sub
             End Try
