@@ -101,12 +101,7 @@ Public Class XtraTimeZoneBio
         End If
         Dim selIDs As String() = val.ToString().Split(New Char() {","c})
         For Each id As String In selIDs
-            If id.Trim.Length = 1 Then
-                id = id.Trim & "  "
-            ElseIf id.Trim.Length = 2 Then
-                id = id.Trim & " "
-            End If
-            Dim rowHandle As Integer = GridViewEmp.LocateByValue("PAYCODE", id.Trim())
+            Dim rowHandle As Integer = GridViewEmp.LocateByValue("PAYCODE", id.TrimStart())
             GridViewEmp.SelectRow(rowHandle)
         Next
     End Sub
@@ -205,9 +200,10 @@ Public Class XtraTimeZoneBio
                         Dim timeZoneStructure As New TIME_ZONE()
                         Dim timezone(31) As Byte
                         ' The device is disabled while zones are read and re-enabled afterwards.
-                        ' Moving on here skips both the re-enable and the disconnect below.
+                        ' Moving on here skips the re-enable below, so the connection is closed first.
                         Dim lResult As Integer = FK_EnableDevice(lResultValue, 0)
                         If lResult <> 1 Then
+                            FK_DisConnect(lResultValue)
                             Continue For
                         End If
                         ' Zone ids run from 1 to 250, which matches the (1-250) label. A zone is
@@ -232,7 +228,7 @@ Public Class XtraTimeZoneBio
                     Else
                         XtraMessageBox.Show(ulf, "<size=10>Device No: " & Devsno & " Not connected..</size>", "Information")
                     End If
-                    FK_DisConnect(totuserdwEnrollNumber)
+                    FK_DisConnect(lResultValue)
                 End If
             End If
         Next
@@ -340,15 +336,16 @@ Public Class XtraTimeZoneBio
                             uw.Init()
                             GetUserWeekPassTimeValue(EnrollNumber, uw)
                             Dim lResult As Integer = FK_EnableDevice(idwMachineNumber, 0)
-                            ' Exit Sub ends the whole run. Later employees and devices are not
-                            ' processed, and the status label is not cleared.
-                            If lResult <> 1 Then Exit Sub
+                            ' Exit For ends this device's employees. The device is then re-enabled
+                            ' and disconnected, and later devices are still processed.
+                            If lResult <> 1 Then Exit For
 
                             ConvertStructureToByteArray(uw, lpWeekPassTime)
                             lResult = FK_HS_SetUserWeekPassTime(idwMachineNumber, lpWeekPassTime)
                             If lResult <> 1 Then
                                 Call XtraMessageBox.Show(ulf, "<size=10>" & ReturnResultPrint(lResult) & "</size>", "Error")
-                                Exit Sub
+                                FK_EnableDevice(idwMachineNumber, 1)
+                                Continue For
                             End If
                             FK_EnableDevice(idwMachineNumber, 1)
                         End If
