@@ -42,25 +42,29 @@ Public Class XtraTimeZoneEditBio
             ' The buffer holds 32 bytes, indices 0 to 31, and ConvertStructureToByteArray fills it
             ' from TZ.
             ReDim lpBuffer(31)
-            ' The terminal gets 0 here before the write and 1 again after a successful write.
+            ' The terminal gets 0 here before the write and 1 again after the write attempt.
             idwErrorCode = FK_EnableDevice(VID, 0)
-            TZ.Init()
-            GetTimeZoneValue(TZ)
-            ' IDs outside 1 to 255 are sent as 1, so an ID of 0 or 300 both write zone 1.
-            If TZ.TimeZoneId < 1 Or TZ.TimeZoneId > 255 Then
-                TZ.TimeZoneId = 1
-            End If
-            ConvertStructureToByteArray(TZ, lpBuffer)
-            idwErrorCode = FK_HS_SetTimeZone(VID, lpBuffer)
+            Try
+                TZ.Init()
+                GetTimeZoneValue(TZ)
+                ' IDs outside 1 to 255 are sent as 1, so an ID of 0 or 300 both write zone 1.
+                If TZ.TimeZoneId < 1 Or TZ.TimeZoneId > 255 Then
+                    TZ.TimeZoneId = 1
+                End If
+                ConvertStructureToByteArray(TZ, lpBuffer)
+                idwErrorCode = FK_HS_SetTimeZone(VID, lpBuffer)
+            Finally
+                FK_EnableDevice(VID, 1)
+                FK_DisConnect(VID)
+            End Try
             ' Only a result of 1 counts as success. Any other code is shown as a message and the
             ' handler returns before logging and closing.
             If idwErrorCode = 1 Then
             Else
                 XtraMessageBox.Show(ulf, "<size=10>" & ReturnResultPrint(idwErrorCode) & "</size>", "Error")
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
-            FK_EnableDevice(VID, 1)
-            FK_DisConnect(VID)
             ' Logged only after a successful write.
             Common.LogPost("Device TimeZone Set; Device Id='" & mMachineNumber)
         Else
