@@ -35,10 +35,21 @@ Public Class XtraTimeZoneEditZK
 
             ' CInt throws on an empty ID; the field is read-only and filled from TZID in Load.
             Dim blnTZset As Boolean = axCZK.SetTZInfo(dwMachinenumbers, CInt(TextEditTZCre.Text.Trim), TZSTR)
+            If blnTZset = False Then
+                axCZK.GetLastError(dwErrorCode)
+                axCZK.Disconnect()
+                Me.Cursor = Cursors.Default
+                MessageBox.Show("Time zone was not set on the device. ErrorCode=" & dwErrorCode.ToString())
+                Exit Sub
+            End If
+            axCZK.Disconnect()
             Common.LogPost("Device TimeZone Set; Device Id='" + ipAdd)
         Else
-            ' The error code is read but not shown; the dialog closes either way.
+            ' The error code is shown and the dialog stays open.
             axCZK.GetLastError(dwErrorCode)
+            Me.Cursor = Cursors.Default
+            MessageBox.Show("Unable to connect to the device. ErrorCode=" & dwErrorCode.ToString())
+            Exit Sub
         End If
         Me.Cursor = Cursors.Default
         Me.Close()
