@@ -114,13 +114,7 @@ Public Class XtraTimeZoneZK
             Dim values As String() = passed_value.ToString().Split(",")
 
             For Each item As String In values
-                If item.Trim.Length = 1 Then
-                    item = item.Trim & "  "
-                ElseIf item.Trim.Length = 2 Then
-                    item = item.Trim & " "
-                End If
-
-                Dim rowHandle As Integer = GridViewEmp.LocateByValue("PAYCODE", item.Trim())
+                Dim rowHandle As Integer = GridViewEmp.LocateByValue("PAYCODE", item.TrimStart())
                 GridViewEmp.SelectRow(rowHandle)
             Next
         End If
@@ -232,11 +226,13 @@ Public Class XtraTimeZoneZK
                                 dt.Rows.Add(Location, dwTZIndex, arrTemp(0) & ":" & arrTemp(1), arrTemp(2) & ":" & arrTemp(3), arrTemp(4) & ":" & arrTemp(5), arrTemp(6) & ":" & arrTemp(7), arrTemp(8) & ":" & arrTemp(9), arrTemp(10) & ":" & arrTemp(11), arrTemp(12) & ":" & arrTemp(13), arrTemp(14) & ":" & arrTemp(15), arrTemp(16) & ":" & arrTemp(17), arrTemp(18) & ":" & arrTemp(19), arrTemp(20) & ":" & arrTemp(21), arrTemp(22) & ":" & arrTemp(23), arrTemp(24) & ":" & arrTemp(25), arrTemp(26) & ":" & arrTemp(27))
                             Else
                                 axCZKEM1.GetLastError(dwErrorCode)
-                                ' A failed read at any index leaves the method before the grid is
-                                ' bound, so no rows are shown and later devices are not read.
-                                Exit Sub
+                                ' A failed read at any index stops reading this device; the rows
+                                ' read so far are still shown.
+                                DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Device No: " & Location1 & " TimeZone " & dwTZIndex & " read failed, ErrorCode=" & dwErrorCode & "</size>", "<size=9>Error</size>")
+                                Exit For
                             End If
                         Next
+                        axCZKEM1.Disconnect()
                     Else
                         axCZKEM1.GetLastError(dwErrorCode)
                         DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Device No: " & Location1 & " Not connected..</size>", "Information")
@@ -295,6 +291,7 @@ Public Class XtraTimeZoneZK
         Dim selectedRows As Integer() = GridView1.GetSelectedRows()
         Dim arrDeviceIndex1(selectedRows.Length - 1) As Object
         Dim EnrollNumber As String
+        Dim allDone As Boolean = True
 
         For rowIndex As Integer = 0 To selectedRows.Length - 1
             Dim i As Integer = selectedRows(rowIndex)
@@ -352,11 +349,16 @@ Public Class XtraTimeZoneZK
                                     ' Data is refreshed only after the terminal accepted the
                                     ' change for that user.
                                     axCZKEM1.RefreshData(deviceValue)
+                                Else
+                                    allDone = False
                                 End If
                             End If
                         Next
+                        axCZKEM1.Disconnect()
                     Else
                         axCZKEM1.GetLastError(dwErrorCode)
+                        allDone = False
+                        DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Device No: " & Location1 & " Not connected..</size>", "Information")
                     End If
                 Else
 
@@ -370,7 +372,11 @@ Public Class XtraTimeZoneZK
 
         XtraMasterTest.LabelControlStatus.Text = ""
         Application.DoEvents()
-        DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Task Completed</size>", "<size=9>Information</size>")
+        If allDone Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Task Completed</size>", "<size=9>Information</size>")
+        Else
+            DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Task Completed with errors. Some devices or employees were not updated.</size>", "<size=9>Error</size>")
+        End If
 
 
     End Sub
