@@ -105,6 +105,7 @@ Public Class XtraUserDetails
             info.pFacePhoto(j) = tmp
 
         Next
+        Dim photoPtrs As IntPtr() = info.pFacePhoto
 
         ' The photo buffers must be set on info before this copy, so that the unmanaged face
         ' record carries their pointers to the device.
@@ -123,6 +124,7 @@ Public Class XtraUserDetails
         ' Copied only after pFaceInfo and pFailCode are allocated, so the unmanaged out-structure
         ' holds both pointers.
         Marshal.StructureToPtr(outParam, intPtrOutParam, True)
+        Try
 
         ' Each device call waits at most 5000 ms.
         Dim res As Boolean = NETClient.OperateAccessFaceService(m_LoginID, EM_NET_ACCESS_CTL_FACE_SERVICE.GET, intPtrInParam, intPtrOutParam, 5000)
@@ -150,12 +152,23 @@ Public Class XtraUserDetails
 
                 Using ms6 As System.IO.MemoryStream = New System.IO.MemoryStream(m_ImageData)
 
-                    Dim img6 As Image = Image.FromStream(ms6)
-                    pictureBox_face.Image = img6
-                    pictureBox_face.Refresh()
+                    Using src6 As Image = Image.FromStream(ms6)
+                        Dim img6 As Image = New Bitmap(src6)
+                        pictureBox_face.Image = img6
+                        pictureBox_face.Refresh()
+                    End Using
                 End Using
             End If
         End If
+        Finally
+            Marshal.FreeHGlobal(outParam.pFaceInfo)
+            Marshal.FreeHGlobal(outParam.pFailCode)
+            Marshal.FreeHGlobal(intPtrInParam)
+            Marshal.FreeHGlobal(intPtrOutParam)
+            For Each p As IntPtr In photoPtrs
+                Marshal.FreeHGlobal(p)
+            Next
+        End Try
     End Sub
     ''' <summary>
     ''' Looks up the user's cards on the device in pages of 10. Crd is left unchanged if an
@@ -199,6 +212,7 @@ Public Class XtraUserDetails
                     ' Room for one page of 10 records, each pre-filled with an empty structure for
                     ' the device to overwrite.
                     outParamNext.pstuInfo = Marshal.AllocHGlobal(Marshal.SizeOf(GetType(NET_ACCESS_CARD_INFO)) * outParamNext.nMaxNum)
+                    Try
 
                     Dim cardInfoArray(outParamNext.nMaxNum - 1) As NET_ACCESS_CARD_INFO
 
@@ -232,6 +246,9 @@ Public Class XtraUserDetails
                     Else
                         Exit While
                     End If
+                    Finally
+                        Marshal.FreeHGlobal(outParamNext.pstuInfo)
+                    End Try
                 End While
 
                 ' Ends the search started above. This is reached only when StartFindCardInfo
@@ -278,6 +295,9 @@ Public Class XtraUserDetails
             ' The out-structure was marshalled with a zero count. If the device writes nothing,
             ' the count stays zero and the icon stays hidden.
             m_FingerprintInfo = CType(Marshal.PtrToStructure(intPtrOutParam, GetType(NET_OUT_ACCESS_FINGERPRINT_SERVICE_GET)), NET_OUT_ACCESS_FINGERPRINT_SERVICE_GET)
+            Marshal.FreeHGlobal(outParam.pbyFingerData)
+            Marshal.FreeHGlobal(intPtrInParam)
+            Marshal.FreeHGlobal(intPtrOutParam)
             If m_FingerprintInfo.nRetFingerPrintCount > 0 Then
                 PictureEdit1.Visible = True
                 ' FPCount is only set here. With no fingerprints it keeps its earlier value, "" on
@@ -300,7 +320,10 @@ Public Class XtraUserDetails
                 lblPass.Text = m_UserInfo.szPsw
                 lblValidFrom.Text = m_UserInfo.stuValidBeginTime.ToString
                 lblValidTo.Text = m_UserInfo.stuValidEndTime.ToString
-                GetFaceInfo()
+                Try
+                    GetFaceInfo()
+                Catch ex As Exception
+                End Try
                 ' CardInfo and GetFP must run before their labels are set, because they fill Crd
                 ' and FPCount.
                 CardInfo()
