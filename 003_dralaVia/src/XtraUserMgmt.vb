@@ -29,6 +29,7 @@ Public Class XtraUserMgmt
                 e.Handled = True
             Else
                 Dim r As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+                If r Is Nothing Then Exit Sub
                 Dim m As String = r.Item("USER_R").ToString.Trim
 
                 ' Setting Handled stops the navigator's remove, so a trimmed "Admin" row stays in
@@ -37,8 +38,9 @@ Public Class XtraUserMgmt
                     Me.Validate()
                     e.Handled = True
                     DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Cannot delete Admin</size>", "<size=9>Error</size>")
+                Else
+                    LogPost("User Delete; User Name:" & m)
                 End If
-                LogPost("User Delete; User Name:" & m)
             End If
         End If
     End Sub
