@@ -303,13 +303,14 @@ Partial Public Class XtraUserMgmtEdit
         Dim LOG_DATE16 As String = CheckEditLeaveR.EditValue
 
         Dim cmdtext As String
+        Dim logText As String
         If UsrId = "" Then
             cmdtext = "Insert into tblUser ([USER_R],[USERDESCRIPRION],[PASSWORD],[AutoProcess],[DataProcess],[Main],[V_Transaction],[Admin],[Payroll],[Reports],[Leave],[Company],[Department],[Section],[Grade],[Category] ,[Shift] ,[Employee] ,[Visitor] ,[Reason_Card] ,[Manual_Attendance] ,[OstoOt] ,[ShiftChange] ,[HoliDay] ,[LeaveMaster] ,[LeaveApplication] ,[LeaveAccural] ,[LeaveAccuralAuto] ,[TimeOfficeSetup] ,[UserPrevilege] ,[Verification],[InstallationSetup] ,[EmployeeSetup] ,[ArearEntry] ,[Advance_Loan],[Form16] ,[Form16Return] ,[payrollFormula] ,[PayrollSetup] ,[LoanAdjustment] ,[TimeOfficeReport] ,[VisitorReport] ,[PayrollReport] ,[RegisterCreation] ,[RegisterUpdation] ,[BackDateProcess] ,[ReProcess] ,[CompAdd] ,[CompModi] ,[CompDel] ,[DeptAdd] ,[DeptModi] ,[DeptDel] ,[CatAdd] ,[CatModi] ,[CatDel] ,[SecAdd] ,[SecModi] ,[SecDel] ,[GrdAdd] ,[GrdModi] ,[GrdDel] ,[SftAdd] ,[SftModi] ,[SftDel] ,[EmpAdd] ,[EmpModi] ,[EmpDel] ,[DataMaintenance],[auth_comp], [Auth_Branch],[USERTYPE], [Canteen],[DeviceMgmt],[LogMgmt],[UserSetupTemplate],[DBSetting],[SMSSetting],[BulkSMS],[EmailSetting],[BackUpSetting],[ParallelSetting],[Branch],[BranchAdd],[BranchModi],[BranchDel],[MonthlyReport],[DalyReport],[LeaveReport],[DeviceAdd],[DeviceModi],[DeviceDelete],[IsCompliance]) " & _
                 "values(  '" & USRNAME.Replace("'", "''") & "','" & USRDESC + "', '" + PWD + "', '" + AUTOPROCESS + "', '" + DATAPROCESS + "', '" + MAIN + "', '" + V_TRANS + "', '" + ADMIN + "', '" + PAY + "', '" & REPORTS & "', '" & LMGT & "', '" & COMP & "', '" & DEPT & "', '" & SECT & "', '" & GRADE & "', '" & CAT & "', '" & SHIFT & "', '" & EMPLOYEE & "', '" & VISITOR & "', '" & REASON_CARD & "', '" & MAN_ATTEND & "', '" & OSTO_OT & "', '" & SHIFT_CHANGE & "', '" & HOLIDAY & "', '" & LEAVE_MASTER & "', '" & LEAVE_APPLICATION & "', '" & LEAVE_ACCURAL & "', '" & LEAVE_ACCURAL_AUTO & "', '" & SHIFT_SETTING & "', '" & USER_PREVILEGE & "', '" & VERIFICATION & "', '" & INS_SET & "', '" & EMP_SET & "', '" & AREAR_ENT & "', '" & ADV_LOAN & "', '" & FORM16 & "', '" & FORM16_RET & "', '" & FORMULA & "', '" & PAY_SET & "', '" & LOAN_ADJ & "', '" & TIME_REPORT & "', '" & VISITOR_REPORT & "', '" & PAY_REPORT & "', '" & REG_CRE & "', '" & REG_UPD & "', '" & BCKDATE_PRCS & "', '" & REPROCESS & "', '" & COMP_ADD & "', '" & COMP_MODI & "', '" & COMP_DEL & "', '" & DEPT_ADD & "', '" & DEPT_MODI & "', '" & DEPT_DEL & "', '" & CAT_ADD & "', '" & CAT_MODI & "', '" & CAT_DEL & "', '" & SEC_ADD & "', '" & SEC_MODI & "', '" & SEC_DEL & "', '" & GRD_ADD & "', '" & GRD_MODI & "', '" & GRD_DEL & "', '" & SFT_ADD & "', '" & SFT_MODI & "', '" & SFT_DEL & "', '" & EMP_ADD & "', '" & EMP_MODI & "', '" & EMP_DEL & "', '" & DATA_MAINT & "','" & auth_comp & "','" & auth_branch & "','" & usertype & "','" & CANTEEN & "' ,'" & DEVICE & "','" & LOG_DATE2 & "','" & LOG_DATE3 & "','" & LOG_DATE4 & "','" & LOG_DATE5 & "','" & LOG_DATE6 & "','" & LOG_DATE7 & "','" & LOG_DATE8 & "','" & LOG_DATE9 & "','" & LOG_DATE10 & "','" & LOG_DATE11 & "','" & LOG_DATE12 & "','" & LOG_DATE13 & "','" & LOG_DATE14 & "','" & LOG_DATE15 & "','" & LOG_DATE16 & "','" & DEVICEADD & "','" & DEVICEEDIT & "','" & DEVICEDEL & "','" & COMPL & "')"
-            LogPost("User Add; User Name:" & USRNAME)
+            logText = "User Add; User Name:" & USRNAME
         Else
             cmdtext = "update tblUser set [USERDESCRIPRION]='" + USRDESC + "', [PASSWORD]='" + PWD + "', [AutoProcess]='" + AUTOPROCESS + "', [DataProcess]='" + DATAPROCESS + "', [Main]='" + MAIN + "', [V_Transaction]='" + V_TRANS + "', [Admin]='" + ADMIN + "', [Payroll]='" + PAY + "', [Reports]='" & REPORTS & "', [Leave]='" & LMGT & "', [Company]='" & COMP & "', [Department]='" & DEPT & "', [Section]='" & SECT & "', [Grade]='" & GRADE & "', [Category]='" & CAT & "', [Shift]='" & SHIFT & "', [Employee]='" & EMPLOYEE & "', [Visitor]='" & VISITOR & "', [Reason_Card]='" & REASON_CARD & "', [Manual_Attendance]='" & MAN_ATTEND & "', [OstoOt]='" & OSTO_OT & "', [ShiftChange]='" & SHIFT_CHANGE & "', [HoliDay]='" & HOLIDAY & "', [LeaveMaster]='" & LEAVE_MASTER & "', [LeaveApplication]='" & LEAVE_APPLICATION & "', [LeaveAccural]='" & LEAVE_ACCURAL & "', [LeaveAccuralAuto]='" & LEAVE_ACCURAL_AUTO & "', [TimeOfficeSetup]='" & SHIFT_SETTING & "', [UserPrevilege]='" & USER_PREVILEGE & "', [Verification]='" & VERIFICATION & "', [InstallationSetup]='" & INS_SET & "', [EmployeeSetup]='" & EMP_SET & "', [ArearEntry]='" & AREAR_ENT & "', [Advance_Loan]='" & ADV_LOAN & "', [Form16]='" & FORM16 & "', [Form16Return]='" & FORM16_RET & "', [payrollFormula]='" + FORMULA & "', [PayrollSetup]='" & PAY_SET & "', [LoanAdjustment]='" & LOAN_ADJ & "', [TimeOfficeReport]='" & TIME_REPORT & "', [VisitorReport]='" & VISITOR_REPORT & "', [PayrollReport]='" & PAY_REPORT & "', [RegisterCreation]='" & REG_CRE & "', [RegisterUpdation]='" & REG_UPD & "', [BackDateProcess]='" & BCKDATE_PRCS & "', [ReProcess]='" & REPROCESS & "', [CompAdd]='" & COMP_ADD & "', [CompModi]='" & COMP_MODI & "', [CompDel]='" & COMP_DEL & "', [DeptAdd]='" & DEPT_ADD & "', [DeptModi]='" & DEPT_MODI & "', [DeptDel]='" & DEPT_DEL & "', [CatAdd]='" & CAT_ADD & "', [CatModi]='" & CAT_MODI & "', [CatDel]='" & CAT_DEL & "', [SecAdd]='" & SEC_ADD & "', [SecModi]='" & SEC_MODI & "', [SecDel]='" & SEC_DEL & "', [GrdAdd]='" & GRD_ADD & "', [GrdModi]='" & GRD_MODI & "', [GrdDel]='" & GRD_DEL & "', [SftAdd]='" & SFT_ADD & "', [SftModi]='" & SFT_MODI & "', [SftDel]='" & SFT_DEL & "', [EmpAdd]='" & EMP_ADD & "', [EmpModi]='" & EMP_MODI & "', [EmpDel]='" & EMP_DEL & "', [DataMaintenance]='" & DATA_MAINT & "', Auth_Branch='" & auth_branch & "', auth_comp='" & auth_comp & "', USERTYPE='" & usertype & "', [Canteen]='" & CANTEEN & "',[DeviceMgmt]='" & DEVICE & "',[LogMgmt]='" & LOG_DATE2 & "' ,[UserSetupTemplate]='" & LOG_DATE3 & "' ,[DBSetting]='" & LOG_DATE4 & "' ,[SMSSetting]='" & LOG_DATE5 & "',[BulkSMS]='" & LOG_DATE6 & "' ,[EmailSetting]='" & LOG_DATE7 & "' ,[BackUpSetting]='" & LOG_DATE8 & "' ,[ParallelSetting]='" & LOG_DATE9 & "' ,[Branch]='" & LOG_DATE10 & "' ,[BranchAdd]='" & LOG_DATE11 & "',[BranchModi]='" & LOG_DATE12 & "' ,[BranchDel]='" & LOG_DATE13 & "' ,[MonthlyReport]='" & LOG_DATE14 & "' ,[DalyReport]='" & LOG_DATE15 & "' ,[LeaveReport]='" & LOG_DATE16 & "' ,[DeviceAdd]='" & DEVICEADD & "' ,[DeviceModi]='" & DEVICEEDIT & "',[DeviceDelete]='" & DEVICEDEL & "',[IsCompliance]='" & COMPL & "' where [USER_R]='" & TextEditUsr.Text.Trim.Replace("'", "''") & "'"
-            LogPost("User Edit; User Name:" & USRNAME)
+            logText = "User Edit; User Name:" & USRNAME
         End If
 
         If servername = "Access" Then
@@ -317,20 +318,31 @@ Partial Public Class XtraUserMgmtEdit
                 con1.Open()
             End If
             cmd1 = New OleDbCommand(cmdtext, con1)
-            cmd1.ExecuteNonQuery()
-            If con1.State <> ConnectionState.Closed Then
-                con1.Close()
-            End If
+            Try
+                cmd1.ExecuteNonQuery()
+            Finally
+                cmd1.Dispose()
+                If con1.State <> ConnectionState.Closed Then
+                    con1.Close()
+                End If
+            End Try
         Else
             If con.State <> ConnectionState.Open Then
                 con.Open()
             End If
             cmd = New SqlCommand(cmdtext, con)
-            cmd.ExecuteNonQuery()
-            If con.State <> ConnectionState.Closed Then
-                con.Close()
-            End If
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As SqlException
+                XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "<size=9>Error</size>")
+                Exit Sub
+            Finally
+                If con.State <> ConnectionState.Closed Then
+                    con.Close()
+                End If
+            End Try
         End If
+        LogPost(logText)
 
         If UsrId = USER_R Then
             XtraMessageBox.Show(ulf, "<size=10>Saved Successfuly. Application will Restart Now.</size>", "<size=9>Success</size>")
