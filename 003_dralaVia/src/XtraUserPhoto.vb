@@ -68,9 +68,11 @@ Public Class XtraUserPhoto
     Private Sub ViewDetails(ByVal BArr As Byte())
         Try
             Using ms As MemoryStream = New MemoryStream(BArr)
-                Dim img As Image = Image.FromStream(ms)
-                pictureBox_face.Image = img
-                pictureBox_face.Refresh()
+                Using src As Image = Image.FromStream(ms)
+                    Dim img As Image = New Bitmap(src)
+                    pictureBox_face.Image = img
+                    pictureBox_face.Refresh()
+                End Using
             End Using
         Catch ex As Exception
 
