@@ -287,6 +287,8 @@ Partial Public Class XtraVisitorEntry
                 str = str.Trim() & " " & " "
             ElseIf str.Trim.Length = 2 Then
                 str = str.Trim() & " "
+            Else
+                str = str.TrimStart()
             End If
             Dim rHandle As Integer = GridView1.LocateByValue("ID_NO", str)
             GridView1.SelectRow(rHandle)
