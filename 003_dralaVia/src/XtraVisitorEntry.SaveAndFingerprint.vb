@@ -11,6 +11,8 @@ Partial Public Class XtraVisitorEntry
 
     Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As Integer
 
+    Private captureThread As Threading.Thread
+
 #End Region
 
 
@@ -20,11 +22,11 @@ Partial Public Class XtraVisitorEntry
     Private Sub SimpleButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButtonSave.Click
         Dim Image As Byte()
         Try
-            ' When there is no picture, the answer is not acted on and saving goes on either way;
+            ' When there is no picture, answering No stops the save so one can be added;
             ' Image is only filled when a picture is present.
             If VisitorPictureEdit.EditValue = Nothing Then
                 If Not XtraMessageBox.Show(ulf, "<size=10>Are you sure you dont want to Add visitor Image</size>", "<size=9>Confirm</size>", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-
+                    Exit Sub
                 End If
             Else
                 Image = imageToByteArray(VisitorPictureEdit.Image)
@@ -70,7 +72,7 @@ Partial Public Class XtraVisitorEntry
 
         Dim Phoneno As String = TextEditPhone.Text.Trim()
 
-        If LookUpEditEmp.EditValue.ToString().Trim() = "" Then
+        If LookUpEditEmp.EditValue Is Nothing OrElse LookUpEditEmp.EditValue.ToString().Trim() = "" Then
             XtraMessageBox.Show(ulf, "<size=10>Please select Employee whom to Meet fail</size>", "<size=9>Error</size>")
             LookUpEditEmp.Select()
             Exit Sub
@@ -78,10 +80,21 @@ Partial Public Class XtraVisitorEntry
 
         Dim Empcode As String = LookUpEditEmp.EditValue.ToString().Trim()
 
-        If LookUpEditDept.EditValue.ToString().Trim() = "" Then
+        If LookUpEditDept.EditValue Is Nothing OrElse LookUpEditDept.EditValue.ToString().Trim() = "" Then
             XtraMessageBox.Show(ulf, "<size=10>Please select Department</size>", "<size=9>Error</size>")
             LookUpEditDept.Select()
             Exit Sub
+        End If
+
+        ' A captured fingerprint with no device chosen is confirmed before anything is saved, so
+        ' answering No leaves a device to be chosen.
+        If Not picFPImg.EditValue Is Nothing Then
+            If PopupContainerEdit1.EditValue = "" Then
+                If Not XtraMessageBox.Show(ulf, "<size=10>Are you sure you dont want to copy Finger Print to Biomatric Device</size>", "<size=9>Confirm</size>", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                    PopupContainerEdit1.Select()
+                    Exit Sub
+                End If
+            End If
         End If
 
 
@@ -175,12 +188,14 @@ Partial Public Class XtraVisitorEntry
                     cmd1.Parameters.Add("@vFingerImage", OleDbType.VarChar).Value = strBase64
                 End If
 
-                cmd1.ExecuteNonQuery()
-
-                If con1.State = ConnectionState.Closed Then
-                Else
-                    con1.Close()
-                End If
+                Try
+                    cmd1.ExecuteNonQuery()
+                Finally
+                    If con1.State = ConnectionState.Closed Then
+                    Else
+                        con1.Close()
+                    End If
+                End Try
             End Using
         Else
 
@@ -202,29 +217,27 @@ Partial Public Class XtraVisitorEntry
                     cmd.Parameters.Add("@visitor_image", SqlDbType.Image).Value = Image
                 End If
 
-                cmd.ExecuteNonQuery()
-
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    If con.State = ConnectionState.Closed Then
+                    Else
+                        con.Close()
+                    End If
+                End Try
             End Using
-            If con.State = ConnectionState.Closed Then
-            Else
-                con.Close()
-            End If
         End If
 
         If Not picFPImg.EditValue Is Nothing Then
-            ' The record is already saved at this point. Answering No returns without printing or
-            ' clearing, so a device can still be chosen; answering Yes goes on to print.
+            ' The record is already saved at this point. Without a chosen device the copy was
+            ' confirmed before saving, so the pass is printed.
             If PopupContainerEdit1.EditValue = "" Then
-                If Not XtraMessageBox.Show(ulf, "<size=10>Are you sure you dont want to copy Finger Print to Biomatric Device</size>", "<size=9>Confirm</size>", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                    PopupContainerEdit1.Select()
-                    Exit Sub
-                End If
             Else
                 Try
-                    ' A failed copy to the device is ignored and the pass is still printed.
+                    ' A failed copy to the device is reported and the pass is still printed.
                     FPCopy()
                 Catch ex As Exception
-
+                    XtraMessageBox.Show(ulf, "<size=10>Finger Print could not be copied to Biomatric Device</size>", "<size=9>Error</size>")
                 End Try
 
             End If
@@ -323,8 +336,9 @@ Partial Public Class XtraVisitorEntry
         Dim thread As New Threading.Thread(threadStart)
         ' A background thread does not keep the process alive after the window closes.
         thread.IsBackground = True
-        thread.Start()
         bIsTimeToDie = False
+        captureThread = thread
+        thread.Start()
         textRes.Text = "Open succ"
     End Sub
 
@@ -361,8 +375,12 @@ Partial Public Class XtraVisitorEntry
                 Dim ms As New System.IO.MemoryStream()
                 Sample.BitmapFormat.GetBitmap(FPBuffer, mfpWidth, mfpHeight, ms)
                 Dim bmp As New Bitmap(ms)
+                Dim oldBmp As System.Drawing.Image = PictureBox1.Image
                 picFPImg.Image = bmp
                 PictureBox1.Image = bmp
+                If oldBmp IsNot Nothing AndAlso Not oldBmp Is bmp Then
+                    oldBmp.Dispose()
+                End If
                 If IsRegister Then
                     Dim ret As Integer = zkfp.ZKFP_ERR_OK
                     Dim fid As Integer = 0, score As Integer = 0
@@ -443,8 +461,25 @@ Partial Public Class XtraVisitorEntry
         End Select
     End Sub
 
+    Private Sub CloseScanner()
+        bIsTimeToDie = True
+        If captureThread IsNot Nothing Then
+            captureThread.Join()
+            captureThread = Nothing
+        End If
+        If IntPtr.Zero <> mDevHandle Then
+            zkfp2.CloseDevice(mDevHandle)
+            mDevHandle = IntPtr.Zero
+        End If
+        If IntPtr.Zero <> mDBHandle Then
+            zkfp2.DBFree(mDBHandle)
+            mDBHandle = IntPtr.Zero
+        End If
+    End Sub
+
     Private Sub SimpleButtonStop_Click(sender As Object, e As EventArgs) Handles SimpleButtonStop.Click
         Try
+            CloseScanner()
             zkfp2.Terminate()
             SimpleButtonInit.Enabled = True
             SimpleButtonStop.Enabled = False
@@ -461,6 +496,7 @@ Partial Public Class XtraVisitorEntry
     ''' </summary>
     Private Sub XtraVisitorEntry_Leave(sender As Object, e As EventArgs) Handles Me.Leave
         Try
+            CloseScanner()
             zkfp2.Terminate()
             SimpleButtonInit.Enabled = True
             SimpleButtonStop.Enabled = False
