@@ -233,6 +233,8 @@ Public Class XtraVisitorOut
                 source = source.Trim & "  "
             ElseIf source.Trim.Length = 2 Then
                 source = source.Trim & " "
+            Else
+                source = source.Trim
             End If
             row = GridView1.LocateByValue("ID_NO", source)
             GridView1.SelectRow(row)
