@@ -75,6 +75,7 @@ Public Class hourToMinute
         remainder = number Mod 10
         finalnum = number \ 10
         reversenum = remainder
+        ReverseNumber = "," + remainder.ToString()
 
         While (finalnum > 0)
             remainder = finalnum Mod 10
