@@ -79,12 +79,12 @@ Friend Class mdlFunction_VF
     Declare Function FK_USBReadAllEnrollDataFromFile Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal astrFilePath As String) As Integer
     Declare Function FK_SetUSBModel Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal anModel As Integer) As Integer
     Declare Function FK_SetUDiskFileFKModel Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal strFKModel As String) As Integer
-    Declare Function FK_USBReadAllEnrollDataCount Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal apnValue As Integer) As Integer
+    Declare Function FK_USBReadAllEnrollDataCount Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByRef apnValue As Integer) As Integer
     Declare Function FK_USBGetOneEnrollData Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByRef apnEnrollNumber As Integer, ByRef apnBackupNumber As Integer, ByRef apnMachinePrivilege As Integer, ByVal apnEnrollData() As Byte, ByRef apnPassword As Integer, ByRef apnEnableFlag As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef apstrEnrollName As String) As Integer
     Declare Function FK_USBSetOneEnrollData Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal anEnrollNumber As Integer, ByVal anBackupNumber As Integer, ByVal anMachinePrivilege As Integer, ByVal apnEnrollData() As Byte, ByVal anPassword As Integer, ByVal anEnableFlag As Integer, ByVal astrEnrollName As String) As Integer
     Declare Function FK_USBWriteAllEnrollDataToFile Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal astrFilePath As String) As Integer
     Declare Function FK_USBReadAllEnrollDataFromFile_Color Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal astrFilePath As String) As Integer
-    Declare Function FK_USBWriteAllEnrollDataToFile_Color Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal astrFilePath As String, ByVal anNewsKind As Long) As Integer
+    Declare Function FK_USBWriteAllEnrollDataToFile_Color Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal astrFilePath As String, ByVal anNewsKind As Integer) As Integer
     Declare Function FK_USBGetOneEnrollData_Color Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByRef apnEnrollNumber As Integer, ByRef apnBackupNumber As Integer, ByRef apnMachinePrivilege As Integer, ByVal apnEnrollData() As Byte, ByRef apnPassWord As Integer, ByRef apnEnableFlag As Integer, <MarshalAs(UnmanagedType.LPStr)> ByRef apstrEnrollName As String, ByVal anNewsKind As Integer) As Integer
     Declare Function FK_USBSetOneEnrollData_Color Lib "\VF\FKAttend.dll" (ByVal anHandleIndex As Integer, ByVal anEnrollNumber As Integer, ByVal anBackupNumber As Integer, ByVal anMachinePrivilege As Integer, ByVal apnEnrollData() As Byte, ByVal anPassWord As Integer, ByVal anEnableFlag As Integer, ByVal astrEnrollName As String, ByVal anNewsKind As Integer) As Integer
 
