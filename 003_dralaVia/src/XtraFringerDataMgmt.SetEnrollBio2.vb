@@ -133,7 +133,7 @@ Partial Public Class XtraFringerDataMgmt
         dwState = AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS
         dwReturned = 0
         While True
-            dwState = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, ptrJsonUserInfo, CUInt(strJsonUserInfo.Length), ptrJsonData, 1024, dwReturned)
+            dwState = AscDemo.CHCNetSDK.NET_DVR_SendWithRecvRemoteConfig(m_lSetUserCfgHandle, ptrJsonUserInfo, CUInt(System.Text.Encoding.Default.GetByteCount(strJsonUserInfo)), ptrJsonData, 1024, dwReturned)
             Dim strJsonData As String = Marshal.PtrToStringAnsi(ptrJsonData)
             ' 1001 is the only state that retries, polling every 10 ms. Every other state ends the
             ' loop after one pass.
@@ -247,6 +247,7 @@ Partial Public Class XtraFringerDataMgmt
         ' gTemplngEnrollData must already hold at least 354 entries before this method runs.
         Dim ppp1 As GCHandle = GCHandle.Alloc(gTemplngEnrollData, GCHandleType.Pinned)
         Dim p1 As IntPtr = ppp1.AddrOfPinnedObject()
+        ppp1.Free()
 
         If FpNo < 10 Then
             ' The enroll number is padded to 12 digits, e.g. 42 becomes "000000000042". mUser_ID
