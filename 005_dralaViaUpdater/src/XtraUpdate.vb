@@ -20,12 +20,12 @@ Public Class XtraUpdate
         Application.DoEvents()
         Try
             Dim AppPath As String = My.Application.Info.DirectoryPath
-            Dim fs As New IO.FileStream(AppPath & "\dralaVia_New.exe", IO.FileMode.Create)
+            Using fs As New IO.FileStream(AppPath & "\dralaVia_New.exe", IO.FileMode.Create)
             Dim ftp As Net.FtpWebRequest =
                 DirectCast(Net.WebRequest.Create(New Uri("ftp://" & My.Settings.FtpServer & "/dralaVia_Merged/dralaVia.exe")), System.Net.FtpWebRequest)
             ftp.Method = Net.WebRequestMethods.Ftp.DownloadFile
             ftp.UseBinary = True
-            Dim ftpResp As Net.FtpWebResponse = DirectCast(ftp.GetResponse, Net.FtpWebResponse)
+            Using ftpResp As Net.FtpWebResponse = DirectCast(ftp.GetResponse, Net.FtpWebResponse)
             Dim ftpStr As IO.Stream = ftpResp.GetResponseStream
             Dim fileSize As Long = ftpResp.ContentLength
             Dim bufferSize As Integer = 25000
@@ -41,6 +41,8 @@ Public Class XtraUpdate
             ftpStr.Close()
             fs.Close()
             ftpResp.Close()
+            End Using
+            End Using
 
             Dim filenameiAS As String = AppPath & "\dralaVia.exe"
             If IO.File.Exists(filenameiAS) Then
@@ -48,6 +50,9 @@ Public Class XtraUpdate
             End If
             My.Computer.FileSystem.RenameFile(AppPath & "\dralaVia_New.exe", "dralaVia.exe")
         Catch ex As Exception
+            If IO.File.Exists(My.Application.Info.DirectoryPath & "\dralaVia.exe") Then
+                IO.File.Delete(My.Application.Info.DirectoryPath & "\dralaVia_New.exe")
+            End If
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message.ToString.Trim & "</size>", "<size=10>Update Failed</size>")
             Application.Exit()
             Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "dralaVia.exe"))
@@ -72,11 +77,12 @@ Public Class XtraUpdate
 
             If SQLType = "Access" Then
                 ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-                Dim SQLCon As New OleDb.OleDbConnection(ConnectionString)
+                Using SQLCon As New OleDb.OleDbConnection(ConnectionString)
                 SQLCon.Open()
                 Dim InstallSystemInfoCom As New OleDb.OleDbCommand(InstallSystemInfoQuery, SQLCon)
                 InstallSystemInfoCom.ExecuteNonQuery()
                 SQLCon.Close()
+                End Using
 
             Else
                 Dim databasename As String = data(1)
@@ -87,11 +93,12 @@ Public Class XtraUpdate
                     Dim Password As String = data(4)
                     ConnectionString = "Data Source=" & SQLType & ";Initial Catalog=" & data(1) & ";User Id=" & UserName & ";Password=" & Password & ";MultipleActiveResultSets=true;"
                 End If
-                Dim SQLCon As New SqlClient.SqlConnection(ConnectionString)
+                Using SQLCon As New SqlClient.SqlConnection(ConnectionString)
                 SQLCon.Open()
                 Dim InstallSystemInfoCom As New SqlClient.SqlCommand(InstallSystemInfoQuery, SQLCon)
                 InstallSystemInfoCom.ExecuteNonQuery()
                 SQLCon.Close()
+                End Using
             End If
 
             ProgressBarControl1.PerformStep()
