@@ -32,6 +32,7 @@ Partial Public Class XtraMasterTest
             Exit Sub
         Finally
         End Try
+        Try
         ' Only the first row of ReportEmailSetting is used. Its branch list, report list and send
         ' time drive the whole run.
         If DtSetReportLoc.Tables(0).Rows.Count > 0 Then
@@ -79,6 +80,7 @@ Partial Public Class XtraMasterTest
                 Dim ObjReportForm As New XtraReportsDaily
                 ' ReportMail stays True for the whole branch loop and is cleared only after it.
                 ReportMail = True
+                Dim mailFailed As Boolean = False
                 ' Both settings are comma-separated lists, and each entry is trimmed before use.
                 ' For example, "B01, B02" gives branches "B01" and "B02". An empty value gives one
                 ' empty entry.
@@ -114,19 +116,21 @@ Partial Public Class XtraMasterTest
                             Dim SmtpServer = New SmtpClient
                             Dim Mail = New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            ' The sender address, not the username column, is passed as the SMTP
-                            ' login.
-                            SmtpServer.Credentials = New System.Net.NetworkCredential(strSender, strPass)
+                            ' The username column is passed as the SMTP login, or the sender
+                            ' address when it is empty.
+                            SmtpServer.Credentials = New System.Net.NetworkCredential(If(strUserName <> "", strUserName, strSender), strPass)
                             ' An empty or non-numeric Port, or one above 32767, makes
                             ' Convert.ToInt16 throw here. This happens before the Try, so the
-                            ' exception leaves the handler.
+                            ' exception leaves the handler; the Finally at the end still turns
+                            ' the timer back on.
                             SmtpServer.Port = Convert.ToInt16(strPort)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = strServer
                             Mail = New MailMessage()
                             Mail.From = New MailAddress(strSender)
-                            ' A failure while building or sending one report mail is swallowed, so
-                            ' the remaining report types and branches are still attempted.
+                            ' A failure while building or sending one report mail is caught and
+                            ' noted for the final alert, so the remaining report types and
+                            ' branches are still attempted.
                             Try
                                 ' Only the first Email row for the branch is used. If the branch
                                 ' code has no row, Rows(0) throws inside the Try and this mail is
@@ -147,7 +151,10 @@ Partial Public Class XtraMasterTest
                                 SmtpServer.Send(Mail)
 
                             Catch ex As Exception
-
+                                mailFailed = True
+                            Finally
+                                Mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
                         End If
                         If ReportTypeArr(j).Trim = "Daily Late Arrival" Then
@@ -157,7 +164,7 @@ Partial Public Class XtraMasterTest
                             Dim SmtpServer = New SmtpClient
                             Dim Mail = New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New System.Net.NetworkCredential(strSender, strPass)
+                            SmtpServer.Credentials = New System.Net.NetworkCredential(If(strUserName <> "", strUserName, strSender), strPass)
                             SmtpServer.Port = Convert.ToInt16(strPort)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = strServer
@@ -177,7 +184,10 @@ Partial Public Class XtraMasterTest
                                 Mail.Attachments.Add(attachment)
                                 SmtpServer.Send(Mail)
                             Catch ex As Exception
-
+                                mailFailed = True
+                            Finally
+                                Mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
 
 
@@ -189,7 +199,7 @@ Partial Public Class XtraMasterTest
                             Dim SmtpServer = New SmtpClient
                             Dim Mail = New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New System.Net.NetworkCredential(strSender, strPass)
+                            SmtpServer.Credentials = New System.Net.NetworkCredential(If(strUserName <> "", strUserName, strSender), strPass)
                             SmtpServer.Port = Convert.ToInt16(strPort)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = strServer
@@ -209,7 +219,10 @@ Partial Public Class XtraMasterTest
                                 Mail.Attachments.Add(attachment)
                                 SmtpServer.Send(Mail)
                             Catch ex As Exception
-
+                                mailFailed = True
+                            Finally
+                                Mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
 
                         End If
@@ -220,7 +233,7 @@ Partial Public Class XtraMasterTest
                             Dim SmtpServer = New SmtpClient
                             Dim Mail = New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New System.Net.NetworkCredential(strSender, strPass)
+                            SmtpServer.Credentials = New System.Net.NetworkCredential(If(strUserName <> "", strUserName, strSender), strPass)
                             SmtpServer.Port = Convert.ToInt16(strPort)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = strServer
@@ -240,7 +253,10 @@ Partial Public Class XtraMasterTest
                                 Mail.Attachments.Add(attachment)
                                 SmtpServer.Send(Mail)
                             Catch ex As Exception
-
+                                mailFailed = True
+                            Finally
+                                Mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
 
                         End If
@@ -251,7 +267,7 @@ Partial Public Class XtraMasterTest
                             Dim SmtpServer = New SmtpClient
                             Dim Mail = New MailMessage()
                             SmtpServer.UseDefaultCredentials = False
-                            SmtpServer.Credentials = New System.Net.NetworkCredential(strSender, strPass)
+                            SmtpServer.Credentials = New System.Net.NetworkCredential(If(strUserName <> "", strUserName, strSender), strPass)
                             SmtpServer.Port = Convert.ToInt16(strPort)
                             SmtpServer.EnableSsl = enableSSL
                             SmtpServer.Host = strServer
@@ -273,7 +289,10 @@ Partial Public Class XtraMasterTest
                                 Mail.Attachments.Add(attachment)
                                 SmtpServer.Send(Mail)
                             Catch ex As Exception
-
+                                mailFailed = True
+                            Finally
+                                Mail.Dispose()
+                                SmtpServer.Dispose()
                             End Try
 
                         End If
@@ -281,15 +300,20 @@ Partial Public Class XtraMasterTest
 
                     whereClauseEmail = ""
                 Next
-                ' This alert is shown once after all branches, whether or not any single mail
-                ' failed.
+                ' This alert is shown once after all branches. It reports a failure if any single
+                ' mail failed.
                 Dim msg As Message = New Message("Mail Sent", "Daily report has been sent to Location mail ID")
+                If mailFailed Then
+                    msg = New Message("Mail Failed", "Some daily reports could not be sent to Location mail ID")
+                End If
                 AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
             End If
 
         End If
+        Finally
         ReportMail = False
         TimerReportEmail.Enabled = True
+        End Try
     End Sub
 
     Private Sub TimerDataProcess_Tick(sender As Object, e As EventArgs) Handles TimerDataProcess.Tick
@@ -478,6 +502,7 @@ Partial Public Class XtraMasterTest
 
         Dim sqlcmd_AccessMasterBackUp As SqlCommand
         TimerAutpBK.Enabled = False
+        Try
         If IsAutoBackUp = True Then
             ' This is a plain string comparison, so NextAutoBackUpDateTime must use exactly the
             ' "yyyy-MM-dd HH:mm" format. The timer must also tick at least once a minute.
@@ -545,7 +570,9 @@ Partial Public Class XtraMasterTest
                 AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
             End If
         End If
+        Finally
         TimerAutpBK.Enabled = True
+        End Try
     End Sub
 
     Private Sub BarButtonLogiAS_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonLogiAS.ItemClick
