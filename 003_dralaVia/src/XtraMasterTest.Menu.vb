@@ -460,8 +460,9 @@ Partial Public Class XtraMasterTest
 
     Private Sub TimerIOCL_Tick(sender As Object, e As EventArgs) Handles TimerIOCL.Tick
         ' The timer is stopped for the whole run so a slow send or update cannot be re-entered by
-        ' the next tick. It is started again only when the run reaches the end of this method.
+        ' the next tick. It is started again when the run leaves this method, even on an error.
         TimerIOCL.Enabled = False
+        Try
         Dim con As Data.SqlClient.SqlConnection
         ' Only the connection for the active backend is created, and the other stays Nothing.
         ' Every later use must therefore branch on the same servername test.
@@ -542,6 +543,7 @@ Partial Public Class XtraMasterTest
                     End If
                     ' Punches inserted after the select are not in iAslist. They stay unflagged
                     ' and go out on a later tick.
+                    Try
                     For i As Integer = 0 To iAslist.Length - 1
                         ' A row is matched by Paycode and punch time to the second, not by
                         ' machine. Every punch of that employee at that same second is flagged,
@@ -557,6 +559,7 @@ Partial Public Class XtraMasterTest
                             cmd.ExecuteNonQuery()
                         End If
                     Next
+                    Finally
                     ' The connection is closed only when it is not already closed.
                     If servername = "Access" Then
                         If conoledb.State = ConnectionState.Closed Then
@@ -569,11 +572,14 @@ Partial Public Class XtraMasterTest
                             con.Close()
                         End If
                     End If
+                    End Try
                 End If
             End If
         End If
+        Finally
         ' The timer is restarted whether or not anything was sent.
         TimerIOCL.Enabled = True
+        End Try
     End Sub
     ''' <summary>
     ''' The method name does not match the button it handles. The Handles clause binds it to
