@@ -170,9 +170,13 @@ Public Class XtraHomeNew
 
                     Dim item As New DashBoardEmp
                     item.IN1 = ds.Tables(0).Rows(cnt).Item("IN1").ToString.Trim
-                    ' Unlike the two fields below, an empty WO_Value is not turned into 0, and
+                    ' Like the two fields below, an empty WO_Value is turned into 0, because
                     ' converting an empty string to Double throws.
-                    item.WO_Value = ds.Tables(0).Rows(cnt).Item("WO_Value").ToString.Trim
+                    If ds.Tables(0).Rows(cnt).Item("WO_Value").ToString.Trim = "" Then
+                        item.WO_Value = 0
+                    Else
+                        item.WO_Value = ds.Tables(0).Rows(cnt).Item("WO_Value").ToString.Trim
+                    End If
                     If ds.Tables(0).Rows(cnt).Item("Leavevalue").ToString.Trim = "" Then
                         item.Leavevalue = 0
                     Else
@@ -290,7 +294,11 @@ Public Class XtraHomeNew
         For cnt As Integer = 0 To ds.Tables(0).Rows.Count - 1 Step 1
             Dim item As New DashBoardEmp
             item.IN1 = ds.Tables(0).Rows(cnt).Item("IN1").ToString.Trim
-            item.WO_Value = ds.Tables(0).Rows(cnt).Item("WO_Value").ToString.Trim
+            If ds.Tables(0).Rows(cnt).Item("WO_Value").ToString.Trim = "" Then
+                item.WO_Value = 0
+            Else
+                item.WO_Value = ds.Tables(0).Rows(cnt).Item("WO_Value").ToString.Trim
+            End If
             If ds.Tables(0).Rows(cnt).Item("Leavevalue").ToString.Trim = "" Then
                 item.Leavevalue = 0
             Else
