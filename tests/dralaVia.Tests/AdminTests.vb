@@ -125,4 +125,17 @@ Public Class AdminTests
             End Using
         End Using
     End Sub
+
+    ' The company, department and employees chosen for the report e-mail are saved with it and shown again.
+    <Fact> Sub EmailSettingKeepsTheChosenCompanyDepartmentAndEmployees()
+        Dim scr = Open(New XtraReportEmailSetting)
+        Ctl(scr, "PopupContainerEditComp").EditValue = "C01"
+        Ctl(scr, "PopupContainerEditDept").EditValue = "D1"
+        Ctl(scr, "PopupContainerEditEmp").EditValue = "E1, E2"
+        Ctl(scr, "PopupContainerEditLocation").EditValue = "B1"
+        Ctl(scr, "PopupContainerEditReports").EditValue = "Daily Attendance"
+        Click(scr, "SimpleButton1")
+        Assert.Equal(("C01", "D1", "E1, E2"), (Value("select CompanyCode from ReportEmailSetting"), Value("select DepartmentCode from ReportEmailSetting"), Value("select Paycode from ReportEmailSetting")))
+        Assert.Equal("E1, E2", Ctl(scr, "PopupContainerEditEmp").EditValue)
+    End Sub
 End Class

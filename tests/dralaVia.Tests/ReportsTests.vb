@@ -139,4 +139,73 @@ Public Class ReportsTests
             End Using
         Loop
     End Sub
+
+    ' Runs one e-mail timer tick on a new main window with the mail setup given (today's processed days, branch B1 with an
+    ' address, SentTime now) and hands back the window's report timer and alerts before the window is disposed.
+    Function MailTick(server As String, user As String, port As String) As (Timer As Timer, Alerts As String())
+        Common.ExecSql("insert into tblTimeRegister (PAYCODE, DateOFFICE, IN1, STATUS, PRESENTVALUE) values ('E1', @p0, @p1, 'P', 1)", Date.Today, Date.Today.AddHours(9))
+        Seed("insert into tblbranch (BRANCHCODE, BRANCHNAME, Email) values ('B1', 'North', 'north@example.com')")
+        Common.ExecSql("insert into tblMailSetup (Server, sender, username, password, IsEnable, Port) values (@p0, 'hr@example.com', @p1, 'x', 'N', @p2)", server, user, port)
+        Common.ExecSql("insert into ReportEmailSetting (BranchCode, ReportType, SentTime) values ('B1', 'Daily Present', @p0)", Now.ToString("HH:mm"))
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "Reports"))
+        Using main As New XtraMasterTest
+            Try
+                GetType(XtraMasterTest).GetMethod("TimerReportEmail_Tick", R.NonPublic Or R.Instance).Invoke(main, {Nothing, EventArgs.Empty})
+            Catch ex As Reflection.TargetInvocationException
+            End Try
+            Dim alerts = CType(GetType(XtraMasterTest).GetProperty("AlertControl1", R.NonPublic Or R.Instance).GetValue(main), DevExpress.XtraBars.Alerter.AlertControl).AlertFormList.Select(Function(f) f.Text).ToArray
+            Return (CType(GetType(XtraMasterTest).GetProperty("TimerReportEmail", R.NonPublic Or R.Instance).GetValue(main), Timer), alerts)
+        End Using
+    End Function
+
+    ' An empty port in the mail setup fails that day's run; the timer still runs for the next day.
+    <Fact> Sub ReportEmailTimerRunsAgainAfterAnEmptyPort()
+        Assert.True(MailTick("127.0.0.1", "", "").Timer.Enabled)
+    End Sub
+
+    ' No SMTP server listening: the run says that the mail was not sent.
+    <Fact> Sub ReportEmailTimerTellsOfAMailNotSent()
+        Assert.Equal({"Mail Failed"}, MailTick("127.0.0.1", "", FreePort().ToString).Alerts)
+    End Sub
+
+    ' The mail setup's username, not the sender address, is the SMTP login.
+    <Fact> Sub ReportEmailTimerLogsInWithTheUsername()
+        Dim port = FreePort(), smtp As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, port), login As String = Nothing
+        smtp.Start()
+        Dim receiver = Threading.Tasks.Task.Run(Sub() login = AuthLogin(smtp))
+        MailTick("127.0.0.1", "hr-login", port.ToString)
+        smtp.Stop()
+        receiver.Wait(5000)
+        Assert.Equal("hr-login", login)
+    End Sub
+
+    ' One SMTP session that offers AUTH LOGIN and PLAIN; gives back the login name the client sent.
+    Shared Function AuthLogin(smtp As Net.Sockets.TcpListener) As String
+        Dim c As Net.Sockets.TcpClient
+        Try : c = smtp.AcceptTcpClient() : Catch : Return Nothing : End Try
+        Dim dec = Function(b As String) Text.Encoding.UTF8.GetString(Convert.FromBase64String(b))
+        Using n = c.GetStream(), r As New StreamReader(n), w As New StreamWriter(n) With {.AutoFlush = True, .NewLine = vbCrLf}
+            w.WriteLine("220 test")
+            Dim l = r.ReadLine(), user As String = Nothing
+            Do Until l Is Nothing
+                Dim u = l.ToUpperInvariant
+                If u.StartsWith("EHLO") Then
+                    w.WriteLine("250-test") : w.WriteLine("250 AUTH LOGIN PLAIN")
+                ElseIf u.StartsWith("AUTH LOGIN") Then
+                    Dim parts = l.Split(" "c)
+                    If parts.Length > 2 Then user = dec(parts(2)) Else w.WriteLine("334 VXNlcm5hbWU6") : user = dec(r.ReadLine())
+                    w.WriteLine("334 UGFzc3dvcmQ6") : r.ReadLine() : w.WriteLine("235 ok")
+                ElseIf u.StartsWith("AUTH PLAIN") Then
+                    Dim parts = l.Split(" "c), b = If(parts.Length > 2, parts(2), Nothing)
+                    If b Is Nothing Then w.WriteLine("334 ") : b = r.ReadLine()
+                    user = dec(b).Split(ChrW(0))(1) : w.WriteLine("235 ok")
+                Else
+                    w.WriteLine("221 bye")
+                    Exit Do
+                End If
+                l = r.ReadLine()
+            Loop
+            Return user
+        End Using
+    End Function
 End Class

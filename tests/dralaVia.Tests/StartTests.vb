@@ -75,4 +75,24 @@ Public Class StartTests
         Start()
         Assert.Equal("1", Value("select count(*) from InstallSystemInfo")) ' the next start reached the database
     End Sub
+
+    ' Today's days with no week-off value (NULL) are counted on the main window's dashboard.
+    <Fact> Sub DashBoardCountsDaysWithoutAWeekOffValue()
+        Dim frm = Start()
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME) values ('Y', 'E1', 'A'), ('Y', 'E2', 'B')",
+             $"insert into tblTimeRegister (PAYCODE, DateOFFICE, IN1) values ('E1', '{Date.Today:yyyy-MM-dd} 00:00:00', '{Date.Today:yyyy-MM-dd} 09:00:00'), ('E2', '{Date.Today:yyyy-MM-dd} 00:00:00', NULL)")
+        Dim main = LogIn("admin", "superadmin", frm)
+        Assert.Equal("2", Ctl(main, "lablTotal").Text)
+    End Sub
+
+    ' The roster the main window builds at start: an employee joining after the first of the month gets it from the joining day,
+    ' also when listed after one who joins later still.
+    <Fact> Sub StartRosterOfALateJoinerBeginsOnTheJoiningDay()
+        Dim frm = Start()
+        Seed("insert into tblShiftMaster (SHIFT, STARTTIME, ENDTIME, SHIFTDURATION) values ('GEN', '1899-12-30 09:00:00', '1899-12-30 18:00:00', 540)",
+             "insert into EmployeeGroup (GroupId, SHIFT, SHIFTTYPE, FIRSTOFFDAY, ISROUNDTHECLOCKWORK) values ('G1', 'GEN', 'F', 'SUN', 'N')",
+             $"insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, DateOFJOIN, EmployeeGroupId) values ('Y', 'E1', 'A', '{Date.Today.AddDays(10):yyyy-MM-dd}', 'G1'), ('Y', 'E2', 'B', '{Date.Today.AddDays(5):yyyy-MM-dd}', 'G1')")
+        Assert.NotNull(LogIn("admin", "superadmin", frm))
+        Assert.Equal(Date.Today.AddDays(5), CDate(Value("select min(DateOFFICE) from tblTimeRegister where PAYCODE = 'E2'")))
+    End Sub
 End Class
