@@ -116,4 +116,42 @@ Public Class PayrollTests
         Assert.Equal("Cannot delete because it has already Employee Setup", Messages.Last)
         Assert.Equal({"D", "H", "T"}, Rows("select CODE from PAY_FORMULA order by CODE"))
     End Sub
+
+    ' XtraGratuity (Full Payroll): an employee without an overtime rate, another without the gratuity flag, a formula written "year".
+    <Fact> Sub GratuityIsWorkedOutFromTheSetupFormula()
+        Seed("update Pay_Master set VEmployeeType = 'O'", "update Pay_Master set GRADUTY_ALLOWED = 'Y' where PAYCODE = 'E1'",
+             "update PAY_SETUP set GRADUTY_YRLIMIT = 5, GRADUTY_FORMULA = 'BASIC * 15 / 26 * year '")
+        Dim f As New XtraGratuity
+        f.Show() : Ctl(f, "dtpProcessDate").DateTime = New Date(2025, 1, 1)
+        Click(f, "SimpleButtonSave")
+        Assert.Equal({"E1 86538.00 5"}, Rows("select PAYCODE, GRATUITY_AMT, PERIOD from PAY_GRATUITY"))
+    End Sub
+
+    ' XtraIncomTaxSlabEdit: an existing slab opened from the grid is saved to its own row.
+    <Fact> Sub IncomeTaxSlabEditSavesTheOpenedSlab()
+        Seed("insert into pay_taxscale (ID_NO, LOWERLIMIT, UPPERLIMIT, PERCENT16, FIXED, gender) values (1, 0, 250000, 0, 0, 'M'), (2, 250000, 500000, 5, 0, 'M')")
+        XtraIncomTaxSlab.ITax_ID_NO = "2"
+        Dim f As New XtraIncomTaxSlabEdit
+        f.Show() : Ctl(f, "TextEditPercent").Text = "10"
+        Click(f, "SimpleButtonSave")
+        Assert.Equal({"1 0.00", "2 10.00"}, Rows("select ID_NO, PERCENT16 from pay_taxscale order by ID_NO"))
+    End Sub
+
+    ' XtraLoanAdvanceGrid: an advance's month adjusted through salary by a user whose decimal separator is a comma.
+    <Fact> Sub AdvanceAdjustedThroughSalaryWithACommaDecimalSeparator()
+        XtraLoanAdvance.IDNO = XtraLoanAdvance.SaveLoan("E1", "A", 12000, 12, 0, June) : XtraLoanAdvance.LAPaycode = "E1" : XtraLoanAdvance.loanType = "A"
+        Dim g As New XtraLoanAdvanceGrid, culture = Threading.Thread.CurrentThread.CurrentCulture
+        g.Show()
+        Ctl(g, "GridControl1").MainView.FocusedRowHandle = 1
+        Ctl(g, "TextEdit1").Text = "1500,5"
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Click(g, "SimpleButtonSave")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("1500.50 9499.50", Rows("select INST_AMT, BALANCE_AMT from TBLADVANCEDATA where MON_YEAR = '2024-07-01'")(0))
+        Dim later = Rows("select INST_AMT, BALANCE_AMT from TBLADVANCEDATA where MON_YEAR > '2024-07-01' order by MON_YEAR")
+        Assert.Equal({"1000.00 8499.50", "499.50 0.00"}, {later(0), later.Last})
+    End Sub
 End Class
