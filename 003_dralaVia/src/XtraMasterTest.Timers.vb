@@ -9,6 +9,7 @@ Partial Public Class XtraMasterTest
         ' The timer is stopped for the whole run so no further tick fires while reports are built
         ' and mailed. Every exit path must turn it back on, or e-mailing stops for good.
         TimerReportEmail.Enabled = False
+        Static lastMailCheck As String = ""
         Dim DtSetReportLoc As New DataSet
         Dim DtSetTime As New DataSet
         Dim DtSetMail As New DataSet
@@ -37,12 +38,19 @@ Partial Public Class XtraMasterTest
         ' time drive the whole run.
         If DtSetReportLoc.Tables(0).Rows.Count > 0 Then
             Dim systemTime As DateTime = Now
-            Dim currTime As String
-            currTime = systemTime.ToString("HH:mm")
-            ' The match is on the minute only, so SentTime must be stored as HH:mm, for example
-            ' "09:05". The timer interval must be under a minute or that minute can pass between
-            ' ticks.
-            If currTime = DtSetReportLoc.Tables(0).Rows(0).Item("SentTime").ToString.Trim Then
+            ' SentTime must be stored as HH:mm, for example "09:05"; any other value never sends. A
+            ' send minute that falls between two ticks is still caught, and a minute already checked
+            ' cannot trigger a second send.
+            Dim nowKey As String = systemTime.ToString("yyyy-MM-dd HH:mm")
+            Dim sentKey As String = systemTime.ToString("yyyy-MM-dd ") & DtSetReportLoc.Tables(0).Rows(0).Item("SentTime").ToString.Trim
+            Dim isDue As Boolean
+            If lastMailCheck = "" Then
+                isDue = (sentKey = nowKey)
+            Else
+                isDue = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastMailCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
+            End If
+            lastMailCheck = nowKey
+            If isDue Then
                 Dim strServer, strSender, strType, strUserName, strPass As String
                 Dim strPort As String
                 Dim enableSSL As Boolean
