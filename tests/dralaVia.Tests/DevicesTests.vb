@@ -359,4 +359,45 @@ Public Class DevicesTests
         Press(d, "BarButtonOldLogs")
         Assert.Equal({"2"}, Enumerable.Range(0, v.RowCount).Select(Function(h) v.GetRowCellValue(h, "ID_NO").ToString.Trim))
     End Sub
+
+    ' A TrueFace terminal whose time zone in the device list is 05:30: its punch is stored 5 h 30 min later.
+    <Fact> Sub TrueFacePunchTakesTheTimeZoneOfItsTerminal()
+        Device("2", "10.0.0.12", "TrueFace", 37777, Store.With("10.0.0.12", Function(dev) dev.Serial))
+        Seed("update tblMachine set TimeZone = '05:30'")
+        Using f As New XtraRealTimePunchesUltra
+            f.Show()
+            Try
+                Store.AddLog("10.0.0.12", "1", #3/3/2025 9:15:00 AM#)
+                Dim until = Now.AddSeconds(10)
+                While Ctl(f, "lblTotal").Text = "Total : 0" AndAlso Now < until : Application.DoEvents() : End While
+                Assert.Equal({"000000000001 14:45 2 E1"}, Punches())
+            Finally
+                NetSDKCS.NETClient.StopLoadPic(GetType(XtraRealTimePunchesUltra).GetField("m_RealLoadID", R.NonPublic Or R.Instance).GetValue(f))
+            End Try
+        End Using
+    End Sub
+
+    ' The real-time monitor closed and opened again: an AI terminal's push reaches the new monitor.
+    <Fact> Sub PushReachesTheMonitorOpenedAgain()
+        Device("4", "10.0.0.4", "AI Series", 0, "AI0042")
+        Dim port = FreePort()
+        Common.ExecSql("update tblSetup set BioPort = 0, ZKPort = 0, Ultra800Port = 0, Bio1EcoPort = 0, TF01Port = 0, TWIR102Port = 0, Bio2Port = 0, AIPort = @p0", port)
+        Using f As New XtraRealTimePunches
+            f.Show() : f.Close()
+        End Using
+        Using f As New XtraRealTimePunches
+            f.Show()
+            Dim post = Threading.Tasks.Task.Run(Function()
+                                                     Using c As New Net.WebClient
+                                                         c.Headers("dev_id") = "AI0042" : c.Headers("request_code") = "realtime_glog"
+                                                         Return c.UploadString($"http://127.0.0.1:{port}/", "{""userId"":""1"",""time"":""20250303091500"",""verifyMode"":""1""}")
+                                                     End Using
+                                                 End Function)
+            Dim until = Now.AddSeconds(20)
+            While Not post.IsCompleted AndAlso Now < until : Application.DoEvents() : End While
+            Dim v = View(f, "GridControl1")
+            Assert.Equal("Asha", Convert.ToString(v.GetRowCellValue(v.GetRowHandle(v.DataRowCount), v.Columns(3))))
+            f.Close()
+        End Using
+    End Sub
 End Class
