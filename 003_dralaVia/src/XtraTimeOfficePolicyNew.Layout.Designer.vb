@@ -1174,7 +1174,7 @@ Partial Class XtraTimeOfficePolicyNew
         Me.TextEditZKPort.Properties.Mask.EditMask = "[0-9]*"
         Me.TextEditZKPort.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TextEditZKPort.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEditZKPort.Properties.MaxLength = 4
+        Me.TextEditZKPort.Properties.MaxLength = 5
         Me.TextEditZKPort.Size = New System.Drawing.Size(84, 24)
         Me.TextEditZKPort.TabIndex = 4
         '
@@ -1224,7 +1224,7 @@ Partial Class XtraTimeOfficePolicyNew
         Me.TextEditBioPort.Properties.Mask.EditMask = "[0-9]*"
         Me.TextEditBioPort.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TextEditBioPort.Properties.Mask.UseMaskAsDisplayFormat = True
-        Me.TextEditBioPort.Properties.MaxLength = 4
+        Me.TextEditBioPort.Properties.MaxLength = 5
         Me.TextEditBioPort.Size = New System.Drawing.Size(84, 24)
         Me.TextEditBioPort.TabIndex = 3
         '
