@@ -138,4 +138,26 @@ Public Class AdminTests
         Assert.Equal(("C01", "D1", "E1, E2"), (Value("select CompanyCode from ReportEmailSetting"), Value("select DepartmentCode from ReportEmailSetting"), Value("select Paycode from ReportEmailSetting")))
         Assert.Equal("E1, E2", Ctl(scr, "PopupContainerEditEmp").EditValue)
     End Sub
+
+    ' A parallel table on the SQL Server stand-in, with a date written without separators.
+    <Fact> Sub ParallelDateFormatWithoutSeparatorsIsSaved()
+        Dim scr = Open(New XtraParallelSetting)
+        Ctl(scr, "ToggleParallel").IsOn = True
+        Ctl(scr, "ComboAuthMode").EditValue = "SQL Server"
+        Fill(scr, "TextServerName", "127.0.0.1," & Port, "TextDBName", Db, "TextUser", "sa", "TextPwd", "pw", "TextTblName", "punches",
+             "TextPresentCardNo", "cardno", "TextPunchDate", "pdate", "TextDateFormat", "yyyyMMdd")
+        Click(scr, "btnSave")
+        Assert.Equal("yyyyMMdd", Value("select PunchDateFormat from ParallelDB"))
+    End Sub
+
+    ' Manual Insert into a parallel table that was never created: the user is told the punch was not copied.
+    <Fact> Sub ManualInsertThatFailsIsNotReportedAsDone()
+        Seed("insert into ParallelDB (IsParallel, DBName, DBType, AuthMode, ServerName, UserName, Pwd, TblName, PreCardNo, PunchDateTime) " &
+             $"values ('Y', '{Db}', 'SQL Server', 'SQL Server', '127.0.0.1,{Port}', 'sa', 'pw', 'punches', 'cardno', 'punchtime')",
+             "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E1', 'Asha', '101')")
+        Common.ExecSql("insert into MachineRawPunch (CARDNO, OFFICEPUNCH, MC_NO, INOUT, PAYCODE, ISMANUAL) values ('101', @p0, '1', 'I', 'E1', 'N')", Date.Today.AddHours(9))
+        Common.LoadParallelDB()
+        Click(Open(New XtraParallelSetting), "BtnManualAdd")
+        Assert.Equal("Manual Insert failed for 1 of 1 records.", Messages.Last)
+    End Sub
 End Class
