@@ -20,9 +20,8 @@ Public Class XtraVisitorMenu
             NavigationPage1.Controls.Add(controlToLoad1)
             controlToLoad1.Show()
         End If
-        ' This is also keyed to index 0, so the history view is rebuilt only on returning to
-        ' entry, not when its own page is selected.
-        If NavigationPane1.SelectedPageIndex = 0 Then
+        ' The history view is rebuilt whenever its own page is selected.
+        If NavigationPane1.SelectedPage Is NavigationPage2 Then
             ClearAndDispose(NavigationPage2)
             Dim controlToLoad2 As UserControl = New XtraVisitorGrid
             controlToLoad2.Dock = DockStyle.Fill
