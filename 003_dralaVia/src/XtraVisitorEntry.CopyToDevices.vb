@@ -102,8 +102,8 @@ Partial Public Class XtraVisitorEntry
                             Dim ValidityEnddate As Date
 
                             ' A numeric card number is passed through Double, which drops leading
-                            ' zeros: "00123" becomes "123". faceUpload gets this converted value,
-                            ' so its file lookup uses that form and not the raw text.
+                            ' zeros: "00123" becomes "123". The device gets this converted value;
+                            ' the photo is looked up under the raw text it was saved with.
                             If IsNumeric(sPIN2) Then
                                 uid1 = Convert.ToDouble(sPIN2)
                             Else
@@ -127,13 +127,17 @@ Partial Public Class XtraVisitorEntry
                             m_lSetUserCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hUserID, CHCNetSDK.NET_DVR_JSON_CONFIG, ptrUrl1, strUrl1.Length, Nothing, IntPtr.Zero)
                             If m_lSetUserCfgHandle < 0 Then
                                 Marshal.FreeHGlobal(ptrUrl1)
+                                isLogin = myCommon.HikvisionLogOut(hUserID)
                             Else
                                 ' The user is sent first because the face record refers to it by
                                 ' the same employee number (FPID). SendUserInfo stops
                                 ' m_lSetUserCfgHandle itself.
                                 SendUserInfo(uid1, enrollName, ValidityStartdate, ValidityEnddate)
                                 Marshal.FreeHGlobal(ptrUrl1)
-                                faceUpload(hUserID, uid1)
+                                Dim faceErr As String = faceUpload(hUserID, uid1, sPIN2)
+                                If faceErr <> "" Then
+                                    XtraMessageBox.Show(ulf, "<size=10>" & faceErr & "</size>", "Failed")
+                                End If
                                 isLogin = myCommon.HikvisionLogOut(hUserID)
                             End If
 
@@ -161,7 +165,7 @@ Partial Public Class XtraVisitorEntry
                         PIN2 = TextEditCard.Text.Trim
                         Try
                             ' Same leading-zero rule as the HKSeries branch, so "00123" is
-                            ' uploaded as 123.
+                            ' uploaded as 123; the photo keeps the raw text's name.
                             If IsNumeric(PIN2) Then
                                 uid1 = Convert.ToDouble(PIN2).ToString
                             Else
@@ -190,12 +194,12 @@ Partial Public Class XtraVisitorEntry
                             ' The photo is looked up as _temp.jpg, then _temp.jpeg, then
                             ' _temp.png. If none exists, Exit Try skips the photo, and the device
                             ' is still re-enabled.
-                            Dim vPath As String = My.Application.Info.DirectoryPath & "\EmpImages\" & sPIN2 & "_temp.jpg"
+                            Dim vPath As String = My.Application.Info.DirectoryPath & "\EmpImages\" & TextEditCard.Text.Trim & "_temp.jpg"
                             If Not My.Computer.FileSystem.FileExists(vPath) Then
-                                vPath = My.Application.Info.DirectoryPath & "\EmpImages\" & sPIN2 & "_temp.jpeg"
+                                vPath = My.Application.Info.DirectoryPath & "\EmpImages\" & TextEditCard.Text.Trim & "_temp.jpeg"
                             End If
                             If Not My.Computer.FileSystem.FileExists(vPath) Then
-                                vPath = My.Application.Info.DirectoryPath & "\EmpImages\" & sPIN2 & "_temp.png"
+                                vPath = My.Application.Info.DirectoryPath & "\EmpImages\" & TextEditCard.Text.Trim & "_temp.png"
                             End If
 
                             If Not My.Computer.FileSystem.FileExists(vPath) Then
@@ -214,10 +218,11 @@ Partial Public Class XtraVisitorEntry
 
                                 ' The resized bitmap is written only when the file is over 400800
                                 ' bytes. CompressAndSaveImage removes "_temp" from a .jpg name, so
-                                ' the file read below keeps its original bytes.
+                                ' the file read below follows it to that name.
                                 If fi.Length > 400800 Then
                                     Dim i1 As Image = Rbmp
                                     CompressAndSaveImage(i1, vPath, 100)
+                                    vPath = vPath.Replace("_temp.jpg", ".jpg")
                                 End If
 
                             End If
@@ -225,7 +230,7 @@ Partial Public Class XtraVisitorEntry
                             fs = New System.IO.FileStream(vPath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                             Dim FileSize As Integer
                             FileSize = Convert.ToInt32(fs.Length)
-                            Dim rawData(FileSize) As Byte
+                            Dim rawData(FileSize - 1) As Byte
                             fs.Read(rawData, 0, FileSize)
                             fs.Close()
                             Try
@@ -249,10 +254,17 @@ Partial Public Class XtraVisitorEntry
 
                             Dim iRetValUser As Boolean
                             ' CInt(sPIN2) throws for a non-numeric card number. The inner Catch
-                            ' then skips the photo upload.
-                            iRetValUser = AxFP_CLOCK11.SetEnrollPhotoCS(CInt(Pin), CInt(sPIN2), photoLen, gchandle)
+                            ' then reports it and skips the photo upload.
+                            Try
+                                iRetValUser = AxFP_CLOCK11.SetEnrollPhotoCS(CInt(Pin), CInt(sPIN2), photoLen, gchandle)
+                            Finally
+                                Marshal.FreeHGlobal(gchandle)
+                            End Try
+                            If Not iRetValUser Then
+                                XtraMessageBox.Show(ulf, "<size=10>Photo upload failed for " & sPIN2 & "</size>", "Failed")
+                            End If
                         Catch ex As Exception
-
+                            XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Failed")
                         End Try
 
                         ' Runs after the Try, so the device is re-enabled whether or not the photo
@@ -290,10 +302,10 @@ Partial Public Class XtraVisitorEntry
     End Sub
 
     ''' <summary>
-    ''' Returns an empty string on success, otherwise a message. FPCopy does not read the return
-    ''' value.
+    ''' Returns an empty string on success, otherwise a message, which FPCopy shows. The photo is
+    ''' looked up under picNo, the card text it was saved with.
     ''' </summary>
-    Private Function faceUpload(ByVal m_UserID As Integer, ByVal empNo As String) As String
+    Private Function faceUpload(ByVal m_UserID As Integer, ByVal empNo As String, ByVal picNo As String) As String
         XtraMasterTest.LabelControlStatus.Text = "Uploading Face " & empNo
         Application.DoEvents()
         ''''''''''''Face Upload
@@ -301,12 +313,12 @@ Partial Public Class XtraVisitorEntry
         Dim ch As String
         ' Lookup order is _temp.jpg, then .jpeg, then .png. Only the first candidate carries
         ' "_temp".
-        ch = My.Application.Info.DirectoryPath & "\EmpImages\" & empNo & "_temp.jpg"
+        ch = My.Application.Info.DirectoryPath & "\EmpImages\" & picNo & "_temp.jpg"
         If Not My.Computer.FileSystem.FileExists(ch) Then
-            ch = My.Application.Info.DirectoryPath & "\EmpImages\" & empNo & ".jpeg"
+            ch = My.Application.Info.DirectoryPath & "\EmpImages\" & picNo & ".jpeg"
         End If
         If Not My.Computer.FileSystem.FileExists(ch) Then
-            ch = My.Application.Info.DirectoryPath & "\EmpImages\" & empNo & ".png"
+            ch = My.Application.Info.DirectoryPath & "\EmpImages\" & picNo & ".png"
         End If
         If Not My.Computer.FileSystem.FileExists(ch) Then
             Return "File Not Found"
@@ -320,6 +332,7 @@ Partial Public Class XtraVisitorEntry
             End If
             Dim Rbmp As New Bitmap(img, 352, 432)
             img.Dispose()
+            img = Rbmp
             Dim fi As New FileInfo(ch)
 
             ' The threshold here is 200000 bytes, not the 400800 used for TF-01.
@@ -346,8 +359,8 @@ Partial Public Class XtraVisitorEntry
 
         End Try
 
-        ' The face is stored through a NET_DVR_FACE_DATA_RECORD session. The handle is stopped at
-        ' the end of every successful start.
+        ' The face is stored through a NET_DVR_FACE_DATA_RECORD session. The handle is stopped on
+        ' every return after a successful start.
         Dim strUrl As String = "PUT /ISAPI/Intelligent/FDLib/FDSetUp?format=json"
         Dim ptrUrl As IntPtr = Marshal.StringToHGlobalAnsi(strUrl)
         m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(m_UserID, CHCNetSDK.NET_DVR_FACE_DATA_RECORD, ptrUrl, strUrl.Length, Nothing, IntPtr.Zero)
@@ -375,12 +388,15 @@ Partial Public Class XtraVisitorEntry
         struFaceData.dwJsonDataSize = CType(strInBuffer.Length, UInteger)
 
         Dim PicFile As String
-        ' The picture bytes come from the name without "_temp", which is the file
-        ' CompressAndSaveImage writes. If that file was never written, the result is "The picture
-        ' does not exist!".
-        PicFile = ch.Replace("_temp", "")
+        ' The picture bytes come from the name without "_temp" when CompressAndSaveImage wrote
+        ' that file, otherwise from the file found above. If the file is missing, the result is
+        ' "The picture does not exist!".
+        PicFile = ch
+        If imageInfo.Length > 200000 Then PicFile = ch.Replace("_temp", "")
         If Not File.Exists(PicFile) Then
             Marshal.FreeHGlobal(byFaceStruCond)
+            CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetFaceCfgHandle)
+            m_lSetFaceCfgHandle = -1
             Return "The picture does not exist!"
 
         End If
@@ -389,6 +405,8 @@ Partial Public Class XtraVisitorEntry
         If ofs.Length = 0 Then
             Marshal.FreeHGlobal(byFaceStruCond)
             ofs.Close()
+            CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetFaceCfgHandle)
+            m_lSetFaceCfgHandle = -1
             Return "The picture size is 0kb"
         End If
 
@@ -397,6 +415,8 @@ Partial Public Class XtraVisitorEntry
         If 204800 < ofs.Length Then
             Marshal.FreeHGlobal(byFaceStruCond)
             ofs.Close()
+            CHCNetSDK.NET_DVR_StopRemoteConfig(m_lSetFaceCfgHandle)
+            m_lSetFaceCfgHandle = -1
             Return "The picture is larger than 200k,please input another picture!"
         End If
 
@@ -461,6 +481,8 @@ Partial Public Class XtraVisitorEntry
             m_lSetFaceCfgHandle = -1
         End If
 
+        Marshal.FreeHGlobal(struFaceData.lpPicData)
+        Marshal.FreeHGlobal(byFaceStruCond)
         Marshal.FreeHGlobal(ptrFaceData)
         Marshal.FreeHGlobal(pBuffer)
         Return errorss
@@ -588,6 +610,8 @@ Partial Public Class XtraVisitorEntry
     ''' </summary>
     Private Sub SimpleButtonFPCopy_Click(sender As Object, e As EventArgs) Handles SimpleButtonFPCopy.Click
 
+        ' The button stays off while the upload runs, so a second click cannot start another one.
+        SimpleButtonFPCopy.Enabled = False
         Try
             Dim pic1 As String = ""
             Dim img As Image = VisitorPictureEdit.Image
@@ -608,8 +632,9 @@ Partial Public Class XtraVisitorEntry
             FPCopy()
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Failed")
         End Try
+        SimpleButtonFPCopy.Enabled = True
     End Sub
     ''' <summary>
     ''' Copies the form values into the shared fields used for the printed pass. Both lookups must
