@@ -151,4 +151,39 @@ Public Class VisitorsTests
         Dim sample = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PayrollUpload.xls")).Worksheets(1)
         Assert.Equal({"Basic", "DA", "HRA", "Conveyance", "Medical"}, Enumerable.Range(2, 5).Select(Function(c) sample.Cells(1, c).Value))
     End Sub
+
+    Dim Reply As DialogResult = DialogResult.Yes
+
+    ' A modal box is noted and answered with Reply.
+    Protected Overrides Sub Answer(f As Form)
+        MyBase.Answer(f) : f.DialogResult = Reply
+    End Sub
+
+    ' Visitor Entry: answering No to saving without a picture saves nothing, so the picture can be added.
+    <Fact> Sub VisitorWithoutPictureIsNotSavedWhenAnsweredNo()
+        Reply = DialogResult.No
+        Visitor("555000111")
+        Assert.Equal("Are you sure you dont want to Add visitor Image", Messages.Last)
+        Assert.Empty(Rows("select VISIT_NO from tblVisitorTransaction"))
+    End Sub
+
+    ' Visitor Entry: a cleared employee lookup is asked for, not a crash.
+    <Fact> Sub VisitorWithClearedEmployeeIsAskedForOne()
+        Dim uc = Open(New XtraVisitorEntry)
+        Fill(uc, "TextEditPhone", "555000111", "TextEditName", "Ravi", "TextEditVComp", "Globex", "MemoEditAddress", "5 Park St")
+        Ctl(uc, "LookUpEditEmp").EditValue = Nothing
+        Click(uc, "SimpleButtonSave")
+        Assert.Equal("Please select Employee whom to Meet fail", Messages.Last)
+        Assert.Empty(Rows("select VISIT_NO from tblVisitorTransaction"))
+    End Sub
+
+    ' Visitor Entry: reopening the device list keeps every device chosen before, also after the first.
+    <Fact> Sub VisitorDeviceListKeepsTheChosenDevices()
+        Seed("insert into tblMachine (ID_NO, LOCATION, DeviceType) values ('101', '10.0.0.1', 'TF-01'), ('102', '10.0.0.2', 'TF-01')")
+        Dim uc = Open(New XtraVisitorEntry), pe = Ctl(uc, "PopupContainerEdit1")
+        pe.EditValue = "101, 102"
+        GetType(DevExpress.XtraEditors.PopupContainerEdit).GetMethod("Opening", R.NonPublic Or R.Instance).Invoke(pe, Nothing)
+        Assert.Equal(2, DevicesTests.View(uc, "GridControl1").GetSelectedRows().Length)
+    End Sub
+
 End Class
