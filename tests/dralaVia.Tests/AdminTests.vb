@@ -160,4 +160,17 @@ Public Class AdminTests
         Click(Open(New XtraParallelSetting), "BtnManualAdd")
         Assert.Equal("Manual Insert failed for 1 of 1 records.", Messages.Last)
     End Sub
+
+    ' A user name saved twice: the second save shows the database's refusal, logs no second add and closes the connection.
+    <Fact> Sub UserSavedTwiceIsRefusedAndLoggedOnce()
+        XtraUserMgmt.UserID = ""
+        For i = 1 To 2
+            Dim frm As New XtraUserMgmtEdit : frm.Show()
+            Fill(frm, "TextEditUsr", "clerk", "TextEditPwd", "pw1")
+            Click(frm, "SimpleButton1")
+        Next
+        Assert.Contains("Violation of PRIMARY KEY", Messages.Last)
+        Assert.Equal(ConnectionState.Closed, Common.con.State)
+        Assert.Single(File.ReadAllLines(Path.Combine(Work, "ProcessLog", "Log_" & Now.ToString("yyyyMMdd") & ".txt")), Function(l) l.EndsWith("User Add; User Name:clerk"))
+    End Sub
 End Class

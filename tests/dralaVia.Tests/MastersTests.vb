@@ -244,4 +244,15 @@ Public Class MastersTests
         v.AddNewRow() : v.SetRowCellValue(v.FocusedRowHandle, "SHIFT", "GEN")
         Assert.False(v.UpdateCurrentRow())
     End Sub
+
+    ' Deleting a holiday reprocesses its day for every employee, also when one of them has no shift master row.
+    <Fact> Sub HolidayDeleteReprocessesTheDayPastAnEmployeeWithoutShiftMaster()
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO, DateOFJOIN, COMPANYCODE, EmployeeGroupId) values ('Y', 'E2', 'Bob', '2', '2025-01-01', 'C1', 'G1')",
+             "insert into Holiday (HDate, HOLIDAY, COMPANYCODE, BRANCHCODE, DEPARTMENTCODE) values ('2025-03-03', 'Fest', 'C1', '', '')")
+        Call New Common().DutyRoster("E1", D.ToString("yyyy-MM-dd"), "N")
+        Assert.Equal("HLD", Value("select STATUS from tblTimeRegister where PAYCODE = 'E1' and DateOFFICE = @p0", D))
+        Remove(Ctl(Open(New XtraHolidayEntry), "GridControl1"), 0)
+        Assert.Equal(0, Count("from Holiday"))
+        Assert.Equal("A", Value("select STATUS from tblTimeRegister where PAYCODE = 'E1' and DateOFFICE = @p0", D))
+    End Sub
 End Class

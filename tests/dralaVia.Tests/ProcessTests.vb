@@ -169,4 +169,11 @@ Public Class ProcessTests
             Assert.Equal({"E1"}, dt.Rows.Cast(Of DataRow).Select(Function(x) x("PAYCODE").ToString))
         End Using
     End Sub
+
+    ' A user with the leave application right only: Leave opens on the application screen.
+    <Fact> Sub LeaveOpensTheApplicationForAUserWithOnlyThatRight()
+        Common.LeaveMaster = "N" : Common.LeaveAccural = "N" : Common.LeaveApplication = "Y"
+        Dim s = Open(New XtraLeaveMgmt)
+        Assert.IsType(Of XtraLeaveApplication)(CType(Ctl(s, "NavigationPage3"), Control).Controls.Cast(Of Control).Single())
+    End Sub
 End Class
