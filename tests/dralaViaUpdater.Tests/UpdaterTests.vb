@@ -83,4 +83,9 @@ Public Class UpdaterTests
         Next
         Directory.Delete(Work, True)
     End Sub
+
+    <Fact> Sub FailedDownloadLeavesNoPartialFile()
+        RunUpdater(Serve("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p {0} -d ftp"))
+        Assert.False(File.Exists(Path.Combine(AppDir, "dralaVia_New.exe")))
+    End Sub
 End Class
