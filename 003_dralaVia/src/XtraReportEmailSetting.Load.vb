@@ -233,16 +233,11 @@ Partial Public Class XtraReportEmailSetting
         If val Is Nothing Then
             Me.GridViewEmp.ClearSelection()
         Else
-            ' Splitting "001, 002" on "," gives "001" and " 002". The Trim before LocateByValue
-            ' removes that space left by the ", " join.
+            ' Splitting "001, 002" on "," gives "001" and " 002". TrimStart removes the space left
+            ' by the ", " join and keeps the trailing blanks of PAYCODE, which the grid compares.
             Dim selIDs() As String = val.ToString().Split(",")
             For Each id As String In selIDs
-                If id.Trim().Length = 1 Then
-                    id = id.Trim() & "  "
-                ElseIf id.Trim().Length = 2 Then
-                    id = id.Trim() & " "
-                End If
-                Dim selIndex As Integer = Me.GridViewEmp.LocateByValue("PAYCODE", id.Trim())
+                Dim selIndex As Integer = Me.GridViewEmp.LocateByValue("PAYCODE", id.TrimStart())
                 GridViewEmp.SelectRow(selIndex)
             Next
         End If
