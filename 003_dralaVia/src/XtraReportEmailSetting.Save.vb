@@ -119,7 +119,7 @@ Partial Public Class XtraReportEmailSetting
             PopupContainerEditLocation.EditValue = ds.Tables(0).Rows(0)("BranchCode").ToString.Trim
             PopupContainerEditDept.EditValue = ds.Tables(0).Rows(0)("DepartmentCode").ToString.Trim
             PopupContainerEditReports.EditValue = ds.Tables(0).Rows(0)("ReportType").ToString.Trim
-            PopupContainerEditEmp.EditValue = ds.Tables(0).Rows(0)("Paycode").ToString.Trim
+            PopupContainerEditEmp.EditValue = ds.Tables(0).Rows(0)("Paycode").ToString
 
             TextEdit3.Text = ds.Tables(0).Rows(0)("SentTime").ToString.Trim
         Else
