@@ -344,13 +344,18 @@ Partial Public Class XtraRealTimePunches
                         If Common.con1.State <> ConnectionState.Open Then
                             Common.con1.Open()
                         End If
-                        ' Each insert has its own Try, so a failure in the first table does not
-                        ' stop the second.
+                        ' Each insert has its own Try. A failure of the MachineRawPunch insert,
+                        ' other than a punch already stored for that minute, closes the
+                        ' connection and returns before the punch is shown, copied or texted.
                         Try
                             cmd1 = New OleDbCommand(sql, Common.con1)
                             AddRawPunchParameters(cmd1, machinerawpunchT, punchValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd1.ExecuteNonQuery()
                         Catch ex As Exception
+                            If Not ex.ToString.Contains("duplicate values") Then
+                                Common.con1.Close()
+                                Return 0
+                            End If
                         End Try
                         Try
                             cmd1 = New OleDbCommand(gr, Common.con1)
@@ -371,6 +376,10 @@ Partial Public Class XtraRealTimePunches
                             AddRawPunchParameters(cmd, machinerawpunchT, punchValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
+                            If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then
+                                con.Close()
+                                Return 0
+                            End If
                         End Try
                         Try
                             cmd = New SqlCommand(gr, con)
