@@ -193,12 +193,18 @@ Partial Public Class XtraRealTimePunches
                                 If connA.State <> ConnectionState.Open Then
                                     connA.Open()
                                 End If
+                                ' A failure of the MachineRawPunch insert, other than a punch
+                                ' already stored for that minute, closes the connection and skips
+                                ' the parallel copy and the SMS.
                                 Try
                                     cmd1 = New OleDbCommand(attDT, connA)
                                     AddNamedTextParameters(cmd1, punchValues)
                                     cmd1.ExecuteNonQuery()
                                 Catch ex As Exception
-
+                                    If Not ex.ToString.Contains("duplicate values") Then
+                                        connA.Close()
+                                        Throw
+                                    End If
                                 End Try
 
                                 Try
@@ -221,7 +227,10 @@ Partial Public Class XtraRealTimePunches
                                     AddNamedTextParameters(cmd, punchValues)
                                     cmd.ExecuteNonQuery()
                                 Catch ex As Exception
-
+                                    If Not ex.ToString.Contains("Violation of PRIMARY KEY constraint") Then
+                                        conn.Close()
+                                        Throw
+                                    End If
                                 End Try
 
                                 Try
