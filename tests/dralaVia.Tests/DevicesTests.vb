@@ -400,4 +400,28 @@ Public Class DevicesTests
             f.Close()
         End Using
     End Sub
+
+    ' An AI terminal's push that a database without MachineRawPunch.VerifyMode cannot store: no SMS tells of the punch.
+    <Fact> Sub PushThatIsNotStoredSendsNoSMS()
+        Device("4", "10.0.0.4", "AI Series", 0, "AI0042")
+        Seed("update TblEmployee set TELEPHONE1 = '9800000001'", "insert into tblSMS (SMSKey, IsAll, AllSMS1) values ('http://127.0.0.1/sms', 'Y', 'Punched at')",
+             "alter table MachineRawPunch drop column VerifyMode")
+        Common.g_SMSApplicable = ""
+        Dim port = FreePort()
+        Common.ExecSql("update tblSetup set BioPort = 0, ZKPort = 0, Ultra800Port = 0, Bio1EcoPort = 0, TF01Port = 0, TWIR102Port = 0, Bio2Port = 0, AIPort = @p0", port)
+        Using f As New XtraRealTimePunches
+            f.Show()
+            Dim post = Threading.Tasks.Task.Run(Function()
+                                                     Using c As New Net.WebClient
+                                                         c.Headers("dev_id") = "AI0042" : c.Headers("request_code") = "realtime_glog"
+                                                         Return c.UploadString($"http://127.0.0.1:{port}/", "{""userId"":""1"",""time"":""20250303091500"",""verifyMode"":""1""}")
+                                                     End Using
+                                                 End Function)
+            Dim until = Now.AddSeconds(20)
+            While Not post.IsCompleted AndAlso Now < until : Application.DoEvents() : End While
+            f.Close()
+        End Using
+        Common.g_SMSApplicable = ""
+        Assert.False(Directory.Exists(Path.Combine(Work, "SMSLog")))
+    End Sub
 End Class
