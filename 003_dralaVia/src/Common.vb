@@ -678,6 +678,22 @@ Partial Public Class Common
         Return v
     End Function
 
+    ' Whether a daily send time written "HH:mm" is due at tNow: on the first check only its own minute, after that
+    ' any minute after the previous check and not after tNow, so a minute between two ticks is still caught and
+    ' none is sent twice; other text never sends. lastCheck keeps the minute of the previous check.
+    Public Shared Function SendTimeDue(ByRef lastCheck As String, ByVal sentTime As String, ByVal tNow As DateTime) As Boolean
+        Dim nowKey As String = tNow.ToString("yyyy-MM-dd HH:mm")
+        Dim sentKey As String = tNow.ToString("yyyy-MM-dd ") & sentTime
+        Dim due As Boolean
+        If lastCheck = "" Then
+            due = (sentKey = nowKey)
+        Else
+            due = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
+        End If
+        lastCheck = nowKey
+        Return due
+    End Function
+
     ' Minutes of an offset given as minutes, "HH:mm" or "+HH:mm"/"-HH:mm".
     Public Shared Function GetMinute(ByVal value As Object) As Double
         Dim s As String = Convert.ToString(value).Trim

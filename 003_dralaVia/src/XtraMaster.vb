@@ -302,17 +302,7 @@ Public Class XtraMaster
             ' SentTime must be stored exactly as 24-hour "HH:mm", for example "09:30" and not
             ' "9:30"; any other value never sends. A send minute that falls between two ticks is
             ' still caught, and a minute already checked cannot trigger a second send.
-            Dim tNow As DateTime = Now
-            Dim nowKey As String = tNow.ToString("yyyy-MM-dd HH:mm")
-            Dim sentKey As String = tNow.ToString("yyyy-MM-dd ") & ds.Tables(0).Rows(0)("SentTime").ToString.Trim
-            Dim isDue As Boolean
-            If lastMailCheck = "" Then
-                isDue = (sentKey = nowKey)
-            Else
-                isDue = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastMailCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
-            End If
-            lastMailCheck = nowKey
-            If isDue Then
+            If Common.SendTimeDue(lastMailCheck, ds.Tables(0).Rows(0)("SentTime").ToString.Trim, Now) Then
                 Dim Server As String, SenderMail As String, type As String, username As String, password As String, Enable As Boolean, Port As String, SenderName As String
                 Dim CCMail As String = ""
                 Dim mailFailed As Boolean = False

@@ -52,17 +52,7 @@ Partial Public Class XtraMasterDashBoard
             ' after the previous tick and not after now; any other value never sends. A send minute
             ' that falls between two ticks is still caught, and a minute already checked cannot
             ' trigger a second send.
-            Dim tNow As DateTime = Now
-            Dim nowKey As String = tNow.ToString("yyyy-MM-dd HH:mm")
-            Dim sentKey As String = tNow.ToString("yyyy-MM-dd ") & ds.Tables(0).Rows(0)("SentTime").ToString.Trim
-            Dim isDue As Boolean
-            If lastMailCheck = "" Then
-                isDue = (sentKey = nowKey)
-            Else
-                isDue = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastMailCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
-            End If
-            lastMailCheck = nowKey
-            If isDue Then
+            If Common.SendTimeDue(lastMailCheck, ds.Tables(0).Rows(0)("SentTime").ToString.Trim, Now) Then
                 Dim CCMail As String = ""
                 sql = "select * from tblMailSetup"
                 If servername = "Access" Then

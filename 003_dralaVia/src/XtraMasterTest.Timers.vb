@@ -41,16 +41,7 @@ Partial Public Class XtraMasterTest
             ' SentTime must be stored as HH:mm, for example "09:05"; any other value never sends. A
             ' send minute that falls between two ticks is still caught, and a minute already checked
             ' cannot trigger a second send.
-            Dim nowKey As String = systemTime.ToString("yyyy-MM-dd HH:mm")
-            Dim sentKey As String = systemTime.ToString("yyyy-MM-dd ") & DtSetReportLoc.Tables(0).Rows(0).Item("SentTime").ToString.Trim
-            Dim isDue As Boolean
-            If lastMailCheck = "" Then
-                isDue = (sentKey = nowKey)
-            Else
-                isDue = sentKey.Length = nowKey.Length AndAlso String.CompareOrdinal(lastMailCheck, sentKey) < 0 AndAlso String.CompareOrdinal(sentKey, nowKey) <= 0
-            End If
-            lastMailCheck = nowKey
-            If isDue Then
+            If Common.SendTimeDue(lastMailCheck, DtSetReportLoc.Tables(0).Rows(0).Item("SentTime").ToString.Trim, systemTime) Then
                 Dim strServer, strSender, strType, strUserName, strPass As String
                 Dim strPort As String
                 Dim enableSSL As Boolean
