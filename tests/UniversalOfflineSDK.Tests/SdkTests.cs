@@ -35,8 +35,8 @@ public class SdkTests : IDisposable
     PersonService Persons() => new PersonService(ip, "pw");
     void Person7() => Ok(Persons().PersonCreate(new PersonCreateParam { id = "7" }));
     static object Bare(string type) => FormatterServices.GetUninitializedObject(Sdk.GetType(type));
-    static void Set(object o, string field, object v) => o.GetType().GetField(field, (BindingFlags)60).SetValue(o, v);
-    static object Call(object o, string m, params object[] a) => (o as Type ?? o.GetType()).GetMethod(m, (BindingFlags)60).Invoke(o is Type ? null : o, a);
+    static void Set(object o, string field, object v) => o.GetType().GetField(field, BindingFlags.Instance | BindingFlags.Static | BindingFlags.Public | BindingFlags.NonPublic).SetValue(o, v);
+    static object Call(object o, string m, params object[] a) => (o as Type ?? o.GetType()).GetMethod(m, BindingFlags.Instance | BindingFlags.Static | BindingFlags.Public | BindingFlags.NonPublic).Invoke(o is Type ? null : o, a);
     static byte[] Packet(object o) => (byte[])Call(Sdk.GetType("PacketProtocol.PacketBuilder"), "BuildPacket", JsonConvert.SerializeObject(o));
 
     [Fact]
