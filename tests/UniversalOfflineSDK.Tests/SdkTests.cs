@@ -144,7 +144,6 @@ public class SdkTests : IDisposable
         Assert.Equal("Illegal parameter", Persons().PersonCreatePasstime(new PersonCreatePasstimeParam { passtime = { "a", "b", "c" } }).SDKErrorInfo);
     }
 
-    // One test per slip mended in 001.
     [Fact]
     public void MulticastListener_forwards_packets_with_the_PacketBuilder_magic()
     {
