@@ -24,14 +24,7 @@ namespace UniversalOfflineSDK
             get { return _imgUrl; }
             set
             {
-                if (value != null)
-                {
-                    _imgUrl = value;
-                }
-                else
-                {
-                    _imgUrl = value;
-                }
+                _imgUrl = value;
             }
         }
     }
@@ -49,14 +42,7 @@ namespace UniversalOfflineSDK
             get { return _url; }
             set
             {
-                if (value != null)
-                {
-                    _url = value;
-                }
-                else
-                {
-                    _url = value;
-                }
+                _url = value;
             }
         }//和base64二选一，必选
         /// <summary>
