@@ -30,8 +30,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// DeviceService class default constructor 
         /// </summary>
-        /// <param na="DeviceIP">Specify device IP</param>
-        /// <param na="Pass">Specify device Pass</param>
+        /// <param name="DeviceIP">Specify device IP</param>
+        /// <param name="Pass">Specify device Pass</param>
         public DeviceService(string DeviceIP, string Pass)
         {
             // The password is kept as given and sent with most later requests. Nothing here hashes
@@ -43,7 +43,7 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// DeviceService class default constructor 
         /// </summary>
-        /// <param na="DeviceIP">Specify device IP</param>
+        /// <param name="DeviceIP">Specify device IP</param>
         public DeviceService(string DeviceIP)
         {
             // The password stays empty. Requests that carry "pass=" then send an empty value.
@@ -85,8 +85,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置连接设备密码
         /// </summary>
-        /// <param na="OldPassword">设备原密码（可登陆设备本地进行修改）</param>
-        /// <param na="NewPassword">新密码（MD5大写加密）</param>
+        /// <param name="OldPassword">设备原密码（可登陆设备本地进行修改）</param>
+        /// <param name="NewPassword">新密码（MD5大写加密）</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetPassWord(string OldPassword, string NewPassword)
         {
@@ -126,33 +126,33 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// APT: 在线下控配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>
-        /// <param na="TempMapSourceMax">自动模型：过滤温度配置上限</param>
-        /// <param na="TempMapSourceMin">自动模型：过滤温度配置下限</param>
-        /// <param na="TempMapTargetMax">自动模型：测出温度映射上限</param>
-        /// <param na="TempMapTargetMin">自动模型：测出温度映射下限</param>
-        /// <param na="lowTempMapSourceMax">校准模式：低温区来源温度的上限</param>
-        /// <param na="lowTempMapSourceMin">校准模式：低温区来源温度的下限</param>
-        /// <param na="highTempMapSourceMax">校准模式：高温区来源温度的上限</param>
-        /// <param na="highTempMapSourceMin">校准模式：高温区来源温度的下限</param>
-        /// <param na="lowTempMapTargetMax">校准模式：低温区映射温度的上限</param>
-        /// <param na="lowTempMapTargetMin">校准模式：低温区映射温度的下限</param>
-        /// <param na="highTempMapTargetMax">校准模式：高温区映射温度的上限</param>
-        /// <param na="highTempMapTargetMin">校准模式：高温区映射温度的下限</param>
-        /// <param na="tempMapSwitch">校准模式：为0时不进行温度映射，为1时进行</param>
-        /// <param na="isTemperatureOpen">是否退出测温: 0否 1是</param>
-        /// <param na="isVoiceOpen">测温时是否允许播报语音：0否 1是</param>
-        /// <param na="temperatureErrorPass">超出范围是否允许通行</param>
-        /// <param na="errorTemperature">测温告警阈值</param>
-        /// <param na="voiceContext">播报内容。@{temp} 表示体温占位符</param>
-        /// <param na="readTemperatureType">读取哪一路的温度</param>
-        /// <param na="temperatureCompensation">温度补偿值，范围0.1-3.0</param>
-        /// <param na="temperatureMeasurePlace">测温位置：0：不采用 1：额头 2：手腕</param>
-        /// <param na="temperatureMeasureMax">设备上报的最大温度</param>
-        /// <param na="temperatureMeasureMin">设备上报的最小温度</param>
-        /// <param na="deviceStyle">设备类型</param>
-        /// <param na="tempUnit">温度单位（0:摄氏度 1:华氏度 2:开尔文）</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>
+        /// <param name="TempMapSourceMax">自动模型：过滤温度配置上限</param>
+        /// <param name="TempMapSourceMin">自动模型：过滤温度配置下限</param>
+        /// <param name="TempMapTargetMax">自动模型：测出温度映射上限</param>
+        /// <param name="TempMapTargetMin">自动模型：测出温度映射下限</param>
+        /// <param name="lowTempMapSourceMax">校准模式：低温区来源温度的上限</param>
+        /// <param name="lowTempMapSourceMin">校准模式：低温区来源温度的下限</param>
+        /// <param name="highTempMapSourceMax">校准模式：高温区来源温度的上限</param>
+        /// <param name="highTempMapSourceMin">校准模式：高温区来源温度的下限</param>
+        /// <param name="lowTempMapTargetMax">校准模式：低温区映射温度的上限</param>
+        /// <param name="lowTempMapTargetMin">校准模式：低温区映射温度的下限</param>
+        /// <param name="highTempMapTargetMax">校准模式：高温区映射温度的上限</param>
+        /// <param name="highTempMapTargetMin">校准模式：高温区映射温度的下限</param>
+        /// <param name="tempMapSwitch">校准模式：为0时不进行温度映射，为1时进行</param>
+        /// <param name="isTemperatureOpen">是否退出测温: 0否 1是</param>
+        /// <param name="isVoiceOpen">测温时是否允许播报语音：0否 1是</param>
+        /// <param name="temperatureErrorPass">超出范围是否允许通行</param>
+        /// <param name="errorTemperature">测温告警阈值</param>
+        /// <param name="voiceContext">播报内容。@{temp} 表示体温占位符</param>
+        /// <param name="readTemperatureType">读取哪一路的温度</param>
+        /// <param name="temperatureCompensation">温度补偿值，范围0.1-3.0</param>
+        /// <param name="temperatureMeasurePlace">测温位置：0：不采用 1：额头 2：手腕</param>
+        /// <param name="temperatureMeasureMax">设备上报的最大温度</param>
+        /// <param name="temperatureMeasureMin">设备上报的最小温度</param>
+        /// <param name="deviceStyle">设备类型</param>
+        /// <param name="tempUnit">温度单位（0:摄氏度 1:华氏度 2:开尔文）</param>
         /// 
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetConfig(SetConfigParam setConfigParam)
@@ -214,30 +214,30 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置个性化配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>
-        /// <param na="modelCode">通用算法模型：0内网 1校园 2企业 3工厂 4商场 5机场</param>
-        /// <param na="isTemperatureOpen">是否进行体温监测：0否 1是</param>
-        /// <param na="isTemperatureOut">是否退出测温:0否 1是</param>
-        /// <param na="isVoiceOpen">是否播放语音：0否 1是</param>
-        /// <param na="voiceContext">播报内容。@{temp} 表示体温占位符</param>
-        /// <param na="voiceContextUnCheck">没有在校园卡内的播报内容</param>
-        /// <param na="isMaskOpen">是否佩戴口罩开关, 0否 1是</param>
-        /// <param na="isMaskTipOpen">是否未带口罩提示开关, 0否 1是</param>
-        /// <param na="isMaskTipOutOpen">是否退出未带口罩提示, 0否 1是</param>
-        /// <param na="isLogVerify">是否使用算法结果上传记录, 0否 1是</param>
-        /// <param na="temperatureErrorPass">体温超范围是否可通行,0否 1是</param>
-        /// <param na="errorTemperature">温度报警阈值</param>
-        /// <param na="temperatureCompensation">温度补偿值，范围0.1-3.0</param>
-        /// <param na="temperatureMeasurePlace">测温位置：0：不采用 1：额头 2：手腕</param>
-        /// <param na="temperatureMeasureMax">设备上报的最大温度</param>
-        /// <param na="temperatureMeasureMin">设备上报的最小温度</param>
-        /// <param na="tempUnit">测温页面温度单位(0:摄氏度 1:华氏度 2:开尔文)</param>
-        /// <param na="isIdentifyOpen">支持人脸开关和刷证开关任一开启: 0否1是</param>
-        /// <param na="isCheckWhite">是否校验白名单</param>
-        /// <param na="isLocalPictureSave">本地是否保存算法比中的图片 0否 1是</param>
-        /// <param na="identifyThreshold">身份证刷证比对阈值</param>
-        /// <param na="identityEnableMask">身份证是否需要佩戴口罩,0否 1是</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>
+        /// <param name="modelCode">通用算法模型：0内网 1校园 2企业 3工厂 4商场 5机场</param>
+        /// <param name="isTemperatureOpen">是否进行体温监测：0否 1是</param>
+        /// <param name="isTemperatureOut">是否退出测温:0否 1是</param>
+        /// <param name="isVoiceOpen">是否播放语音：0否 1是</param>
+        /// <param name="voiceContext">播报内容。@{temp} 表示体温占位符</param>
+        /// <param name="voiceContextUnCheck">没有在校园卡内的播报内容</param>
+        /// <param name="isMaskOpen">是否佩戴口罩开关, 0否 1是</param>
+        /// <param name="isMaskTipOpen">是否未带口罩提示开关, 0否 1是</param>
+        /// <param name="isMaskTipOutOpen">是否退出未带口罩提示, 0否 1是</param>
+        /// <param name="isLogVerify">是否使用算法结果上传记录, 0否 1是</param>
+        /// <param name="temperatureErrorPass">体温超范围是否可通行,0否 1是</param>
+        /// <param name="errorTemperature">温度报警阈值</param>
+        /// <param name="temperatureCompensation">温度补偿值，范围0.1-3.0</param>
+        /// <param name="temperatureMeasurePlace">测温位置：0：不采用 1：额头 2：手腕</param>
+        /// <param name="temperatureMeasureMax">设备上报的最大温度</param>
+        /// <param name="temperatureMeasureMin">设备上报的最小温度</param>
+        /// <param name="tempUnit">测温页面温度单位(0:摄氏度 1:华氏度 2:开尔文)</param>
+        /// <param name="isIdentifyOpen">支持人脸开关和刷证开关任一开启: 0否1是</param>
+        /// <param name="isCheckWhite">是否校验白名单</param>
+        /// <param name="isLocalPictureSave">本地是否保存算法比中的图片 0否 1是</param>
+        /// <param name="identifyThreshold">身份证刷证比对阈值</param>
+        /// <param name="identityEnableMask">身份证是否需要佩戴口罩,0否 1是</param>
         /// 
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetIdentifyModel(SetIdentifyModelParam config)
@@ -261,12 +261,12 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置陌生人脸匹配输出信号
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="relaySwitch">陌生人继电器输出状态 0常闭;1常开</param>
-        /// <param na="serialOutMode">串口输出模式0字符串 1微耕</param>
-        /// <param na="serialOutContent">外扩输出内容</param>
-        /// <param na="weigenContent">外扩输出微耕内容</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="relaySwitch">陌生人继电器输出状态 0常闭;1常开</param>
+        /// <param name="serialOutMode">串口输出模式0字符串 1微耕</param>
+        /// <param name="serialOutContent">外扩输出内容</param>
+        /// <param name="weigenContent">外扩输出微耕内容</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetStrangerOutInfo(SetStrangerOutInfoParam setStrangerOutInfoParam)
         {
@@ -288,11 +288,11 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：左上角控件属性
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="showIp">是否显示IP地址 0-不显示 1-显示</param>
-        /// <param na="showDeviceKey">是否显示DeviceKey 0-不显示 1-显示</param>
-        /// <param na="showPeopleNum">是否显示当日算法比对人数 0-不显示 1-显示</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="showIp">是否显示IP地址 0-不显示 1-显示</param>
+        /// <param name="showDeviceKey">是否显示DeviceKey 0-不显示 1-显示</param>
+        /// <param name="showPeopleNum">是否显示当日算法比对人数 0-不显示 1-显示</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg WidgetConfig(WidgetConfigParam widgetConfigParam)
         {
@@ -315,9 +315,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API: 替换内置背景图片
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="imageBase64">背景图片(base64编码)</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="imageBase64">背景图片(base64编码)</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg ChangeLogo(string imageBase64)
         {
@@ -340,9 +340,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API: 修改设备屏保显示图片（base64）
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="imageBase64">背景图片(base64编码)</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="imageBase64">背景图片(base64编码)</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg ChangeDeviceImg1(string imgBase64)
         {
@@ -364,9 +364,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API: 修改设备锁定界面（base64）
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="imageBase64">背景图片(base64编码)</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="imageBase64">背景图片(base64编码)</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetDeviceDisableImg(string base64)
         {
@@ -391,9 +391,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设备屏幕旋转
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="orientation">旋转方向(0:顺时针旋转 90度 1:顺时针旋转 180度 2:顺时针旋转 270度)</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="orientation">旋转方向(0:顺时针旋转 90度 1:顺时针旋转 180度 2:顺时针旋转 270度)</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetScreenOrt(string orientation)
         {
@@ -416,13 +416,13 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置IP
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>
-        /// <param na="isDHCPMod">动态获取：0否 1是</param>
-        /// <param na="ip">指定IP</param>
-        /// <param na="gateway">指定网关</param>
-        /// <param na="subnetMask">指定子网掩码</param>
-        /// <param na="DNS">指定DNS</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>
+        /// <param name="isDHCPMod">动态获取：0否 1是</param>
+        /// <param name="ip">指定IP</param>
+        /// <param name="gateway">指定网关</param>
+        /// <param name="subnetMask">指定子网掩码</param>
+        /// <param name="DNS">指定DNS</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>  
         public ResponseMsg SetNetInfo(SetNetInfoParam setNetInfoParam)
         {
@@ -443,19 +443,19 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：WiFi连接
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>
-        /// <param na="enableWifi">启用WIFI 0停用 1启用</param>
-        /// <param na="isHide">隐藏Wi-Fi网络并防止被其他人发现 0否 1是</param>
-        /// <param na="security">安全性选项 0无密码 1WPA/WAP2 PSK</param>
-        /// <param na="password">wifi密码 security为1时加密码时有效</param>
-        /// <param na="isDHCP">是否自动获取IP地址 0否 1是</param>
-        /// <param na="ip">wifi的ip地址</param>
-        /// <param na="gateway">指定默认网关</param>
-        /// <param na="subnetMask">子网掩码</param>
-        /// <param na="DNS">指定DNS</param>
-        /// <param na="wifiType">编辑或新增wifi，默认为编辑；删除固定传参0</param>
-        /// <param na="activityIndex">要编辑的wifi的位置，wifiType为编辑时必传，删除固定传参0</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>
+        /// <param name="enableWifi">启用WIFI 0停用 1启用</param>
+        /// <param name="isHide">隐藏Wi-Fi网络并防止被其他人发现 0否 1是</param>
+        /// <param name="security">安全性选项 0无密码 1WPA/WAP2 PSK</param>
+        /// <param name="password">wifi密码 security为1时加密码时有效</param>
+        /// <param name="isDHCP">是否自动获取IP地址 0否 1是</param>
+        /// <param name="ip">wifi的ip地址</param>
+        /// <param name="gateway">指定默认网关</param>
+        /// <param name="subnetMask">子网掩码</param>
+        /// <param name="DNS">指定DNS</param>
+        /// <param name="wifiType">编辑或新增wifi，默认为编辑；删除固定传参0</param>
+        /// <param name="activityIndex">要编辑的wifi的位置，wifiType为编辑时必传，删除固定传参0</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetWifi(SetWifiParam setWifiParam)
         {
@@ -494,9 +494,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：校准设备时间
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md 加密）</param>
-        /// <param na="timestamp">时间戳</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md 加密）</param>
+        /// <param name="timestamp">时间戳</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetTime(string timestamp)
         {
@@ -519,9 +519,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:设置屏保对时器时长
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>
-        /// <param na="time">screenMode为“1”时，对时间间隔秒数量，大于10秒，range{10-1440}</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>
+        /// <param name="time">screenMode为“1”时，对时间间隔秒数量，大于10秒，range{10-1440}</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg ScreenSaverTime(int Time_Minute)
         {
@@ -543,10 +543,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:设置屏保内置图片展示模式
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>
-        /// <param na="time">screenMode为“1”时，对时间间隔秒数量，大于10秒，range{10-1440}</param>
-        /// <param na="screenMode">在屏保状态下显示内置图片模式 0:不显示时间 1:显示当前时间</param>
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>
+        /// <param name="time">screenMode为“1”时，对时间间隔秒数量，大于10秒，range{10-1440}</param>
+        /// <param name="screenMode">在屏保状态下显示内置图片模式 0:不显示时间 1:显示当前时间</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         private ResponseMsg device_setScreenMode(int o)
         {
@@ -568,8 +568,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:设置屏保内置图片展示模式
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         private ResponseMsg device_setActScreenImg(string o)
         {
@@ -591,8 +591,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：重启设备
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg RestartDevice()
         {
@@ -615,9 +615,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设备信息恢复出厂设置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="delete">是否清空人员信息  false-不清空；true-清空</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="delete">是否清空人员信息  false-不清空；true-清空</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceReset(bool delete)
         {
@@ -639,9 +639,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置设备停用状态
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="isDisable">是否被停用</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="isDisable">是否被停用</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceDisable(bool isDisable)
         {
@@ -665,9 +665,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：升级设备固件
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="url">固件下载地址</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="url">固件下载地址</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceUpgrade(string url)
         {
@@ -692,10 +692,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：人脸回调配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="callbackUrl">回调地址</param>  
-        /// <param na="base64Enable">是否返回图片信息 0 否 1 是</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="callbackUrl">回调地址</param>  
+        /// <param name="base64Enable">是否返回图片信息 0 否 1 是</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetIdentifyCallBack(string callbackUrl, int base64Enable = 1)
         {
@@ -717,10 +717,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：注册图片回调配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="url">回调地址</param>  
-        /// <param na="base64Enable">是否返回图片信息 0 否 1 是</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="url">回调地址</param>  
+        /// <param name="base64Enable">是否返回图片信息 0 否 1 是</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetImgRegCallBack(string url, int base64Enable = 1)
         {
@@ -744,10 +744,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设备心跳配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="url">回调地址</param>  
-        /// <param na="interval">心跳间隔 单位：秒 默认 10</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="url">回调地址</param>  
+        /// <param name="interval">心跳间隔 单位：秒 默认 10</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetDeviceHeartBeat(string url, int interval)
         {
@@ -768,8 +768,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：查询设备回调检测配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceCallback()
         {
@@ -794,10 +794,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：远程开关门控制
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="type">开门类型 1：继电器开 2：门磁打开</param>  
-        /// <param na="content">开门动作 值0 常闭 值1 常开</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="type">开门类型 1：继电器开 2：门磁打开</param>  
+        /// <param name="content">开门动作 值0 常闭 值1 常开</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceOpenDoorControl(int type, string content)
         {
@@ -820,11 +820,11 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设备文字信息展示
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>  
-        /// <param na="displayTime">显示时间持续时间秒钟为单位 1-120 </param>  
-        /// <param na="displayText">显示文字</param>  
-        /// <param na="speech">发送内容</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>  
+        /// <param name="displayTime">显示时间持续时间秒钟为单位 1-120 </param>  
+        /// <param name="displayText">显示文字</param>  
+        /// <param name="speech">发送内容</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         private ResponseMsg device_remoteHint(int o, string u, string v)
         {
@@ -847,9 +847,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置系统设备模式
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="password">连接密码（md5加密）</param>  
-        /// <param na="systemMode">系统设备模式0 体温模式 1 考勤机模式</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="password">连接密码（md5加密）</param>  
+        /// <param name="systemMode">系统设备模式0 体温模式 1 考勤机模式</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceSystemMode(string systemMode)
         {
@@ -872,9 +872,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置系统设备模式图标展示
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="isShow">0否 1是</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="isShow">0否 1是</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceSystemModeIcon(string isShow)
         {
@@ -913,7 +913,7 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：读取/修改 设备密钥, 离线接口通讯加密使用
         /// </summary>
-        /// <param na="writeSecretKey">写入密钥，空白时认为读取密钥</param>  
+        /// <param name="writeSecretKey">写入密钥，空白时认为读取密钥</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg DeviceWriteSecretKey(string writeSecretKey)
         {
@@ -935,9 +935,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：用户卡号注册图片回调配置
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="url">回调地址</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="url">回调地址</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetCardRegCallBack(string url)
         {
@@ -959,8 +959,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:获取SDK版本
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg GetSDKVersion()
         {
@@ -983,10 +983,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:设置FTP信息
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="username">FTP账户</param>  
-        /// <param na="password">FTP密码</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="username">FTP账户</param>  
+        /// <param name="password">FTP密码</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetFTP(string username, string password)
         {
@@ -1010,9 +1010,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：切换设备语言
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="languageType">语言类型  0-中文 1-英语</param>  
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="languageType">语言类型  0-中文 1-英语</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetLanguage(string languageType)
         {
@@ -1035,9 +1035,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置时区
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="timeZone">默认 GMT+08:00</param> 
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="timeZone">默认 GMT+08:00</param> 
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetTimeZone(string timeZone)
         {
@@ -1058,8 +1058,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：获取设备信息
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg GetInformation()
         {
@@ -1081,8 +1081,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：获取人脸算法规则信息
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg GetIdentifyModel()
         {
@@ -1107,11 +1107,11 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置硬件接口
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="antiTamper">防拆配置 计数2</param>  
-        /// <param na="audioVolume">播报音量开关 计数3 最小值0 最大值10</param>  
-        /// <param na="lightBrightness">补光灯亮度 计数4 最小值0 最大值100</param>  
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="antiTamper">防拆配置 计数2</param>  
+        /// <param name="audioVolume">播报音量开关 计数3 最小值0 最大值10</param>  
+        /// <param name="lightBrightness">补光灯亮度 计数4 最小值0 最大值100</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetHardWareInterface(int antiTamper, int audioVolume, int lightBrightness)
         {
@@ -1132,8 +1132,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：获取硬件接口
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg GetHardWareInterface()
         {
@@ -1159,12 +1159,12 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：数字信号输入设置
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="inputNo">设备通道</param>  
-        /// <param na="isEnable">启用状态 0不启用 1启用</param>  
-        /// <param na="type">类型</param>  
-        /// <param na="name">名称</param>  
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="inputNo">设备通道</param>  
+        /// <param name="isEnable">启用状态 0不启用 1启用</param>  
+        /// <param name="type">类型</param>  
+        /// <param name="name">名称</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetSignalInput(int inputNo, bool isEnable, int type, string name)
         {
@@ -1185,8 +1185,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：获取数字信号输入列表
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg GetSignalInput()
         {
@@ -1209,8 +1209,8 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:取消报警
         /// </summary>
-        /// <param na="deviceIp">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>
+        /// <param name="deviceIp">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg AlarmCancel()
         {
@@ -1235,7 +1235,7 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置温度测量模块配置
         /// </summary>
-        /// <param na="config">设置温度测量模块配置参数</param>  
+        /// <param name="config">设置温度测量模块配置参数</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetTemperatureConfig(SetTemperatureConfigClass config)
         {
@@ -1257,10 +1257,10 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：设置测口罩配置
         /// </summary>
-        /// <param na="isMaskOpen"> 是否启用口罩测量模块 0：不启用，1：启用</param>  
-        ///<param na="isVoiceOpen"> 启用口罩测量时， 是否允许播报语音//（口罩未佩戴播报AudioNo.12）， 播报内容为测温配置的</param>  
-        ///<param na="voiceContext"> 测量到未带口罩时语音播报内容</param> 
-        ///<param na="isMaskForceOpen"> 是否启用口罩强制开启配置 0：不启用，1：启用</param>  
+        /// <param name="isMaskOpen"> 是否启用口罩测量模块 0：不启用，1：启用</param>  
+        ///<param name="isVoiceOpen"> 启用口罩测量时， 是否允许播报语音//（口罩未佩戴播报AudioNo.12）， 播报内容为测温配置的</param>  
+        ///<param name="voiceContext"> 测量到未带口罩时语音播报内容</param> 
+        ///<param name="isMaskForceOpen"> 是否启用口罩强制开启配置 0：不启用，1：启用</param>  
         ///
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetMaskConfig(int isMaskOpen, int isVoiceOpen, string voiceContext, int isMaskForceOpen)
@@ -1283,9 +1283,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API：事件回调地址
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>  
-        /// <param na="pass">连接密码（md5加密）</param> 
-        /// <param na="url"> 事件回调地址</param>   
+        /// <param name="DeviceIP">设备IP</param>  
+        /// <param name="pass">连接密码（md5加密）</param> 
+        /// <param name="url"> 事件回调地址</param>   
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg EventCallBack(string url)
         {
@@ -1307,9 +1307,9 @@ namespace UniversalOfflineSDK
         /// <summary>
         /// API:配置二维码扫码内容回调地址
         /// </summary>
-        /// <param na="DeviceIP">设备IP</param>
-        /// <param na="pass">连接密码（md5加密）</param>  
-        /// <param na="url">二维码扫码内容回调地址</param>  
+        /// <param name="DeviceIP">设备IP</param>
+        /// <param name="pass">连接密码（md5加密）</param>  
+        /// <param name="url">二维码扫码内容回调地址</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
         public ResponseMsg SetQRCodeCallback(string url)
         {
