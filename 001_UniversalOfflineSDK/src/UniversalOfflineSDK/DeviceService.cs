@@ -205,10 +205,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetIdentifyModel(SetIdentifyModelParam o)
+        private string ContentStr_SetIdentifyModel(SetIdentifyModelParam config)
         {
             // The parameter object is serialized to JSON and sent as the single config field.
-            return "pass=" + FormValue(this.password) + "&config=" + FormValue(JsonHelper.Serialize<SetIdentifyModelParam>(o));
+            return "pass=" + FormValue(this.password) + "&config=" + FormValue(JsonHelper.Serialize<SetIdentifyModelParam>(config));
         }
 
         /// <summary>
@@ -252,10 +252,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetStrangerOutInfo(SetStrangerOutInfoParam o)
+        private string ContentStr_SetStrangerOutInfo(SetStrangerOutInfoParam setStrangerOutInfoParam)
         {
             // All four fields are always sent. A null field goes as an empty value, not left out.
-            return "pass=" + FormValue(this.password) + "&relaySwitch=" + FormValue(o.relaySwitch) + "&serialOutMode=" + FormValue(o.serialOutMode) + "&serialOutContent=" + FormValue(o.serialOutContent) + "&weigenContent=" + FormValue(o.weigenContent);
+            return "pass=" + FormValue(this.password) + "&relaySwitch=" + FormValue(setStrangerOutInfoParam.relaySwitch) + "&serialOutMode=" + FormValue(setStrangerOutInfoParam.serialOutMode) + "&serialOutContent=" + FormValue(setStrangerOutInfoParam.serialOutContent) + "&weigenContent=" + FormValue(setStrangerOutInfoParam.weigenContent);
         }
 
         /// <summary>
@@ -279,10 +279,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_WidgetConfig(WidgetConfigParam o)
+        private string ContentStr_WidgetConfig(WidgetConfigParam widgetConfigParam)
         {
             // All three display flags are always sent. Null ones go as empty values.
-            return "pass=" + FormValue(this.password) + "&showIp=" + FormValue(o.showIp) + "&showDeviceKey=" + FormValue(o.showDeviceKey) + "&showPeopleNum=" + FormValue(o.showPeopleNum);
+            return "pass=" + FormValue(this.password) + "&showIp=" + FormValue(widgetConfigParam.showIp) + "&showDeviceKey=" + FormValue(widgetConfigParam.showDeviceKey) + "&showPeopleNum=" + FormValue(widgetConfigParam.showPeopleNum);
         }
 
         /// <summary>
@@ -305,11 +305,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_ChangeLogo(string o)
+        private string ContentStr_ChangeLogo(string imageBase64)
         {
             // The base64 text is URL-encoded. Its '+', '/' and '=' characters grow to
             // three-character escapes, which makes the body noticeably larger than the image text.
-            return "pass=" + FormValue(this.password) + "&imgBase64=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&imgBase64=" + FormValue(imageBase64);
         }
 
         /// <summary>
@@ -330,11 +330,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_ChangeDeviceImg1(string o)
+        private string ContentStr_ChangeDeviceImg1(string imgBase64)
         {
             // The image goes in the field named base64, which differs from the imgBase64 field
             // that ChangeLogo uses.
-            return "pass=" + FormValue(this.password) + "&base64=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&base64=" + FormValue(imgBase64);
         }
 
         /// <summary>
@@ -356,9 +356,9 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetDeviceDisableImg(string o)
+        private string ContentStr_SetDeviceDisableImg(string base64)
         {
-            return "pass=" + FormValue(this.password) + "&base64=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&base64=" + FormValue(base64);
         }
 
         /// <summary>
@@ -381,11 +381,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetScreenOrt(string o)
+        private string ContentStr_SetScreenOrt(string orientation)
         {
             // The orientation string is sent as given. Nothing here limits it to the codes listed
             // above.
-            return "pass=" + FormValue(this.password) + "&orientation=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&orientation=" + FormValue(orientation);
         }
 
         /// <summary>
@@ -406,11 +406,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetNetInfo(SetNetInfoParam o)
+        private string ContentStr_SetNetInfo(SetNetInfoParam setNetInfoParam)
         {
             // Static address fields are sent even when isDHCPMod asks for dynamic addressing. Null
             // ones go as empty values.
-            return "pass=" + FormValue(this.password) + "&isDHCPMod=" + FormValue(o.isDHCPMod) + "&ip=" + FormValue(o.ip) + "&gateway=" + FormValue(o.gateway) + "&subnetMask=" + FormValue(o.subnetMask) + "&DNS=" + FormValue(o.DNS);
+            return "pass=" + FormValue(this.password) + "&isDHCPMod=" + FormValue(setNetInfoParam.isDHCPMod) + "&ip=" + FormValue(setNetInfoParam.ip) + "&gateway=" + FormValue(setNetInfoParam.gateway) + "&subnetMask=" + FormValue(setNetInfoParam.subnetMask) + "&DNS=" + FormValue(setNetInfoParam.DNS);
         }
 
         /// <summary>
@@ -435,9 +435,9 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetWifi(string o)
+        private string ContentStr_SetWifi(string wifiConfigString)
         {
-            return "pass=" + FormValue(this.password) + "&wifiMsg=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&wifiMsg=" + FormValue(wifiConfigString);
         }
 
         /// <summary>
@@ -484,11 +484,11 @@ namespace UniversalOfflineSDK
             return msg;
         }
 
-        private string ContentStr_SetTime(string o)
+        private string ContentStr_SetTime(string timestamp)
         {
             // The timestamp string is passed through unchanged, so its unit and format are
             // whatever the caller supplies.
-            return "pass=" + FormValue(this.password) + "&timestamp=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&timestamp=" + FormValue(timestamp);
         }
 
         /// <summary>
@@ -509,11 +509,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_screenSaverTime(int o)
+        private string ContentStr_device_screenSaverTime(int time)
         {
             // The int is appended without encoding. Digits and a minus sign need no escaping in a
             // form body.
-            return "pass=" + FormValue(this.password) + "&time=" + o;
+            return "pass=" + FormValue(this.password) + "&time=" + time;
         }
 
         /// <summary>
@@ -534,10 +534,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_setScreenMode(int o)
+        private string ContentStr_device_setScreenMode(int screenMode)
         {
             // The int is appended without encoding. Digits and a minus sign need no escaping.
-            return "pass=" + FormValue(this.password) + "&screenMode=" + o;
+            return "pass=" + FormValue(this.password) + "&screenMode=" + screenMode;
         }
 
         /// <summary>
@@ -548,10 +548,10 @@ namespace UniversalOfflineSDK
         /// <param name="time">screenMode为“1”时，对时间间隔秒数量，大于10秒，range{10-1440}</param>
         /// <param name="screenMode">在屏保状态下显示内置图片模式 0:不显示时间 1:显示当前时间</param>
         /// <returns>返回响应bool对象和返回的json字符串</returns>
-        private ResponseMsg device_setScreenMode(int o)
+        private ResponseMsg device_setScreenMode(int screenMode)
         {
             string url = Url_Head("device/setScreenMode");
-            string contentStr = ContentStr_device_setScreenMode(o);
+            string contentStr = ContentStr_device_setScreenMode(screenMode);
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";
             var flag = rct.PostForm(url, contentStr, null, out ErrorInfo, out jsonStr);
@@ -559,10 +559,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_setActScreenImg(string o)
+        private string ContentStr_device_setActScreenImg(string img)
         {
             // The image text is sent in the field named img.
-            return "pass=" + FormValue(this.password) + "&img=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&img=" + FormValue(img);
         }
 
         /// <summary>
@@ -571,10 +571,10 @@ namespace UniversalOfflineSDK
         /// <param name="DeviceIP">设备IP</param>
         /// <param name="pass">连接密码（md5加密）</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
-        private ResponseMsg device_setActScreenImg(string o)
+        private ResponseMsg device_setActScreenImg(string img)
         {
             string url = Url_Head("device/setActScreenImg");
-            string contentStr = ContentStr_device_setActScreenImg(o);
+            string contentStr = ContentStr_device_setActScreenImg(img);
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";
             var flag = rct.PostForm(url, contentStr, null, out ErrorInfo, out jsonStr);
@@ -605,11 +605,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_reset(bool o)
+        private string ContentStr_device_reset(bool delete)
         {
             // bool.ToString gives "True" or "False". Lower-casing turns these into "true" or
             // "false" for the delete field.
-            return "pass=" + FormValue(this.password) + "&delete=" + o.ToString().ToLower();
+            return "pass=" + FormValue(this.password) + "&delete=" + delete.ToString().ToLower();
         }
 
         /// <summary>
@@ -630,10 +630,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_disable(bool o)
+        private string ContentStr_device_disable(bool isDisable)
         {
             // The flag is sent as lower-case "true" or "false" in isDisable.
-            return "pass=" + FormValue(this.password) + "&isDisable=" + o.ToString().ToLower();
+            return "pass=" + FormValue(this.password) + "&isDisable=" + isDisable.ToString().ToLower();
         }
 
         /// <summary>
@@ -655,11 +655,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_upgrade(string o)
+        private string ContentStr_device_upgrade(string url)
         {
             // The firmware address is URL-encoded as a form value. It is a separate value from the
             // device URL built in DeviceUpgrade.
-            return "pass=" + FormValue(this.password) + "&url=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&url=" + FormValue(url);
         }
 
         /// <summary>
@@ -683,10 +683,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetIdentifyCallBack(string o, int u)
+        private string ContentStr_SetIdentifyCallBack(string callbackUrl, int base64Enable)
         {
             // base64Enable is appended as a raw int. The callback address is encoded.
-            return "pass=" + FormValue(this.password) + "&callbackUrl=" + FormValue(o) + "&base64Enable=" + u;
+            return "pass=" + FormValue(this.password) + "&callbackUrl=" + FormValue(callbackUrl) + "&base64Enable=" + base64Enable;
         }
 
         /// <summary>
@@ -708,10 +708,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetImgRegCallBack(string o, int u)
+        private string ContentStr_SetImgRegCallBack(string url, int base64Enable)
         {
             // This body uses the field name url, where SetIdentifyCallBack uses callbackUrl.
-            return "pass=" + FormValue(this.password) + "&url=" + FormValue(o) + "&base64Enable=" + u;
+            return "pass=" + FormValue(this.password) + "&url=" + FormValue(url) + "&base64Enable=" + base64Enable;
         }
 
         /// <summary>
@@ -735,10 +735,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_SetDeviceHeartBeat(string o, int u)
+        private string ContentStr_SetDeviceHeartBeat(string url, int interval)
         {
             // interval is appended as a raw int, and no range check is made here.
-            return "pass=" + FormValue(this.password) + "&url=" + FormValue(o) + "&interval=" + u;
+            return "pass=" + FormValue(this.password) + "&url=" + FormValue(url) + "&interval=" + interval;
         }
 
         /// <summary>
@@ -783,10 +783,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_openDoorControl(int o, string u)
+        private string ContentStr_device_openDoorControl(int type, string content)
         {
             // type is appended as a raw int. content is encoded as a string and passed unchecked.
-            return "pass=" + FormValue(this.password) + "&type=" + o + "&content=" + FormValue(u);
+            return "pass=" + FormValue(this.password) + "&type=" + type + "&content=" + FormValue(content);
         }
 
 
@@ -810,11 +810,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_remoteHint(int o, string u, string v)
+        private string ContentStr_device_remoteHint(int displayTime, string displayText, string speech)
         {
             // Display time goes raw. The text and speech are encoded, so line breaks and symbols
             // survive.
-            return "pass=" + FormValue(this.password) + "&displayTime=" + o + "&displayText=" + FormValue(u) + "&speech=" + FormValue(v);
+            return "pass=" + FormValue(this.password) + "&displayTime=" + displayTime + "&displayText=" + FormValue(displayText) + "&speech=" + FormValue(speech);
         }
 
         /// <summary>
@@ -826,10 +826,10 @@ namespace UniversalOfflineSDK
         /// <param name="displayText">显示文字</param>  
         /// <param name="speech">发送内容</param>  
         /// <returns>返回响应bool对象和返回的json字符串</returns>
-        private ResponseMsg device_remoteHint(int o, string u, string v)
+        private ResponseMsg device_remoteHint(int displayTime, string displayText, string speech)
         {
             string url = Url_Head("device/remoteHint");
-            string contentStr = ContentStr_device_remoteHint(o, u, v);
+            string contentStr = ContentStr_device_remoteHint(displayTime, displayText, speech);
             HttpClientHelper rct = new HttpClientHelper();
             string ErrorInfo = "", jsonStr = "";
             // This call uses PUT.
@@ -838,10 +838,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_systemMode(string o)
+        private string ContentStr_device_systemMode(string systemMode)
         {
             // The mode string is sent as given, with no check against the listed codes.
-            return "pass=" + FormValue(this.password) + "&systemMode=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&systemMode=" + FormValue(systemMode);
         }
 
         /// <summary>
@@ -863,10 +863,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_SystemModeIcon(string o)
+        private string ContentStr_device_SystemModeIcon(string isShow)
         {
             // The flag is sent as a string, so "0" or "1" is passed through untouched.
-            return "pass=" + FormValue(this.password) + "&isShow=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&isShow=" + FormValue(isShow);
         }
 
         /// <summary>
@@ -903,11 +903,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_deviceWriteSecretKey(string o)
+        private string ContentStr_deviceWriteSecretKey(string writeSecretKey)
         {
             // This body contains no "pass" field, only writeSecretKey. A null key is sent as an
             // empty value.
-            return "writeSecretKey=" + FormValue(o);
+            return "writeSecretKey=" + FormValue(writeSecretKey);
         }
 
         /// <summary>
@@ -926,10 +926,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_setCardRegCallBack(string o)
+        private string ContentStr_setCardRegCallBack(string url)
         {
             // Only the password and the callback address are sent. There is no base64Enable field.
-            return "pass=" + FormValue(this.password) + "&url=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&url=" + FormValue(url);
         }
 
         /// <summary>
@@ -973,11 +973,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string Content_SetFTP(string o, string u)
+        private string Content_SetFTP(string username, string password)
         {
             // The FTP password goes in a field named password, next to the device pass field. The
             // two are separate values.
-            return "pass=" + FormValue(this.password) + "&username=" + FormValue(o) + "&password=" + FormValue(u);
+            return "pass=" + FormValue(this.password) + "&username=" + FormValue(username) + "&password=" + FormValue(password);
         }
 
         /// <summary>
@@ -1001,10 +1001,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_setLanguage(string o)
+        private string ContentStr_device_setLanguage(string languageType)
         {
             // The language code is sent as a string, unchecked.
-            return "pass=" + FormValue(this.password) + "&languageType=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&languageType=" + FormValue(languageType);
         }
 
         /// <summary>
@@ -1025,11 +1025,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_TimeZone(string o)
+        private string ContentStr_TimeZone(string timeZone)
         {
             // The time zone text is URL-encoded, so "GMT+08:00" goes out as "GMT%2B08%3A00" and
             // the '+' is not read as a space.
-            return "pass=" + FormValue(this.password) + "&timeZone=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&timeZone=" + FormValue(timeZone);
         }
 
         /// <summary>
@@ -1096,12 +1096,12 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentSetHardWareInterfaceString(int o, int u, int v)
+        private string ContentSetHardWareInterfaceString(int antiTamper, int audioVolume, int lightBrightness)
         {
             // The config JSON is assembled by hand from three ints, which always form valid JSON
             // numbers. For example, 1, 5, 80 give
             // {"antiTamper":1,"audioVolume":5,"lightBrightness":80} before URL encoding.
-            return "pass=" + FormValue(this.password) + "&config=" + FormValue("{\"antiTamper\":" + o + ",\"audioVolume\":" + u + ",\"lightBrightness\":" + v + "}");
+            return "pass=" + FormValue(this.password) + "&config=" + FormValue("{\"antiTamper\":" + antiTamper + ",\"audioVolume\":" + audioVolume + ",\"lightBrightness\":" + lightBrightness + "}");
         }
 
         /// <summary>
@@ -1147,13 +1147,13 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentSetSignalInputString(int o, bool u, int v, string w)
+        private string ContentSetSignalInputString(int inputNo, bool isEnable, int type, string name)
         {
             // The config JSON is built by hand. JsonConvert.ToString quotes and escapes the name,
             // so a"b becomes "a\"b" and null becomes "". isEnable is written as true or false in
             // lower case, which JSON requires. The whole JSON text is then URL-encoded a second
             // time as the config field.
-            return "pass=" + FormValue(this.password) + "&config=" + FormValue("{\"inputNo\":" + o + ",\"isEnable\":" + u.ToString().ToLower() + ",\"type\":" + v + ",\"name\":" + JsonConvert.ToString(w ?? string.Empty) + "}");
+            return "pass=" + FormValue(this.password) + "&config=" + FormValue("{\"inputNo\":" + inputNo + ",\"isEnable\":" + isEnable.ToString().ToLower() + ",\"type\":" + type + ",\"name\":" + JsonConvert.ToString(name ?? string.Empty) + "}");
         }
 
         /// <summary>
@@ -1223,11 +1223,11 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_setTemperatureConfig(SetTemperatureConfigClass o)
+        private string ContentStr_setTemperatureConfig(SetTemperatureConfigClass config)
         {
             // Every temperature field is always sent, in this fixed order. Null ones go as empty
             // values, so the device sees each key even when unset.
-            return "pass=" + FormValue(this.password) + "&deviceStyle=" + FormValue(o.deviceStyle) + "&errorTemperature=" + FormValue(o.errorTemperature) + "&highTempMapSourceMax=" + FormValue(o.highTempMapSourceMax) + "&highTempMapSourceMin=" + FormValue(o.highTempMapSourceMin) + "&highTempMapTargetMax=" + FormValue(o.highTempMapTargetMax) + "&highTempMapTargetMin=" + FormValue(o.highTempMapTargetMin) + "&isTemperatureOpen=" + FormValue(o.isTemperatureOpen) + "&isVoiceOpen=" + FormValue(o.isVoiceOpen) + "&lowTempMapSourceMax=" + FormValue(o.lowTempMapSourceMax) + "&lowTempMapSourceMin=" + FormValue(o.lowTempMapSourceMin) + "&lowTempMapTargetMax=" + FormValue(o.lowTempMapTargetMax) + "&lowTempMapTargetMin=" + FormValue(o.lowTempMapTargetMin) + "&readTemperatureType=" + FormValue(o.readTemperatureType) + "&temperatureCompensation=" + FormValue(o.temperatureCompensation) + "&temperatureErrorPass=" + FormValue(o.temperatureErrorPass) + "&temperatureMeasureMax=" + FormValue(o.temperatureMeasureMax) + "&temperatureMeasureMin=" + FormValue(o.temperatureMeasureMin) + "&temperatureMeasurePlace=" + FormValue(o.temperatureMeasurePlace) + "&tempMapSwitch=" + FormValue(o.tempMapSwitch) + "&voiceContext=" + FormValue(o.voiceContext) + "&tempUnit=" + FormValue(o.tempUnit);
+            return "pass=" + FormValue(this.password) + "&deviceStyle=" + FormValue(config.deviceStyle) + "&errorTemperature=" + FormValue(config.errorTemperature) + "&highTempMapSourceMax=" + FormValue(config.highTempMapSourceMax) + "&highTempMapSourceMin=" + FormValue(config.highTempMapSourceMin) + "&highTempMapTargetMax=" + FormValue(config.highTempMapTargetMax) + "&highTempMapTargetMin=" + FormValue(config.highTempMapTargetMin) + "&isTemperatureOpen=" + FormValue(config.isTemperatureOpen) + "&isVoiceOpen=" + FormValue(config.isVoiceOpen) + "&lowTempMapSourceMax=" + FormValue(config.lowTempMapSourceMax) + "&lowTempMapSourceMin=" + FormValue(config.lowTempMapSourceMin) + "&lowTempMapTargetMax=" + FormValue(config.lowTempMapTargetMax) + "&lowTempMapTargetMin=" + FormValue(config.lowTempMapTargetMin) + "&readTemperatureType=" + FormValue(config.readTemperatureType) + "&temperatureCompensation=" + FormValue(config.temperatureCompensation) + "&temperatureErrorPass=" + FormValue(config.temperatureErrorPass) + "&temperatureMeasureMax=" + FormValue(config.temperatureMeasureMax) + "&temperatureMeasureMin=" + FormValue(config.temperatureMeasureMin) + "&temperatureMeasurePlace=" + FormValue(config.temperatureMeasurePlace) + "&tempMapSwitch=" + FormValue(config.tempMapSwitch) + "&voiceContext=" + FormValue(config.voiceContext) + "&tempUnit=" + FormValue(config.tempUnit);
         }
 
 
@@ -1248,10 +1248,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_setMaskConfig(int o, int u, string v, int w)
+        private string ContentStr_setMaskConfig(int isMaskOpen, int isVoiceOpen, string voiceContext, int isMaskForceOpen)
         {
             // The three switches are appended as raw ints. Only voiceContext is encoded.
-            return "pass=" + FormValue(this.password) + "&isMaskOpen=" + o + "&isVoiceOpen=" + u + "&voiceContext=" + FormValue(v) + "&isMaskForceOpen=" + w;
+            return "pass=" + FormValue(this.password) + "&isMaskOpen=" + isMaskOpen + "&isVoiceOpen=" + isVoiceOpen + "&voiceContext=" + FormValue(voiceContext) + "&isMaskForceOpen=" + isMaskForceOpen;
         }
 
         /// <summary>
@@ -1274,10 +1274,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_EventCallBack(string o)
+        private string ContentStr_EventCallBack(string url)
         {
             // The event callback address is encoded as the url field.
-            return "pass=" + FormValue(this.password) + "&url=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&url=" + FormValue(url);
         }
 
         /// <summary>
@@ -1298,10 +1298,10 @@ namespace UniversalOfflineSDK
             return responseMsg;
         }
 
-        private string ContentStr_device_setQRCodeCallback(string o)
+        private string ContentStr_device_setQRCodeCallback(string url)
         {
             // The QR callback address is encoded as the url field.
-            return "pass=" + FormValue(this.password) + "&url=" + FormValue(o);
+            return "pass=" + FormValue(this.password) + "&url=" + FormValue(url);
         }
 
         /// <summary>
