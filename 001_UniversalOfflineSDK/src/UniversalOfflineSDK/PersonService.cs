@@ -80,13 +80,13 @@ namespace UniversalOfflineSDK
         /// <summary>
         ///  获取urlencoded格式
         /// </summary>
-        /// <param name="responseJson"></param> 
+        /// <param name="paramJson"></param> 
         /// <returns></returns>
-        private string GetURLEncoded(string responseJson)
+        private string GetURLEncoded(string paramJson)
         {
             // The person field carries the serialized JSON of the create or update parameters as a
             // single form value.
-            return "pass=" + HttpUtility.UrlEncode(Pass) + "&person=" + HttpUtility.UrlEncode(responseJson);
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&person=" + HttpUtility.UrlEncode(paramJson);
         }
 
         /// <summary>
@@ -173,11 +173,11 @@ namespace UniversalOfflineSDK
         /// <summary>
         ///  获取urlencoded格式
         /// </summary>
-        /// <param name="responseJson"></param> 
+        /// <param name="paramJson"></param> 
         /// <returns></returns>
-        private string GetURLEncodedTemporary(string responseJson)
+        private string GetURLEncodedTemporary(string paramJson)
         {
-            return "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(responseJson);
+            return "pass=" + HttpUtility.UrlEncode(Pass) + "&passtime=" + HttpUtility.UrlEncode(paramJson);
         }
 
         /// <summary>
@@ -246,9 +246,9 @@ namespace UniversalOfflineSDK
             JsonHelper jsonHelper = new JsonHelper();
             // If serialization fails, the method returns with IsSuccess false and never contacts
             // the device.
-            if (jsonHelper.TrySerialize<PersonCreateParam>(out string responseJson, personCreateParam))
+            if (jsonHelper.TrySerialize<PersonCreateParam>(out string paramJson, personCreateParam))
             {
-                urlencoded = GetURLEncoded(responseJson);
+                urlencoded = GetURLEncoded(paramJson);
             }
             else
             {
@@ -327,9 +327,9 @@ namespace UniversalOfflineSDK
             JsonHelper jsonHelper = new JsonHelper();
             // All fields of PersonUpdateParam are serialized, including integer permissions left
             // at their default of 0.
-            if (jsonHelper.TrySerialize<PersonUpdateParam>(out string responseJson, personUpdateParam))
+            if (jsonHelper.TrySerialize<PersonUpdateParam>(out string paramJson, personUpdateParam))
             {
-                urlencoded = GetURLEncoded(responseJson);
+                urlencoded = GetURLEncoded(paramJson);
             }
             else
             {
@@ -466,11 +466,11 @@ namespace UniversalOfflineSDK
             JsonHelper jsonHelper = new JsonHelper();
             // The flattened object is serialized to JSON, and that whole JSON text becomes the
             // value of the passtime form field.
-            if (jsonHelper.TrySerialize<PersonCreatePasstimeTemporaryParam>(out string responseJson, PersonCreatePasstimeTemporaryParam))
+            if (jsonHelper.TrySerialize<PersonCreatePasstimeTemporaryParam>(out string paramJson, PersonCreatePasstimeTemporaryParam))
             {
                 // This uses the string overload, which writes "pass=...&passtime=<json>". The
                 // other overload writes separate personId, startTime and endTime fields.
-                urlencoded = GetURLEncodedTemporary(responseJson);
+                urlencoded = GetURLEncodedTemporary(paramJson);
             }
             else
             {
