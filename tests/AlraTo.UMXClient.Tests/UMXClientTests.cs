@@ -131,7 +131,7 @@ public class UMXClientTests : IDisposable
         Assert.True(_client.IsConnected());
     }
 
-    // A second UploadFW sent the first file again.
+    // A second UploadFW sends the second file, not the first one again.
     [Fact]
     public void UploadFW_SecondUploadSendsTheSecondFile()
     {
@@ -152,7 +152,7 @@ public class UMXClientTests : IDisposable
         Assert.Equal(File.ReadAllBytes(first), Convert.FromBase64String((string)_device.State["firmware"]));
     }
 
-    // A face feature object holding no array failed with ArgumentNullException.
+    // A face feature object holding no array is added, and read back without one.
     [Fact]
     public void AddFace_WithEmptyFeature()
     {
