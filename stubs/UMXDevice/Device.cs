@@ -70,7 +70,7 @@ namespace UMXDevice
         void Handle(HttpListenerContext context)
         {
             HttpListenerRequest request = context.Request;
-            string[] s = request.Url.AbsolutePath.Trim('/').Split('/').Select(Uri.UnescapeDataString).ToArray();
+            string[] segments = request.Url.AbsolutePath.Trim('/').Split('/').Select(Uri.UnescapeDataString).ToArray();
             string body = new StreamReader(request.InputStream).ReadToEnd();
             object reply = null;
             int status;
@@ -78,7 +78,7 @@ namespace UMXDevice
             {
                 lock (State)
                 {
-                    status = s.Length > 1 && s[0] == "1.0" ? Route(request.HttpMethod, s, request.QueryString, body.Length > 0 ? Json.DeserializeObject(body) : null, out reply) : 404;
+                    status = segments.Length > 1 && segments[0] == "1.0" ? Route(request.HttpMethod, segments, request.QueryString, body.Length > 0 ? Json.DeserializeObject(body) : null, out reply) : 404;
                     if (_file != null && request.HttpMethod != "GET" && status == 200) File.WriteAllText(_file, Json.Serialize(State));
                 }
             }
@@ -92,11 +92,11 @@ namespace UMXDevice
             context.Response.Close();
         }
 
-        int Route(string verb, string[] s, NameValueCollection q, object data, out object reply)
+        int Route(string verb, string[] segments, NameValueCollection query, object data, out object reply)
         {
             reply = null;
             var record = data as Dictionary<string, object>;
-            switch (s[1])
+            switch (segments[1])
             {
                 case "version":
                     reply = new Dictionary<string, object> { { "version", State["version"] } };
@@ -104,7 +104,7 @@ namespace UMXDevice
                 case "lock":
                     if (verb == "DELETE")
                     {
-                        if (s.Length < 3 || s[2] != _lock) return 404;
+                        if (segments.Length < 3 || segments[2] != _lock) return 404;
                         _lock = null;
                         return 200;
                     }
@@ -115,43 +115,43 @@ namespace UMXDevice
                 case "heartbeat":
                     return _lock != null && (string)data == _lock ? 200 : 409;
             }
-            if (_lock == null || q["lock_uid"] != _lock) return 409;
-            switch (s[1])
+            if (_lock == null || query["lock_uid"] != _lock) return 409;
+            switch (segments[1])
             {
                 case "camera":
-                    if (s.Length > 2) return 404;
+                    if (segments.Length > 2) return 404;
                     if (verb == "PUT") State["camera"] = data; else reply = State["camera"];
                     return 200;
                 case "config":
-                    if (s[2] == "door-status") { reply = State["door_status"]; return 200; }
+                    if (segments[2] == "door-status") { reply = State["door_status"]; return 200; }
                     var config = (Dictionary<string, object>)State["config"];
-                    if (verb == "PUT") { record["title"] = s[2]; config[s[2]] = record; return 200; }
-                    if (!config.ContainsKey(s[2])) return 404;
-                    reply = config[s[2]];
+                    if (verb == "PUT") { record["title"] = segments[2]; config[segments[2]] = record; return 200; }
+                    if (!config.ContainsKey(segments[2])) return 404;
+                    reply = config[segments[2]];
                     return 200;
                 case "user-info":
-                    if (s.Length == 2) return verb == "GET" ? Page("users", null, q, out reply) : Records("users", verb, r => Is(r, "user_uuid", record["user_uuid"]), record, out reply);
-                    return Records("users", verb, r => Is(r, s[2] == "card" ? "card" : "user_uuid", s[3]), record, out reply);
+                    if (segments.Length == 2) return verb == "GET" ? Page("users", null, query, out reply) : Records("users", verb, r => Is(r, "user_uuid", record["user_uuid"]), record, out reply);
+                    return Records("users", verb, r => Is(r, segments[2] == "card" ? "card" : "user_uuid", segments[3]), record, out reply);
                 case "subjects":
-                    if (s.Length == 2) return verb == "GET" ? Page("subjects", null, q, out reply) : Records("subjects", verb, r => Is(r, "user_uuid", record["user_uuid"]), record, out reply);
-                    if (s[2] == "-delete all-" && verb == "DELETE") { ((ArrayList)State["subjects"]).Clear(); return 200; }
-                    return Records("subjects", verb, r => Is(r, "user_uuid", s[2]), record, out reply);
+                    if (segments.Length == 2) return verb == "GET" ? Page("subjects", null, query, out reply) : Records("subjects", verb, r => Is(r, "user_uuid", record["user_uuid"]), record, out reply);
+                    if (segments[2] == "-delete all-" && verb == "DELETE") { ((ArrayList)State["subjects"]).Clear(); return 200; }
+                    return Records("subjects", verb, r => Is(r, "user_uuid", segments[2]), record, out reply);
                 case "faces":
-                    if (s.Length == 2) return verb == "GET" ? Page("faces", null, q, out reply) : Records("faces", verb, r => Is(r, "user_uuid", record["user_uuid"]) && Is(r, "sub_id", record["sub_id"]), record, out reply);
-                    if (s[2] == "subId") return Records("faces", verb, r => Is(r, "user_uuid", s[3]) && Is(r, "sub_id", q["subId"]), record, out reply);
-                    if (verb == "GET") return Page("faces", r => Is(r, "user_uuid", s[2]), q, out reply);
-                    return Records("faces", verb, r => Is(r, "user_uuid", s[2]) && Is(r, "sub_id", q["subId"]), record, out reply);
+                    if (segments.Length == 2) return verb == "GET" ? Page("faces", null, query, out reply) : Records("faces", verb, r => Is(r, "user_uuid", record["user_uuid"]) && Is(r, "sub_id", record["sub_id"]), record, out reply);
+                    if (segments[2] == "subId") return Records("faces", verb, r => Is(r, "user_uuid", segments[3]) && Is(r, "sub_id", query["subId"]), record, out reply);
+                    if (verb == "GET") return Page("faces", r => Is(r, "user_uuid", segments[2]), query, out reply);
+                    return Records("faces", verb, r => Is(r, "user_uuid", segments[2]) && Is(r, "sub_id", query["subId"]), record, out reply);
                 case "logs":
-                    if (s.Length == 3 && s[2] == "db" && verb == "DELETE") { ((ArrayList)State["logs"]).Clear(); return 200; }
-                    return s.Length == 2 && verb == "GET" ? Page("logs", null, q, out reply) : Records("logs", verb, r => Is(r, "id", s[2]), null, out reply);
+                    if (segments.Length == 3 && segments[2] == "db" && verb == "DELETE") { ((ArrayList)State["logs"]).Clear(); return 200; }
+                    return segments.Length == 2 && verb == "GET" ? Page("logs", null, query, out reply) : Records("logs", verb, r => Is(r, "id", segments[2]), null, out reply);
                 case "match-data":
-                    return s.Length == 2 ? Page("match_data", null, q, out reply) : Records("match_data", verb, r => Is(r, "encounter_id", s[2]), null, out reply);
+                    return segments.Length == 2 ? Page("match_data", null, query, out reply) : Records("match_data", verb, r => Is(r, "encounter_id", segments[2]), null, out reply);
                 case "update":
-                    if (s[2] == "start") { _upload.Clear(); return 200; }
+                    if (segments[2] == "start") { _upload.Clear(); return 200; }
                     _upload.Append((string)data);
-                    if (s[2] != "done") return 200;
+                    if (segments[2] != "done") return 200;
                     byte[] firmware = Convert.FromBase64String(_upload.ToString());
-                    bool complete = firmware.Length.ToString() == s[4];
+                    bool complete = firmware.Length.ToString() == segments[4];
                     if (complete) State["firmware"] = _upload.ToString();
                     reply = new Dictionary<string, object> { { "file", complete ? "Upload success" : "Upload fail" }, { "size", firmware.Length } };
                     return 200;
@@ -182,11 +182,11 @@ namespace UMXDevice
             return 200;
         }
 
-        int Page(string list, Func<Dictionary<string, object>, bool> match, NameValueCollection q, out object reply)
+        int Page(string list, Func<Dictionary<string, object>, bool> match, NameValueCollection query, out object reply)
         {
             var all = ((ArrayList)State[list]).Cast<Dictionary<string, object>>().Where(match ?? (r => true)).ToList();
-            if (q["order"] == "desc") all.Reverse();
-            int page = int.Parse(q["page"] ?? "1"), size = int.Parse(q["page_size"] ?? "50");
+            if (query["order"] == "desc") all.Reverse();
+            int page = int.Parse(query["page"] ?? "1"), size = int.Parse(query["page_size"] ?? "50");
             reply = new Dictionary<string, object> { { "status_code", 200 }, { "reason_phrase", "OK" }, { "items", all.Skip((page - 1) * size).Take(size).ToList() },
                 { "page", page }, { "page_size", size }, { "total", all.Count }, { "has_more", page * size < all.Count } };
             return 200;
