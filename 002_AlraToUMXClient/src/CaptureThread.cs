@@ -606,9 +606,9 @@ namespace AlraTo.UMXClient
                     int t; //자주쓰는 변수재사용
                     t = yo_buf_offset + (height << 1);
                     // The 16 and 128 offsets follow the video-range YCbCr convention.
-                    Y = (int)(image[t + 1] - 16);//yo 16~235
-                    U = (int)(image[t] - 128);//uo -112~128
-                    V = (int)(image[t + 2] - 128);//vo -100~128
+                    Y = image[t + 1] - 16;//yo 16~235
+                    U = image[t] - 128;//uo -112~128
+                    V = image[t + 2] - 128;//vo -100~128
 
                     int R, G, B;
                     // These are BT.601 integer coefficients scaled by 256, and +128 rounds before
@@ -638,7 +638,7 @@ namespace AlraTo.UMXClient
                     toBuffer[idx + bmp_buf_offset + 2] = (byte)(R);
 
                     // The second luma sample shares the same U and V as the first.
-                    Y = (int)(image[t + 3] - 16);//y1
+                    Y = image[t + 3] - 16;//y1
                     R = (298 * Y + 409 * V + 128) >> 8;
                     G = (298 * Y - 100 * U - 208 * V + 128) >> 8;
                     B = (298 * Y + 516 * U + 128) >> 8;
