@@ -316,7 +316,7 @@ namespace NetSDKCS
                     foreach (var e in events)
                     {
                         var p = Marshal.AllocHGlobal(Marshal.SizeOf<NET_A_DEV_EVENT_ACCESS_CTL_INFO>());
-                        try { Marshal.StructureToPtr(e, p, false); cbAnalyzerData?.Invoke(h, 0x204, p, IntPtr.Zero, 0, dwUser, 0, IntPtr.Zero); }
+                        try { Marshal.StructureToPtr(e, p, false); cbAnalyzerData?.Invoke(h, (uint)EM_EVENT_IVS_TYPE.EVENT_IVS_ACCESS_CTL, p, IntPtr.Zero, 0, dwUser, 0, IntPtr.Zero); }
                         finally { Marshal.FreeHGlobal(p); }
                     }
                     System.Threading.Thread.Sleep(300);
