@@ -36,8 +36,7 @@ Public Class TakePictureDialog
 
     Private Sub SimpleButtonTake_Click(sender As Object, e As EventArgs) Handles SimpleButtonTake.Click
         Try
-            ' WebEye's GetCurrentFrame, called late-bound.
-            PictureEdit1.Image = CObj(StreamPlayerControl1).GetCurrentFrame()
+            PictureEdit1.Image = StreamPlayerControl1.GetCurrentFrame()
         Catch ex As Exception
             XtraMessageBox.Show(ulf, "<size=10>No picture from the camera: " & ex.Message & "</size>", "<size=9>Error</size>")
         End Try
