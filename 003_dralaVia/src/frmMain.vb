@@ -1,4 +1,4 @@
-''' <summary>The SDK sample's main form; only its machine number is still read, by XtraFringerDataMgmt.</summary>
+''' <summary>The SDK sample's main form; XtraFringerDataMgmt reads its machine number.</summary>
 Public Class frmMain
     Inherits System.Windows.Forms.Form
     Public Shared gMachineNumber As Integer = 1
