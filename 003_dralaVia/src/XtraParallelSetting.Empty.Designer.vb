@@ -1,4 +1,0 @@
-Partial Class XtraParallelSetting
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class

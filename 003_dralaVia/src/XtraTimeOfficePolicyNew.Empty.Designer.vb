@@ -1,4 +1,0 @@
-Partial Class XtraTimeOfficePolicyNew
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class
