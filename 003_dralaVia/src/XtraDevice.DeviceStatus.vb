@@ -28,7 +28,7 @@ Partial Public Class XtraDevice
     ''' </summary>
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem6.ItemClick
         Dim ConState As Long
-        Dim ssssu As String
+        Dim statusUpdateSql As String
         Dim sqlValues As New List(Of Object)
         Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
         ' Clears every Status cell first, so rows not yet reached show blank instead of the
@@ -151,14 +151,14 @@ Partial Public Class XtraDevice
                     retnValue = mdlPublic.FK_EnableDevice(cn, 1)                'Enable Device
 
                     ' Placeholders @p0 to @p5 follow the order of sqlValues on the next line.
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     sqlValues = New List(Of Object) From {UserCount, FPCount, FaceCount, AttLogCount, AdminCount, MachineSrNo}
                     mdlPublic.FK_DisConnect(cn)
                 Else
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 End If
                 ' "Access" selects the OLE DB connection con1; any other server name uses the SQL
@@ -170,7 +170,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -182,7 +182,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -229,14 +229,14 @@ Partial Public Class XtraDevice
                     ' saved as AttLogCount. The PassCode and OpLogCount reads are not saved.
                     axCZKEM1.GetDeviceStatus(Times, 21, TMPCount)
                     axCZKEM1.Disconnect()
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     sqlValues = New List(Of Object) From {UserCount, FPCount, TMPCount, AttCount, AdminCount, MachineSrNo}
                 Else
                     Dim idwErrorCode As Integer
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                     ' Offline ZK devices are also added to DeviceFailList.
                     axCZKEM1.GetLastError(idwErrorCode)
@@ -248,7 +248,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -260,7 +260,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -291,13 +291,13 @@ Partial Public Class XtraDevice
                     GridView1.SetRowCellValue(intRow, "Status", "Online")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 Else
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 End If
                 If Common.servername = "Access" Then
@@ -306,7 +306,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -318,7 +318,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -460,7 +460,7 @@ Partial Public Class XtraDevice
                         logscount = String.Format("{0, 6:D}", sSysInfo.wLogNum)
 
 
-                        ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                        statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                         sqlValues = New List(Of Object) From {usercount, fpCount, faceCount, attlogcount, Adminlogcount, MachineSrNo}
                     End If
                     ' CloseCom runs whenever the open call returned 0, whether or not the test and
@@ -471,7 +471,7 @@ Partial Public Class XtraDevice
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                     DeviceFailList.Add(ipaddress.ToString)
                 End If
@@ -483,7 +483,7 @@ Partial Public Class XtraDevice
                             Common.con1.Open()
                         End If
                         Dim cmd1 As OleDbCommand
-                        cmd1 = New OleDbCommand(ssssu, Common.con1)
+                        cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                         AddStatusQueryParameters(cmd1, sqlValues)
                         cmd1.ExecuteNonQuery()
                         If Common.con1.State <> ConnectionState.Closed Then
@@ -495,7 +495,7 @@ Partial Public Class XtraDevice
                             Common.con.Open()
                         End If
                         Dim cmd1 As SqlCommand
-                        cmd1 = New SqlCommand(ssssu, Common.con)
+                        cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                         AddStatusQueryParameters(cmd1, sqlValues)
                         cmd1.ExecuteNonQuery()
                         If Common.con.State <> ConnectionState.Closed Then
@@ -576,14 +576,14 @@ Partial Public Class XtraDevice
                     End If
                     retnValue = mdlPublic_f9.FK_EnableDevice(cn, 1)                'Enable Device
 
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     sqlValues = New List(Of Object) From {UserCount, FPCount, FaceCount, AttLogCount, AdminCount, MachineSrNo}
                     mdlPublic.FK_DisConnect(cn)
                 Else
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 End If
                 If Common.servername = "Access" Then
@@ -592,7 +592,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -604,7 +604,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -707,7 +707,7 @@ Partial Public Class XtraDevice
                     If IsConnect = True Then
                         AdminCount = piRetValue
                     End If
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     sqlValues = New List(Of Object) From {UserCount, FPCount, FaceCount, AttLogCount, AdminCount, MachineSrNo}
                     AxFP_CLOCK1.EnableDevice(iMachineNumber, 1)
 
@@ -716,7 +716,7 @@ Partial Public Class XtraDevice
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
 
                 End If
@@ -726,7 +726,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -738,7 +738,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -787,13 +787,13 @@ Partial Public Class XtraDevice
 
                         ' Only UserCount and FaceCount are set for this type, so the other count
                         ' columns keep their stored values.
-                        ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FaceCount]=@p1 where ID_NO=@p2"
+                        statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FaceCount]=@p1 where ID_NO=@p2"
                         sqlValues = New List(Of Object) From {PersonCout, faceCout, MachineSrNo}
                     Else
                         GridView1.SetRowCellValue(intRow, "Status", "Offline")
                         Application.DoEvents()
                         Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                        ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                        statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                         sqlValues = New List(Of Object) From {MachineSrNo}
 
                         DeviceFailList.Add(ipaddress.ToString)
@@ -804,7 +804,7 @@ Partial Public Class XtraDevice
                             Common.con1.Open()
                         End If
                         Dim cmd1 As OleDbCommand
-                        cmd1 = New OleDbCommand(ssssu, Common.con1)
+                        cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                         AddStatusQueryParameters(cmd1, sqlValues)
                         cmd1.ExecuteNonQuery()
                         If Common.con1.State <> ConnectionState.Closed Then
@@ -816,7 +816,7 @@ Partial Public Class XtraDevice
                             Common.con.Open()
                         End If
                         Dim cmd1 As SqlCommand
-                        cmd1 = New SqlCommand(ssssu, Common.con)
+                        cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                         AddStatusQueryParameters(cmd1, sqlValues)
                         cmd1.ExecuteNonQuery()
                         If Common.con.State <> ConnectionState.Closed Then
@@ -894,14 +894,14 @@ Partial Public Class XtraDevice
                     End If
                     retnValue = mdlFunction_VF.FK_EnableDevice(cn, 1)                'Enable Device
 
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     sqlValues = New List(Of Object) From {UserCount, FPCount, FaceCount, AttLogCount, AdminCount, MachineSrNo}
                     mdlFunction_VF.FK_DisConnect(cn)
                 Else
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 End If
                 If Common.servername = "Access" Then
@@ -910,7 +910,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -922,7 +922,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -951,7 +951,7 @@ Partial Public Class XtraDevice
                     GridView1.SetRowCellValue(intRow, "Status", "Online")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     ' All five counts come from result_data, and managerCount is saved as
                     ' AdminCount.
                     sqlValues = New List(Of Object) From {result.result_data.userCount, result.result_data.fpCount, result.result_data.faceCount, result.result_data.logCount, result.result_data.managerCount, MachineSrNo}
@@ -959,7 +959,7 @@ Partial Public Class XtraDevice
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 End If
                 If Common.servername = "Access" Then
@@ -967,7 +967,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -978,7 +978,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
@@ -1065,14 +1065,14 @@ Partial Public Class XtraDevice
                     ' Re-enables the device with 255 here, not the 1 used by the other types.
                     sbxpc.SBXPCDLL.EnableDevice(iMachineNumber, 255)
 
-                    ssssu = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Online',  [UserCount]  = @p0 ,[FPCount]=@p1,[FaceCount]=@p2,[AttLogCount]=@p3,[AdminCount]=@p4 where ID_NO=@p5"
                     sqlValues = New List(Of Object) From {UserCount, FPCount, FaceCount, AttLogCount, AdminCount, MachineSrNo}
                     sbxpc.SBXPCDLL.Disconnect(iMachineNumber)
                 Else
                     GridView1.SetRowCellValue(intRow, "Status", "Offline")
                     Application.DoEvents()
                     Me.Cursor = Cursors.WaitCursor ' Cursors.WaitCursor
-                    ssssu = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
+                    statusUpdateSql = "UPDATE tblMachine set  [Status] ='Offline' where ID_NO=@p0"
                     sqlValues = New List(Of Object) From {MachineSrNo}
                 End If
                 If Common.servername = "Access" Then
@@ -1080,7 +1080,7 @@ Partial Public Class XtraDevice
                         Common.con1.Open()
                     End If
                     Dim cmd1 As OleDbCommand
-                    cmd1 = New OleDbCommand(ssssu, Common.con1)
+                    cmd1 = New OleDbCommand(statusUpdateSql, Common.con1)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con1.State <> ConnectionState.Closed Then
@@ -1091,7 +1091,7 @@ Partial Public Class XtraDevice
                         Common.con.Open()
                     End If
                     Dim cmd1 As SqlCommand
-                    cmd1 = New SqlCommand(ssssu, Common.con)
+                    cmd1 = New SqlCommand(statusUpdateSql, Common.con)
                     AddStatusQueryParameters(cmd1, sqlValues)
                     cmd1.ExecuteNonQuery()
                     If Common.con.State <> ConnectionState.Closed Then
