@@ -571,12 +571,12 @@ get_again:
                 ' 1001 re-sends the same request after a 10 ms pause, and 1003 re-sends it at
                 ' once. 1000 carries a reply to parse. 1004 and any other value end the attempt
                 ' for this finger.
-                If 1001 = dwReturn Then
+                If AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_NEEDWAIT = dwReturn Then
                     System.Threading.Thread.Sleep(10)
                     Continue While
-                ElseIf 1003 = dwReturn Then
+                ElseIf AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_FAILED = dwReturn Then
                     Continue While
-                ElseIf 1000 = dwReturn Then
+                ElseIf AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_SUCCESS = dwReturn Then
 
                     Dim struFingerPrintUploadCfg As New AscDemo.CFingerPrintInfoCfg
                     struFingerPrintUploadCfg = JsonConvert.DeserializeObject(Of AscDemo.CFingerPrintInfoCfg)(strFingerPrintInfo)
@@ -699,7 +699,7 @@ get_again:
                     ' Each finger gets exactly one parsed reply, then the For loop moves to the
                     ' next fingerPrintID.
                     Exit While
-                ElseIf 1004 = dwReturn Then
+                ElseIf AscDemo.CHCNetSDK.NET_SDK_CONFIG_STATUS_EXCEPTION = dwReturn Then
 
                     Exit While
                 Else
