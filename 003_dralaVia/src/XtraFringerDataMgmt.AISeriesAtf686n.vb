@@ -86,8 +86,7 @@ Partial Public Class XtraFringerDataMgmt
                     ' Numeric IDs are stored zero-padded to 12 digits, so "42" becomes
                     ' "000000000042". Other IDs are stored as trimmed text.
                     If IsNumeric(enroll_number) = True Then
-                        Dim ccc As Double = Convert.ToDouble(enroll_number)
-                        enroll_number = ccc.ToString("000000000000")
+                        enroll_number = Convert.ToDouble(enroll_number).ToString("000000000000")
                     End If
 
                     username = If(username, "")
@@ -488,8 +487,7 @@ Partial Public Class XtraFringerDataMgmt
                 Dim mEnrollNumber_ As String = mEnrollNumber
                 ' This is the same padding rule as for AI Series: "42" becomes "000000000042".
                 If IsNumeric(mEnrollNumber) = True Then
-                    Dim ccc As Double = Convert.ToDouble(mEnrollNumber)
-                    mEnrollNumber_ = ccc.ToString("000000000000")
+                    mEnrollNumber_ = Convert.ToDouble(mEnrollNumber).ToString("000000000000")
                 End If
 
                 Dim enrollSql As String = mEnrollNumber_
