@@ -18,8 +18,8 @@ Public Class XtraEmployeePayroll
     Dim cmd As New SqlCommand
     Dim cmd1 As New OleDbCommand
     ''' <summary>
-    ''' Shared, so it holds the paycode picked last on any instance; it is set just before S is
-    ''' shown.
+    ''' Shared, so it holds the paycode picked last on any instance; it is set just before
+    ''' XtraEmployeePaySetup is shown.
     ''' </summary>
     Public Shared EmpId As String
     Public Sub New()
@@ -252,7 +252,7 @@ Public Class XtraEmployeePayroll
             XtraEmployeePayroll.EmpId = ""
         End Try
 
-        ' Cancels the grid's inline edit form so that editing happens in the S dialog instead.
+        ' Cancels the grid's inline edit form so that editing happens in the XtraEmployeePaySetup dialog instead.
         e.Allow = False
         XtraEmployeePaySetup.ShowDialog()
 
