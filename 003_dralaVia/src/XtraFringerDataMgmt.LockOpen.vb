@@ -23,10 +23,6 @@ Partial Public Class XtraFringerDataMgmt
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Timeout passed to every NETClient call in this class.
-    ''' </summary>
-
-    ''' <summary>
     ''' Validates the selection and admin password, then opens the door on each selected
     ''' terminal in turn. Every terminal family is chosen by the row's exact DeviceType text,
     ''' and a row with an unmatched type is passed over.

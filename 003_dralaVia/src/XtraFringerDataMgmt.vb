@@ -186,6 +186,9 @@ Partial Public Class XtraFringerDataMgmt
     Private Const ALARM_START As Integer = 0 ' 开始报警
     Private Const ALARM_STOP As Integer = 1 ' 停止报警
 
+    ''' <summary>
+    ''' Timeout passed to every NETClient call in this class.
+    ''' </summary>
     Private Const m_WaitTime As Integer = 5000
 
     'This is for Fingerprint
