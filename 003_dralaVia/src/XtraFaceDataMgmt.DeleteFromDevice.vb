@@ -31,7 +31,7 @@ Partial Public Class XtraFaceDataMgmt
             Return
         End If
 
-        ' This check ignores case. btnClearAdmin compares case-sensitively at 424.
+        ' This check ignores case. btnClearAdmin compares case-sensitively.
         If TextPassword.Text.ToLower <> Common.PASSWORD.ToLower Then
             XtraMessageBox.Show(ulf, "<size=10>Login Password Incorrect</size>", "<size=9>Error</size>")
             TextPassword.Select()
@@ -50,7 +50,7 @@ Partial Public Class XtraFaceDataMgmt
             Dim selectedRowHandlesForMachine As Integer() = GridView1.GetSelectedRows()
             Dim objMachine(selectedRowHandlesForMachine.Length - 1) As Object
             ' Group rows are skipped. Every other selected row is a terminal, and its ID_NO must
-            ' parse as Long at 70 or the handler throws.
+            ' parse as Long below or the handler throws.
             For Each selectionRowForMachine In selectedRowHandlesForMachine
                 If Not GridView1.IsGroupRow(selectionRowForMachine) Then
                     Dim DevID As String = GridView1.GetRowCellValue(selectionRowForMachine, "ID_NO").ToString().Trim()
@@ -105,7 +105,7 @@ Partial Public Class XtraFaceDataMgmt
                                     m_UserInfo.szUserID = EnrollNo
                                     m_UserInfo.szName = UName1
                                     ' FingerNumber picks the extra record to remove: "50" removes
-                                    ' the face, "11" removes the card. The user record at 171 is
+                                    ' the face, "11" removes the card. The user record below is
                                     ' removed for every selected row either way.
                                     If GridView2.GetRowCellValue(rowHandle1, "FingerNumber").ToString.Trim = "50" Then
 
@@ -125,7 +125,7 @@ Partial Public Class XtraFaceDataMgmt
                                             stuOutput.pFailCode = IntPtr.Zero
 
                                             ' The SDK writes the per-user result through
-                                            ' pFailCode. It is read back at 138 only when the call
+                                            ' pFailCode. It is read back below only when the call
                                             ' returns False.
                                             stuOutput.pFailCode = Marshal.AllocHGlobal(Marshal.SizeOf(GetType(NET_EM_FAILCODE)))
                                             Marshal.StructureToPtr(New NET_EM_FAILCODE, stuOutput.pFailCode, True)
@@ -348,7 +348,7 @@ Partial Public Class XtraFaceDataMgmt
                                         Dim strGetCfg As String = "GET /ISAPI/AccessControl/UserInfoDetail/DeleteProcess?format=json"
                                         Dim ptrURL1 = Marshal.StringToHGlobalAnsi(strGetCfg)
                                         ' ptrURL1 must stay allocated while the handle is in use.
-                                        ' It is freed at 300 if start fails, otherwise at 374
+                                        ' It is freed below if start fails, otherwise
                                         ' after the stop.
                                         m_lDelUserCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(permission, 2550, ptrURL1, strGetCfg.Length, Nothing, IntPtr.Zero)
 
@@ -358,7 +358,7 @@ Partial Public Class XtraFaceDataMgmt
 
                                             Dim ptrDelUserInfo As IntPtr = Marshal.AllocHGlobal(1024)
 
-                                            ' Zeroing means PtrToStringAnsi at 318 stops at the
+                                            ' Zeroing means PtrToStringAnsi below stops at the
                                             ' end of the reply instead of reading stray bytes.
                                             For j As Integer = 0 To 1023
                                                 Marshal.WriteByte(ptrDelUserInfo, j, 0)

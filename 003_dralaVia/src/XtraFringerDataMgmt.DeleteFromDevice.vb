@@ -527,7 +527,7 @@ Partial Public Class XtraFringerDataMgmt
                             lst.Add(MachineIPAddress)
                         End If
                         ' ST_EnableDevice(…, 0) is the point where a bad handle shows up. A failed
-                        ' connect is listed at 455, and also here if this call fails; Distinct at
+                        ' connect is listed just above, and also here if this call fails; Distinct at
                         ' the end removes the duplicate.
                         vnResponseCode = mdlFunction_Atf686n.ST_EnableDevice(vnResult, 0)
                         If vnResponseCode <> RUN_SUCCESS Then
