@@ -350,7 +350,7 @@ Partial Public Class XtraFaceDataMgmt
                                         ' ptrURL1 must stay allocated while the handle is in use.
                                         ' It is freed below if start fails, otherwise
                                         ' after the stop.
-                                        m_lDelUserCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(permission, 2550, ptrURL1, strGetCfg.Length, Nothing, IntPtr.Zero)
+                                        m_lDelUserCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(permission, CHCNetSDK.NET_DVR_JSON_CONFIG, ptrURL1, strGetCfg.Length, Nothing, IntPtr.Zero)
 
                                         If (m_lDelUserCfgHandle < 0) Then
                                             Marshal.FreeHGlobal(ptrURL1)

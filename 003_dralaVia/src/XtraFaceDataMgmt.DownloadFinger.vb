@@ -337,7 +337,7 @@ Partial Public Class XtraFaceDataMgmt
                         Dim strUserInfoSearch As String = ("POST /ISAPI/AccessControl/UserInfo/Search?format=json")
                         Dim ptrUserInfoSearch As IntPtr = Marshal.StringToHGlobalAnsi(strUserInfoSearch)
 
-                        m_lSetUserCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(lUserID, 2550,
+                        m_lSetUserCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(lUserID, AscDemo.CHCNetSDK.NET_DVR_JSON_CONFIG,
                                                                                       ptrUserInfoSearch, strUserInfoSearch.Length,
                                                                                       Nothing, IntPtr.Zero)
 

@@ -30,7 +30,7 @@ Partial Public Class XtraFaceDataMgmt
         While True
             ' Up to three attempts are made, 5 seconds apart, so a terminal that refuses blocks
             ' this thread for about 15 seconds before giving up with nothing saved.
-            m_lGetFingerPrintCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(m_lUserID, 2550, lpFingerPrintCondition, dwFingerPrintConditionSize, Nothing, IntPtr.Zero)
+            m_lGetFingerPrintCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(m_lUserID, AscDemo.CHCNetSDK.NET_DVR_JSON_CONFIG, lpFingerPrintCondition, dwFingerPrintConditionSize, Nothing, IntPtr.Zero)
             If m_lGetFingerPrintCfgHandle < 0 Then
                 Threading.Thread.Sleep(m_WaitTime)
                 ncount += 1

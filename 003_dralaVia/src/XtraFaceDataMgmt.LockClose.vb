@@ -424,7 +424,7 @@ Partial Public Class XtraFaceDataMgmt
         End If
         Dim sUrlF As String = "POST /ISAPI/AccessControl/CardInfo/Search?format=json"
         Dim ptrUrl As IntPtr = Marshal.StringToHGlobalAnsi(sUrlF)
-        m_lGetCardCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(m_lUserID, 2550, ptrUrl, sUrlF.Length, Nothing, IntPtr.Zero)
+        m_lGetCardCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(m_lUserID, CHCNetSDK.NET_DVR_JSON_CONFIG, ptrUrl, sUrlF.Length, Nothing, IntPtr.Zero)
 
         If (m_lGetCardCfgHandle < 0) Then
             Marshal.FreeHGlobal(ptrUrl)

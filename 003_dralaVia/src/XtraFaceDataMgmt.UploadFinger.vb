@@ -656,10 +656,10 @@ Partial Public Class XtraFaceDataMgmt
 
                                 Dim ptrSendUrl As IntPtr = Marshal.StringToHGlobalAnsi(struSendUrl)
 
-                                ' This call passes command 2551 instead of NET_DVR_JSON_CONFIG,
+                                ' This call passes NET_DVR_FACE_DATA_RECORD instead of NET_DVR_JSON_CONFIG,
                                 ' and the URL pointer is freed right after the connection is
                                 ' opened.
-                                m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(iPort, 2551, ptrSendUrl, struSendUrl.Length, Nothing, IntPtr.Zero)
+                                m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(iPort, CHCNetSDK.NET_DVR_FACE_DATA_RECORD, ptrSendUrl, struSendUrl.Length, Nothing, IntPtr.Zero)
                                 If m_lSetFaceCfgHandle = -1 Then
                                     Marshal.FreeHGlobal(ptrSendUrl)
                                     ' Only -1 counts as failure here, and it ends the upload

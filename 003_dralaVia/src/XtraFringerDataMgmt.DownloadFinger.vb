@@ -1349,7 +1349,7 @@ CloseBio1Eco:
                             Dim struUserInfoSearchCond As String
                             struUserInfoSearchCond = "POST /ISAPI/AccessControl/UserInfo/Search?format=json"
                             Dim pBuf As IntPtr = Marshal.StringToHGlobalAnsi(struUserInfoSearchCond)
-                            m_lSetUserCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(lUserID, 2550, pBuf, struUserInfoSearchCond.Length, Nothing, IntPtr.Zero)
+                            m_lSetUserCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(lUserID, AscDemo.CHCNetSDK.NET_DVR_JSON_CONFIG, pBuf, struUserInfoSearchCond.Length, Nothing, IntPtr.Zero)
                             ' If the search session cannot be started, the device is logged out
                             ' and skipped without being added to the failed list.
                             If m_lSetUserCfgHandle < 0 Then

@@ -521,7 +521,7 @@ get_again:
         ' This runs at most three times, with a 5000 ms pause after each failure. An unreachable
         ' device therefore stalls the call for about 15 seconds. After the last failure the handle
         ' stays negative and nothing is written.
-        m_lGetFingerPrintCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(m_lUserID, 2550, ptrFingerPrintCfgURL, szFingerPrintCfgURL.Length, Nothing, IntPtr.Zero)
+        m_lGetFingerPrintCfgHandle = AscDemo.CHCNetSDK.NET_DVR_StartRemoteConfig(m_lUserID, AscDemo.CHCNetSDK.NET_DVR_JSON_CONFIG, ptrFingerPrintCfgURL, szFingerPrintCfgURL.Length, Nothing, IntPtr.Zero)
         If m_lGetFingerPrintCfgHandle < 0 Then
             Threading.Thread.Sleep(m_WaitTime)
             nGetRetryCount += 1

@@ -1815,7 +1815,7 @@ Partial Public Class XtraFringerDataMgmt
                                 Dim userUrlPtr As IntPtr = Marshal.StringToHGlobalAnsi(userUrl)
                                 ' A negative handle means the session did not start. That user is
                                 ' skipped, and the URL memory is freed on both paths.
-                                m_lSetUserCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2550, userUrlPtr, userUrl.Length, Nothing, IntPtr.Zero)
+                                m_lSetUserCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, CHCNetSDK.NET_DVR_JSON_CONFIG, userUrlPtr, userUrl.Length, Nothing, IntPtr.Zero)
                                 If m_lSetUserCfgHandle < 0 Then
                                     Marshal.FreeHGlobal(userUrlPtr)
                                 Else
@@ -1843,7 +1843,7 @@ Partial Public Class XtraFringerDataMgmt
                                     End If
                                     Dim cardUrl As String = "PUT /ISAPI/AccessControl/CardInfo/SetUp?format=json"
                                     Dim cardUrlPtr As IntPtr = Marshal.StringToHGlobalAnsi(cardUrl)
-                                    m_lSetCardCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2550, cardUrlPtr, cardUrl.Length, Nothing, IntPtr.Zero)
+                                    m_lSetCardCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, CHCNetSDK.NET_DVR_JSON_CONFIG, cardUrlPtr, cardUrl.Length, Nothing, IntPtr.Zero)
                                     If m_lSetCardCfgHandle < 0 Then
                                         Marshal.FreeHGlobal(cardUrlPtr)
                                         Continue For
@@ -1892,7 +1892,7 @@ Partial Public Class XtraFringerDataMgmt
                                     End If
                                     Dim fpUrl As String = "POST /ISAPI/AccessControl/FingerPrintDownload?format=json"
                                     Dim fpUrlPtr As IntPtr = Marshal.StringToHGlobalAnsi(fpUrl)
-                                    m_lSetFingerPrintCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2550, fpUrlPtr, fpUrl.Length, Nothing, IntPtr.Zero)
+                                    m_lSetFingerPrintCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, CHCNetSDK.NET_DVR_JSON_CONFIG, fpUrlPtr, fpUrl.Length, Nothing, IntPtr.Zero)
                                     If m_lSetFingerPrintCfgHandle < 0 Then
                                         Marshal.FreeHGlobal(fpUrlPtr)
                                         Continue For
@@ -1972,7 +1972,7 @@ Partial Public Class XtraFringerDataMgmt
                                 If Me.GridView2.GetRowCellValue(selectedrow1, "FingerNumber").ToString().Trim() = "50" Then
                                     Dim faceUrl As String = "PUT /ISAPI/Intelligent/FDLib/FDSetUp?format=json"
                                     Dim faceUrlPtr As IntPtr = Marshal.StringToHGlobalAnsi(faceUrl)
-                                    m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, 2551, faceUrlPtr, faceUrl.Length, Nothing, IntPtr.Zero)
+                                    m_lSetFaceCfgHandle = CHCNetSDK.NET_DVR_StartRemoteConfig(hikUserId, CHCNetSDK.NET_DVR_FACE_DATA_RECORD, faceUrlPtr, faceUrl.Length, Nothing, IntPtr.Zero)
                                     If m_lSetFaceCfgHandle = -1 Then
                                         Marshal.FreeHGlobal(faceUrlPtr)
                                         Continue For
