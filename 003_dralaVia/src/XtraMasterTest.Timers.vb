@@ -305,7 +305,7 @@ Partial Public Class XtraMasterTest
                 If mailFailed Then
                     msg = New Message("Mail Failed", "Some daily reports could not be sent to Location mail ID")
                 End If
-                AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
+                AlertControl1.Show(Me, msg.Caption, msg.Text, "", msg.Image, msg)
             End If
 
         End If
@@ -338,7 +338,7 @@ Partial Public Class XtraMasterTest
         Dim cmnCls As New Common
         Dim msg As Message = New Message("Data Process", "Data Process is running in background")
         If AutoProcess = "Y" Then
-            AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
+            AlertControl1.Show(Me, msg.Caption, msg.Text, "", msg.Image, msg)
             Dim sqldataDAt As SqlDataAdapter
             Dim oleExlAdp As OleDbDataAdapter
             Dim dtSetEmp As New DataSet
@@ -386,7 +386,7 @@ Partial Public Class XtraMasterTest
                 AlertControl1.AlertFormList(0).Close()
             End If
             msg = New Message("Data Process", "Data Process finished")
-            AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
+            AlertControl1.Show(Me, msg.Caption, msg.Text, "", msg.Image, msg)
         End If
         LabelControlCount.Text = ""
         Application.DoEvents()
@@ -511,7 +511,7 @@ Partial Public Class XtraMasterTest
                 Dim fromDat As DateTime = Now.AddDays(-AutoBackUpForDays)
                 Dim toDate As DateTime = Now
                 Dim msg As Message = New Message("Data BackUp", "Data BackUp is running in background")
-                AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
+                AlertControl1.Show(Me, msg.Caption, msg.Text, "", msg.Image, msg)
                 backUpTxtDat(fromDat, toDate, BackUpType.ToString.Trim, BackUpPath, DeleteAfterAutoBackUp)
                 Dim strUpdate As String
 
@@ -566,7 +566,7 @@ Partial Public Class XtraMasterTest
                     My.Computer.FileSystem.CopyFile(strSourceDB, strDest, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 End If
                 msg = New Message("Data BackUp", "Data BackUp is Successful")
-                AlertControl1.Show(Me, msg.Caption, msg.Text, "", DirectCast(msg.Image, Image), msg)
+                AlertControl1.Show(Me, msg.Caption, msg.Text, "", msg.Image, msg)
             End If
         End If
         Finally

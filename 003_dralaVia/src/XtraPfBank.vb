@@ -11,7 +11,7 @@ Public Class XtraPfBank
         BankBranch = TextEditBranch.Text.Trim
         ' An empty amount becomes 0; the digit-only mask means amounts are whole numbers.
         ChequeAmt = IIf(TextEditChAmt.Text.Trim = "", 0, TextEditChAmt.Text.Trim)
-        ChequeDate = CType(DateEdit1.DateTime, Date)
+        ChequeDate = DateEdit1.DateTime
         ChequeNo = TextEditChNo.Text.Trim
         Depositor = TextEditDepositor.Text.Trim
         Me.Close()

@@ -68,7 +68,7 @@ Public Class XtraPieceMaster
    
     
     Private Sub GridView1_EditFormShowing(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.EditFormShowingEventArgs) Handles GridView1.EditFormShowing
-        Dim row As System.Data.DataRow = CType(GridView1.GetDataRow(GridView1.FocusedRowHandle), System.Data.DataRow)
+        Dim row As System.Data.DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
         Try
             ' PieceID is shared so the editor dialog can read it. When no data row sits behind the
             ' focused handle, this line throws and PieceID falls back to empty.
