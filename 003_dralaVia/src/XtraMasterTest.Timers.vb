@@ -37,11 +37,10 @@ Partial Public Class XtraMasterTest
         ' Only the first row of ReportEmailSetting is used. Its branch list, report list and send
         ' time drive the whole run.
         If DtSetReportLoc.Tables(0).Rows.Count > 0 Then
-            Dim systemTime As DateTime = Now
             ' SentTime must be stored as HH:mm, for example "09:05"; any other value never sends. A
             ' send minute that falls between two ticks is still caught, and a minute already checked
             ' cannot trigger a second send.
-            If Common.SendTimeDue(lastMailCheck, DtSetReportLoc.Tables(0).Rows(0).Item("SentTime").ToString.Trim, systemTime) Then
+            If Common.SendTimeDue(lastMailCheck, DtSetReportLoc.Tables(0).Rows(0).Item("SentTime").ToString.Trim, Now) Then
                 Dim strServer, strSender, strType, strUserName, strPass As String
                 Dim strPort As String
                 Dim enableSSL As Boolean
