@@ -581,11 +581,7 @@ Partial Public Class XtraMasterTest
         TimerIOCL.Enabled = True
         End Try
     End Sub
-    ''' <summary>
-    ''' The method name does not match the button it handles. The Handles clause binds it to
-    ''' BarButtonOTComp.
-    ''' </summary>
-    Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonOTComp.ItemClick
+    Private Sub BarButtonOTComp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonOTComp.ItemClick
         ' This opens modally on the default instance, and the content panel keeps its current
         ' module.
         XtraComplianceOT.ShowDialog()
