@@ -187,7 +187,7 @@ Public Class XtraGratuity
         XtraMessageBox.Show(ulf, "<size=10>Processed Successfully</size>", "Success")
         Me.Close()
     End Sub
-    Private Sub XtraCompanyInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraGratuity_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

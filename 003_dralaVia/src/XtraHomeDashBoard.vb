@@ -491,7 +491,7 @@ Public Class XtraHomeDashBoard
     ''' The timer is stopped only when the control is hidden. Becoming visible again does not
     ''' restart it.
     ''' </summary>
-    Private Sub XtraHomeNew_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub XtraHomeDashBoard_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then
             TimerRefreshDashBoard.Enabled = False
         End If

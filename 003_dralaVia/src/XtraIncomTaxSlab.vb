@@ -23,7 +23,7 @@ Public Class XtraIncomTaxSlab
         InitializeComponent()
         SetGridFont(GridView1, New Font("Tahoma", 11))
     End Sub
-    Private Sub XtraCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraIncomTaxSlab_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

@@ -89,7 +89,7 @@ Public Class XtraIncomTaxSlabEdit
         Me.Close()
     End Sub
 
-    Private Sub XtraCompanyInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraIncomTaxSlabEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         ' HTML text must be allowed for the <size=10> tags in the save message to render.

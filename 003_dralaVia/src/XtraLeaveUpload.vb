@@ -29,7 +29,7 @@ Public Class XtraLeaveUpload
         DevExpress.XtraEditors.XtraMessageBox.AllowCustomLookAndFeel = True
     End Sub
 
-    Private Sub XtraEmployeeUpload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraLeaveUpload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextEdit1.Text = ""
     End Sub
 

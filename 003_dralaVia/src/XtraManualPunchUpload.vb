@@ -26,7 +26,7 @@ Public Class XtraManualPunchUpload
         DevExpress.XtraEditors.XtraMessageBox.AllowHtmlText = True
         DevExpress.XtraEditors.XtraMessageBox.AllowCustomLookAndFeel = True
     End Sub
-    Private Sub XtraEmployeeUpload_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraManualPunchUpload_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TextEdit1.Text = ""
     End Sub
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click

@@ -10,7 +10,7 @@ Partial Public Class XtraMasterDashBoard
         InitializeComponent()
     End Sub
 
-    Private Sub XtraMaster_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub XtraMasterDashBoard_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Kept on the form so the close prompt can use the same skin.
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
@@ -269,7 +269,7 @@ Partial Public Class XtraMasterDashBoard
         TimerDataProcess.Enabled = True
     End Sub
 
-    Private Sub XtraMaster_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub XtraMasterDashBoard_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only a user close asks for confirmation; Windows shutdown, task manager and
         ' Application.Exit close without a prompt.
         If e.CloseReason = CloseReason.UserClosing Then

@@ -7,7 +7,7 @@ Partial Public Class XtraMasterDashBoard
     Inherits DevExpress.XtraEditors.XtraForm
     Private lastMailCheck As String = ""
 
-    Private Sub XtraMaster_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub XtraMasterDashBoard_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Both real-time punch forms are closed only when the first is open. Application.Exit
             ' then ends the whole program, and errors are ignored.

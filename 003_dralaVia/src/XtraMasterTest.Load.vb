@@ -6,7 +6,7 @@ Imports dralaVia.Common
 Partial Public Class XtraMasterTest
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub XtraMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraMasterTest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ulf must exist before any message box. The close prompts pass it to XtraMessageBox.Show.
         ulf = New UserLookAndFeel(Me) 'Default LookandFeel When the application Starts
         ulf.SetSkinStyle("iMaginary")
@@ -400,7 +400,7 @@ Partial Public Class XtraMasterTest
 
     End Sub
 
-    Private Sub XtraMaster_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub XtraMasterTest_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only a user-initiated close asks for confirmation. Closes from Application.Exit or
         ' Windows shutdown go straight through.
         If e.CloseReason = CloseReason.UserClosing Then
@@ -437,7 +437,7 @@ Partial Public Class XtraMasterTest
         End If
     End Sub
 
-    Private Sub XtraMaster_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub XtraMasterTest_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Both real-time punch forms are closed only when XtraRealTimePunches is open.
             If (Application.OpenForms().OfType(Of XtraRealTimePunches)().Any) Then

@@ -16,7 +16,7 @@ Partial Public Class XtraParallelSetting
 
 
 
-    Private Sub XtraDBBackUpSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraParallelSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         ' These are shared settings, so they apply to every XtraMessageBox in the application, not

@@ -16,7 +16,7 @@ Public Class XtraPfBank
         Depositor = TextEditDepositor.Text.Trim
         Me.Close()
     End Sub
-    Private Sub XtraCompanyInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub XtraPfBank_Load(sender As Object, e As EventArgs) Handles Me.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

@@ -12,7 +12,7 @@ Public Class XtraPieceEdit
     Dim ulf As DevExpress.LookAndFeel.UserLookAndFeel
     Dim previousBranchName As String
 
-    Private Sub XtraBranchEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraPieceEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'To load the Form with User Look and Feel
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")

@@ -21,7 +21,7 @@ Public Class XtraPieceMaster
         SetGridFont(Me.GridView1, New Font("Tahoma", 11))
     End Sub
     
-    Private Sub XtraDevice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraPieceMaster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Width = NavWidth
         Me.Height = NavHeight
         SplitContainerControl1.SplitterPosition = SplitterPosition
