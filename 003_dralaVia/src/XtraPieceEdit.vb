@@ -43,25 +43,25 @@ Public Class XtraPieceEdit
     Private Sub SetFormValue()
         'To set form value for editing
         TextPCode.Enabled = False
-        Dim DSbranch As New DataSet
-        Dim DAbranch As SqlDataAdapter
-        Dim DAbranchAcc As OleDbDataAdapter
+        Dim DSpiece As New DataSet
+        Dim DApiece As SqlDataAdapter
+        Dim DApieceAcc As OleDbDataAdapter
         '3. fill dataset
         Dim strsql = "select * from tblPiece where Pcode = @Pcode"
         If servername = "Access" Then
-            DAbranchAcc = New OleDbDataAdapter(strsql, con1)
-            DAbranchAcc.SelectCommand.Parameters.AddWithValue("@Pcode", pId)
-            DAbranchAcc.Fill(DSbranch)
+            DApieceAcc = New OleDbDataAdapter(strsql, con1)
+            DApieceAcc.SelectCommand.Parameters.AddWithValue("@Pcode", pId)
+            DApieceAcc.Fill(DSpiece)
         Else
-            DAbranch = New SqlDataAdapter(strsql, con)
-            DAbranch.SelectCommand.Parameters.AddWithValue("@Pcode", pId)
-            DAbranch.Fill(DSbranch)
+            DApiece = New SqlDataAdapter(strsql, con)
+            DApiece.SelectCommand.Parameters.AddWithValue("@Pcode", pId)
+            DApiece.Fill(DSpiece)
         End If
         '5.populate form content from dataset
         TextPCode.Text = pId
         ' The code must exist in tblPiece. An empty result throws here.
-        TextPDes.Text = (DSbranch.Tables(0).Rows(0).Item("Pname").ToString).Trim
-        TextPRate.Text = (DSbranch.Tables(0).Rows(0).Item("Prate").ToString).Trim
+        TextPDes.Text = (DSpiece.Tables(0).Rows(0).Item("Pname").ToString).Trim
+        TextPRate.Text = (DSpiece.Tables(0).Rows(0).Item("Prate").ToString).Trim
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
