@@ -37,13 +37,13 @@ Public Class XtraTimeOfficePolicy
         TblSetupTableAdapter.Update(Me.CYNOTRADataSet.tblSetup)
         TblSetup1TableAdapter1.Update(Me.CYNOTRADataSet.tblSetup1)
         Common.Load_Corporate_PolicySql()
-        XtraMessageBox.Show(ulf, "<size=10>" & CStr(Common.res_man.GetString("deletesuccess", Common.cul)) & "</size>", CStr(Common.res_man.GetString("msgsuccess", Common.cul)))
+        XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("deletesuccess", Common.cul) & "</size>", Common.res_man.GetString("msgsuccess", Common.cul))
     End Sub
 
     Private Sub GridControl1_EmbeddedNavigator_ButtonClick(sender As Object, e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick
         Dim str As String
         If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Remove Then
-            If XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("askdelete", Common.cul) & "</size>", CStr(Common.res_man.GetString("confirmdeleteion", Common.cul)), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("askdelete", Common.cul) & "</size>", Common.res_man.GetString("confirmdeleteion", Common.cul), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 str = "select * from tblSetup"
                 Dim cmd As SqlClient.SqlDataAdapter
                 Dim cmd1 As OleDb.OleDbDataAdapter
@@ -94,7 +94,7 @@ Public Class XtraTimeOfficePolicy
         Dim grid As DevExpress.XtraGrid.GridControl = CType(sender, DevExpress.XtraGrid.GridControl)
         Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(grid.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
         If e.KeyData = Keys.Delete Then
-            If XtraMessageBox.Show(ulf, "<size=10>" & CStr(Common.res_man.GetString("askdelete", Common.cul)) & "</size>", CStr(Common.res_man.GetString("confirmdeleteion", Common.cul)), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("askdelete", Common.cul) & "</size>", Common.res_man.GetString("confirmdeleteion", Common.cul), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 If view.SelectedRowsCount >= view.DataRowCount Then
                     XtraMessageBox.Show(ulf, "<size=10>Minimum one record is necessary.</size>", "<size=9>Error</size>")
                 Else
