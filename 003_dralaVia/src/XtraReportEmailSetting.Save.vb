@@ -239,7 +239,7 @@ Partial Public Class XtraReportEmailSetting
         Dim strDepartment As String = ""
         Dim strBranch As String = ""
         Dim str As String = ""
-        Dim abc As String = ""
+        Dim companyNames As String = ""
 
         ' Each grid's selected codes become a list of conditions joined by OR. Group rows are
         ' skipped because they carry no code.
@@ -254,7 +254,7 @@ Partial Public Class XtraReportEmailSetting
                 End If
                 strComp = strComp + "tblEmployee.CompanyCode = "
                 strComp = strComp + "'" + RowValues2(ix) + "'"
-                abc = abc & GridViewComp.GetRowCellValue(rowHandle2, "COMPANYNAME") & ", "
+                companyNames = companyNames & GridViewComp.GetRowCellValue(rowHandle2, "COMPANYNAME") & ", "
             End If
         Next
 
