@@ -36,6 +36,8 @@ Partial Public Class XtraVisitorEntry
     Dim iFid As Integer = 1
     ''' <summary>
     ''' Three template buffers, indexes 0 to 2, matching REGISTER_FINGER_COUNT.
+    ''' This is a jagged array that stays Nothing until each row is allocated. Indexing it before
+    ''' then throws.
     ''' </summary>
     Dim RegTmps(2)() As Byte
     Dim mfpWidth As Integer = 0

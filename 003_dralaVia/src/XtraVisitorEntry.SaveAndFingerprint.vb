@@ -9,6 +9,10 @@ Partial Public Class XtraVisitorEntry
 
 #Region "FINGER PRINT INITIATIONS"
 
+    ''' <summary>
+    ''' Window handle and message parameters are IntPtr, so they hold full pointers in both 32-bit
+    ''' and 64-bit processes. The alias binds the ANSI entry point, SendMessageA.
+    ''' </summary>
     Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As Integer
 
     Private captureThread As Threading.Thread

@@ -26,19 +26,11 @@ Partial Class XtraVisitorEntry
     Friend WithEvents AxFP_CLOCK11 As AxFP_CLOCKLib.AxFP_CLOCK
 
     Private ulf As DevExpress.LookAndFeel.UserLookAndFeel
-    ''' <summary>
-    ''' This is a jagged array that stays Nothing until each row is allocated. Indexing it before
-    ''' then throws.
-    ''' </summary>
     Private FPBuffer() As Byte
 
     Private strBase64 As String
 #Region "     FOR SAGEM DEVICE        "
 
-    ''' <summary>
-    ''' Window handle and message parameters are IntPtr, so they hold full pointers in both 32-bit
-    ''' and 64-bit processes. The alias binds the ANSI entry point, SendMessageA.
-    ''' </summary>
 #End Region
 
     ''' <summary>
