@@ -206,7 +206,7 @@ Partial Public Class XtraRealTimePunches
 
             Dim con As SqlConnection
             Dim conA As OleDbConnection
-            Dim sql, paycode, toml, machinerawpunchT As String
+            Dim sql, paycode, recogMode, machinerawpunchT As String
             Dim ds As DataSet
             Dim empId As Integer
             Dim LEDIP As String
@@ -228,11 +228,11 @@ Partial Public Class XtraRealTimePunches
 
 
             paycode = ""
-            toml = ""
+            recogMode = ""
             Try
-                toml = recogtype.ToUpper
+                recogMode = recogtype.ToUpper
             Catch ex As Exception
-                toml = ""
+                recogMode = ""
             End Try
             PunchTime = Convert.ToDateTime(punchRec.PunchTime.ToString)
 
@@ -439,9 +439,9 @@ Partial Public Class XtraRealTimePunches
 
                 Catch ex As Exception
                 End Try
-                SetText(machinerawpunchT, punchRec.Paycode, punchRec.EmpName, toml, Convert.ToDateTime(punchRec.PunchTime.ToString), machine, punchRec.MachineNo, LEDIP, empId)
+                SetText(machinerawpunchT, punchRec.Paycode, punchRec.EmpName, recogMode, Convert.ToDateTime(punchRec.PunchTime.ToString), machine, punchRec.MachineNo, LEDIP, empId)
             Else
-                SetText(machinerawpunchT, "", "Not registered", toml, Convert.ToDateTime(punchRec.PunchTime.ToString), machine, punchRec.MachineNo, LEDIP, empId)
+                SetText(machinerawpunchT, "", "Not registered", recogMode, Convert.ToDateTime(punchRec.PunchTime.ToString), machine, punchRec.MachineNo, LEDIP, empId)
             End If
         Catch ex As Exception
         End Try
