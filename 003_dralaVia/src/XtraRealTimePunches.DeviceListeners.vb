@@ -330,7 +330,7 @@ Partial Public Class XtraRealTimePunches
                 ' MachineRawPunch always gets the time cut to the minute, so 09:15:42 is stored as
                 ' 09:15:00. MachineRawPunchAll below keeps 09:15:42 only when AllowSeconds is "Y".
                 Dim punchValue As String = Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm:00")
-                Dim gr As String = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE]) values(@card,@punch,'N', 'N','',@mcno,@inout,@paycode ) "
+                Dim sqlAll As String = "insert into MachineRawPunchAll ([CARDNO],[OFFICEPUNCH],[P_DAY],[ISMANUAL],[ReasonCode],[MC_NO],[INOUT],[PAYCODE]) values(@card,@punch,'N', 'N','',@mcno,@inout,@paycode ) "
                 Dim punchAllValue As String = ""
                 If Common.AllowSeconds = "Y" Then
                     punchAllValue = Convert.ToDateTime(punchRec.PunchTime.ToString).ToString("yyyy-MM-dd HH:mm:ss")
@@ -358,7 +358,7 @@ Partial Public Class XtraRealTimePunches
                             End If
                         End Try
                         Try
-                            cmd1 = New OleDbCommand(gr, Common.con1)
+                            cmd1 = New OleDbCommand(sqlAll, Common.con1)
                             AddRawPunchParameters(cmd1, machinerawpunchT, punchAllValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd1.ExecuteNonQuery()
                         Catch ex As Exception
@@ -382,7 +382,7 @@ Partial Public Class XtraRealTimePunches
                             End If
                         End Try
                         Try
-                            cmd = New SqlCommand(gr, con)
+                            cmd = New SqlCommand(sqlAll, con)
                             AddRawPunchParameters(cmd, machinerawpunchT, punchAllValue, punchRec.MachineNo, punchRec.InOut, punchRec.Paycode)
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
