@@ -863,8 +863,6 @@ Partial Public Class Common
         End Try
     End Sub
 
-    ' Copies one punch into the parallel database's table, with the column names, prefixes and formats set in XtraParallelSetting;
-    ' True when the row was written.
     ' The parallel database's connection for ParallelDB.DBType: MY SQL and Oracle use the connection string XtraParallelSetting stored, SQL Server the one given.
     Public Shared Function ParallelConnection(ByVal r As DataRow, ByVal sqlServerCs As String) As Data.Common.DbConnection
         Select Case Col(r, "DBType")
@@ -874,6 +872,8 @@ Partial Public Class Common
         End Select
     End Function
 
+    ' Copies one punch into the parallel database's table, with the column names, prefixes and formats set in XtraParallelSetting;
+    ' True when the row was written.
     Public Shared Function parallelInsert(ByVal cardNo As String, ByVal paycode As String, ByVal punch As DateTime, ByVal inOut As String, ByVal isManual As String, ByVal name As String, ByVal machineNo As String, ByVal temperature As String) As Boolean
         If IsParallel <> "Y" OrElse ParallelDBRow Is Nothing Then Return False
         Try
