@@ -53,15 +53,15 @@ Public Class hourToMinute
     ''' digits return Nothing.
     ''' </summary>
     Public Function leaveAccural(ByVal time As String) As String
-        Dim arr As String() = time.ToString().Split(".")
+        Dim arr As String() = time.Split(".")
         Dim length As String = Nothing
-        Dim a As Int32 = Convert.ToInt32(arr(0).Length)
+        Dim a As Int32 = arr(0).Length
         If (a = 1) Then
-            length = "00" & time.ToString & "00"
+            length = "00" & time & "00"
         ElseIf (a = 2) Then
-            length = "0" & time.ToString & "00"
+            length = "0" & time & "00"
         ElseIf (a = 3) Then
-            length = time.ToString & "00"
+            length = time & "00"
         End If
 
         Return length
