@@ -5,7 +5,7 @@ Public Class XtraAdminMenu
     ''' The parent must already be set when Load runs, since its width and height are read without a
     ''' null check. Privilege flags count as granted only when exactly "Y".
     ''' </summary>
-    Private Sub XtraMasterMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraAdminMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         NavigationPane1.Width = NavigationPane1.Parent.Width
         NavigationPage1.Width = NavigationPage1.Parent.Width

@@ -42,7 +42,7 @@ Public Class XtraCategoryEdit
     End Sub
 
 
-    Private Sub XtraCategory_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub XtraCategoryEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim xcat As New XtraCategory()
         ' CatId is read when the form loads, so the caller must set it before showing the form.
         CtId = XtraCategory.CatId

@@ -50,7 +50,7 @@ Public Class XtraEmpGroupEditDemo
         End If
     End Sub
 
-    Private Sub XtraTestDemo_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub XtraEmpGroupEditDemo_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         TextEdit1.Text = GrpId
     End Sub
 

@@ -27,7 +27,7 @@ Public Class XtraEmployeeExperiedValidity
         DevExpress.XtraEditors.XtraMessageBox.AllowCustomLookAndFeel = True
     End Sub
 
-    Private Sub XtraEmployeeCopyToDevice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraEmployeeExperiedValidity_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         LabelControl1.Text = "User's validity expiring today " & Now.ToString("dd MMMM yyyy")
         Dim str As String

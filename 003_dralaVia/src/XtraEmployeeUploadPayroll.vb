@@ -26,7 +26,7 @@ Public Class XtraEmployeeUploadPayroll
 
     End Sub
 
-    Private Sub XtraEmployeeUpload_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraEmployeeUploadPayroll_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextEdit1.Text = ""
     End Sub
 

@@ -44,7 +44,7 @@ Partial Public Class XtraFaceDataMgmt
         CheckFace.Checked = True
     End Sub
 
-    Private Sub XtraFringerDataMgmt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraFaceDataMgmt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

@@ -27,7 +27,7 @@ Public Class XtraProfessionalTaxSlab
         Common.SetGridFont(GridView1, New Font("Tahoma", 11))
     End Sub
 
-    Private Sub XtraCompany_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraProfessionalTaxSlab_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

@@ -82,7 +82,7 @@ Public Class XtraProfessionalTaxSlabEdit
         DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Saved Successfully</size>", "<size=10>dralaVia</size>")
         Me.Close()
     End Sub
-    Private Sub XtraCompanyInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraProfessionalTaxSlabEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         DevExpress.XtraEditors.XtraMessageBox.AllowHtmlText = True

@@ -38,7 +38,7 @@ Public Class XtraRealTimePunchesUltra
         Common.SetGridFont(GridView1, New Font("Tahoma", 10))
     End Sub
 
-    Private Sub XtraRealTimePunches_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub XtraRealTimePunchesUltra_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         m_AnalyzerDataCallBack = New fAnalyzerDataCallBack(AddressOf AnalyzerDataCallBack)
 
@@ -214,7 +214,7 @@ Public Class XtraRealTimePunchesUltra
 
     End Function
 
-    Private Sub XtraRealTimePunches_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub XtraRealTimePunchesUltra_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         SidePanel3.Width = Me.Width * 80 / 100
         PictureEdit.Width = SidePanel1.Width * 1 / 4
         PictureEdit1.Width = SidePanel1.Width * 1 / 4
@@ -223,7 +223,7 @@ Public Class XtraRealTimePunchesUltra
 
     End Sub
 
-    Private Sub XtraRealTimePunches_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub XtraRealTimePunchesUltra_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>Are you sure to stop Real Time Monitor?</size>", "<size=9>Confirmation</size>", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
 
 

@@ -20,7 +20,7 @@ Public Class XtraReimburse
         InitializeComponent()
         Common.SetGridFont(GridView1, New Font("Tahoma", 11))
     End Sub
-    Private Sub XtraEmployee_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraReimburse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

@@ -36,7 +36,7 @@ Partial Public Class XtraReportEmailSetting
     ''' LoadEmailSetting runs last, so the stored settings are written into the editors after all
     ''' grid setup is done.
     ''' </summary>
-    Private Sub XtraEmailSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub XtraReportEmailSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The look and feel is created for this control only, so the "iMaginary" skin covers this
         ' control and its children, not the whole application.
         ulf = New UserLookAndFeel(Me)

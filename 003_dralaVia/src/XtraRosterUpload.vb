@@ -30,7 +30,7 @@ Public Class XtraRosterUpload
         DevExpress.XtraEditors.XtraMessageBox.AllowHtmlText = True
         DevExpress.XtraEditors.XtraMessageBox.AllowCustomLookAndFeel = True
     End Sub
-    Private Sub XtraEmployeeUpload_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraRosterUpload_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         TextEdit1.Text = ""
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class XtraTimeOfficePolicyNew
     ''' This sizes the control to the navigation area and records the split sizes in Common before
     ''' the saved settings are loaded.
     ''' </summary>
-    Private Sub XtraTimeOfficePolicy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraTimeOfficePolicyNew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Width = Common.NavWidth
         Me.Height = Common.NavHeight
 

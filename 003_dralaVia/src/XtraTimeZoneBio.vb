@@ -24,7 +24,7 @@ Public Class XtraTimeZoneBio
     ''' XtraMessageBox in the application, not just this form. They are what make the
     ''' &lt;size=..&gt; tags in the messages below render.
     ''' </summary>
-    Private Sub XtraTimeZone_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraTimeZoneBio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         DevExpress.XtraEditors.XtraMessageBox.AllowHtmlText = True

@@ -74,7 +74,7 @@ Public Class XtraTimeZoneEditBio
         Me.Close()
     End Sub
 
-    Private Sub XtraTimeZoneEdit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub XtraTimeZoneEditBio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextEditTZCre.Text = XtraTimeZoneBio.TZID
         ' TZTime must hold at least twelve space-separated times, paired start then end from
         ' Sunday to Friday, or an index here throws.

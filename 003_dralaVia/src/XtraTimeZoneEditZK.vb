@@ -55,7 +55,7 @@ Public Class XtraTimeZoneEditZK
         Me.Close()
     End Sub
 
-    Private Sub XtraTimeZoneEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub XtraTimeZoneEditZK_Load(sender As Object, e As EventArgs) Handles Me.Load
         TextEditTZCre.Text = XtraTimeZoneZK.TZID
 
         ' TZTime must hold at least fourteen space-separated times in that day order, or the

@@ -30,7 +30,7 @@ Public Class XtraTimeZoneUltra
     Private m_struPlanCfg As New CHCNetSDK.NET_DVR_WEEK_PLAN_CFG
     Private m_struPlanCond As New CHCNetSDK.NET_DVR_WEEK_PLAN_COND
 
-    Private Sub XtraTimeZone_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraTimeZoneUltra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ulf = New UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")
         XtraMessageBox.AllowHtmlText = True

@@ -26,7 +26,7 @@ Public Class XtraTimeZoneZK
         Common.SetGridFont(GridView1, New Font("Tahoma", 10))
         Common.SetGridFont(GridViewEmp, New Font("Tahoma", 10))
     End Sub
-    Private Sub XtraTimeZone_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub XtraTimeZoneZK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
         ulf.SetSkinStyle("iMaginary")

@@ -46,7 +46,7 @@ Public Class XtraUserDetails
     ''' Any exception while loading is swallowed, so the dialog opens with whatever was filled
     ''' before the failure.
     ''' </summary>
-    Private Sub XtraEmployeeCopyToDevice_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub XtraUserDetails_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ulf = New DevExpress.LookAndFeel.UserLookAndFeel(Me)
             ulf.SetSkinStyle("iMaginary")

@@ -49,7 +49,7 @@ Public Class XtraUserPhoto
 
     End Sub
 
-    Private Sub XtraEmployeeCopyToDevice_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub XtraUserPhoto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ulf = New UserLookAndFeel(Me)
             ulf.SetSkinStyle("iMaginary")
