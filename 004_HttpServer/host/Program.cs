@@ -4,8 +4,8 @@ using System.IO;
 using System.Linq;
 using System.Threading;
 using HttpServer.Model;
+using Microsoft.Owin.Hosting;
 using Newtonsoft.Json.Linq;
-using Owin;
 
 static class Program
 {
@@ -18,7 +18,7 @@ static class Program
             var task = JObject.Parse(File.ReadAllText(file));
             GlobalAction.AppToTaskList((string)task["taskNo"], task);
         }
-        new global::HttpServer.Startup().Configuration(new ListenerAppBuilder(url));
+        WebApp.Start<global::HttpServer.Startup>(url);
         Console.WriteLine("listening on " + url);
         Thread.Sleep(Timeout.Infinite);
     }

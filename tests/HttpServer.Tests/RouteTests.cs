@@ -1,16 +1,18 @@
+using System;
 using System.Collections.Generic;
+using System.Net;
 using System.Net.Http;
+using System.Net.Sockets;
 using System.Text;
 using System.Text.RegularExpressions;
 using HttpServer.Model;
-using Owin;
+using Microsoft.Owin.Hosting;
 using Xunit;
 
-public class RouteTests
+public class RouteTests : IDisposable
 {
-    class App : IAppBuilder { public HttpMessageHandler Handler; public void Use(HttpMessageHandler h) => Handler = h; }
-
     readonly List<string> shown = new List<string>();
+    readonly IDisposable server;
     readonly HttpClient client;
 
     public RouteTests()
@@ -18,14 +20,29 @@ public class RouteTests
         GlobalAction.OnlineDev.Clear();
         GlobalAction.TaskList.Clear();
         GlobalAction.ShowMsg = (text, caption) => shown.Add(caption + "|" + Regex.Replace(text, @"\s", ""));
-        var app = new App();
-        new global::HttpServer.Startup().Configuration(app);
-        client = new HttpClient(app.Handler);
+        var url = "http://127.0.0.1:" + FreePort() + "/";
+        server = WebApp.Start<global::HttpServer.Startup>(url);
+        client = new HttpClient { BaseAddress = new Uri(url) };
+    }
+
+    static int FreePort()
+    {
+        var listener = new TcpListener(IPAddress.Loopback, 0);
+        listener.Start();
+        var port = ((IPEndPoint)listener.LocalEndpoint).Port;
+        listener.Stop();
+        return port;
+    }
+
+    public void Dispose()
+    {
+        client.Dispose();
+        server.Dispose();
     }
 
     string Post(string route, string body, int status = 200)
     {
-        var r = client.PostAsync("http://localhost/api/" + route, new StringContent(body, Encoding.UTF8, "application/json")).Result;
+        var r = client.PostAsync("api/" + route, new StringContent(body, Encoding.UTF8, "application/json")).Result;
         Assert.Equal(status, (int)r.StatusCode);
         return r.Content.ReadAsStringAsync().Result;
     }
