@@ -171,8 +171,8 @@ Public Class login
             XtraDB.ShowDialog()
             Exit Sub
         ElseIf Common.servername = "Access" Then
-            ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=SSS"
-            Common.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=SSS"
+            ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=" & My.Settings.AccessPassword
+            Common.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=" & My.Settings.AccessPassword
 
             Common.con1 = New OleDbConnection(Common.ConnectionString)
             Try
@@ -422,7 +422,7 @@ Public Class login
         Dim fs As IO.FileStream
         Dim Query As String = "select USER_R , PASSWORD, auth_comp, Auth_dept from tblUser where USER_R = @UserId and PASSWORD = @Password "
 
-        If TextEdit1.Text.Trim.ToLower = "admin" And TextEdit2.Text.Trim.ToLower = "superadmin" Then
+        If TextEdit1.Text.Trim.ToLower = My.Settings.SuperAdminUser And TextEdit2.Text.Trim.ToLower = My.Settings.SuperAdminPassword Then
             IsSuperAdmin = True
         Else
             IsSuperAdmin = False

@@ -76,7 +76,7 @@ Public Class XtraUpdate
             Dim InstallSystemInfoQuery = "update InstallSystemInfo set LastUpdated='" & DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss") & "'"
 
             If SQLType = "Access" Then
-                ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+                ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\TimeWatch.mdb;Persist Security Info=True;Jet OLEDB:Database Password=" & My.Settings.AccessPassword
                 Using SQLCon As New OleDb.OleDbConnection(ConnectionString)
                 SQLCon.Open()
                 Dim InstallSystemInfoCom As New OleDb.OleDbCommand(InstallSystemInfoQuery, SQLCon)

@@ -25,5 +25,28 @@ Namespace My
                 Return CType(Me("LicenceServer"), String)
             End Get
         End Property
+
+        ' Password of the Access database TimeWatch.mdb, when db.txt names Access.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("SSS")>
+        Public ReadOnly Property AccessPassword() As String
+            Get
+                Return CType(Me("AccessPassword"), String)
+            End Get
+        End Property
+
+        ' User id and password of the built-in administrator that login accepts without tblUser, in lower case.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("admin")>
+        Public ReadOnly Property SuperAdminUser() As String
+            Get
+                Return CType(Me("SuperAdminUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("superadmin")>
+        Public ReadOnly Property SuperAdminPassword() As String
+            Get
+                Return CType(Me("SuperAdminPassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace

@@ -52,6 +52,15 @@ Namespace My
                 Return CType(Me("FtpServer"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SSS")>  _
+        Public ReadOnly Property AccessPassword() As String
+            Get
+                Return CType(Me("AccessPassword"),String)
+            End Get
+        End Property
     End Class
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
