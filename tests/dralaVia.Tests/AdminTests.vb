@@ -157,7 +157,9 @@ Public Class AdminTests
              "insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, PRESENTCARDNO) values ('Y', 'E1', 'Asha', '101')")
         Common.ExecSql("insert into MachineRawPunch (CARDNO, OFFICEPUNCH, MC_NO, INOUT, PAYCODE, ISMANUAL) values ('101', @p0, '1', 'I', 'E1', 'N')", Date.Today.AddHours(9))
         Common.LoadParallelDB()
-        Click(Open(New XtraParallelSetting), "BtnManualAdd")
+        Dim frm = Open(New XtraParallelSetting)
+        Ctl(frm, "DateEditFrmDate").EditValue = Date.Today
+        Click(frm, "BtnManualAdd")
         Assert.Equal("Manual Insert failed for 1 of 1 records.", Messages.Last)
     End Sub
 
