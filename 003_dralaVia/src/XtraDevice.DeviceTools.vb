@@ -141,8 +141,8 @@ Partial Public Class XtraDevice
                 If GridView1_DeviceType = "TrueFace" Then
 
                     Dim m_strIP As String = GridView1_LOCATION.Trim
-                    Dim m_strUserID As String = "TrueConnect"
-                    Dim m_strPwd As String = "DEVICE_PASSWORD"
+                    Dim m_strUserID As String = My.Settings.TrueFaceUserName
+                    Dim m_strPwd As String = My.Settings.TrueFacePassword
                     Dim m_nPort As UInt32 = 37777
                     Dim deviceInfo As New NET_DEVICEINFO_Ex()
                     m_LoginID = NETClient.LoginWithHighLevelSecurity(m_strIP.Trim, CUShort(m_nPort), m_strUserID.Trim, m_strPwd.Trim, EM_LOGIN_SPAC_CAP_TYPE.TCP, IntPtr.Zero, deviceInfo)

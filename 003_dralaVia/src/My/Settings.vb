@@ -48,5 +48,21 @@ Namespace My
                 Return CType(Me("SuperAdminPassword"), String)
             End Get
         End Property
+
+        ' User name of the login that every TrueFace terminal is reached with.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("TrueConnect")>
+        Public ReadOnly Property TrueFaceUserName() As String
+            Get
+                Return CType(Me("TrueFaceUserName"), String)
+            End Get
+        End Property
+
+        ' Password of that TrueFace login.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("DEVICE_PASSWORD")>
+        Public ReadOnly Property TrueFacePassword() As String
+            Get
+                Return CType(Me("TrueFacePassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace
