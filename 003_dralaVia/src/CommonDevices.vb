@@ -323,7 +323,7 @@ Partial Public Class Common
             Case "TrueFace"
                 Dim info As New NetSDKCS.NET_DEVICEINFO_Ex, port As UInteger = 37777, fails As NetSDKCS.NET_EM_FAILCODE() = Nothing
                 UInteger.TryParse(key, port)
-                Dim login As IntPtr = NetSDKCS.NETClient.LoginWithHighLevelSecurity(ip, CUShort(port), "TrueConnect", "DEVICE_PASSWORD", NetSDKCS.EM_LOGIN_SPAC_CAP_TYPE.TCP, IntPtr.Zero, info)
+                Dim login As IntPtr = NetSDKCS.NETClient.LoginWithHighLevelSecurity(ip, CUShort(port), My.Settings.TrueFaceUserName, My.Settings.TrueFacePassword, NetSDKCS.EM_LOGIN_SPAC_CAP_TYPE.TCP, IntPtr.Zero, info)
                 If login = IntPtr.Zero Then Return False
                 Try
                     Dim user As New NetSDKCS.NET_ACCESS_USER_INFO With {.szUserID = id, .szName = name, .szPsw = "", .nDoorNum = 1, .nDoors = New Integer(31) {}, .nTimeSectionNum = 1,

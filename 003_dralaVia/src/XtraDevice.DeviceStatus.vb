@@ -1423,8 +1423,8 @@ Partial Public Class XtraDevice
                 End If
             ElseIf DeviceType.ToString.Trim = "TrueFace" Then
                 Dim ipaddress1 As String = ipaddress.Trim
-                Dim username As String = "TrueConnect"
-                Dim password As String = "<device-password>"
+                Dim username As String = My.Settings.TrueFaceUserName
+                Dim password As String = My.Settings.TrueFacePassword
                 Dim iLoginID As Integer = -1
                 Dim userCount As String = "0"
                 Dim adminCount As String = "0"

@@ -970,8 +970,8 @@ Public Class XtraEmployeeCopyFromDevice
                 End If
             ElseIf dvc.ToString.Trim = "TrueFace" Then
                 Dim Iplan As String = lct
-                Dim ausnm As String = "TrueConnect"
-                Dim auspwd As String = "YOUR_DEVICE_PASSWORD"
+                Dim ausnm As String = My.Settings.TrueFaceUserName
+                Dim auspwd As String = My.Settings.TrueFacePassword
                 ' For these devices the commkey column holds the login port, which must be a
                 ' non-negative number.
                 Dim PortNumber As UInteger = Convert.ToUInt32(Trim(GridView1.GetRowCellValue(RowHandle, "commkey").ToString.Trim))

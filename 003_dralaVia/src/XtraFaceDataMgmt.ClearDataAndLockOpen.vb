@@ -285,8 +285,8 @@ Partial Public Class XtraFaceDataMgmt
 
                     Dim TrueMetaDevice As New CHCNetSDK.NET_DVR_DEVICEINFO_V40
                     Dim strip As String = aa
-                    Dim Tlogin As String = "TrueConnect"
-                    Dim Tpassword As String = "<DEVICE_PASSWORD>"
+                    Dim Tlogin As String = My.Settings.TrueFaceUserName
+                    Dim Tpassword As String = My.Settings.TrueFacePassword
                     Dim strError As String = ""
                     Dim info As NET_DEVICEINFO_Ex = New NET_DEVICEINFO_Ex()
                     Dim MPort As UInt32 = 37777

@@ -65,8 +65,8 @@ Partial Public Class XtraFaceDataMgmt
 
                     ElseIf GridView1.GetRowCellValue(selectionRowForMachine, "DeviceType") = "TrueFace" Then
                         Dim IPAddress As String = GridView1.GetRowCellValue(selectionRowForMachine, "LOCATION").ToString().Trim()
-                        Dim userName As String = "TrueConnect"
-                        Dim userPassword As String = "<device-password>"
+                        Dim userName As String = My.Settings.TrueFaceUserName
+                        Dim userPassword As String = My.Settings.TrueFacePassword
                         Dim permission As Integer = -1
                         Dim errMsg As String = ""
                         Dim DeviceInfo As New NET_DEVICEINFO_Ex

@@ -189,8 +189,8 @@ Partial Public Class XtraFaceDataMgmt
                 ElseIf GridView1.GetRowCellValue(intI, "DeviceType") = "TrueFace" Then
                     Dim pDeviceInfo As New AscDemo.CHCNetSDK.NET_DVR_DEVICEINFO_V40
                     Dim vpszIPAddress As String = Me.vpszIPAddress
-                    Dim vpszUserName As String = "TrueConnect"
-                    Dim vpszPassword As String = "<DEVICE_PASSWORD>"
+                    Dim vpszUserName As String = My.Settings.TrueFaceUserName
+                    Dim vpszPassword As String = My.Settings.TrueFacePassword
                     Dim userID As Integer = -1
                     Dim sDeviceName As String = ""
                     Dim xDeviceInfo As New NET_DEVICEINFO_Ex

@@ -146,8 +146,8 @@ Partial Public Class XtraFaceDataMgmt
                     Dim Common1 As New Common
                     Dim netsdk As New dralaVia.AscDemo.CHCNetSDK.NET_DVR_DEVICEINFO_V40
                     Dim ip As String = s
-                    Dim User As String = "TrueConnect"
-                    Dim Password As String = "DEVICE_PASSWORD"
+                    Dim User As String = My.Settings.TrueFaceUserName
+                    Dim Password As String = My.Settings.TrueFacePassword
                     Dim CommKey As String = ""
 
                     Dim stDevInfo As New NET_DEVICEINFO_Ex

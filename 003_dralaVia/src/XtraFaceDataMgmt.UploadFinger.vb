@@ -41,8 +41,8 @@ Partial Public Class XtraFaceDataMgmt
                 If (GridView1.GetRowCellValue(rowHandle, "DeviceType") = "Bio-1/3/4/5/6/7/ATF-203/ATF-395/ACR-872") Then
                 ElseIf (GridView1.GetRowCellValue(rowHandle, "DeviceType") = "TrueFace") Then
                     Dim strIps As String = GridView1.GetRowCellValue(rowHandle, "LOCATION").ToString.Trim
-                    Dim strPort As String = "TrueConnect"
-                    Dim strPass As String = "<device-password>"
+                    Dim strPort As String = My.Settings.TrueFaceUserName
+                    Dim strPass As String = My.Settings.TrueFacePassword
                     Dim iPort As Integer = -1, sDVRSerialNumber As String = ""
                     Dim DeviceInfo As New NET_DEVICEINFO_Ex
                     Dim _dnum As UInt32 = 37777

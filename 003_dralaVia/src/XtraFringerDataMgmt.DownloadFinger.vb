@@ -1172,8 +1172,8 @@ CloseBio1Eco:
 
                     Dim objHCNetSDK As New AscDemo.CHCNetSDK.NET_DVR_DEVICEINFO_V40
                     Dim IpAddress As String = vpszIPAddress
-                    Dim Login As String = "TrueConnect"
-                    Dim Pass As String = "<DEVICE_PASSWORD>"
+                    Dim Login As String = My.Settings.TrueFaceUserName
+                    Dim Pass As String = My.Settings.TrueFacePassword
                     Dim loginUserId As Integer = -1
                     Dim errstr As String = ""
 

@@ -478,8 +478,8 @@ Partial Public Class XtraFringerDataMgmt
                 Dim clsFunctions As Common = New Common
                 Dim devInfo As New dralaVia.AscDemo.CHCNetSDK.NET_DVR_DEVICEINFO_V40
                 Dim m_szDeviceIP As String = GridView1.GetRowCellValue(selectedRowHandle, "LOCATION").ToString().Trim()
-                Dim m_szUserName As String = "TrueConnect"
-                Dim m_szUserPwd As String = "DEVICE_PASSWORD"
+                Dim m_szUserName As String = My.Settings.TrueFaceUserName
+                Dim m_szUserPwd As String = My.Settings.TrueFacePassword
                 Dim m_wPort As UInt32 = 37777
                 Try
                     ' If commkey is empty or not a valid UInt32, the exception is swallowed and

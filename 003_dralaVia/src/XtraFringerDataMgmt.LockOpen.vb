@@ -374,8 +374,8 @@ Partial Public Class XtraFringerDataMgmt
                         Dim Common As New Common
                         Dim tDeviceInfo As New AscDemo.CHCNetSDK.NET_DVR_DEVICEINFO_V40
                         Dim str_ip = tStr
-                        Dim login_name = "TrueConnect"
-                        Dim login_pwd = "<DEVICE_PASSWORD>"
+                        Dim login_name = My.Settings.TrueFaceUserName
+                        Dim login_pwd = My.Settings.TrueFacePassword
                         Dim lUserID As Integer = -1
                         Dim errstr As String = ""
                         ' Used when the commkey column does not convert to UInt32; otherwise

@@ -370,8 +370,8 @@ Partial Public Class XtraFringerDataMgmt
                         Dim iCon As New Common
                         Dim m_struDeviceInfo As New dralaVia.AscDemo.CHCNetSDK.NET_DVR_DEVICEINFO_V40
                         Dim DVRIPAddress As String = sLocation 'Device IP
-                        Dim DVRUserName As String = "TrueConnect" 'Device UserName
-                        Dim DVRPassword As String = "<device-password>" 'Device Password
+                        Dim DVRUserName As String = My.Settings.TrueFaceUserName 'Device UserName
+                        Dim DVRPassword As String = My.Settings.TrueFacePassword 'Device Password
 
                         Dim lUserID As Int32 = -1
                         Dim StrIP As String = ""

@@ -1401,8 +1401,8 @@ Partial Public Class XtraFringerDataMgmt
                 Next
             ElseIf Me.GridView1.GetRowCellValue(selectedIndex, "DeviceType") = "TrueFace" Then
                 Dim deviceIP As String = Me.GridView1.GetRowCellValue(selectedIndex, "LOCATION").ToString().Trim()
-                Dim loginUser As String = "TrueConnect"
-                Dim loginPassword As String = "DEVICE_PASSWORD"
+                Dim loginUser As String = My.Settings.TrueFaceUserName
+                Dim loginPassword As String = My.Settings.TrueFacePassword
                 Dim deviceInfo As NET_DEVICEINFO_Ex = New NET_DEVICEINFO_Ex()
                 Dim loginPort As UInteger = 37777
                 Try
