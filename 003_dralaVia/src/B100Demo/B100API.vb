@@ -7,8 +7,8 @@ Namespace B100Demo
 ''' free it after the call; the runtime neither allocates nor frees it. The text written there can
 ''' be read back with Marshal.PtrToStringAnsi. The delegates passed to F_Init become native function
 ''' pointers. Keep each delegate in a field for as long as the DLL may call it; if the delegate is
-''' garbage-collected, the DLL ends up calling freed code. Both F_DeleteUsers declarations bind to
-''' the one export, and the number of arguments given decides which parameter list is passed to it.
+''' garbage-collected, the DLL ends up calling freed code. The DLL exports one F_DeleteUsers; the
+''' five-argument F_DeleteUsers calls it with the users counted in userIdList and dataType "user".
 ''' </summary>
 Public Class B100API
 
@@ -108,7 +108,9 @@ Public Class B100API
     ''' <param name="resultBuf">结果缓冲区。不能为0</param>
     ''' <param name="resultLen">结果缓冲区长度</param>
     ''' <returns>resultbuf  -返回删除结果。返回的数据分为2部分：status和数量、USERS（删除的用户）、CARDS（删除的卡），注:返回的用户数据实际上是个json数组。json示例如下：{"status":0,"msg":"操作成功"}{"1":"zhangsan","2":"lisi"}</returns>
-    Public Declare Function F_DeleteUsers Lib "B100.dll" Alias "F_DeleteUsers" (ByVal a20IP As String, ByVal a20Port As Integer, ByVal userIdList As String, ByVal resultBuf As IntPtr, ByVal resultLen As Integer) As Integer
+    Public Shared Function F_DeleteUsers(ByVal a20IP As String, ByVal a20Port As Integer, ByVal userIdList As String, ByVal resultBuf As IntPtr, ByVal resultLen As Integer) As Integer
+        Return F_DeleteUsers(a20IP, a20Port, userIdList.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Length, "user", userIdList, resultBuf, resultLen)
+    End Function
 
 
     ''' <summary>
