@@ -368,9 +368,9 @@ Partial Public Class XtraFringerDataMgmt
             End If
             Try
                 If ds.Tables(0).Rows(0)("Cardnumber").ToString.Trim() <> "" Then
-                    ' CInt fails for card numbers beyond the Int32 range, such as 3000000000, and
-                    ' fails for non-numeric text. The Catch below then skips setting the card.
-                    Dim cardNo As String = CInt(ds.Tables(0).Rows(0)("Cardnumber").ToString.Trim())
+                    ' CLng keeps card numbers beyond the Int32 range, such as 3000000000. It fails
+                    ' for non-numeric text, and the Catch below then skips setting the card.
+                    Dim cardNo As String = CLng(ds.Tables(0).Rows(0)("Cardnumber").ToString.Trim())
                     Dim ret = fmVF.FK_SetPasswordAndCardToEnrollDataBuf(mbytEnrollData, BACKUP_CARD, CLng(cardNo))
                 End If
             Catch ex As Exception
