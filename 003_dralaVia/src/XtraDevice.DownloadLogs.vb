@@ -886,8 +886,8 @@ Partial Public Class XtraDevice
 
 
                 Dim sDevIP As String = ID
-                Dim sUserName As String = "deviceuser"
-                Dim sPWD As String = "<DEVICE_PASSWORD>"
+                Dim sUserName As String = My.Settings.TrueFaceUserName
+                Dim sPWD As String = My.Settings.TrueFacePassword
                 Dim iLoginID As Integer = -1
                 Dim Error_ As String = ""
                 Dim stuDeviceInfo As NET_DEVICEINFO_Ex

@@ -544,8 +544,8 @@ Partial Public Class XtraFringerDataMgmt
                     ElseIf GridView1.GetRowCellValue(i, "DeviceType") = "TrueFace" Then
 
                         Dim ipaddress As String = GridView1.GetRowCellValue(i, "LOCATION").ToString().Trim()
-                        Dim usernameVal As String = "deviceuser"
-                        Dim passwordVal As String = "<DEVICE_PASSWORD>"
+                        Dim usernameVal As String = My.Settings.TrueFaceUserName
+                        Dim passwordVal As String = My.Settings.TrueFacePassword
                         Dim Logid As Int32 = -1
                         Dim deviceSerialnumStr = ""
                         Dim newdevice As NET_DEVICEINFO_Ex = New NET_DEVICEINFO_Ex

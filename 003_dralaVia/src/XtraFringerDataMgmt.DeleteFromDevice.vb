@@ -833,8 +833,8 @@ Partial Public Class XtraFringerDataMgmt
                         End If
                     ElseIf GridView1.GetRowCellValue(selectedRowHandle, "DeviceType") = "TrueFace" Then
                         Dim m_strDeviceIP As String = Me.GridView1.GetRowCellValue(selectedRowHandle, "LOCATION").ToString.Trim
-                        Dim m_strUserName As String = "deviceuser"
-                        Dim m_strPassword As String = "DEVICE_PASSWORD"
+                        Dim m_strUserName As String = My.Settings.TrueFaceUserName
+                        Dim m_strPassword As String = My.Settings.TrueFacePassword
                         Dim m_nPort As Integer = -1
                         Dim errormsg As String = ""
 

@@ -88,7 +88,7 @@ Public Class XtraRealTimePunchesUltra
             If HDeviceType.Trim = "TrueFace" Then
                 Dim DeviceInfo_info_Ultra As New NET_DEVICEINFO_Ex()
 
-                m_LoginID = NETClient.LoginWithHighLevelSecurity(DeviceAdd, commkey, "<DEVICE_USER>", "<DEVICE_PASSWORD>", EM_LOGIN_SPAC_CAP_TYPE.TCP, IntPtr.Zero, DeviceInfo_info_Ultra)
+                m_LoginID = NETClient.LoginWithHighLevelSecurity(DeviceAdd, commkey, My.Settings.TrueFaceUserName, My.Settings.TrueFacePassword, EM_LOGIN_SPAC_CAP_TYPE.TCP, IntPtr.Zero, DeviceInfo_info_Ultra)
 
 
                 If IntPtr.Zero = m_LoginID Then
