@@ -571,9 +571,8 @@ Partial Public Class XtraFaceDataMgmt
         ' The index is raised before sending, so m_iSendIndex points at the record in flight, and
         ' the callbacks use it to name the card and employee number.
         m_iSendIndex = m_iSendIndex + 1
-        Dim strTemp As String = "0"
-        Dim iFingerPrintNum As Integer = 0
-        Int32.TryParse(strTemp, iFingerPrintNum)
+        ' The records to send are those UpdateFingerPrintCfg has filled in, which sets dwSize.
+        Dim iFingerPrintNum As Integer = m_struRecordCardCfg.Count(Function(r) r.dwSize <> 0)
         If (m_iSendIndex >= iFingerPrintNum) Then
             Return True
         End If
