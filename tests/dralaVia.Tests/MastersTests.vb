@@ -155,6 +155,17 @@ Public Class MastersTests
         Assert.Single(Messages)
     End Sub
 
+    ' A day's manual OT and its approval are stored through the time register's adapter, when the row is added and when it is changed.
+    <Fact> Sub TimeRegisterAdapterStoresManualOTAndApproval()
+        Setting("CYNOTRAConnectionString", Common.ConnectionString)
+        Dim t = New CYNOTRADataSet().Tables("tblTimeRegister"), a As Object = New CYNOTRADataSetTableAdapters.tblTimeRegisterTableAdapter
+        Dim r = t.NewRow() : r("PAYCODE") = "E1" : r("DateOFFICE") = D : r("ManOTDuration") = "90" : r("OTApprove") = "N" : t.Rows.Add(r)
+        a.Update({r})
+        Assert.Equal({"90 N"}, Rows("select ManOTDuration, OTApprove from tblTimeRegister"))
+        r("ManOTDuration") = "120" : r("OTApprove") = "Y" : a.Update({r})
+        Assert.Equal({"120 Y"}, Rows("select ManOTDuration, OTApprove from tblTimeRegister"))
+    End Sub
+
     <Fact> Sub PayrollEmployeeDialogSavesThePayMasterRow()
         XtraEmployeePayroll.EmpId = "E1"
         For Each basic In {"x", "20000"}

@@ -229,17 +229,18 @@ Namespace CYNOTRADataSetTableAdapters
                 "[SECONDHALFLEAVECODE], [REASON], [SHIFT], [SHIFTATTENDED], [IN1], [IN2], [OUT1], [OUT2], [IN1MANNUAL], [IN2MANNUAL], " & _
                 "[OUT1MANNUAL], [OUT2MANNUAL], [LEAVEVALUE], [PRESENTVALUE], [ABSENTVALUE], [HOLIDAY_VALUE], [WO_VALUE], [OUTWORKDURATION], " & _
                 "[LEAVETYPE], [LEAVECODE], [LEAVEAMOUNT], [LEAVEAMOUNT1], [LEAVEAMOUNT2], [FLAG], [LEAVEAPRDate], [VOUCHER_NO], [ReasonCode], " & _
-                "[AbsentSMS], [LateSMS], [InSMS], [OutSMS]) VALUES (@PAYCODE, @DateOFFICE, @SHIFTSTARTTIME, @SHIFTENDTIME, @LUNCHSTARTTIME, " & _
+                "[AbsentSMS], [LateSMS], [InSMS], [OutSMS], [ManOTDuration], [OTApprove]) VALUES (@PAYCODE, @DateOFFICE, @SHIFTSTARTTIME, @SHIFTENDTIME, @LUNCHSTARTTIME, " & _
                 "@LUNCHENDTIME, @HOURSWORKED, @EXCLUNCHHOURS, @OTDURATION, @OSDURATION, @OTAMOUNT, @EARLYARRIVAL, @EARLYDEPARTURE, @LATEARRIVAL, " & _
                 "@LUNCHEARLYDEPARTURE, @LUNCHLATEARRIVAL, @TOTALLOSSHRS, @STATUS, @LEAVETYPE1, @LEAVETYPE2, @FIRSTHALFLEAVECODE, @SECONDHALFLEAVECODE, " & _
                 "@REASON, @SHIFT, @SHIFTATTENDED, @IN1, @IN2, @OUT1, @OUT2, @IN1MANNUAL, @IN2MANNUAL, @OUT1MANNUAL, @OUT2MANNUAL, @LEAVEVALUE, " & _
                 "@PRESENTVALUE, @ABSENTVALUE, @HOLIDAY_VALUE, @WO_VALUE, @OUTWORKDURATION, @LEAVETYPE, @LEAVECODE, @LEAVEAMOUNT, @LEAVEAMOUNT1, " & _
-                "@LEAVEAMOUNT2, @FLAG, @LEAVEAPRDate, @VOUCHER_NO, @ReasonCode, @AbsentSMS, @LateSMS, @InSMS, @OutSMS);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+                "@LEAVEAMOUNT2, @FLAG, @LEAVEAPRDate, @VOUCHER_NO, @ReasonCode, @AbsentSMS, @LateSMS, @InSMS, @OutSMS, @ManOTDuration, @OTApprove);" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                 "SELECT PAYCODE, DateOFFICE, SHIFTSTARTTIME, SHIFTENDTIME, LUNCHSTARTTIME, LUNCHENDTIME, HOURSWORKED, EXCLUNCHHOURS, OTDURATION, " & _
                 "OSDURATION, OTAMOUNT, EARLYARRIVAL, EARLYDEPARTURE, LATEARRIVAL, LUNCHEARLYDEPARTURE, LUNCHLATEARRIVAL, TOTALLOSSHRS, STATUS, " & _
                 "LEAVETYPE1, LEAVETYPE2, FIRSTHALFLEAVECODE, SECONDHALFLEAVECODE, REASON, SHIFT, SHIFTATTENDED, IN1, IN2, OUT1, OUT2, IN1MANNUAL, " & _
                 "IN2MANNUAL, OUT1MANNUAL, OUT2MANNUAL, LEAVEVALUE, PRESENTVALUE, ABSENTVALUE, HOLIDAY_VALUE, WO_VALUE, OUTWORKDURATION, LEAVETYPE, " & _
-                "LEAVECODE, LEAVEAMOUNT, LEAVEAMOUNT1, LEAVEAMOUNT2, FLAG, LEAVEAPRDate, VOUCHER_NO, ReasonCode, AbsentSMS, LateSMS, InSMS, OutSMS " & _
+                "LEAVECODE, LEAVEAMOUNT, LEAVEAMOUNT1, LEAVEAMOUNT2, FLAG, LEAVEAPRDate, VOUCHER_NO, ReasonCode, AbsentSMS, LateSMS, InSMS, OutSMS, " & _
+                "ManOTDuration, OTApprove " & _
                 "FROM tblTimeRegister WHERE (DateOFFICE = @DateOFFICE) AND (PAYCODE = @PAYCODE)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PAYCODE", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PAYCODE", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -294,6 +295,8 @@ Namespace CYNOTRADataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LateSMS", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LateSMS", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InSMS", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InSMS", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OutSMS", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OutSMS", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ManOTDuration", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ManOTDuration", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OTApprove", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OTApprove", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [tblTimeRegister] SET [PAYCODE] = @PAYCODE, [DateOFFICE] = @DateOFFICE, [SHIFTSTARTTIME] = @SHIFTSTARTTIME, " & _
@@ -308,7 +311,8 @@ Namespace CYNOTRADataSetTableAdapters
                 "[ABSENTVALUE] = @ABSENTVALUE, [HOLIDAY_VALUE] = @HOLIDAY_VALUE, [WO_VALUE] = @WO_VALUE, [OUTWORKDURATION] = @OUTWORKDURATION, " & _
                 "[LEAVETYPE] = @LEAVETYPE, [LEAVECODE] = @LEAVECODE, [LEAVEAMOUNT] = @LEAVEAMOUNT, [LEAVEAMOUNT1] = @LEAVEAMOUNT1, " & _
                 "[LEAVEAMOUNT2] = @LEAVEAMOUNT2, [FLAG] = @FLAG, [LEAVEAPRDate] = @LEAVEAPRDate, [VOUCHER_NO] = @VOUCHER_NO, " & _
-                "[ReasonCode] = @ReasonCode, [AbsentSMS] = @AbsentSMS, [LateSMS] = @LateSMS, [InSMS] = @InSMS, [OutSMS] = @OutSMS" & _
+                "[ReasonCode] = @ReasonCode, [AbsentSMS] = @AbsentSMS, [LateSMS] = @LateSMS, [InSMS] = @InSMS, [OutSMS] = @OutSMS, " & _
+                "[ManOTDuration] = @ManOTDuration, [OTApprove] = @OTApprove" & _
                 " WHERE (([PAYCODE] = @Original_PAYCODE) AND ([DateOFFICE] = @Original_DateOFFICE)" & _
                 " AND ((@IsNull_SHIFTSTARTTIME = 1 AND [SHIFTSTARTTIME] IS NULL) OR ([SHIFTSTARTTIME] = @Original_SHIFTSTARTTIME))" & _
                 " AND ((@IsNull_SHIFTENDTIME = 1 AND [SHIFTENDTIME] IS NULL) OR ([SHIFTENDTIME] = @Original_SHIFTENDTIME))" & _
@@ -364,7 +368,8 @@ Namespace CYNOTRADataSetTableAdapters
                 "OSDURATION, OTAMOUNT, EARLYARRIVAL, EARLYDEPARTURE, LATEARRIVAL, LUNCHEARLYDEPARTURE, LUNCHLATEARRIVAL, TOTALLOSSHRS, STATUS, " & _
                 "LEAVETYPE1, LEAVETYPE2, FIRSTHALFLEAVECODE, SECONDHALFLEAVECODE, REASON, SHIFT, SHIFTATTENDED, IN1, IN2, OUT1, OUT2, IN1MANNUAL, " & _
                 "IN2MANNUAL, OUT1MANNUAL, OUT2MANNUAL, LEAVEVALUE, PRESENTVALUE, ABSENTVALUE, HOLIDAY_VALUE, WO_VALUE, OUTWORKDURATION, LEAVETYPE, " & _
-                "LEAVECODE, LEAVEAMOUNT, LEAVEAMOUNT1, LEAVEAMOUNT2, FLAG, LEAVEAPRDate, VOUCHER_NO, ReasonCode, AbsentSMS, LateSMS, InSMS, OutSMS " & _
+                "LEAVECODE, LEAVEAMOUNT, LEAVEAMOUNT1, LEAVEAMOUNT2, FLAG, LEAVEAPRDate, VOUCHER_NO, ReasonCode, AbsentSMS, LateSMS, InSMS, OutSMS, " & _
+                "ManOTDuration, OTApprove " & _
                 "FROM tblTimeRegister WHERE (DateOFFICE = @DateOFFICE) AND (PAYCODE = @PAYCODE)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PAYCODE", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PAYCODE", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -419,6 +424,8 @@ Namespace CYNOTRADataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LateSMS", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "LateSMS", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@InSMS", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "InSMS", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OutSMS", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OutSMS", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ManOTDuration", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ManOTDuration", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OTApprove", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "OTApprove", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_PAYCODE", Global.System.Data.SqlDbType.[Char], 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PAYCODE", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_DateOFFICE", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DateOFFICE", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_SHIFTSTARTTIME", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SHIFTSTARTTIME", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))

@@ -193,6 +193,8 @@ Namespace CYNOTRADataSetTableAdapters
                     ByVal LateSMS As String, _
                     ByVal InSMS As String, _
                     ByVal OutSMS As String, _
+                    ByVal ManOTDuration As String, _
+                    ByVal OTApprove As String, _
                     ByVal Original_PAYCODE As String, _
                     ByVal Original_DateOFFICE As Date, _
                     ByVal Original_SHIFTSTARTTIME As Global.System.Nullable(Of Date), _
@@ -298,6 +300,8 @@ Namespace CYNOTRADataSetTableAdapters
                     LateSMS, _
                     InSMS, _
                     OutSMS, _
+                    ManOTDuration, _
+                    OTApprove, _
                     Original_PAYCODE, _
                     Original_DateOFFICE, _
                     Original_SHIFTSTARTTIME, _

@@ -62,7 +62,9 @@ Namespace CYNOTRADataSetTableAdapters
                     ByVal AbsentSMS As String,  _
                     ByVal LateSMS As String,  _
                     ByVal InSMS As String,  _
-                    ByVal OutSMS As String) As Integer
+                    ByVal OutSMS As String,  _
+                    ByVal ManOTDuration As String,  _
+                    ByVal OTApprove As String) As Integer
             If (PAYCODE Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("PAYCODE")
             Else
@@ -318,6 +320,16 @@ Namespace CYNOTRADataSetTableAdapters
                 Me.Adapter.InsertCommand.Parameters(51).Value = Global.System.DBNull.Value
             Else
                 Me.Adapter.InsertCommand.Parameters(51).Value = CType(OutSMS, String)
+            End If
+            If (ManOTDuration Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(52).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(52).Value = CType(ManOTDuration, String)
+            End If
+            If (OTApprove Is Nothing) Then
+                Me.Adapter.InsertCommand.Parameters(53).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.InsertCommand.Parameters(53).Value = CType(OTApprove, String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
