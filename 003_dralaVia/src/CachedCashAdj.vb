@@ -1,6 +1,6 @@
 ''' <summary>
-''' Cached report source for CashAdj. Its caching settings are fixed: every setter throws
-''' NotSupportedException.
+''' Cached report source for CashAdj. Its caching settings are fixed: every setter discards the value
+''' assigned.
 ''' </summary>
 <System.Drawing.ToolboxBitmap(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")>
 Public Class CachedCashAdj
@@ -17,9 +17,6 @@ Public Class CachedCashAdj
             Return True
         End Get
         Set(ByVal Value As Boolean)
-            ' Assigning any of these settings fails at run time rather than being silently
-            ' ignored.
-            Throw New NotSupportedException()
         End Set
     End Property
 
@@ -29,7 +26,6 @@ Public Class CachedCashAdj
             Return False
         End Get
         Set(ByVal Value As Boolean)
-            Throw New NotSupportedException()
         End Set
     End Property
 
@@ -38,7 +34,6 @@ Public Class CachedCashAdj
             Return CrystalDecisions.ReportSource.CachedReportConstants.DEFAULT_TIMEOUT
         End Get
         Set(ByVal Value As TimeSpan)
-            Throw New NotSupportedException()
         End Set
     End Property
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport

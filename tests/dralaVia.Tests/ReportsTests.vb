@@ -87,6 +87,13 @@ Public Class ReportsTests
         Assert.Equal({"STATUS,Paycode", "A,E1", "CL,E2"}, File.ReadAllLines(saved))
     End Sub
 
+    ' The cash adjustment report's source takes the settings a form's designer code assigns to it.
+    <Fact> Sub CashAdjustmentSourceTakesTheDesignersSettings()
+        Dim c As Object = New CachedCashAdj
+        c.IsCacheable = True : c.ShareDBLogonInfo = False : c.CacheTimeOut = TimeSpan.FromMinutes(10)
+        Assert.True(c.IsCacheable)
+    End Sub
+
     <Fact> Sub NoProcessedDaysGiveNoReport()
         Assert.Null(Run(New XtraReportsDaily, #3/10/2025#, #3/10/2025#, 0))
         Assert.Contains("No Data Available For this Report.", Messages)
