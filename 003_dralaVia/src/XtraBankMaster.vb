@@ -57,7 +57,8 @@ Public Class XtraBankMaster
         XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("deletesuccess", cul), res_man.GetString("msgsuccess", cul) & "</size>")
     End Sub
 
-    Private Sub GridView1_RowUpdated1(sender As Object, e As RowObjectEventArgs) Handles GridView1.RowUpdated
+    ' Not a RowUpdated handler: GridView1_RowUpdated saves and logs each row once, after listing its changes.
+    Private Sub GridView1_RowUpdated1(sender As Object, e As RowObjectEventArgs)
         TblBankTableAdapter.Update(CYNOTRADataSet.tblBank)
         TblBank1TableAdapter1.Update(CYNOTRADataSet.tblBank1)
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then

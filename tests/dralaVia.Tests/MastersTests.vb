@@ -64,6 +64,17 @@ Public Class MastersTests
         Assert.False(v.UpdateCurrentRow())
     End Sub
 
+    ' Editing a bank's name saves the row once and logs it once, with the old and new name.
+    <Fact> Sub BankEditIsLoggedOnceWithItsChanges()
+        Seed("insert into tblBank (BANKCODE, BANKNAME) values ('B1', 'State Bank')")
+        Dim v = Ctl(Open(New XtraBankMaster), "GridControl1").MainView
+        v.FocusedRowHandle = v.LocateByValue("BANKCODE", "B1") : v.SetRowCellValue(v.FocusedRowHandle, "BANKNAME", "SBI") : v.UpdateCurrentRow()
+        Dim log = File.ReadAllText(Path.Combine(Work, "ProcessLog", "Log_" & Now.ToString("yyyyMMdd") & ".txt"))
+        Assert.Equal("SBI", Value("select BANKNAME from tblBank where BANKCODE = 'B1'"))
+        Assert.Equal(1, log.Split(vbTab).Count(Function(x) x.StartsWith("Bank")))
+        Assert.Contains("BANKNAME: 'State Bank' " & ChrW(&H2192) & " 'SBI'", log)
+    End Sub
+
     <Fact> Sub EmployeeGroupDialogAddsEditsAndCopiesTheRulesToItsEmployees()
         XtraEmployeeGroup.GpId = ""
         Save(New XtraEmpGrpEdit, ("TextEditGroupId", "G3"), ("TextEditGroupName", "Night"), ("LookUpEditShift", "GEN"), ("CheckEditRTC", True))
