@@ -38,8 +38,9 @@ Public Class XtraEmpGroupEditDemo
         reader.Close()
         sr.Close()
 
-        ' con is created only in this branch. With Access it stays Nothing.
+        ' Access saves through con1, every other server through con.
         If Common.servername = "Access" Then
+            con1 = New OleDb.OleDbConnection(Common.ConnectionString)
         Else
             con = New SqlClient.SqlConnection(Common.ConnectionString)
 
@@ -55,6 +56,18 @@ Public Class XtraEmpGroupEditDemo
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+        If Common.servername = "Access" Then
+            con1.Open()
+            Try
+                Dim cmd1 As New OleDb.OleDbCommand("insert into EmployeeGroup (GroupId, GroupName) values(@GroupId, @GroupName)", con1)
+                cmd1.Parameters.AddWithValue("@GroupId", TextEdit1.Text)
+                cmd1.Parameters.AddWithValue("@GroupName", TextEdit2.Text)
+                cmd1.ExecuteNonQuery()
+            Finally
+                con1.Close()
+            End Try
+            Exit Sub
+        End If
         con.Open()
         Try
             cmd = New SqlCommand("insert into EmployeeGroup (GroupId, GroupName) values(@GroupId, @GroupName)", con)
