@@ -259,7 +259,7 @@ loop1:
         ' count columns.
         xlapp.Cells(ro, 5) = "Company Name:" & g_CompanyNames
         ro = ro + 1
-        xlapp.Cells(ro, 5) = "Run Date & Time :" & Format(Now, "dd/mm/yyyy HH:MM")
+        xlapp.Cells(ro, 5) = "Run Date & Time :" & Format(Now, "dd/MM/yyyy HH:mm")
 
         ro = ro + 2
         xlapp.Cells.Font.Size = 10

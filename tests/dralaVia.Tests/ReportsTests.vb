@@ -94,6 +94,20 @@ Public Class ReportsTests
         Assert.True(c.IsCacheable)
     End Sub
 
+    ' The canteen's monthly Excel workbook is headed with the day and time it was run.
+    <Fact> Sub CanteenMonthlyWorkbookShowsTheRunDateAndTime()
+        Seed("insert into tblCatagory (CAT, CATAGORYNAME) values ('K', 'Staff')", "update TblEmployee set CAT = 'K'")
+        Common.ExecSql("insert into tblcanteen (CARDNO, OFFICEPUNCH, PURPOSE) values ('101', @p0, 'L')", Now.Date.AddHours(13))
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(GetType(Common).Assembly.Location), "Reports"))
+        Dim uc = Open(New XtraCanteenReport), f = R.NonPublic Or R.Instance
+        Ctl(uc, "DateEdit1").DateTime = Now.Date : Ctl(uc, "DateEdit2").DateTime = Now.Date
+        GetType(XtraCanteenReport).GetField("g_RepMealtype", f).SetValue(uc, "A")
+        uc.Xl_MonthlyConsumption("")
+        Dim book = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(GetType(XtraCanteenReport).GetField("mstrFile_Name", f).GetValue(uc))
+        Dim run = DateTime.ParseExact(book.Worksheets(1).Cells(2, 5).Value.ToString.Replace("Run Date & Time :", ""), "dd/MM/yyyy HH:mm", Globalization.CultureInfo.CurrentCulture)
+        Assert.InRange(run, Now.AddMinutes(-2), Now)
+    End Sub
+
     <Fact> Sub NoProcessedDaysGiveNoReport()
         Assert.Null(Run(New XtraReportsDaily, #3/10/2025#, #3/10/2025#, 0))
         Assert.Contains("No Data Available For this Report.", Messages)
