@@ -820,6 +820,11 @@ Partial Public Class Common
         For Each r As DataRow In MachineNonAdmin.Rows
             If r("DeviceType").ToString.Trim.ToUpper.Contains("ULTRA") Or r("DeviceType").ToString.Trim.ToUpper.Contains("TRUEFACE") Or r("DeviceType").ToString.Trim.ToUpper.Contains("HKSERIES") Then MachineNonAdminUltra.ImportRow(r)
         Next
+        ' The real-time and Hikvision listeners find a terminal by its address (Rows.Find); two terminals on one address leave the table without a key.
+        Try
+            MachineNonAdminUltra.PrimaryKey = {MachineNonAdminUltra.Columns("LOCATION")}
+        Catch ex As Exception
+        End Try
     End Sub
 
     ' Numbers EmployeeGroup.Id 1..n in GroupId order; EmpGrpArr is indexed by it.
@@ -922,7 +927,7 @@ Partial Public Class Common
             "TWAccessDBName,OnlineStartUp,PrcessMode;tblUser:Auth_Branch,BackUpSetting,Branch,BranchAdd,BranchDel,BranchModi,BulkSMS,Canteen,DalyReport," &
             "DBSetting,DeviceAdd,DeviceDelete,DeviceMgmt,DeviceModi,EmailSetting,IsCompliance,LeaveReport,LogMgmt,MonthlyReport,ParallelSetting,SMSSetting," &
             "UserSetupTemplate;MachineRawPunch:Temperature,MaskStatus,IsAbnomal,VerifyMode,MachineCarNo,IsIOCLCheck,IsFENRIVOCheck,DownloadedTime;" &
-            "tblMachine:LEDIP,TimeZone;tblTimeRegister:ManualRoster,WBR_Flag;InstallSystemInfo:LastUpdated").Split(";"c)
+            "tblMachine:LEDIP,TimeZone,AlowVisitor,SaveImage;tblTimeRegister:ManualRoster,WBR_Flag;InstallSystemInfo:LastUpdated").Split(";"c)
         For Each t As String In cols
             Dim parts() As String = t.Split(":"c)
             Dim have As DataTable

@@ -419,6 +419,8 @@ CREATE TABLE [tblMachine] (
   [TimeZone] varchar(50),
   [HLogin] varchar(50),
   [HPassword] varchar(50),
+  [AlowVisitor] char(1),
+  [SaveImage] char(1),
   PRIMARY KEY ([ID_NO])
 );
 CREATE TABLE [tblSetup] (

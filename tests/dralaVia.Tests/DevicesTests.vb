@@ -360,6 +360,17 @@ Public Class DevicesTests
         Assert.Equal({"2"}, Enumerable.Range(0, v.RowCount).Select(Function(h) v.GetRowCellValue(h, "ID_NO").ToString.Trim))
     End Sub
 
+    ' A Hikvision terminal's punch handed to the real-time monitor is saved under its terminal's number.
+    <Fact> Sub HikvisionPunchIsSavedUnderItsTerminal()
+        Device("3", "10.0.0.3", "HKSeries")
+        Common.loadDevice()
+        Using f As New XtraRealTimePunchesUltra
+            f.Show()
+            f.saveattlog("1", #3/3/2025 9:15:00 AM#, "", "", "", "", "", "10.0.0.3", "", 75)
+        End Using
+        Assert.Equal({"000000000001 09:15 3 E1"}, Punches())
+    End Sub
+
     ' A TrueFace terminal whose time zone in the device list is 05:30: its punch is stored 5 h 30 min later.
     <Fact> Sub TrueFacePunchTakesTheTimeZoneOfItsTerminal()
         Device("2", "10.0.0.12", "TrueFace", 37777, Store.With("10.0.0.12", Function(dev) dev.Serial))
