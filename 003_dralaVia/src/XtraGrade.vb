@@ -64,7 +64,8 @@ Public Class XtraGrade
         XtraMessageBox.Show(ulf, "<size=10>" & Common.res_man.GetString("deletesuccess", Common.cul) & "</size>", Common.res_man.GetString("msgsuccess", Common.cul))
     End Sub
 
-    Private Sub GridView1_RowUpdated1(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridView1.RowUpdated
+    ' Not a RowUpdated handler: GridView1_RowUpdated saves and logs each row once, after listing its changes.
+    Private Sub GridView1_RowUpdated1(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs)
         Me.TblGradeTableAdapter.Update(Me.CYNOTRADataSet.tblGrade)
         Me.TblGrade1TableAdapter1.Update(Me.CYNOTRADataSet.tblGrade1)
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then

@@ -84,11 +84,8 @@ Public Class XtraShift
         XtraMessageBox.Show(ulf, "<size=10>" & res_man.GetString("deletesuccess", cul) & "</size>", res_man.GetString("msgsuccess", cul))
     End Sub
 
-    ''' <summary>
-    ''' This handler and GridView1_RowUpdated both handle RowUpdated, so each edit runs both saves
-    ''' and writes both log entries.
-    ''' </summary>
-    Private Sub GridView1_RowUpdated1(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridView1.RowUpdated
+    ' Not a RowUpdated handler: GridView1_RowUpdated saves and logs each row once, after listing its changes.
+    Private Sub GridView1_RowUpdated1(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs)
         Me.TblShiftMasterTableAdapter.Update(Me.CYNOTRADataSet.tblShiftMaster)
         Me.TblShiftMaster1TableAdapter1.Update(Me.CYNOTRADataSet.tblShiftMaster1)
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) = True Then
@@ -119,8 +116,7 @@ Public Class XtraShift
 
     ''' <summary>
     ''' Logs a per-column change summary for edited rows. It relies on the row still holding its
-    ''' pre-edit Original version. Once any adapter Update has accepted the changes, Original equals
-    ''' Current and the summary reads "No changes detected."
+    ''' pre-edit Original version, so the summary is built before the Update below accepts the changes.
     ''' </summary>
     Private Sub GridView1_RowUpdated(ByVal sender As Object, ByVal e As RowObjectEventArgs) Handles GridView1.RowUpdated
         Dim shiftID As String = ""

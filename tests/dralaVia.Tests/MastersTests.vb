@@ -64,15 +64,19 @@ Public Class MastersTests
         Assert.False(v.UpdateCurrentRow())
     End Sub
 
-    ' Editing a bank's name saves the row once and logs it once, with the old and new name.
-    <Fact> Sub BankEditIsLoggedOnceWithItsChanges()
-        Seed("insert into tblBank (BANKCODE, BANKNAME) values ('B1', 'State Bank')")
-        Dim v = Ctl(Open(New XtraBankMaster), "GridControl1").MainView
-        v.FocusedRowHandle = v.LocateByValue("BANKCODE", "B1") : v.SetRowCellValue(v.FocusedRowHandle, "BANKNAME", "SBI") : v.UpdateCurrentRow()
+    ' Editing a row of a master grid saves it once and logs it once, with the old and new value.
+    <Theory>
+    <InlineData("XtraBankMaster", "tblBank", "BANKCODE", "BANKNAME", "Bank")>
+    <InlineData("XtraGrade", "tblGrade", "GradeCode", "GradeName", "Grade")>
+    <InlineData("XtraShift", "tblShiftMaster", "SHIFT", "SHIFTPOSITION", "Shift")>
+    Sub MasterEditIsLoggedOnceWithItsChanges(screen As String, table As String, code As String, name As String, logged As String)
+        Common.ExecSql($"delete from {table}") : Seed($"insert into {table} ({code}, {name}) values ('B1', 'State Bank')")
+        Dim v = Ctl(Open(CType(Activator.CreateInstance(GetType(Common).Assembly.GetType("dralaVia." & screen)), Control)), "GridControl1").MainView
+        v.FocusedRowHandle = v.LocateByValue(code, "B1") : v.SetRowCellValue(v.FocusedRowHandle, name, "SBI") : v.UpdateCurrentRow()
         Dim log = File.ReadAllText(Path.Combine(Work, "ProcessLog", "Log_" & Now.ToString("yyyyMMdd") & ".txt"))
-        Assert.Equal("SBI", Value("select BANKNAME from tblBank where BANKCODE = 'B1'"))
-        Assert.Equal(1, log.Split(vbTab).Count(Function(x) x.StartsWith("Bank")))
-        Assert.Contains("BANKNAME: 'State Bank' " & ChrW(&H2192) & " 'SBI'", log)
+        Assert.Equal("SBI", Value($"select {name} from {table} where {code} = 'B1'"))
+        Assert.Equal(1, log.Split(vbTab).Count(Function(x) x.StartsWith(logged)))
+        Assert.Contains($"{name}: 'State Bank' " & ChrW(&H2192) & " 'SBI'", log)
     End Sub
 
     <Fact> Sub EmployeeGroupDialogAddsEditsAndCopiesTheRulesToItsEmployees()
