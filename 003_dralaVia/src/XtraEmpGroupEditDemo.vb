@@ -38,9 +38,8 @@ Public Class XtraEmpGroupEditDemo
         reader.Close()
         sr.Close()
 
-        ' Access saves through con1, every other server through con.
+        ' con is created only in this branch. With Access, Save goes through Common's connection.
         If Common.servername = "Access" Then
-            con1 = New OleDb.OleDbConnection(Common.ConnectionString)
         Else
             con = New SqlClient.SqlConnection(Common.ConnectionString)
 
@@ -57,15 +56,7 @@ Public Class XtraEmpGroupEditDemo
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         If Common.servername = "Access" Then
-            con1.Open()
-            Try
-                Dim cmd1 As New OleDb.OleDbCommand("insert into EmployeeGroup (GroupId, GroupName) values(@GroupId, @GroupName)", con1)
-                cmd1.Parameters.AddWithValue("@GroupId", TextEdit1.Text)
-                cmd1.Parameters.AddWithValue("@GroupName", TextEdit2.Text)
-                cmd1.ExecuteNonQuery()
-            Finally
-                con1.Close()
-            End Try
+            Common.ExecSql("insert into EmployeeGroup (GroupId, GroupName) values(@p0, @p1)", TextEdit1.Text, TextEdit2.Text)
             Exit Sub
         End If
         con.Open()
