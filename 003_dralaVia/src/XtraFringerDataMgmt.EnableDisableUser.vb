@@ -45,8 +45,8 @@ Partial Public Class XtraFringerDataMgmt
         Dim IPPort, timeout, ParentConn, TimeOut1A As Long
         Me.Cursor = Cursors.WaitCursor
         ' Every control stays disabled while Application.DoEvents repaints the screen, so the
-        ' buttons cannot start a second run in the middle of the loop. They are re-enabled only
-        ' after the outer loop ends.
+        ' buttons cannot start a second run in the middle of the loop. They are re-enabled when
+        ' the outer loop ends or is left by an error.
         For Each ctl As Control In Controls
             ctl.Enabled = False
         Next

@@ -134,6 +134,20 @@ Public Class DevicesTests
         Assert.Equal({"3 000000000001 Asha 6 TPL-6"}, Common.FillTable("select EMachineNumber, EnrollNumber, UserName, FingerNumber, Template from fptable").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(x) x.ToString.Trim))))
     End Sub
 
+    ' Template Management > Enable User: a ZK clock row without a comm key ends the run with the screen usable again.
+    <Fact> Sub EnableUserOnAClockWithoutACommKeyLeavesTheScreenUsable()
+        Device("3", "10.0.0.3", "ZK(TFT)") : Common.ExecSql("update tblMachine set commkey = null")
+        Common.ExecSql("insert into fptable (EMachineNumber, EnrollNumber, UserName, FingerNumber, Privilege, DeviceType) values (3, '1', 'Asha', 6, 0, 'ZK(TFT)')")
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : View(f, "GridControl2").SelectRow(0)
+            Try : Click(f, "BtnEnable") : Catch ex As FormatException : End Try
+            Assert.True(Ctl(f, "BtnEnable").Enabled)
+            Assert.Equal(Cursors.Default, f.Cursor)
+        End Using
+    End Sub
+
     ' Template Management: a TF-01 fingerprint of a user without a photo comes down once, not again as a face (50).
     <Fact> Sub TF01FingerprintWithoutPhotoComesDownOnce()
         Device("5", "10.0.0.5", "TF-01")
