@@ -235,6 +235,21 @@ Public Class DevicesTests
         Assert.Equal({"0 0 N", "11 2 N", "50 0 Y"}, Rows("select FingerNumber, Privilege, case when Template_Face is null then 'N' else 'Y' end from fptable order by FingerNumber"))
     End Sub
 
+    ' Template Management (Ultra): a face uploaded to a TrueFace reaches it, and its login is given back.
+    <Fact> Sub TrueFaceUploadSendsTheFaceAndLogsOut()
+        Device("2", "10.0.0.2", "TrueFace", 37777)
+        Common.ExecSql("insert into fptable (EMachineNumber, EnrollNumber, UserName, FingerNumber, Privilege, Template_Face, DeviceType) values (2, '1', 'Asha', 50, 0, @p0, 'TrueFace')", New Byte() {70, 65, 67, 69})
+        Common.loadDevice() : Common.loadLocation()
+        Dim logins = CType(GetType(NetSDKCS.NETClient).GetField("logins", R.NonPublic Or R.Static).GetValue(Nothing), Collections.IDictionary), before = logins.Count
+        Using f As New XtraFaceDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0) : View(f, "GridControl2").SelectRow(0)
+            Click(f, "btnUploadFinger")
+        End Using
+        Assert.Equal("RkFDRQ==", Store.With("10.0.0.2", Function(dev) dev.User("1").Face))
+        Assert.Equal(before, logins.Count)
+    End Sub
+
     ' Export to Device: a ticked employee goes up to the ticked clocks as a user under its card number.
     <Fact> Sub EmployeeGoesUpToTheClocks()
         Device("3", "10.0.0.3", "ZK(TFT)") : Device("5", "10.0.0.5", "TF-01")
