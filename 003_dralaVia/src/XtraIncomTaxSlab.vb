@@ -73,7 +73,7 @@ Public Class XtraIncomTaxSlab
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
             Dim ds As New DataSet
             Dim sql As String
-            sql = "select COMPANYCODE from tblCompany where COMPANYCODE = @code"
+            sql = "select ID_NO from pay_taxscale where ID_NO = @code"
             If servername = "Access" Then
                 Dim adapt As System.Data.OleDb.OleDbDataAdapter
                 adapt = New System.Data.OleDb.OleDbDataAdapter(sql, con1)
@@ -92,11 +92,11 @@ Public Class XtraIncomTaxSlab
             End If
         End If
         Dim query As String
-        Dim values As Object() = {row("COMPANYNAME").ToString(), row("COMPANYADDRESS").ToString(), row("SHORTNAME").ToString(), row("PANNUM").ToString(), row("TANNUMBER").ToString(), row("LCNO").ToString(), row("PFNO").ToString(), row("GSTIN").ToString(), USER_R, Now.ToString("yyyy-MM-dd HH:mm:ss"), row("COMPANYCODE").ToString()}
+        Dim values As Object() = {row("LOWERLIMIT"), row("UPPERLIMIT"), row("PERCENT16"), row("FIXED"), row("gender"), row("ID_NO")}
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then
-            query = "insert into tblCompany (COMPANYNAME, COMPANYADDRESS, SHORTNAME, PANNUM, TANNUMBER, LCNO, PFNO, GSTIN, LastModifiedBy, LastModifiedDate, COMPANYCODE) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)"
+            query = "insert into pay_taxscale (LOWERLIMIT, UPPERLIMIT, PERCENT16, FIXED, gender, ID_NO) values (@p0, @p1, @p2, @p3, @p4, @p5)"
         Else
-            query = "update tblCompany SET COMPANYNAME=@p0, COMPANYADDRESS=@p1, SHORTNAME=@p2, PANNUM=@p3, TANNUMBER=@p4, LCNO=@p5, PFNO=@p6, GSTIN=@p7, LastModifiedBy=@p8, LastModifiedDate=@p9 where COMPANYCODE = @p10"
+            query = "update pay_taxscale SET LOWERLIMIT=@p0, UPPERLIMIT=@p1, PERCENT16=@p2, FIXED=@p3, gender=@p4 where ID_NO = @p5"
         End If
         If servername = "Access" Then
             If con1.State <> ConnectionState.Open Then

@@ -79,14 +79,14 @@ Public Class XtraProfessionalTaxSlab
         Dim s1 As String
         If (GridView1.IsNewItemRow(GridView1.FocusedRowHandle)) Then
             Dim ds As New DataSet
-            s1 = "select COMPANYCODE from tblCompany where COMPANYCODE = @COMPANYCODE"
+            s1 = "select ID_NO from PROFESSIONALTAX where ID_NO = @ID_NO"
             If Common.servername = "Access" Then
                 Dim da As New OleDb.OleDbDataAdapter(s1, Common.con1)
-                da.SelectCommand.Parameters.AddWithValue("@COMPANYCODE", row1.Item(0).ToString)
+                da.SelectCommand.Parameters.AddWithValue("@ID_NO", row1.Item(0).ToString)
                 da.Fill(ds)
             Else
                 Dim da As New SqlClient.SqlDataAdapter(s1, Common.con)
-                da.SelectCommand.Parameters.AddWithValue("@COMPANYCODE", row1.Item(0).ToString)
+                da.SelectCommand.Parameters.AddWithValue("@ID_NO", row1.Item(0).ToString)
                 da.Fill(ds)
             End If
             If ds.Tables(0).Rows.Count > 0 Then
@@ -97,13 +97,13 @@ Public Class XtraProfessionalTaxSlab
         End If
         ' Names and values are matched by index. OleDb binds parameters by position, so this order
         ' must match the placeholder order in both the insert and the update text, with
-        ' COMPANYCODE last.
-        Dim paramNames As String() = {"@COMPANYNAME", "@COMPANYADDRESS", "@SHORTNAME", "@PANNUM", "@TANNUMBER", "@LCNO", "@PFNO", "@GSTIN", "@LastModifiedBy", "@LastModifiedDate", "@COMPANYCODE"}
-        Dim paramValues As Object() = {row1("COMPANYNAME").ToString, row1("COMPANYADDRESS").ToString, row1("SHORTNAME").ToString, row1("PANNUM").ToString, row1("TANNUMBER").ToString, row1("LCNO").ToString, row1("PFNO").ToString, row1("GSTIN").ToString, Common.USER_R, Now.ToString("yyyy-MM-dd HH:mm:ss"), row1("COMPANYCODE").ToString}
+        ' ID_NO last.
+        Dim paramNames As String() = {"@LOWERLIMIT", "@UPPERLIMIT", "@TAXAMOUNT", "@BRANCHCODE", "@ID_NO"}
+        Dim paramValues As Object() = {row1("LOWERLIMIT"), row1("UPPERLIMIT"), row1("TAXAMOUNT"), row1("BRANCHCODE"), row1("ID_NO")}
         If (GridView1.IsNewItemRow(GridView1.FocusedRowHandle)) Then
-            s1 = "insert into tblCompany (COMPANYNAME, COMPANYADDRESS, SHORTNAME, PANNUM, TANNUMBER, LCNO, PFNO, GSTIN, LastModifiedBy, LastModifiedDate, COMPANYCODE) values (@COMPANYNAME, @COMPANYADDRESS, @SHORTNAME, @PANNUM, @TANNUMBER, @LCNO, @PFNO, @GSTIN, @LastModifiedBy, @LastModifiedDate, @COMPANYCODE)"
+            s1 = "insert into PROFESSIONALTAX (LOWERLIMIT, UPPERLIMIT, TAXAMOUNT, BRANCHCODE, ID_NO) values (@LOWERLIMIT, @UPPERLIMIT, @TAXAMOUNT, @BRANCHCODE, @ID_NO)"
         Else
-            s1 = "update tblCompany SET COMPANYNAME=@COMPANYNAME, COMPANYADDRESS=@COMPANYADDRESS, SHORTNAME=@SHORTNAME, PANNUM=@PANNUM, TANNUMBER=@TANNUMBER, LCNO=@LCNO, PFNO=@PFNO, GSTIN=@GSTIN, LastModifiedBy=@LastModifiedBy, LastModifiedDate=@LastModifiedDate where COMPANYCODE = @COMPANYCODE"
+            s1 = "update PROFESSIONALTAX SET LOWERLIMIT=@LOWERLIMIT, UPPERLIMIT=@UPPERLIMIT, TAXAMOUNT=@TAXAMOUNT, BRANCHCODE=@BRANCHCODE where ID_NO = @ID_NO"
         End If
         If Common.servername = "Access" Then
             If Common.con1.State = ConnectionState.Open Then

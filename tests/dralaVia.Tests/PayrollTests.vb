@@ -137,6 +137,16 @@ Public Class PayrollTests
         Assert.Equal({"1 0.00", "2 10.00"}, Rows("select ID_NO, PERCENT16 from pay_taxscale order by ID_NO"))
     End Sub
 
+    ' XtraIncomTaxSlab, XtraProfessionalTaxSlab: a slab row added in the grid is checked against and saved to the grid's own table.
+    <Theory, InlineData("XtraIncomTaxSlab", "pay_taxscale", "PERCENT16"), InlineData("XtraProfessionalTaxSlab", "PROFESSIONALTAX", "TAXAMOUNT")>
+    Sub TaxSlabGridRowIsSavedToItsOwnTable(screen As String, table As String, col As String)
+        Seed($"insert into {table} (ID_NO, LOWERLIMIT, {col}) values (1, 0, 0)", "insert into tblCompany (COMPANYCODE, COMPANYNAME) values ('2', 'Acme')")
+        Dim v = Ctl(Open(CType(Activator.CreateInstance(GetType(Common).Assembly.GetType("dralaVia." & screen)), Control)), "GridControl1").MainView
+        v.AddNewRow() : v.SetRowCellValue(v.FocusedRowHandle, "ID_NO", 2) : v.SetRowCellValue(v.FocusedRowHandle, "LOWERLIMIT", 250000) : v.SetRowCellValue(v.FocusedRowHandle, col, 5)
+        Assert.True(v.UpdateCurrentRow())
+        Assert.Equal({"1 0.00", "2 5.00"}, Rows($"select ID_NO, {col} from {table} order by ID_NO"))
+    End Sub
+
     ' XtraLoanAdvanceGrid: an advance's month adjusted through salary by a user whose decimal separator is a comma.
     <Fact> Sub AdvanceAdjustedThroughSalaryWithACommaDecimalSeparator()
         XtraLoanAdvance.IDNO = XtraLoanAdvance.SaveLoan("E1", "A", 12000, 12, 0, June) : XtraLoanAdvance.LAPaycode = "E1" : XtraLoanAdvance.loanType = "A"
