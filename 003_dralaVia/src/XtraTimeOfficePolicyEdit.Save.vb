@@ -280,8 +280,8 @@ Partial Public Class XtraTimeOfficePolicyEdit
         If servername = "Access" Then
             ' OleDb matches parameters by position, not by name. Each entry here must sit at the
             ' same index as its column in the insert list below, so add or remove a value and its
-            ' column together. This list also carries OtEarlyComeDur for OTEARLYDUR, which the SQL
-            ' Server list does not have.
+            ' column together. OtEarlyComeDur for OTEARLYDUR sits after Msg, as in the SQL Server
+            ' list.
             Dim values As String() = {CorpRegno, PermisLateArr, PermisEarlyDep, DuplicateCheckmin, ShiftInTime.ToString("yyyy-MM-dd HH:mm:ss"), ShiftOutTime.ToString("yyyy-MM-dd HH:mm:ss"),
               OtOnSTtimeMinOutHrs, WorkingHrsShiftHrs, OtEarlyComePlspLate, IsEarlyComeDurAllowed, OtLateComeDur, OtExitDur, EarlyDepartureDur,
               DeductOTIfWO, DeductOTifHLD, IsPresentOnWeekOff, IsPresentOnHLD, IsAbsentAlerted, AutoShiftEarly, AutoshiftLate, IsAutoShiftAllowed, WeekOffInclude, OutWorkAllow,
@@ -317,14 +317,13 @@ Partial Public Class XtraTimeOfficePolicyEdit
             Dim values As String() = {CorpRegno, PermisLateArr, PermisEarlyDep, DuplicateCheckmin, ShiftInTime.ToString("yyyy-MM-dd HH:mm:ss"), ShiftOutTime.ToString("yyyy-MM-dd HH:mm:ss"),
               OtOnSTtimeMinOutHrs, WorkingHrsShiftHrs, OtEarlyComePlspLate, IsEarlyComeDurAllowed, OtLateComeDur, OtExitDur, EarlyDepartureDur,
               DeductOTIfWO, DeductOTifHLD, IsPresentOnWeekOff, IsPresentOnHLD, IsAbsentAlerted, AutoShiftEarly, AutoshiftLate, IsAutoShiftAllowed, WeekOffInclude, OutWorkAllow,
-              NightFourPunch, RecordsPerPrint, OTRound, NoOfPresentOnWeekOff, IsPresentOnAWA, isABSENTONWEEKOFF, LeaveFinancialYear, IsOnline, AutoDownload, MisAbsent, OWMinus, Pwd, UserId, Msg, BioPort, ZKPort, canteen, visitor, IsNep, "N", RealTimeEvent, timer, TWIR102Port, AutoDwnDur}
-            ' This column list has no OTEARLYDUR, matching the array above, which has one entry
-            ' fewer than the Access array.
+              NightFourPunch, RecordsPerPrint, OTRound, NoOfPresentOnWeekOff, IsPresentOnAWA, isABSENTONWEEKOFF, LeaveFinancialYear, IsOnline, AutoDownload, MisAbsent, OWMinus, Pwd, UserId, Msg, OtEarlyComeDur, BioPort, ZKPort, canteen, visitor, IsNep, "N", RealTimeEvent, timer, TWIR102Port, AutoDwnDur}
+            ' This column list follows the array above, OTEARLYDUR included, as the Access list does.
             qry = "insert into tblSetup(SETUPID,PERMISLATEARR,PERMISEARLYDEP,DUPLICATECHECKMIN,S_END," & _
               "S_OUT,ISOTOUTMINUSSHIFTENDTIME,ISOTWRKGHRSMINUSSHIFTHRS,ISOTEARLYCOMEPLUSLATEDEP,ISOTEARLYCOMING," & _
               "OTLATECOMINGDUR,OTRESTRICTENDDUR,OTEARLYDEPARTUREDUR,DEDUCTWOOT,DEDUCTHOLIDAYOT," & _
               "ISPRESENTONWOPRESENT,ISPRESENTONHLDPRESENT,ISAUTOABSENT,AUTOSHIFT_LOW,AUTOSHIFT_UP,ISAUTOSHIFT,WOINCLUDE,IsOutWork," & _
-              "NightShiftFourPunch,LinesPerPage,OTROUND,PREWO,ISAWA,ISPREWO,LeaveFinancialYear,Online,AutoDownload,MIS,OwMinus,SMSPassword,SMSUserID,SMSMessage, BioPort, ZKPort, Canteen, Visitor, IsNepali, CreateEmpPunchDwnld,StartRealTime, TimerDur, TWIR102Port, AutoDwnDur) " & _
+              "NightShiftFourPunch,LinesPerPage,OTROUND,PREWO,ISAWA,ISPREWO,LeaveFinancialYear,Online,AutoDownload,MIS,OwMinus,SMSPassword,SMSUserID,SMSMessage,OTEARLYDUR, BioPort, ZKPort, Canteen, Visitor, IsNepali, CreateEmpPunchDwnld,StartRealTime, TimerDur, TWIR102Port, AutoDwnDur) " & _
               "VALUES(" & String.Join(",", Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)) & ")"
             If con.State <> ConnectionState.Open Then
                 con.Open()

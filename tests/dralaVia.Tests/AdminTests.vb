@@ -20,11 +20,11 @@ Public Class AdminTests
     End Sub
 
     <Fact> Sub EarlyComingOtFlagIsSavedAsItIsShown()
-        Common.ExecSql("update tblSetUp set S_END = '2000-01-01 06:00', S_OUT = '2000-01-01 23:00', ISOTEARLYCOMEPLUSLATEDEP = 'Y', ISOTEARLYCOMING = 'Y'")
+        Common.ExecSql("update tblSetUp set S_END = '2000-01-01 06:00', S_OUT = '2000-01-01 23:00', ISOTEARLYCOMEPLUSLATEDEP = 'Y', ISOTEARLYCOMING = 'Y', OTEARLYDUR = 15")
         Dim frm As New XtraTimeOfficePolicyEdit : frm.Show()
         Assert.True(Ctl(frm, "ToggleOTisAllowedInEarlyComing").IsOn)
         Click(frm, "SimpleButtonSave")
-        Assert.Equal("Y", Value("select ISOTEARLYCOMING from tblSetUp where SETUPID = 2"))
+        Assert.Equal("Y 15", Rows("select ISOTEARLYCOMING, OTEARLYDUR from tblSetUp where SETUPID = 2")(0))
     End Sub
 
     <Fact> Sub SmsSettingIsSavedAndNeedsItsLink()
