@@ -97,6 +97,7 @@ Public Class XtraEmployeeUpload
             j = 2
         Catch ex As Exception
             If xlApp IsNot Nothing Then xlApp.Quit()
+            Cursor = Cursors.Default
             XtraMessageBox.Show(ulf, "<size=10>" + ex.Message.ToString.Trim + "</size>", "<size=9>Error</size>")
             Exit Sub
         End Try

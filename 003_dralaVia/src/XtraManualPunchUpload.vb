@@ -89,6 +89,7 @@ Public Class XtraManualPunchUpload
             Sheetcnt = 2
         Catch ex As Exception
             If appRun IsNot Nothing Then appRun.Quit()
+            Me.Cursor = Cursors.Default
             XtraMessageBox.Show(ulf, "<size=10>" + ex.Message.ToString.Trim & "</size>", "<size=9>Error</size>")
             Exit Sub
         End Try

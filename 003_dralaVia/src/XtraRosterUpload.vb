@@ -130,6 +130,7 @@ Public Class XtraRosterUpload
             Rowno = 2
         Catch ex As Exception
             If objExcel IsNot Nothing Then objExcel.Quit()
+            Cursor = Cursors.Default
             DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" + ex.Message.ToString.Trim + "</size>", "<size=9>Error</size>")
             Exit Sub
         End Try

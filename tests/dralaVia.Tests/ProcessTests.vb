@@ -54,6 +54,16 @@ Public Class ProcessTests
         Assert.Equal(("NGT", "Y", #3/3/2025 10:00:00 PM#), (r("SHIFT").ToString.Trim, r("ManualRoster").ToString, CDate(r("SHIFTSTARTTIME"))))
     End Sub
 
+    ' A file that is no workbook: the upload shows why and gives the pointer back.
+    <Theory, InlineData(GetType(XtraManualPunchUpload)), InlineData(GetType(XtraRosterUpload)), InlineData(GetType(XtraEmployeeUpload))>
+    Sub UploadOfAFileThatIsNoWorkbookEndsWithTheDefaultCursor(screen As Type)
+        Dim f As Form = Activator.CreateInstance(screen), file = Path.Combine(Work, "punches.xlsx")
+        IO.File.WriteAllText(file, "not a workbook")
+        f.Show() : Ctl(f, "TextEdit1").Text = file
+        Click(f, "SimpleButton1")
+        Assert.Equal(Cursors.Default, f.Cursor)
+    End Sub
+
     <Fact> Sub DataProcessFillsPresentLateHalfDayAndAbsentDays()
         Punch("E1", "2025-03-03 08:55", "2025-03-03 18:30", "2025-03-04 09:40", "2025-03-04 18:00", "2025-03-05 09:00", "2025-03-05 13:00")
         Punch("E2", "2025-03-03 21:55", "2025-03-04 06:05")
