@@ -359,17 +359,18 @@ Public Class XtraReports
             XtraMessageBox.Show(ulf, "<size=10>No date to export</size>", "Information")
             Exit Sub
         End If
-        GridView1.ExportToXlsx(".\Performance Register.xlsx")
-        Dim sr1 As New StreamReader(".\Performance Register.xlsx")
-        Dim cont As String = sr1.ReadToEnd
-        sr1.Close()
-        Dim sw1 As New StreamWriter(".\Performance Register.xlsx")
-        Dim str As String = "Run date time : " & Now.ToString("dd-MM-yyyy HH:mm") & vbNewLine
-        Dim str1 As String = "Performance register for " + Me.DateEdit1.DateTime.ToString("dd-MM-yyyy") + " to " + Me.DateEdit2.DateTime.ToString("dd-MM-yyyy") + vbNewLine
-        sw1.WriteLine(str)
-        sw1.WriteLine(str1 + vbNewLine)
-        sw1.WriteLine(cont)
-        sw1.Close()
+        ' A workbook is a binary package, so the two header lines go in as sheet rows above the
+        ' column captions, which needs the data-aware export type.
+        Dim str As String = "Run date time : " & Now.ToString("dd-MM-yyyy HH:mm")
+        Dim str1 As String = "Performance register for " + Me.DateEdit1.DateTime.ToString("dd-MM-yyyy") + " to " + Me.DateEdit2.DateTime.ToString("dd-MM-yyyy")
+        Dim options As New DevExpress.XtraPrinting.XlsxExportOptionsEx
+        AddHandler options.CustomizeSheetHeader, Sub(ev)
+                                                     ev.ExportContext.AddRow(New DevExpress.Export.CellObject() {New DevExpress.Export.CellObject With {.Value = str}})
+                                                     ev.ExportContext.AddRow(New DevExpress.Export.CellObject() {New DevExpress.Export.CellObject With {.Value = str1}})
+                                                     ev.ExportContext.AddRow()
+                                                 End Sub
+        DevExpress.Export.ExportSettings.DefaultExportType = DevExpress.Export.ExportType.DataAware
+        GridControl1.ExportToXlsx(".\Performance Register.xlsx", options)
     End Sub
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         If GridView1.DataRowCount = 0 Then
@@ -403,17 +404,12 @@ Public Class XtraReports
             XtraMessageBox.Show(ulf, "<size=10>No date to export</size>", "Information")
             Exit Sub
         End If
-        GridView1.ExportToPdf(".\Performance Register.pdf")
-        Dim sr1 As New StreamReader(".\Performance Register.pdf")
-        Dim cont As String = sr1.ReadToEnd
-        sr1.Close()
-        Dim sw1 As New StreamWriter(".\Performance Register.pdf")
         Dim str As String = "Run date time : " & Now.ToString("dd-MM-yyyy HH:mm") & vbNewLine
         Dim str1 As String = "Performance register for " + Me.DateEdit1.DateTime.ToString("dd-MM-yyyy") + " to " + Me.DateEdit2.DateTime.ToString("dd-MM-yyyy") + vbNewLine
-        sw1.WriteLine(str)
-        sw1.WriteLine(str1 + vbNewLine)
-        sw1.WriteLine(cont)
-        sw1.Close()
+        ' A PDF is binary, so the two header lines are drawn on the page above the grid.
+        Dim link As New DevExpress.XtraPrinting.PrintableComponentLink With {.PrintingSystemBase = New DevExpress.XtraPrinting.PrintingSystem, .Component = GridControl1}
+        AddHandler link.CreateReportHeaderArea, Sub(s, ev) ev.Graph.DrawString(str & str1, Color.Black, New RectangleF(0, 0, ev.Graph.ClientPageSize.Width, 50), DevExpress.XtraPrinting.BorderSide.None)
+        link.ExportToPdf(".\Performance Register.pdf")
     End Sub
     Private Sub SimpleButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton5.Click
         If GridView1.DataRowCount = 0 Then

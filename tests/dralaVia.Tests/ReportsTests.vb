@@ -108,6 +108,18 @@ Public Class ReportsTests
         Assert.InRange(run, Now.AddMinutes(-2), Now)
     End Sub
 
+    ' The performance register's .xlsx and PDF exports stay files their programs open, headed by the period.
+    <Fact> Sub PerformanceRegisterExportsKeepTheirFormat()
+        Dim uc = Open(New XtraReports)
+        Ctl(uc, "DateEdit1").DateTime = #3/3/2025# : Ctl(uc, "DateEdit2").DateTime = #3/4/2025#
+        Click(uc, "SimpleButton1")
+        For Each b In {"SimpleButton2", "SimpleButton4"} : Ctl(uc, b).Visible = True : Click(uc, b) : Next ' the designer hides both
+        Dim sheet = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(Path.Combine(Work, "Performance Register.xlsx")).Worksheets(1)
+        Assert.Equal(("Performance register for 03-03-2025 to 04-03-2025", "Pay Code"), (sheet.Cells(2, 1).Value, sheet.Cells(4, 1).Value))
+        Dim pdf = File.ReadAllText(Path.Combine(Work, "Performance Register.pdf"))
+        Assert.True(pdf.StartsWith("%PDF") AndAlso pdf.Contains("(Performance register for 03-03-2025 to 04-03-2025) Tj"), pdf)
+    End Sub
+
     <Fact> Sub NoProcessedDaysGiveNoReport()
         Assert.Null(Run(New XtraReportsDaily, #3/10/2025#, #3/10/2025#, 0))
         Assert.Contains("No Data Available For this Report.", Messages)
