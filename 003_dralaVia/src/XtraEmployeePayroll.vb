@@ -66,38 +66,48 @@ Public Class XtraEmployeePayroll
                 Dim empid As String = dr("PAYCODE").ToString.Trim
                 Dim cmdstr As String = "Delete from Pay_Master WHERE PAYCODE=@PAYCODE"
                 ' OLE DB parameters bind by position, not name; each command here has exactly one.
-                If servername = "Access" Then
-                    If con1.State <> ConnectionState.Open Then
-                        con1.Open()
-                    End If
-                    cmd1 = New OleDbCommand(cmdstr, con1)
-                    cmd1.Parameters.AddWithValue("@PAYCODE", empid)
-                    cmd1.ExecuteNonQuery()
-                    cmd1 = New OleDbCommand("DELETE from PAY_RESULT where PAYCODE = @PAYCODE", con1)
-                    cmd1.Parameters.AddWithValue("@PAYCODE", empid)
-                    cmd1.ExecuteNonQuery()
-                    cmd1 = New OleDbCommand("DELETE from PAY_REIMURSH where PAYCODE = @PAYCODE", con1)
-                    cmd1.Parameters.AddWithValue("@PAYCODE", empid)
-                    cmd1.ExecuteNonQuery()
-                    ' ConnectionState.Closed is 0, so any other state counts as True and closes
-                    ' the connection.
-                    If con1.State Then con1.Close()
-                Else
-                    If con.State <> ConnectionState.Open Then
-                        con.Open()
-                    End If
-                    cmd = New SqlCommand(cmdstr, con)
-                    cmd.Parameters.AddWithValue("@PAYCODE", empid)
-                    cmd.ExecuteNonQuery()
-                    cmd = New SqlCommand("DELETE from PAY_RESULT where PAYCODE = @PAYCODE", con)
-                    cmd.Parameters.AddWithValue("@PAYCODE", empid)
-                    cmd.ExecuteNonQuery()
-                    cmd = New SqlCommand("DELETE from PAY_REIMURSH where PAYCODE = @PAYCODE", con)
-                    cmd.Parameters.AddWithValue("@PAYCODE", empid)
-                    cmd.ExecuteNonQuery()
-                    If con.State Then con.Close()
+                Try
+                    If servername = "Access" Then
+                        If con1.State <> ConnectionState.Open Then
+                            con1.Open()
+                        End If
+                        cmd1 = New OleDbCommand(cmdstr, con1)
+                        cmd1.Parameters.AddWithValue("@PAYCODE", empid)
+                        cmd1.ExecuteNonQuery()
+                        cmd1 = New OleDbCommand("DELETE from PAY_RESULT where PAYCODE = @PAYCODE", con1)
+                        cmd1.Parameters.AddWithValue("@PAYCODE", empid)
+                        cmd1.ExecuteNonQuery()
+                        cmd1 = New OleDbCommand("DELETE from PAY_REIMURSH where PAYCODE = @PAYCODE", con1)
+                        cmd1.Parameters.AddWithValue("@PAYCODE", empid)
+                        cmd1.ExecuteNonQuery()
+                        ' ConnectionState.Closed is 0, so any other state counts as True and closes
+                        ' the connection.
+                        If con1.State Then con1.Close()
+                    Else
+                        If con.State <> ConnectionState.Open Then
+                            con.Open()
+                        End If
+                        cmd = New SqlCommand(cmdstr, con)
+                        cmd.Parameters.AddWithValue("@PAYCODE", empid)
+                        cmd.ExecuteNonQuery()
+                        cmd = New SqlCommand("DELETE from PAY_RESULT where PAYCODE = @PAYCODE", con)
+                        cmd.Parameters.AddWithValue("@PAYCODE", empid)
+                        cmd.ExecuteNonQuery()
+                        cmd = New SqlCommand("DELETE from PAY_REIMURSH where PAYCODE = @PAYCODE", con)
+                        cmd.Parameters.AddWithValue("@PAYCODE", empid)
+                        cmd.ExecuteNonQuery()
+                        If con.State Then con.Close()
 
-                End If
+                    End If
+                Catch ex As Exception
+                    XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Finally
+                    If servername = "Access" Then
+                        If con1.State <> ConnectionState.Closed Then con1.Close()
+                    Else
+                        If con.State <> ConnectionState.Closed Then con.Close()
+                    End If
+                End Try
             End If
 
         End If

@@ -182,31 +182,42 @@ Public Class XtraFormulaSetup
 
 
                 sSQLstring = "delete from PAY_FORMULA WHERE CODE='" & formValue & "'"
-                If servername = "Access" Then
-                    ' The connection is opened only if needed, but it is always closed afterwards,
-                    ' even if it was open before.
-                    If con1.State = ConnectionState.Open Then
+                Try
+                    If servername = "Access" Then
+                        ' The connection is opened only if needed, but it is always closed afterwards,
+                        ' even if it was open before.
+                        If con1.State = ConnectionState.Open Then
+                        Else
+                            con1.Open()
+                        End If
+                        cmd1 = New OleDb.OleDbCommand(sSQLstring, con1)
+                        cmd1.ExecuteNonQuery()
+                        If con1.State = ConnectionState.Closed Then
+                        Else
+                            con1.Close()
+                        End If
                     Else
-                        con1.Open()
+                        If con.State = ConnectionState.Open Then
+                        Else
+                            con.Open()
+                        End If
+                        cmd = New SqlClient.SqlCommand(sSQLstring, con)
+                        cmd.ExecuteNonQuery()
+                        If con.State = ConnectionState.Closed Then
+                        Else
+                            con.Close()
+                        End If
                     End If
-                    cmd1 = New OleDb.OleDbCommand(sSQLstring, con1)
-                    cmd1.ExecuteNonQuery()
-                    If con1.State = ConnectionState.Closed Then
+                Catch ex As Exception
+                    XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                Finally
+                    If servername = "Access" Then
+                        If con1.State <> ConnectionState.Closed Then con1.Close()
                     Else
-                        con1.Close()
+                        If con.State <> ConnectionState.Closed Then con.Close()
                     End If
-                Else
-                    If con.State = ConnectionState.Open Then
-                    Else
-                        con.Open()
-                    End If
-                    cmd = New SqlClient.SqlCommand(sSQLstring, con)
-                    cmd.ExecuteNonQuery()
-                    If con.State = ConnectionState.Closed Then
-                    Else
-                        con.Close()
-                    End If
-                End If
+                End Try
 
                 ' Refills so the deleted row disappears. ClearBeforeFill is set on both adapters,
                 ' so rows are not duplicated.

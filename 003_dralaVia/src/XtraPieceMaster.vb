@@ -106,37 +106,49 @@ Public Class XtraPieceMaster
                 If Not GridView1.IsGroupRow(item) Then
                     Dim id As String = GridView1.GetRowCellValue(item, "Piece Type Code").ToString.Trim
                     str = "DELETE from tblPiece where Pcode = @Pcode"
-                    If servername = "Access" Then
-                        If con1.State = ConnectionState.Open Then
+                    Try
+                        If servername = "Access" Then
+                            If con1.State = ConnectionState.Open Then
 
+                            Else
+                                con1.Open()
+                            End If
+                            Dim cmd As OleDbCommand
+                            cmd = New OleDbCommand(str, con1)
+                            ' OleDb fills placeholders by position, not by name, so the order of
+                            ' parameters is what counts.
+                            cmd.Parameters.AddWithValue("@Pcode", id)
+                            cmd.ExecuteNonQuery()
+                            If con1.State = ConnectionState.Closed Then
+                            Else
+                                con1.Close()
+                            End If
                         Else
-                            con1.Open()
-                        End If
-                        Dim cmd As OleDbCommand
-                        cmd = New OleDbCommand(str, con1)
-                        ' OleDb fills placeholders by position, not by name, so the order of
-                        ' parameters is what counts.
-                        cmd.Parameters.AddWithValue("@Pcode", id)
-                        cmd.ExecuteNonQuery()
-                        If con1.State = ConnectionState.Closed Then
-                        Else
-                            con1.Close()
-                        End If
-                    Else
-                        If con.State = ConnectionState.Open Then
+                            If con.State = ConnectionState.Open Then
 
-                        Else
-                            con.Open()
+                            Else
+                                con.Open()
+                            End If
+                            Dim cmd As SqlCommand
+                            cmd = New SqlCommand(str, con)
+                            cmd.Parameters.AddWithValue("@Pcode", id)
+                            cmd.ExecuteNonQuery()
+                            If con.State = ConnectionState.Closed Then
+                            Else
+                                con.Close()
+                            End If
                         End If
-                        Dim cmd As SqlCommand
-                        cmd = New SqlCommand(str, con)
-                        cmd.Parameters.AddWithValue("@Pcode", id)
-                        cmd.ExecuteNonQuery()
-                        If con.State = ConnectionState.Closed Then
+                    Catch ex As Exception
+                        DevExpress.XtraEditors.XtraMessageBox.Show(ulf, "<size=10>" & ex.Message & "</size>", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        loadPieceGrid()
+                        Exit Sub
+                    Finally
+                        If servername = "Access" Then
+                            If con1.State <> ConnectionState.Closed Then con1.Close()
                         Else
-                            con.Close()
+                            If con.State <> ConnectionState.Closed Then con.Close()
                         End If
-                    End If
+                    End Try
 
                 End If
             Next

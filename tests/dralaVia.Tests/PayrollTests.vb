@@ -117,6 +117,22 @@ Public Class PayrollTests
         Assert.Equal({"D", "H", "T"}, Rows("select CODE from PAY_FORMULA order by CODE"))
     End Sub
 
+    ' A payroll master's delete that the database refuses (a view stands for the table: the stand-in keeps no foreign keys)
+    ' is reported, and the shared connection is left closed.
+    <Theory>
+    <InlineData("XtraPieceMaster", "tblPiece", "Piece Type Code", "P1")>
+    <InlineData("XtraEmployeePayroll", "Pay_Master", "Paycode", "E1")>
+    <InlineData("XtraFormulaSetup", "PAY_FORMULA", "CODE", "H")>
+    Sub DeleteThatTheDatabaseRefusesIsReportedAndClosesTheConnection(screen As String, table As String, col As String, key As String)
+        Seed("insert into tblPiece (Pcode, Pname, Prate) values ('P1', 'Cut', 2)", $"select * into Old{table} from {table}", $"drop table {table}", $"create view {table} as select * from Old{table}")
+        XtraFullPayrollMenuMaster.PayEmpMster = "E" : Common.USERTYPE = "A"
+        Dim g = Ctl(Open(CType(Activator.CreateInstance(GetType(Common).Assembly.GetType("dralaVia." & screen)), Control)), "GridControl1")
+        g.MainView.FocusedRowHandle = g.MainView.LocateByValue(col, key) : g.MainView.SelectRow(g.MainView.FocusedRowHandle)
+        CType(g.EmbeddedNavigator.Controls(5), Button).PerformClick()
+        Assert.Contains(table, Messages.Last, StringComparison.OrdinalIgnoreCase)
+        Assert.Equal(ConnectionState.Closed, Common.con.State)
+    End Sub
+
     ' XtraGratuity (Full Payroll): an employee without an overtime rate, another without the gratuity flag, a formula written "year".
     <Fact> Sub GratuityIsWorkedOutFromTheSetupFormula()
         Seed("update Pay_Master set VEmployeeType = 'O'", "update Pay_Master set GRADUTY_ALLOWED = 'Y' where PAYCODE = 'E1'",
