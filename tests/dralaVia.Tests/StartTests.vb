@@ -95,4 +95,19 @@ Public Class StartTests
         Assert.NotNull(LogIn("admin", "superadmin", frm))
         Assert.Equal(Date.Today.AddDays(5), CDate(Value("select min(DateOFFICE) from tblTimeRegister where PAYCODE = 'E2'")))
     End Sub
+
+    ' A menu page shown again holds a new screen; the screen it replaced is disposed, not left alive outside the window.
+    <Theory>
+    <InlineData("XtraAdminMenu", 1, 4)>
+    <InlineData("XtraMasterMenu", 1, 2)>
+    <InlineData("XtraLeaveMgmt", 1, 2)>
+    <InlineData("XtraCanteenMenu", 0, 1)>
+    Sub MenuPageShownAgainDisposesTheScreenItReplaced(menu As String, a As Integer, b As Integer)
+        Dim m = Open(CType(Activator.CreateInstance(GetType(Common).Assembly.GetType("dralaVia." & menu)), Control)), pane = Ctl(m, "NavigationPane1")
+        pane.SelectedPageIndex = a
+        Dim page As Control = Ctl(m, "NavigationPage" & (a + 1)), old = page.Controls(0)
+        pane.SelectedPageIndex = b : pane.SelectedPageIndex = a
+        Assert.True(old.IsDisposed)
+        Assert.Equal(1, page.Controls.Count)
+    End Sub
 End Class
