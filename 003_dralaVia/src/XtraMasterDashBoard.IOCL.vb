@@ -3,10 +3,11 @@ Partial Public Class XtraMasterDashBoard
 
     ''' <summary>
     ''' Posts the punches not yet sent to the IOCL service, as XtraMasterTest does, and flags the ones
-    ''' the service took. The timer is off while a pass runs.
+    ''' the service took. The timer is off while a pass runs and on again after it, even on an error.
     ''' </summary>
     Private Sub TimerIOCL_Tick(sender As Object, e As EventArgs) Handles TimerIOCL.Tick
         TimerIOCL.Enabled = False
+        Try
         If IsIOCL = "Y" And IOCLInterval > 0 Then
             Dim rows As DataTable = FillTable("SELECT m.*, c.companycode, c.companyname, mc.branch from MachineRawPunch m, TblEmployee e, tblCompany c, tblMachine mc  where(m.PAYCODE = e.PAYCODE And e.COMPANYCODE = c.COMPANYCODE And m.MC_NO = mc.ID_NO) and (m.IsIOCLCheck <> 'Y' or IsIOCLCheck IS NULL) order by OFFICEPUNCH")
             Dim list As New List(Of IOCLDATA)
@@ -22,6 +23,8 @@ Partial Public Class XtraMasterDashBoard
                 Next
             End If
         End If
+        Finally
         TimerIOCL.Enabled = True
+        End Try
     End Sub
 End Class

@@ -175,4 +175,33 @@ Public Class AdminTests
         Assert.Equal(ConnectionState.Closed, Common.con.State)
         Assert.Single(File.ReadAllLines(Path.Combine(Work, "ProcessLog", "Log_" & Now.ToString("yyyyMMdd") & ".txt")), Function(l) l.EndsWith("User Add; User Name:clerk"))
     End Sub
+
+    ' A main window's upload timer: a punch the link takes is sent once; the timer runs again after the database fails.
+    <Theory>
+    <InlineData(GetType(XtraMasterTest), "TimerIOCL")>
+    <InlineData(GetType(XtraMasterDashBoard), "TimerIOCL")>
+    <InlineData(GetType(XtraMasterDashBoard), "TimerFENRIVO")>
+    Sub UploadTimerSendsAPunchOnceAndRunsAgainAfterAnError(form As Type, timer As String)
+        Seed("insert into TblEmployee (ACTIVE, PAYCODE, EMPNAME, COMPANYCODE) values ('Y', 'E1', 'Asha', 'C1')", "insert into tblCompany (COMPANYCODE, COMPANYNAME) values ('C1', 'One')",
+             "insert into tblMachine (ID_NO, branch) values ('1', 'North')", "insert into MachineRawPunch (CARDNO, OFFICEPUNCH, MC_NO, INOUT, PAYCODE) values ('101', '2025-03-03 09:15:00', '1', 'I', 'E1')")
+        Dim http As New Net.HttpListener, port = FreePort(), posts = 0
+        http.Prefixes.Add($"http://127.0.0.1:{port}/") : http.Start()
+        Threading.Tasks.Task.Run(Sub()
+                                     Do : Dim c = http.GetContext() : posts += 1 : c.Response.Close() : Loop
+                                 End Sub)
+        Common.IsIOCL = "Y" : Common.IsFENRIVO = "Y" : Common.IOCLInterval = 1 : Common.FENRIVOInterval = 1 : Common.IOCLLink = $"http://127.0.0.1:{port}/"
+        Try
+            Using main = CType(Activator.CreateInstance(form), Form), t As New Timer
+                Dim tick = Sub() form.GetMethod(timer & "_Tick", R.NonPublic Or R.Instance).Invoke(main, {Nothing, EventArgs.Empty})
+                form.GetProperty(timer, R.NonPublic Or R.Instance).SetValue(main, t) ' the dashboard makes no FENRIVO timer
+                tick() : tick()
+                Assert.Equal(1, posts)
+                Common.ConnectionString = $"Data Source=127.0.0.1,{FreePort()};User Id=sa;Password=pw;Connect Timeout=1" : Common.con = New SqlConnection(Common.ConnectionString)
+                Try : tick() : Catch ex As Reflection.TargetInvocationException : End Try
+                Assert.True(t.Enabled)
+            End Using
+        Finally
+            http.Close() : Common.IsIOCL = "" : Common.IsFENRIVO = "" : Common.IOCLLink = ""
+        End Try
+    End Sub
 End Class
