@@ -333,7 +333,7 @@ namespace DevExpress.XtraEditors
             get => editValue;
             set { bool ch = !Tip.Same(editValue, value); editValue = value is DBNull ? null : value; Show(); if (ch) EditValueChanged?.Invoke(this, EventArgs.Empty); }
         }
-        public int ItemIndex { get => SelectedIndex; set { SelectedIndex = value; } }
+        public int ItemIndex { get => SelectedIndex; set { SelectedIndex = value < Items.Count ? value : -1; } }
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
             if (!binding && SelectedIndex >= 0) { editValue = string.IsNullOrEmpty(ValueMember) ? SelectedItem : SelectedValue; EditValueChanged?.Invoke(this, EventArgs.Empty); }
