@@ -557,7 +557,8 @@ Partial Public Class XtraRealTimePunches
     Private Sub TcpServerUltra800_OnDataAvailable(ByVal connection As tcpServer.TcpServerConnection) Handles TcpServerUltra800.OnDataAvailable
         Try
             ' This wait is shorter than the one in tcpServer1_OnDataAvailable. Only bytes present
-            ' when it ends are read.
+            ' when it ends are read here; the rest of a callback body its Content-Length announces
+            ' is read below.
             System.Threading.Thread.Sleep(500)
             Dim dataFromSvr As Byte()
             Try
@@ -574,6 +575,19 @@ Partial Public Class XtraRealTimePunches
                         ' 4 skips the CR LF CR LF separator.
                         Dim index As Integer = ss.IndexOf(vbCrLf + vbCrLf, 1)
                         s = ss.Substring(index + 4)
+                        ' When the Content-Length header announces more body bytes than have arrived,
+                        ' the rest is read from the connection before the body is used.
+                        Dim length = System.Text.RegularExpressions.Regex.Match(ss.Substring(0, Math.Max(index, 0)), "(?im)^Content-Length:\s*(\d+)")
+                        If length.Success AndAlso CInt(length.Groups(1).Value) > s.Length Then
+                            Dim rest(CInt(length.Groups(1).Value) - s.Length - 1) As Byte
+                            Dim got As Integer = 0
+                            Do While got < rest.Length
+                                Dim n As Integer = connection.Socket.GetStream.Read(rest, got, rest.Length - got)
+                                If n = 0 Then Exit Do
+                                got += n
+                            Loop
+                            s &= System.Text.Encoding.ASCII.GetString(rest, 0, got)
+                        End If
 
                         Dim datatosend As String = "{""result"":1,""success"":true}"
                         ' The success reply is sent before SaveAttUltra800 runs.

@@ -354,6 +354,29 @@ Public Class DevicesTests
         Assert.Equal({"000000000001 09:14 4 E1", "000000000001 09:15 4 E1"}, Punches())
     End Sub
 
+    ' An Ultra800 callback whose body comes in two parts, the second after the listener's wait, is saved whole.
+    <Fact> Sub Ultra800CallbackInTwoPartsIsSaved()
+        Device("8", "10.0.0.8", "Ultra800", 0, "U800")
+        Dim port = FreePort()
+        Common.ExecSql("update tblSetup set BioPort = 0, ZKPort = 0, AIPort = 0, Bio1EcoPort = 0, TF01Port = 0, TWIR102Port = 0, Bio2Port = 0, Ultra800Port = @p0", port)
+        Dim body = "{""personId"":""1"",""time"":""1740973500000"",""deviceKey"":""U800"",""base64"":""" & New String("A"c, 4000) & """}"
+        Using f As New XtraRealTimePunches
+            f.Show()
+            Threading.Tasks.Task.Run(Sub()
+                                         Using c As New Net.Sockets.TcpClient("127.0.0.1", port), s = c.GetStream
+                                             Dim head = Text.Encoding.ASCII.GetBytes($"POST /lan/IdentifyCallBack HTTP/1.1{vbCrLf}Content-Length: {body.Length}{vbCrLf}{vbCrLf}{body.Substring(0, 100)}")
+                                             s.Write(head, 0, head.Length) : Threading.Thread.Sleep(1500)
+                                             s.Write(Text.Encoding.ASCII.GetBytes(body.Substring(100)), 0, body.Length - 100)
+                                             s.ReadByte()
+                                         End Using
+                                     End Sub)
+            Dim v = View(f, "GridControl1"), until = Now.AddSeconds(10)
+            While v.GetRowCellValue(v.GetRowHandle(v.DataRowCount), v.Columns(1)) Is Nothing AndAlso Now < until : Application.DoEvents() : End While
+            f.Close()
+        End Using
+        Assert.Equal({"000000000001 09:15 8 E1"}, Punches())
+    End Sub
+
     ' The TrueFace monitor in a fresh session (Master > Employee not opened): a terminal's punch is saved and shown.
     <Fact> Sub TrueFacePunchIsSavedAndShownInAFreshSession()
         Common.EmpNonAdminGrp = New DataTable
