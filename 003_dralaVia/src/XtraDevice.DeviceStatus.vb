@@ -1498,8 +1498,8 @@ Partial Public Class XtraDevice
 
                         Dim nIndex As Integer = 0
                         ' Each page starts at the running total, so nStartNo moves forward by the
-                        ' number of users just returned. The loop ends only when DoFindUserInfo
-                        ' returns False.
+                        ' number of users just returned. The loop ends when DoFindUserInfo
+                        ' returns False or no users.
                         Do
                             stInDoBuff.nStartNo = nIndex
                             If Not NETClient.DoFindUserInfo(m_FindUserID, stInDoBuff, stOutDoBuff, 5000) Then
@@ -1510,6 +1510,8 @@ Partial Public Class XtraDevice
                                 ' The string is converted back to a number for the addition, so 0
                                 ' + "50" gives 50.
                                 countquery = countquery + stOutDoBuff.nRetNum.ToString().Trim
+                            Else
+                                Exit Do
                             End If
                         Loop
                         NETClient.StopFindUserInfo(m_FindUserID)

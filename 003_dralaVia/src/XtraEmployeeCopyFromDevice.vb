@@ -1018,8 +1018,8 @@ Public Class XtraEmployeeCopyFromDevice
                 Next
                 stuDoFindParamOut.pstuInfo = ptr
                 Dim nIndex As Integer = 0
-                ' nStartNo advances by the number of users returned. The loop ends only when
-                ' DoFindUserInfo returns False.
+                ' nStartNo advances by the number of users returned. The loop ends when
+                ' DoFindUserInfo returns False or no users.
                 While True
                     stuDoFindParamIn.nStartNo = nIndex
                     Dim bRet As Boolean = NETClient.DoFindUserInfo(m_FindUserID, stuDoFindParamIn, stuDoFindParamOut, 5000)
@@ -1034,6 +1034,8 @@ Public Class XtraEmployeeCopyFromDevice
                             userInfoList.Add(userInfo)
                             uids.Add(userInfo.szUserID & ";" & userInfo.szName)
                         Next
+                    Else
+                        Exit While
                     End If
                 End While
                 NETClient.StopFindUserInfo(m_FindUserID)

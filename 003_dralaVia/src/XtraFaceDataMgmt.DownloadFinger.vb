@@ -267,7 +267,7 @@ Partial Public Class XtraFaceDataMgmt
                     While True
                         ' nStartNo advances by however many records the last call returned. For
                         ' example, a first call returning 20 makes the next call start at 20. The
-                        ' loop ends only when DoFindUserInfo returns False.
+                        ' loop ends when DoFindUserInfo returns False or no records.
                         stuFindIn.nStartNo = loadCount
                         Dim blRet As Boolean = NETClient.DoFindUserInfo(m_FindUserID, stuFindIn, stuFindOut, m_WaitTime)
                         If blRet Then
@@ -279,6 +279,8 @@ Partial Public Class XtraFaceDataMgmt
                                     Dim userInfo = DirectCast(Marshal.PtrToStructure(IntPtr.Add(stuFindOut.pstuInfo, Marshal.SizeOf(GetType(NET_ACCESS_USER_INFO)) * i2), GetType(NET_ACCESS_USER_INFO)), NET_ACCESS_USER_INFO)
                                     SaveTrueFaceData(userInfo.szUserID, userInfo.szName, mno)
                                 Next
+                            Else
+                                Exit While
                             End If
                         Else
                             Exit While
