@@ -352,8 +352,8 @@ Partial Public Class XtraFringerDataMgmt
 
                 Try
 
-                    ' bfacedownloaded is declared outside the Do loop, so once set it stays True
-                    ' for the rest of the download.
+                    ' bfacedownloaded is set once the record's face photo is fetched and reset
+                    ' for the next record.
                     If bfacedownloaded = False Then
                         Enroll = vEnrollNumber.ToString.Trim
                         Dim paramEnrollNumber As Object = New VariantWrapper(vEnrollNumber)
@@ -388,8 +388,9 @@ tagagain:
 
             End While
 NextStep:
-            ' Resetting here keeps a card number from carrying over to the next record.
+            ' Resetting here keeps a card number and the face flag from carrying over to the next record.
             Cardnumber = 0
+            bfacedownloaded = False
             mTempIndex = mTempIndex + 1
         Loop While vRet
         Me.Cursor = Cursors.Default

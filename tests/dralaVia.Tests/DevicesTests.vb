@@ -161,6 +161,24 @@ Public Class DevicesTests
         Assert.Equal({"5 000000000001 0"}, Rows("select EMachineNumber, EnrollNumber, FingerNumber from fptable"))
     End Sub
 
+    ' Template Management: the photos of two TF-01 users both come down as faces (50), not only the first user's.
+    <Fact> Sub TF01PhotoOfEachUserComesDown()
+        Device("5", "10.0.0.5", "TF-01")
+        Store.With("10.0.0.5", Sub(dev)
+                                   For Each id In {"1", "2"}
+                                       dev.User(id, True).Templates(0) = Convert.ToBase64String(Enumerable.Repeat(CByte(7), 1888).ToArray)
+                                       dev.User(id).Photo = Convert.ToBase64String({1, 2, 3})
+                                   Next
+                               End Sub)
+        Common.loadDevice() : Common.loadLocation()
+        Using f As New XtraFringerDataMgmt
+            f.Show()
+            View(f, "GridControl1").SelectRow(0)
+            Click(f, "btnDownloadFinger")
+        End Using
+        Assert.Equal({"000000000001 0", "000000000001 50", "000000000002 0", "000000000002 50"}, Rows("select EnrollNumber, FingerNumber from fptable order by EnrollNumber, FingerNumber"))
+    End Sub
+
     ' Template Management, TF-01 with user 0 (each employee's card in turn): a twelve-digit card number does not end the run,
     ' so the employee after it still comes down.
     <Fact> Sub TF01DownloadByCardGoesOnPastATwelveDigitCard()
