@@ -266,7 +266,8 @@ Partial Public Class XtraFringerDataMgmt
                     strLastName = bytPrivilege
 
                     ' The photo is fetched only with backup 0, so it is requested at most once per
-                    ' user rather than once per finger.
+                    ' user rather than once per finger. Other records store no photo byte.
+                    strFaceImage = ""
                     If nBackupNumber = 0 Then
                         ReDim mbytPhotoImage(4)
                         vPhotoState = 0
