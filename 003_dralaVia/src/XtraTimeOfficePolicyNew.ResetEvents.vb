@@ -61,7 +61,7 @@ Partial Public Class XtraTimeOfficePolicyNew
 
             Dim sqlinst As String = sql1 & sql2
             ' The UPDATE has no WHERE, so it sets every row; the INSERT runs only when the table
-            ' had no rows.
+            ' had no rows. Access takes one statement at a time, so there the two are sent apart.
             Dim sqlexec As String = sql & " IF @@ROWCOUNT=0 " & sqlinst
 
             ' The SET clause is still unchanged when no box is checked, so nothing is sent to the
@@ -77,8 +77,11 @@ Partial Public Class XtraTimeOfficePolicyNew
                 If con1.State <> ConnectionState.Open Then
                     con1.Open()
                 End If
-                mycom1 = New OleDb.OleDbCommand(sqlexec, con1)
-                mycom1.ExecuteNonQuery()
+                mycom1 = New OleDb.OleDbCommand(sql, con1)
+                If mycom1.ExecuteNonQuery() = 0 Then
+                    mycom1 = New OleDb.OleDbCommand(sqlinst, con1)
+                    mycom1.ExecuteNonQuery()
+                End If
                 If con1.State <> ConnectionState.Closed Then
                     con1.Close()
                 End If
