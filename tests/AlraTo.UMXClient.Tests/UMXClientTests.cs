@@ -83,7 +83,8 @@ public class UMXClientTests : IDisposable
     [Fact]
     public void Face_Delete()
     {
-        _client.AddFace(new Face { FaceUID = "7", SubId = 2, EnrolFaceFeature = new EnrolFaceFeature(new byte[] { 9 }) });
+        _client.AddFace(new Face { FaceUID = "7", SubId = 2, FaceLEDState = 3, EnrolFaceFeature = new EnrolFaceFeature(new byte[] { 9 }) });
+        Assert.Equal(3, _client.GetFace("7", 2).FaceLEDState);
         _client.DeleteFace("7", 2);
         Assert.Empty(_client.GetFaces("7"));
         Assert.Throws<ArgumentException>(() => _client.DeleteFace("7", 2));

@@ -255,10 +255,6 @@ namespace AlraTo.UMXClient.Operations
             return faceData;
         }
 
-        /// <summary>
-        /// FaceLEDState is not copied back, so after a round trip through GetFace and UpdateFace it
-        /// holds the Face default.
-        /// </summary>
         private Face ConvertFaceData(FaceData faceData)
         {
             Face face = new Face();
@@ -272,6 +268,7 @@ namespace AlraTo.UMXClient.Operations
             face.FaceRightEyeX = faceData.FaceRightEyeX;
             face.FaceRoll = (float)faceData.FaceRoll;
             face.FaceScore = (float)faceData.FaceScore;
+            face.FaceLEDState = faceData.FaceLEDState;
             face.EnrolFaceFeature = CreateEnrolFaceFeature(faceData.FaceFeature);
             return face;
         }
