@@ -246,8 +246,8 @@ Public Class XtraRosterUpload
                 If dtmrosterempl.Tables(0).Rows.Count = 0 Then
                     GoTo Skip
                 End If
-                ' A failed register update is swallowed, so reprocessing below still runs for that
-                ' employee and date.
+                ' A failed register update stops the import like any other row error, before
+                ' reprocessing runs for that employee and date.
                 Try
                     Dim updParams As New List(Of String())
                     ' The Access update also zeroes hours, overtime and the leave and holiday
@@ -357,6 +357,7 @@ Public Class XtraRosterUpload
                     End If
                     '----------------------------------------------------------
                 Catch ex As Exception
+                    Throw
                 End Try
 
                 ' Round-the-clock employees are reprocessed from the day before the roster date.

@@ -45,13 +45,16 @@ Public Class ProcessTests
         Assert.Equal(("OFF", "WO"), (Day("E2", #3/1/2025#)("SHIFT").ToString.Trim, Day("E2", #3/1/2025#)("STATUS").ToString.Trim))
     End Sub
 
-    ' A roster sheet: the day takes the new shift and is processed with it; a row with a bad date stops the upload.
+    ' A roster sheet: the day takes the new shift and is processed with it; a row with a bad date, or one the time register
+    ' can't take, stops the upload.
     <Fact> Sub RosterUploadChangesTheDaysShift()
         Seed("insert into tblEmployeeShiftMaster (PAYCODE, CARDNO, ISROUNDTHECLOCKWORK) values ('E1', 'E1', 'N')")
         Call New Common().DutyRoster("E1", "01/Mar/2025", Common.EmpGrpArr(1).g_Wo_Include)
         Assert.StartsWith(" Paycode: E1" & vbNewLine, Upload(New XtraRosterUpload, "RosterUpload.xls", {"E1", #3/3/2025#, "NGT"}, {"E1", "3rd March", "GEN"}))
         Dim r = Day("E1", #3/3/2025#)
         Assert.Equal(("NGT", "Y", #3/3/2025 10:00:00 PM#), (r("SHIFT").ToString.Trim, r("ManualRoster").ToString, CDate(r("SHIFTSTARTTIME"))))
+        Seed("alter table tblTimeRegister drop column ManualRoster")
+        Assert.StartsWith(" Paycode: E1" & vbNewLine, Upload(New XtraRosterUpload, "RosterUpload.xls", {"E1", #3/4/2025#, "GEN"}))
     End Sub
 
     ' A file that is no workbook: the upload shows why and gives the pointer back.
