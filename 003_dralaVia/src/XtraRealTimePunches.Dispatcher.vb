@@ -195,7 +195,7 @@ Partial Public Class XtraRealTimePunches
                                 End If
                                 ' A failure of the MachineRawPunch insert, other than a punch
                                 ' already stored for that minute, closes the connection and skips
-                                ' the parallel copy and the SMS.
+                                ' the parallel copy, the SMS, the display and the reply.
                                 Try
                                     cmd1 = New OleDbCommand(attDT, connA)
                                     AddNamedTextParameters(cmd1, punchValues)
@@ -283,6 +283,7 @@ Partial Public Class XtraRealTimePunches
                                 End If
                             End If
                         Catch ex As Exception
+                            Throw
                         End Try
 
                         Dim d_showData As New invokeDelegate(Sub() showData(userId, OfficePunch))
@@ -294,7 +295,13 @@ Partial Public Class XtraRealTimePunches
 
                     End If
 
+                    ' A punch that can't be read or stored is logged, and the terminal gets an error
+                    ' status instead of the reply that acknowledges it.
                 Catch ex As Exception
+                    Common.LogPost("Device Real Time Log Save Error: " & ex.Message)
+                    context.Response.StatusCode = 500
+                    context.Response.Close()
+                    Exit Sub
                 End Try
             End If
 

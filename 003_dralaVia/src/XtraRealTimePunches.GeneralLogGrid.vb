@@ -274,6 +274,9 @@ Partial Public Class XtraRealTimePunches
                         Common.con.Close()
                     End If
                 End If
+                If saveFailed Then
+                    Return False
+                End If
                 If Common.IsParallel = "Y" Then
                     Dim thdmxPunch As New System.Threading.Thread(Sub() funcProcessMidnightPunchSandwich(aEnrollNumber, adtLog))
                     thdmxPunch.Start()

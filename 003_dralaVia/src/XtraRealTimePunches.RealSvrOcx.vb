@@ -396,11 +396,13 @@ Partial Public Class XtraRealTimePunches
             verify_mode = 3
         End If
         ' Door-open logs always pass in/out mode 1, port 1 and device id "1".
-        funcShowGeneralLogDataToGrid(enroll_id, verify_mode, 1, Convert.ToDateTime(punch_time), True, e.astrClientIP, 1, "1", "", "", "Bio", "")
+        Dim saved As Boolean = funcShowGeneralLogDataToGrid(enroll_id, verify_mode, 1, Convert.ToDateTime(punch_time), True, e.astrClientIP, 1, "1", "", "", "Bio", "")
         Dim _SearchResult1 As String = jObjectSend.ToString()
         ' The reply echoes log_id with result "OK". It is sent only after the punch has gone
-        ' through funcShowGeneralLogDataToGrid.
-        AxRealSvrOcxTcp1.SendRtLogResponseV3(e.astrClientIP, e.anClientPort, _SearchResult1)
+        ' through funcShowGeneralLogDataToGrid, and not when it could not be stored.
+        If saved Then
+            AxRealSvrOcxTcp1.SendRtLogResponseV3(e.astrClientIP, e.anClientPort, _SearchResult1)
+        End If
 
     End Sub
     Private Sub AxRealSvrOcxTcp1_OnReceiveGLogTextAndImage(ByVal sender As System.Object, ByVal e As AxRealSvrOcxTcpLib._DRealSvrOcxTcpEvents_OnReceiveGLogTextAndImageEvent)

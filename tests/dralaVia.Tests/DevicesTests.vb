@@ -482,7 +482,8 @@ Public Class DevicesTests
         End Using
     End Sub
 
-    ' An AI terminal's push that a database without MachineRawPunch.VerifyMode cannot store: no SMS tells of the punch.
+    ' An AI terminal's push that a database without MachineRawPunch.VerifyMode cannot store: the terminal gets an error, not
+    ' the OK, and no SMS tells of the punch.
     <Fact> Sub PushThatIsNotStoredSendsNoSMS()
         Device("4", "10.0.0.4", "AI Series", 0, "AI0042")
         Seed("update TblEmployee set TELEPHONE1 = '9800000001'", "insert into tblSMS (SMSKey, IsAll, AllSMS1) values ('http://127.0.0.1/sms', 'Y', 'Punched at')",
@@ -500,7 +501,31 @@ Public Class DevicesTests
                                                  End Function)
             Dim until = Now.AddSeconds(20)
             While Not post.IsCompleted AndAlso Now < until : Application.DoEvents() : End While
+            Assert.True(post.IsFaulted)
             f.Close()
+        End Using
+        Common.g_SMSApplicable = ""
+        Assert.False(Directory.Exists(Path.Combine(Work, "SMSLog")))
+    End Sub
+
+    ' A Bio terminal's door-open log that a database without MachineRawPunch.Temperature cannot store: no OK goes back, no SMS.
+    <Fact> Sub DoorLogThatIsNotStoredGetsNoOKAndSendsNoSMS()
+        Seed("update TblEmployee set TELEPHONE1 = '9800000001'", "insert into tblSMS (SMSKey, IsAll, AllSMS1) values ('http://127.0.0.1/sms', 'Y', 'Punched at')",
+             "alter table MachineRawPunch drop column Temperature")
+        Common.g_SMSApplicable = ""
+        Dim port = FreePort()
+        Common.ExecSql("update tblSetup set AIPort = 0, ZKPort = 0, Ultra800Port = 0, Bio1EcoPort = 0, TF01Port = 0, TWIR102Port = 0, Bio2Port = 0, BioPort = @p0", port)
+        Using f As New XtraRealTimePunches
+            f.Show()
+            Dim c As New Net.Sockets.TcpClient("127.0.0.1", port) With {.ReceiveTimeout = 5000}
+            Dim r As New StreamReader(c.GetStream()), w As New StreamWriter(c.GetStream()) With {.AutoFlush = True}
+            w.WriteLine("{""kind"":""door"",""astrLogText"":""{\""log_id\"":\""5\"",\""user_id\"":\""1\"",\""fk_device_id\"":\""1\"",\""verify_mode\"":\""FP\"",\""io_mode\"":\""1\"",\""io_time\"":\""20250303091500\""}""}")
+            Dim reply = Threading.Tasks.Task.Run(Function()
+                                                      Try : Return r.ReadLine() : Catch ex As IOException : Return Nothing : End Try
+                                                  End Function)
+            While Not reply.IsCompleted : Application.DoEvents() : End While
+            Assert.Null(reply.Result)
+            c.Close() : f.Close()
         End Using
         Common.g_SMSApplicable = ""
         Assert.False(Directory.Exists(Path.Combine(Work, "SMSLog")))
